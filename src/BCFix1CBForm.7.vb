@@ -1,0 +1,183 @@
+Partial Public Class BCFix1CBForm
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents TextBox13 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox14 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox15 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox16 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox31 As System.Windows.Forms.TextBox
+    Friend WithEvents GroupBox4 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
+
+    Private Sub Button7_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button7.Click
+        Dialog32.TextBox15.Text = TextBox68.Text
+        Dialog32.TextBox16.Text = V1TextBox.Text
+        Dialog32.Text = Me.Text
+        Dialog32.ShowDialog()
+        If Dialog32.DialogResult = Windows.Forms.DialogResult.OK Then
+            Dim BC As String = Nothing
+            ' Index 1 enables only GroupBox2 and index 3 enables both; any other index leaves both
+            ' boxes as they were.
+            If ComboBox4.SelectedIndex = 1 Then
+                BC = "1"
+            End If
+            If ComboBox4.SelectedIndex = 3 Then
+                BC = "3"
+            End If
+            If BC = "1" Then
+                GroupBox2.Enabled = True
+                GroupBox4.Enabled = False
+            End If
+            If BC = "3" Then
+                GroupBox2.Enabled = True
+                GroupBox4.Enabled = True
+            End If
+        End If
+    End Sub
+
+    Private Sub Button11_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button11.Click
+        Dim PN = Me.Text
+        Dim myQuery4 As String = "Select * from Template Where Project_Name = ?"
+
+        Dim myCommand As New OleDb.OleDbCommand(myQuery4, myConn)
+        myCommand.Parameters.AddWithValue("?", PN)
+        myConn.Open()
+        Dim myReader As OleDb.OleDbDataReader = myCommand.ExecuteReader
+        ' Any read error leaves V1TextBox as it was, and Finally still closes the reader and the
+        ' shared connection.
+        Try
+            ' If several rows share the project name, the last row's V1 wins.
+            While myReader.Read
+                V1TextBox.Text = myReader.Item("V1")
+            End While
+
+        Catch ex As Exception
+
+        Finally
+            myReader.Close()
+            myConn.Close()
+        End Try
+        ' An empty V1 means no cross-section type is stored for this project yet, so the user
+        ' picks one through Dialog37; cancelling either prompt leaves without saving anything.
+        If V1TextBox.Text = "" Then
+            Dialog37.Text = Me.Text
+            Dialog37.ShowDialog()
+            If Dialog37.DialogResult = Windows.Forms.DialogResult.OK Then
+                If Dialog37.RadioButton1.Checked Then
+                    Dim i As MsgBoxResult = MsgBox("                            Click  'OK'  to  select  Circular  Cross  Section .                               ", MsgBoxStyle.OkCancel)
+                    If i = MsgBoxResult.Ok Then
+                        V1TextBox.Text = "Circular Section with Steel Rebars"
+                        showDialog31()
+
+                    Else
+                        Exit Sub
+                    End If
+                End If
+                If Dialog37.RadioButton2.Checked Then
+                    Dim i As MsgBoxResult = MsgBox("                            Click  'OK'  to  select  Rectangular  Cross  Section .                               ", MsgBoxStyle.OkCancel)
+                    If i = MsgBoxResult.Ok Then
+                        V1TextBox.Text = "Rectangular Concrete Section"
+                        showDialog36()
+                    Else
+                        Exit Sub
+                    End If
+
+                End If
+            End If
+        Else
+
+            ' These must match the exact strings written above and saved to V1; any other stored
+            ' text opens no dialog.
+            If (V1TextBox.Text = "Circular Section with Steel Rebars") Then
+                showDialog31()
+            ElseIf (V1TextBox.Text = "Rectangular Concrete Section") Then
+                showDialog36()
+            End If
+        End If
+    End Sub
+
+    Private Sub showDialog31()
+        ' The chosen section type is written to the database before the dead loads are totalled
+        ' and the dialog opens.
+        saveV1()
+        Dim MyDeadLoad4 As Double
+        ' Val reads leading digits and gives 0 for empty or non-numeric text, so blank boxes add
+        ' nothing.
+        Dim MyDeadLoad6 As Double = CDbl(Val(TextBox69.Text) + Val(TextBox78.Text) + Val(TextBox79.Text))
+        ' Each thickness or count is multiplied by its unit load, e.g. 2 × 3 + 1 × 4 = 10.
+        Dim MyDeadLoad7 As Double = CDbl(Val(TextBox5.Text) * Val(TextBox73.Text) + Val(TextBox6.Text) * Val(TextBox74.Text))
+        Dim iRow As Integer
+        ' Adds the third column of every grid row to the total.
+        For iRow = 0 To DeadLoadDataGridView.RowCount - 1
+            MyDeadLoad4 += DeadLoadDataGridView.Rows(iRow).Cells(2).Value
+        Next
+        ' Sum of the three parts, e.g. 5 + 10 + 7 = 22.
+        Dialog31.TextBox16.Text = MyDeadLoad6 + MyDeadLoad7 + MyDeadLoad4
+        Dialog31.LTextBox.Text = TextBox1.Text
+        Dialog31.TextBox13.Text = "1"
+        Dialog31.TextBox14.Text = TextBox68.Text
+        Dialog31.Text = Me.Text
+        Dialog31.ShowDialog()
+    End Sub
+    Private Sub saveV1()
+
+        Dim myDealer As String = Me.Text
+
+        ' OLE DB parameters bind by position, so the V1 value must be added before the project
+        ' name.
+        Dim myQuery As String = "UPDATE Template SET V1 = ? Where Project_Name = ?"
+        Dim myCommand As New OleDb.OleDbCommand(myQuery, myConn)
+        myCommand.CommandType = CommandType.Text
+        myCommand.Parameters.AddWithValue("?", V1TextBox.Text)
+        myCommand.Parameters.AddWithValue("?", myDealer)
+        myConn.Open()
+        myCommand.ExecuteNonQuery()
+
+        myConn.Close()
+    End Sub
+    Private Sub showDialog36()
+        saveV1()
+        Dim MyDeadLoad4 As Double
+        Dim MyDeadLoad6 As Double = CDbl(Val(TextBox69.Text) + Val(TextBox78.Text) + Val(TextBox79.Text))
+        Dim MyDeadLoad7 As Double = CDbl(Val(TextBox5.Text) * Val(TextBox73.Text) + Val(TextBox6.Text) * Val(TextBox74.Text))
+        Dim iRow As Integer
+        For iRow = 0 To DeadLoadDataGridView.RowCount - 1
+            MyDeadLoad4 += DeadLoadDataGridView.Rows(iRow).Cells(2).Value
+        Next
+        Dialog36.TextBox16.Text = MyDeadLoad6 + MyDeadLoad7 + MyDeadLoad4
+        Dialog36.LTextBox.Text = TextBox1.Text
+        Dialog36.TextBox13.Text = "1"
+        Dialog36.TextBox14.Text = TextBox68.Text
+        Dialog36.Text = Me.Text
+        Dialog36.ShowDialog()
+    End Sub
+
+    Private Sub Button13_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button13.Click
+        Dialog34.TextBox15.Text = TextBox68.Text
+        Dialog34.TextBox16.Text = V1TextBox.Text
+        Dialog34.TextBox31.Text = TextBox42.Text
+        Dialog34.Text = Me.Text
+        Dialog34.ShowDialog()
+        If Dialog34.DialogResult = Windows.Forms.DialogResult.OK Then
+            Dim BC As String = Nothing
+            ' Index 2 enables only GroupBox4 and index 3 enables both; any other index leaves both
+            ' boxes as they were.
+            If ComboBox4.SelectedIndex = 2 Then
+                BC = "2"
+            End If
+            If ComboBox4.SelectedIndex = 3 Then
+                BC = "3"
+            End If
+            If BC = "2" Then
+                GroupBox2.Enabled = False
+                GroupBox4.Enabled = True
+            End If
+            If BC = "3" Then
+                GroupBox2.Enabled = True
+                GroupBox4.Enabled = True
+            End If
+        End If
+
+    End Sub
+
+End Class

@@ -1,0 +1,320 @@
+Imports System.Data.OleDb
+
+Partial Public Class BCFix2CBForm
+    Inherits System.Windows.Forms.Form
+
+    Dim pn As String
+    ''' <summary>
+    ''' One connection is shared by all instances of this form; each command opens it and closes it
+    ''' around a single call.
+    ''' </summary>
+    Shared myConn As OleDbConnection
+
+    Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox2 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox5 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox6 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox7 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox10 As System.Windows.Forms.TextBox
+    Friend WithEvents TabControl1 As System.Windows.Forms.TabControl
+    Friend WithEvents TabPage1 As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage3 As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage4 As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage2 As System.Windows.Forms.TabPage
+    Friend WithEvents V1TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents GroupBox4 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
+    Friend WithEvents TextBox75 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox74 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox73 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox79 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox78 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox69 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox70 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox37 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox38 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox40 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox41 As System.Windows.Forms.TextBox
+    Friend WithEvents InelasticDataGridView As System.Windows.Forms.DataGridView
+
+#Region "Form Load & Exit"
+
+    '**********************************************************************************************
+    Private Sub BCFix2CBForm_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' The form caption is the project name, and it picks the rows both loaded and saved, so it
+        ' must be set before the form loads.
+        pn = Me.Text
+
+
+        Me.DeadLoadTableAdapter.FillByProjectName(Me.AccessDatabase1DataSet.DeadLoad, pn)
+        Me.InelasticTableAdapter.FillByProjectName(Me.AccessDatabase1DataSet.Inelastic, pn)
+        TemplateTableAdapter.FillByProjectName(Me.AccessDatabase1DataSet.Template, pn)
+
+        ' This needs at least one Template row for the project, or Rows(0) throws. The cell
+        ' numbers are fixed column positions in the grid, so reordering Template columns breaks
+        ' this mapping.
+        TextBox11.Text = TemplateDataGridView.Rows(0).Cells(36).Value.ToString
+        ComboBox5.Text = TemplateDataGridView.Rows(0).Cells(37).Value.ToString
+        ComboBox6.Text = TemplateDataGridView.Rows(0).Cells(38).Value.ToString
+        TextBox78.Text = TemplateDataGridView.Rows(0).Cells(21).Value.ToString
+        TextBox69.Text = TemplateDataGridView.Rows(0).Cells(22).Value.ToString
+        TextBox70.Text = TemplateDataGridView.Rows(0).Cells(23).Value.ToString
+        TextBox79.Text = TemplateDataGridView.Rows(0).Cells(28).Value.ToString
+        TextBox73.Text = TemplateDataGridView.Rows(0).Cells(29).Value.ToString
+        TextBox74.Text = TemplateDataGridView.Rows(0).Cells(30).Value.ToString
+        TextBox75.Text = TemplateDataGridView.Rows(0).Cells(31).Value.ToString
+        TextBox37.Text = TemplateDataGridView.Rows(0).Cells(39).Value.ToString
+        TextBox38.Text = TemplateDataGridView.Rows(0).Cells(40).Value.ToString
+        TextBox40.Text = TemplateDataGridView.Rows(0).Cells(42).Value.ToString
+        TextBox41.Text = TemplateDataGridView.Rows(0).Cells(43).Value.ToString
+
+        ' ComboBox4 picks the groups: empty text or 0 disables both, 1 enables GroupBox2 only, 2
+        ' enables GroupBox4 only, 3 enables both.
+        If ComboBox4.Text = "" Then
+            GroupBox2.Enabled = False
+            GroupBox4.Enabled = False
+        End If
+        If ComboBox4.SelectedIndex = 0 Then
+            GroupBox2.Enabled = False
+            GroupBox4.Enabled = False
+        End If
+        If ComboBox4.SelectedIndex = 1 Then
+            GroupBox2.Enabled = True
+            GroupBox4.Enabled = False
+        End If
+        If ComboBox4.SelectedIndex = 2 Then
+            GroupBox2.Enabled = False
+            GroupBox4.Enabled = True
+        End If
+        If ComboBox4.SelectedIndex = 3 Then
+            GroupBox2.Enabled = True
+            GroupBox4.Enabled = True
+        End If
+        ' Inelastic rows are shown for reading only.
+        Dim column As DataGridViewBand
+        For Each column In InelasticDataGridView.Columns
+            column.ReadOnly = True
+        Next
+        ' The template grid only feeds the text boxes above, so it stays hidden.
+        TemplateDataGridView.Visible = False
+        V1TextBox.Visible = False
+
+    End Sub
+    ''' <summary>
+    ''' Closing the form is the only point where data is saved.
+    ''' </summary>
+    Private Sub BCFix2CBForm_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        saveAll()
+    End Sub
+    Private Sub saveAll()
+        ' If any step throws, the rest are skipped and the error is swallowed. A failed template
+        ' update therefore also skips the dead-load save.
+        Try
+            templateUpdate()
+            InelasticUpdate2()
+
+            pn = Me.Text
+
+            Dim x As Integer
+            Dim delete As Integer
+            ' The last grid row is left out because the loop treats it as the blank new-entry row.
+            ' For example, 4 grid rows give delete = 3, so rows 0 to 2 are tagged and saved.
+            delete = DeadLoadDataGridView.RowCount - 1
+            If delete > 0 Then
+                For x = 0 To delete - 1
+                    ' Column 1 holds the project name, so stamping it makes new rows belong to
+                    ' this project and come back from FillByProjectName.
+                    DeadLoadDataGridView.Rows(x).Cells(1).Value = pn
+                Next
+                ' Validate and EndEdit push the cell still being edited into the DataSet; without
+                ' them the last typed value is not saved.
+                Me.Validate()
+                DeadLoadBindingSource.EndEdit()
+                DeadLoadTableAdapter.Update(Me.AccessDatabase1DataSet.DeadLoad)
+                DeadLoadTableAdapter.FillByProjectName(Me.AccessDatabase1DataSet.DeadLoad, pn)
+            End If
+            ' When only the entry row is left, the user has cleared the grid, so every DeadLoad
+            ' row for this project is deleted directly. A grid with no rows at all (delete = -1)
+            ' changes nothing.
+            If delete = 0 Then
+                Dim sqlCmd1 As String
+                sqlCmd1 = "Delete * from DeadLoad Where Project_Name = ?"
+                Dim cmd1 As New OleDb.OleDbCommand(sqlCmd1, myConn)
+                cmd1.Parameters.AddWithValue("@Project_Name", pn)
+                myConn.Open()
+                cmd1.ExecuteNonQuery()
+                myConn.Close()
+            End If
+        Catch ex As Exception
+            myConn.Close()
+        End Try
+
+    End Sub
+    ''' <summary>
+    ''' This overwrites every field of the project's Template row; if no row matches, the update
+    ''' affects nothing.
+    ''' </summary>
+    Private Sub templateUpdate()
+        pn = Me.Text
+        Dim model, title, L1, L2, L3, L4, S1, S2, S3, S4, S5, D, N, I, Xc, CS, C1, C2, C3, C4, CE, W1, W2, W3, W4, W5, E, G, Izz, Iyy, A, V1 As String
+
+        model = ModelRichTextBox.Text
+        title = TitleRichTextBox.Text
+
+        L1 = TextBox1.Text
+        L2 = TextBox2.Text
+        ' L3, L4, S4, S5, C3, C4, W4 and W5 are always written as empty strings, so every save
+        ' clears those columns for the project.
+        L3 = ""
+        L4 = ""
+
+        S1 = TextBox5.Text
+        S2 = TextBox6.Text
+        S3 = TextBox7.Text
+        S4 = ""
+        S5 = ""
+
+        D = TextBox10.Text
+        Xc = TextBox11.Text
+        N = ComboBox5.Text
+        I = ComboBox6.Text
+        CS = TextBox78.Text
+        C1 = TextBox69.Text
+        C2 = TextBox70.Text
+        C3 = ""
+        C4 = ""
+        CE = TextBox79.Text
+        W1 = TextBox73.Text
+        W2 = TextBox74.Text
+        W3 = TextBox75.Text
+        W4 = ""
+        W5 = ""
+        E = TextBox37.Text
+        G = TextBox38.Text
+        Izz = TextBox40.Text
+        Iyy = TextBox40.Text
+        A = TextBox41.Text
+        V1 = V1TextBox.Text
+
+        Dim updateStr As String = "UPDATE Template SET " _
+ & "Model = ?, " _
+ & "Title = ?, " _
+ & "L1 = ?, " _
+ & "L2 = ?, " _
+ & "L3 = ?, " _
+ & "L4 = ?, " _
+ & "S1 = ?, " _
+ & "S2 = ?, " _
+ & "S3 = ?, " _
+ & "S4 = ?, " _
+ & "S5 = ?, " _
+ & "D = ?, " _
+ & "Xc = ?, " _
+ & "N = ?, " _
+ & "I = ?, " _
+ & "CS = ?, " _
+ & "C1 = ?, " _
+ & "C2 = ?, " _
+ & "C3 = ?, " _
+ & "C4 = ?, " _
+ & "CE = ?, " _
+ & "W1 = ?, " _
+ & "W2 = ?, " _
+ & "W3 = ?, " _
+ & "W4 = ?, " _
+ & "W5 = ?, " _
+ & "E = ?, " _
+ & "G = ?, " _
+ & "Izz = ?, " _
+ & "Iyy = ?, " _
+ & "A = ?, " _
+ & "V1 = ? " _
+ & "Where Project_Name = ?"
+
+        ' OleDb binds "?" markers by position, not by name, so the AddWithValue calls must stay in
+        ' the same order as the columns in the SET list.
+        Dim cmd As OleDbCommand = New OleDbCommand(updateStr, myConn)
+        cmd.CommandType = CommandType.Text
+        cmd.Parameters.AddWithValue("@Model", model)
+        cmd.Parameters.AddWithValue("@Title", title)
+        cmd.Parameters.AddWithValue("@L1", L1)
+        cmd.Parameters.AddWithValue("@L2", L2)
+        cmd.Parameters.AddWithValue("@L3", L3)
+        cmd.Parameters.AddWithValue("@L4", L4)
+        cmd.Parameters.AddWithValue("@S1", S1)
+        cmd.Parameters.AddWithValue("@S2", S2)
+        cmd.Parameters.AddWithValue("@S3", S3)
+        cmd.Parameters.AddWithValue("@S4", S4)
+        cmd.Parameters.AddWithValue("@S5", S5)
+        cmd.Parameters.AddWithValue("@D", D)
+        cmd.Parameters.AddWithValue("@Xc", Xc)
+        cmd.Parameters.AddWithValue("@N", N)
+        cmd.Parameters.AddWithValue("@I", I)
+        cmd.Parameters.AddWithValue("@CS", CS)
+        cmd.Parameters.AddWithValue("@C1", C1)
+        cmd.Parameters.AddWithValue("@C2", C2)
+        cmd.Parameters.AddWithValue("@C3", C3)
+        cmd.Parameters.AddWithValue("@C4", C4)
+        cmd.Parameters.AddWithValue("@CE", CE)
+        cmd.Parameters.AddWithValue("@W1", W1)
+        cmd.Parameters.AddWithValue("@W2", W2)
+        cmd.Parameters.AddWithValue("@W3", W3)
+        cmd.Parameters.AddWithValue("@W4", W4)
+        cmd.Parameters.AddWithValue("@W5", W5)
+        cmd.Parameters.AddWithValue("@E", E)
+        cmd.Parameters.AddWithValue("@G", G)
+        cmd.Parameters.AddWithValue("@Izz", Izz)
+        cmd.Parameters.AddWithValue("@Iyy", Iyy)
+        cmd.Parameters.AddWithValue("@A", A)
+        cmd.Parameters.AddWithValue("@V1", V1)
+        cmd.Parameters.AddWithValue("@Project_Name", pn)
+        myConn.Open()
+        cmd.ExecuteNonQuery()
+        myConn.Close()
+    End Sub
+#End Region
+
+#Region "TabControl"
+    '******************************************************************************************************
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        TabControl1.SelectTab(TabPage2)
+    End Sub
+
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+        TabControl1.SelectTab(TabPage1)
+    End Sub
+
+    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
+        TabControl1.SelectTab(TabPage3)
+        ' Focus moves to the first input on the newly shown tab.
+        TextBox37.Select()
+    End Sub
+
+    Private Sub Button9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button9.Click
+        TabControl1.SelectTab(TabPage2)
+    End Sub
+
+    Private Sub Button10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button10.Click
+        TabControl1.SelectTab(TabPage4)
+        TextBox42.Select()
+    End Sub
+
+    Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button8.Click
+        TabControl1.SelectTab(TabPage3)
+    End Sub
+
+#End Region
+
+#Region "DeadLoad"
+
+    ''' <summary>
+    ''' Reloads inelastic rows for the current project name.
+    ''' </summary>
+    Private Sub InelasticFill()
+        Me.InelasticTableAdapter.FillByProjectName(Me.AccessDatabase1DataSet.Inelastic, pn)
+    End Sub
+
+
+#End Region
+
+End Class

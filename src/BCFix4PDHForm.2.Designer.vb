@@ -1,0 +1,1112 @@
+Partial Class BCFix4PDHForm
+    Inherits System.Windows.Forms.Form
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponentPart2()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(BCFix4PDHForm))
+        '
+        'DataGridViewTextBoxColumn145
+        '
+        Me.DataGridViewTextBoxColumn145.HeaderText = "CS"
+        Me.DataGridViewTextBoxColumn145.Name = "DataGridViewTextBoxColumn145"
+        '
+        'DataGridViewTextBoxColumn146
+        '
+        Me.DataGridViewTextBoxColumn146.DataPropertyName = "C1"
+        Me.DataGridViewTextBoxColumn146.HeaderText = "C1"
+        Me.DataGridViewTextBoxColumn146.Name = "DataGridViewTextBoxColumn146"
+        '
+        'DataGridViewTextBoxColumn147
+        '
+        Me.DataGridViewTextBoxColumn147.DataPropertyName = "C2"
+        Me.DataGridViewTextBoxColumn147.HeaderText = "C2"
+        Me.DataGridViewTextBoxColumn147.Name = "DataGridViewTextBoxColumn147"
+        '
+        'DataGridViewTextBoxColumn148
+        '
+        Me.DataGridViewTextBoxColumn148.DataPropertyName = "C3"
+        Me.DataGridViewTextBoxColumn148.HeaderText = "C3"
+        Me.DataGridViewTextBoxColumn148.Name = "DataGridViewTextBoxColumn148"
+        '
+        'DataGridViewTextBoxColumn149
+        '
+        Me.DataGridViewTextBoxColumn149.DataPropertyName = "C4"
+        Me.DataGridViewTextBoxColumn149.HeaderText = "C4"
+        Me.DataGridViewTextBoxColumn149.Name = "DataGridViewTextBoxColumn149"
+        '
+        'DataGridViewTextBoxColumn150
+        '
+        Me.DataGridViewTextBoxColumn150.DataPropertyName = "C5"
+        Me.DataGridViewTextBoxColumn150.HeaderText = "C5"
+        Me.DataGridViewTextBoxColumn150.Name = "DataGridViewTextBoxColumn150"
+        '
+        'DataGridViewTextBoxColumn151
+        '
+        Me.DataGridViewTextBoxColumn151.DataPropertyName = "C6"
+        Me.DataGridViewTextBoxColumn151.HeaderText = "C6"
+        Me.DataGridViewTextBoxColumn151.Name = "DataGridViewTextBoxColumn151"
+        '
+        'DataGridViewTextBoxColumn152
+        '
+        Me.DataGridViewTextBoxColumn152.DataPropertyName = "CE"
+        Me.DataGridViewTextBoxColumn152.HeaderText = "CE"
+        Me.DataGridViewTextBoxColumn152.Name = "DataGridViewTextBoxColumn152"
+        '
+        'DataGridViewTextBoxColumn153
+        '
+        Me.DataGridViewTextBoxColumn153.DataPropertyName = "W1"
+        Me.DataGridViewTextBoxColumn153.HeaderText = "W1"
+        Me.DataGridViewTextBoxColumn153.Name = "DataGridViewTextBoxColumn153"
+        '
+        'DataGridViewTextBoxColumn154
+        '
+        Me.DataGridViewTextBoxColumn154.DataPropertyName = "W2"
+        Me.DataGridViewTextBoxColumn154.HeaderText = "W2"
+        Me.DataGridViewTextBoxColumn154.Name = "DataGridViewTextBoxColumn154"
+        '
+        'DataGridViewTextBoxColumn155
+        '
+        Me.DataGridViewTextBoxColumn155.DataPropertyName = "W3"
+        Me.DataGridViewTextBoxColumn155.HeaderText = "W3"
+        Me.DataGridViewTextBoxColumn155.Name = "DataGridViewTextBoxColumn155"
+        '
+        'DataGridViewTextBoxColumn156
+        '
+        Me.DataGridViewTextBoxColumn156.DataPropertyName = "W4"
+        Me.DataGridViewTextBoxColumn156.HeaderText = "W4"
+        Me.DataGridViewTextBoxColumn156.Name = "DataGridViewTextBoxColumn156"
+        '
+        'DataGridViewTextBoxColumn157
+        '
+        Me.DataGridViewTextBoxColumn157.DataPropertyName = "W5"
+        Me.DataGridViewTextBoxColumn157.HeaderText = "W5"
+        Me.DataGridViewTextBoxColumn157.Name = "DataGridViewTextBoxColumn157"
+        '
+        'DataGridViewTextBoxColumn158
+        '
+        Me.DataGridViewTextBoxColumn158.DataPropertyName = "W6"
+        Me.DataGridViewTextBoxColumn158.HeaderText = "W6"
+        Me.DataGridViewTextBoxColumn158.Name = "DataGridViewTextBoxColumn158"
+        '
+        'DataGridViewTextBoxColumn159
+        '
+        Me.DataGridViewTextBoxColumn159.DataPropertyName = "W7"
+        Me.DataGridViewTextBoxColumn159.HeaderText = "W7"
+        Me.DataGridViewTextBoxColumn159.Name = "DataGridViewTextBoxColumn159"
+        '
+        'DataGridViewTextBoxColumn160
+        '
+        Me.DataGridViewTextBoxColumn160.DataPropertyName = "Xc"
+        Me.DataGridViewTextBoxColumn160.HeaderText = "Xc"
+        Me.DataGridViewTextBoxColumn160.Name = "DataGridViewTextBoxColumn160"
+        '
+        'DataGridViewTextBoxColumn161
+        '
+        Me.DataGridViewTextBoxColumn161.DataPropertyName = "N"
+        Me.DataGridViewTextBoxColumn161.HeaderText = "N"
+        Me.DataGridViewTextBoxColumn161.Name = "DataGridViewTextBoxColumn161"
+        '
+        'DataGridViewTextBoxColumn162
+        '
+        Me.DataGridViewTextBoxColumn162.DataPropertyName = "I"
+        Me.DataGridViewTextBoxColumn162.HeaderText = "I"
+        Me.DataGridViewTextBoxColumn162.Name = "DataGridViewTextBoxColumn162"
+        '
+        'DataGridViewTextBoxColumn163
+        '
+        Me.DataGridViewTextBoxColumn163.DataPropertyName = "E"
+        Me.DataGridViewTextBoxColumn163.HeaderText = "E"
+        Me.DataGridViewTextBoxColumn163.Name = "DataGridViewTextBoxColumn163"
+        '
+        'DataGridViewTextBoxColumn164
+        '
+        Me.DataGridViewTextBoxColumn164.DataPropertyName = "G"
+        Me.DataGridViewTextBoxColumn164.HeaderText = "G"
+        Me.DataGridViewTextBoxColumn164.Name = "DataGridViewTextBoxColumn164"
+        '
+        'DataGridViewTextBoxColumn165
+        '
+        Me.DataGridViewTextBoxColumn165.DataPropertyName = "Izz"
+        Me.DataGridViewTextBoxColumn165.HeaderText = "Izz"
+        Me.DataGridViewTextBoxColumn165.Name = "DataGridViewTextBoxColumn165"
+        '
+        'DataGridViewTextBoxColumn166
+        '
+        Me.DataGridViewTextBoxColumn166.DataPropertyName = "Iyy"
+        Me.DataGridViewTextBoxColumn166.HeaderText = "Iyy"
+        Me.DataGridViewTextBoxColumn166.Name = "DataGridViewTextBoxColumn166"
+        '
+        'DataGridViewTextBoxColumn167
+        '
+        Me.DataGridViewTextBoxColumn167.DataPropertyName = "A"
+        Me.DataGridViewTextBoxColumn167.HeaderText = "A"
+        Me.DataGridViewTextBoxColumn167.Name = "DataGridViewTextBoxColumn167"
+        '
+        'DataGridViewTextBoxColumn168
+        '
+        Me.DataGridViewTextBoxColumn168.DataPropertyName = "V1"
+        Me.DataGridViewTextBoxColumn168.HeaderText = "V1"
+        Me.DataGridViewTextBoxColumn168.Name = "DataGridViewTextBoxColumn168"
+        '
+        'DataGridViewTextBoxColumn169
+        '
+        Me.DataGridViewTextBoxColumn169.DataPropertyName = "V2"
+        Me.DataGridViewTextBoxColumn169.HeaderText = "V2"
+        Me.DataGridViewTextBoxColumn169.Name = "DataGridViewTextBoxColumn169"
+        '
+        'DataGridViewTextBoxColumn170
+        '
+        Me.DataGridViewTextBoxColumn170.DataPropertyName = "V3"
+        Me.DataGridViewTextBoxColumn170.HeaderText = "V3"
+        Me.DataGridViewTextBoxColumn170.Name = "DataGridViewTextBoxColumn170"
+        '
+        'DataGridViewTextBoxColumn171
+        '
+        Me.DataGridViewTextBoxColumn171.DataPropertyName = "V4"
+        Me.DataGridViewTextBoxColumn171.HeaderText = "V4"
+        Me.DataGridViewTextBoxColumn171.Name = "DataGridViewTextBoxColumn171"
+        '
+        'DataGridViewTextBoxColumn172
+        '
+        Me.DataGridViewTextBoxColumn172.DataPropertyName = "V5"
+        Me.DataGridViewTextBoxColumn172.HeaderText = "V5"
+        Me.DataGridViewTextBoxColumn172.Name = "DataGridViewTextBoxColumn172"
+        '
+        'DataGridViewTextBoxColumn173
+        '
+        Me.DataGridViewTextBoxColumn173.DataPropertyName = "V6"
+        Me.DataGridViewTextBoxColumn173.HeaderText = "V6"
+        Me.DataGridViewTextBoxColumn173.Name = "DataGridViewTextBoxColumn173"
+        '
+        'DataGridViewTextBoxColumn174
+        '
+        Me.DataGridViewTextBoxColumn174.DataPropertyName = "V7"
+        Me.DataGridViewTextBoxColumn174.HeaderText = "V7"
+        Me.DataGridViewTextBoxColumn174.Name = "DataGridViewTextBoxColumn174"
+        '
+        'DataGridViewTextBoxColumn175
+        '
+        Me.DataGridViewTextBoxColumn175.DataPropertyName = "V8"
+        Me.DataGridViewTextBoxColumn175.HeaderText = "V8"
+        Me.DataGridViewTextBoxColumn175.Name = "DataGridViewTextBoxColumn175"
+        '
+        'DataGridViewTextBoxColumn176
+        '
+        Me.DataGridViewTextBoxColumn176.DataPropertyName = "V9"
+        Me.DataGridViewTextBoxColumn176.HeaderText = "V9"
+        Me.DataGridViewTextBoxColumn176.Name = "DataGridViewTextBoxColumn176"
+        '
+        'DataGridViewTextBoxColumn177
+        '
+        Me.DataGridViewTextBoxColumn177.DataPropertyName = "V10"
+        Me.DataGridViewTextBoxColumn177.HeaderText = "V10"
+        Me.DataGridViewTextBoxColumn177.Name = "DataGridViewTextBoxColumn177"
+        '
+        'Label12
+        '
+        Me.Label12.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label12.Location = New System.Drawing.Point(605, 560)
+        Me.Label12.Name = "Label12"
+        Me.Label12.Size = New System.Drawing.Size(32, 20)
+        Me.Label12.TabIndex = 28
+        Me.Label12.Text = "D :"
+        Me.Label12.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'GroupBox9
+        '
+        Me.GroupBox9.Controls.Add(Me.Label128)
+        Me.GroupBox9.Controls.Add(Me.Label76)
+        Me.GroupBox9.Controls.Add(Me.ModelRichTextBox)
+        Me.GroupBox9.Controls.Add(Me.TitleRichTextBox)
+        Me.GroupBox9.Controls.Add(Me.Label77)
+        Me.GroupBox9.Controls.Add(Me.Label78)
+        Me.GroupBox9.Font = New System.Drawing.Font("Times New Roman", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.GroupBox9.Location = New System.Drawing.Point(35, 21)
+        Me.GroupBox9.Name = "GroupBox9"
+        Me.GroupBox9.Size = New System.Drawing.Size(602, 262)
+        Me.GroupBox9.TabIndex = 0
+        Me.GroupBox9.TabStop = False
+        Me.GroupBox9.Text = "Define the structural model to be analyzed :"
+        '
+        'Label128
+        '
+        Me.Label128.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label128.Location = New System.Drawing.Point(225, 148)
+        Me.Label128.Name = "Label128"
+        Me.Label128.Size = New System.Drawing.Size(339, 20)
+        Me.Label128.TabIndex = 9
+        Me.Label128.Text = "(  Example : Project No. : 123456,  I - 40 Bridge over...Road. )" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10)
+        '
+        'Label76
+        '
+        Me.Label76.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label76.Location = New System.Drawing.Point(225, 40)
+        Me.Label76.Name = "Label76"
+        Me.Label76.Size = New System.Drawing.Size(374, 16)
+        Me.Label76.TabIndex = 8
+        Me.Label76.Text = "(  Example :  Four-Column Bent with AASHTO Girders. )"
+        '
+        'ModelRichTextBox
+        '
+        Me.ModelRichTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TemplateBindingSource, "Model", True))
+        Me.ModelRichTextBox.Font = New System.Drawing.Font("Courier New", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.ModelRichTextBox.Location = New System.Drawing.Point(29, 60)
+        Me.ModelRichTextBox.MaxLength = 80
+        Me.ModelRichTextBox.Name = "ModelRichTextBox"
+        Me.ModelRichTextBox.ScrollBars = System.Windows.Forms.RichTextBoxScrollBars.None
+        Me.ModelRichTextBox.Size = New System.Drawing.Size(535, 59)
+        Me.ModelRichTextBox.TabIndex = 0
+        Me.ModelRichTextBox.Text = ""
+        '
+        'TitleRichTextBox
+        '
+        Me.TitleRichTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TemplateBindingSource, "Title", True))
+        Me.TitleRichTextBox.Font = New System.Drawing.Font("Courier New", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.TitleRichTextBox.Location = New System.Drawing.Point(29, 171)
+        Me.TitleRichTextBox.MaxLength = 80
+        Me.TitleRichTextBox.Name = "TitleRichTextBox"
+        Me.TitleRichTextBox.ScrollBars = System.Windows.Forms.RichTextBoxScrollBars.None
+        Me.TitleRichTextBox.Size = New System.Drawing.Size(535, 59)
+        Me.TitleRichTextBox.TabIndex = 0
+        Me.TitleRichTextBox.Text = ""
+        '
+        'Label77
+        '
+        Me.Label77.Font = New System.Drawing.Font("Times New Roman", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label77.Location = New System.Drawing.Point(26, 37)
+        Me.Label77.Name = "Label77"
+        Me.Label77.Size = New System.Drawing.Size(189, 21)
+        Me.Label77.TabIndex = 0
+        Me.Label77.Text = "Name of  Structural  Model :"
+        '
+        'Label78
+        '
+        Me.Label78.Font = New System.Drawing.Font("Times New Roman", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label78.Location = New System.Drawing.Point(26, 148)
+        Me.Label78.Name = "Label78"
+        Me.Label78.Size = New System.Drawing.Size(146, 21)
+        Me.Label78.TabIndex = 0
+        Me.Label78.Text = "Project Title / Remark :" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10)
+        '
+        'Button1
+        '
+        Me.Button1.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Button1.ForeColor = System.Drawing.SystemColors.ActiveCaption
+        Me.Button1.Location = New System.Drawing.Point(674, 118)
+        Me.Button1.Name = "Button1"
+        Me.Button1.Size = New System.Drawing.Size(86, 22)
+        Me.Button1.TabIndex = 25
+        Me.Button1.Text = "Next"
+        Me.Button1.TextAlign = System.Drawing.ContentAlignment.TopCenter
+        Me.Button1.UseVisualStyleBackColor = True
+        '
+        'Panel1
+        '
+        Me.Panel1.BackgroundImage = CType(resources.GetObject("Panel1.BackgroundImage"), System.Drawing.Image)
+        Me.Panel1.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Center
+        Me.Panel1.Location = New System.Drawing.Point(35, 308)
+        Me.Panel1.Name = "Panel1"
+        Me.Panel1.Size = New System.Drawing.Size(514, 382)
+        Me.Panel1.TabIndex = 20
+        '
+        'TabPage2
+        '
+        Me.TabPage2.AutoScroll = True
+        Me.TabPage2.AutoScrollMinSize = New System.Drawing.Size(1, 1)
+        Me.TabPage2.BackColor = System.Drawing.Color.Linen
+        Me.TabPage2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.TabPage2.Controls.Add(Me.GroupBox5)
+        Me.TabPage2.Controls.Add(Me.GroupBox1)
+        Me.TabPage2.Controls.Add(Me.Button14)
+        Me.TabPage2.Controls.Add(Me.GroupBox10)
+        Me.TabPage2.Controls.Add(Me.GroupBox8)
+        Me.TabPage2.Controls.Add(Me.GroupBox7)
+        Me.TabPage2.Controls.Add(Me.GroupBox6)
+        Me.TabPage2.Controls.Add(Me.ComboBox3)
+        Me.TabPage2.Controls.Add(Me.ComboBox2)
+        Me.TabPage2.Controls.Add(Me.ComboBox1)
+        Me.TabPage2.Controls.Add(Me.Button3)
+        Me.TabPage2.Controls.Add(Me.Button2)
+        Me.TabPage2.Controls.Add(Me.Panel6)
+        Me.TabPage2.Location = New System.Drawing.Point(4, 23)
+        Me.TabPage2.Name = "TabPage2"
+        Me.TabPage2.Padding = New System.Windows.Forms.Padding(3)
+        Me.TabPage2.Size = New System.Drawing.Size(1276, 909)
+        Me.TabPage2.TabIndex = 1
+        Me.TabPage2.Text = "             Load             "
+        '
+        'GroupBox5
+        '
+        Me.GroupBox5.Controls.Add(Me.Label99)
+        Me.GroupBox5.Controls.Add(Me.Label69)
+        Me.GroupBox5.Controls.Add(Me.Label98)
+        Me.GroupBox5.Controls.Add(Me.TextBox76)
+        Me.GroupBox5.Controls.Add(Me.Label97)
+        Me.GroupBox5.Controls.Add(Me.Label73)
+        Me.GroupBox5.Controls.Add(Me.Label96)
+        Me.GroupBox5.Controls.Add(Me.TextBox75)
+        Me.GroupBox5.Controls.Add(Me.Label95)
+        Me.GroupBox5.Controls.Add(Me.TextBox77)
+        Me.GroupBox5.Controls.Add(Me.Label72)
+        Me.GroupBox5.Controls.Add(Me.TextBox74)
+        Me.GroupBox5.Controls.Add(Me.TextBox73)
+        Me.GroupBox5.Controls.Add(Me.Label71)
+        Me.GroupBox5.Controls.Add(Me.Label70)
+        Me.GroupBox5.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.GroupBox5.Location = New System.Drawing.Point(605, 425)
+        Me.GroupBox5.Name = "GroupBox5"
+        Me.GroupBox5.Size = New System.Drawing.Size(251, 221)
+        Me.GroupBox5.TabIndex = 1008
+        Me.GroupBox5.TabStop = False
+        Me.GroupBox5.Text = "Distributed load on capbeam"
+        '
+        'Label99
+        '
+        Me.Label99.BackColor = System.Drawing.Color.Transparent
+        Me.Label99.Font = New System.Drawing.Font("Times New Roman", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label99.ForeColor = System.Drawing.Color.Black
+        Me.Label99.Location = New System.Drawing.Point(174, 147)
+        Me.Label99.Name = "Label99"
+        Me.Label99.Size = New System.Drawing.Size(65, 20)
+        Me.Label99.TabIndex = 1044
+        Me.Label99.Text = "( kip/in )"
+        '
+        'Label69
+        '
+        Me.Label69.AutoSize = True
+        Me.Label69.Font = New System.Drawing.Font("Times New Roman", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label69.Location = New System.Drawing.Point(15, 46)
+        Me.Label69.Name = "Label69"
+        Me.Label69.Size = New System.Drawing.Size(47, 19)
+        Me.Label69.TabIndex = 665
+        Me.Label69.Text = "W1   :"
+        '
+        'Label98
+        '
+        Me.Label98.BackColor = System.Drawing.Color.Transparent
+        Me.Label98.Font = New System.Drawing.Font("Times New Roman", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label98.ForeColor = System.Drawing.Color.Black
+        Me.Label98.Location = New System.Drawing.Point(174, 121)
+        Me.Label98.Name = "Label98"
+        Me.Label98.Size = New System.Drawing.Size(65, 20)
+        Me.Label98.TabIndex = 1043
+        Me.Label98.Text = "( kip/in )"
+        '
+        'TextBox76
+        '
+        Me.TextBox76.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TemplateBindingSource, "W4", True))
+        Me.TextBox76.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.TextBox76.Location = New System.Drawing.Point(68, 123)
+        Me.TextBox76.Name = "TextBox76"
+        Me.TextBox76.Size = New System.Drawing.Size(100, 20)
+        Me.TextBox76.TabIndex = 672
+        '
+        'Label97
+        '
+        Me.Label97.BackColor = System.Drawing.Color.Transparent
+        Me.Label97.Font = New System.Drawing.Font("Times New Roman", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label97.ForeColor = System.Drawing.Color.Black
+        Me.Label97.Location = New System.Drawing.Point(174, 95)
+        Me.Label97.Name = "Label97"
+        Me.Label97.Size = New System.Drawing.Size(65, 20)
+        Me.Label97.TabIndex = 1042
+        Me.Label97.Text = "( kip/in )"
+        '
+        'Label73
+        '
+        Me.Label73.AutoSize = True
+        Me.Label73.Font = New System.Drawing.Font("Times New Roman", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label73.Location = New System.Drawing.Point(15, 150)
+        Me.Label73.Name = "Label73"
+        Me.Label73.Size = New System.Drawing.Size(47, 19)
+        Me.Label73.TabIndex = 673
+        Me.Label73.Text = "W5   :"
+        '
+        'Label96
+        '
+        Me.Label96.BackColor = System.Drawing.Color.Transparent
+        Me.Label96.Font = New System.Drawing.Font("Times New Roman", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label96.ForeColor = System.Drawing.Color.Black
+        Me.Label96.Location = New System.Drawing.Point(174, 69)
+        Me.Label96.Name = "Label96"
+        Me.Label96.Size = New System.Drawing.Size(65, 20)
+        Me.Label96.TabIndex = 1041
+        Me.Label96.Text = "( kip/in )"
+        '
+        'TextBox75
+        '
+        Me.TextBox75.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TemplateBindingSource, "W3", True))
+        Me.TextBox75.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.TextBox75.Location = New System.Drawing.Point(68, 97)
+        Me.TextBox75.Name = "TextBox75"
+        Me.TextBox75.Size = New System.Drawing.Size(100, 20)
+        Me.TextBox75.TabIndex = 671
+        '
+        'Label95
+        '
+        Me.Label95.BackColor = System.Drawing.Color.Transparent
+        Me.Label95.Font = New System.Drawing.Font("Times New Roman", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label95.ForeColor = System.Drawing.Color.Black
+        Me.Label95.Location = New System.Drawing.Point(174, 45)
+        Me.Label95.Name = "Label95"
+        Me.Label95.Size = New System.Drawing.Size(65, 20)
+        Me.Label95.TabIndex = 1040
+        Me.Label95.Text = "( kip/in )"
+        '
+        'TextBox77
+        '
+        Me.TextBox77.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TemplateBindingSource, "W5", True))
+        Me.TextBox77.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.TextBox77.Location = New System.Drawing.Point(68, 149)
+        Me.TextBox77.Name = "TextBox77"
+        Me.TextBox77.Size = New System.Drawing.Size(100, 20)
+        Me.TextBox77.TabIndex = 674
+        '
+        'Label72
+        '
+        Me.Label72.AutoSize = True
+        Me.Label72.Font = New System.Drawing.Font("Times New Roman", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label72.Location = New System.Drawing.Point(15, 96)
+        Me.Label72.Name = "Label72"
+        Me.Label72.Size = New System.Drawing.Size(47, 19)
+        Me.Label72.TabIndex = 667
+        Me.Label72.Text = "W3   :"
+        '
+        'TextBox74
+        '
+        Me.TextBox74.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TemplateBindingSource, "W2", True))
+        Me.TextBox74.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.TextBox74.Location = New System.Drawing.Point(68, 71)
+        Me.TextBox74.Name = "TextBox74"
+        Me.TextBox74.Size = New System.Drawing.Size(100, 20)
+        Me.TextBox74.TabIndex = 670
+        '
+        'TextBox73
+        '
+        Me.TextBox73.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TemplateBindingSource, "W1", True))
+        Me.TextBox73.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.TextBox73.Location = New System.Drawing.Point(68, 45)
+        Me.TextBox73.Name = "TextBox73"
+        Me.TextBox73.Size = New System.Drawing.Size(100, 20)
+        Me.TextBox73.TabIndex = 668
+        '
+        'Label71
+        '
+        Me.Label71.AutoSize = True
+        Me.Label71.Font = New System.Drawing.Font("Times New Roman", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label71.Location = New System.Drawing.Point(15, 122)
+        Me.Label71.Name = "Label71"
+        Me.Label71.Size = New System.Drawing.Size(47, 19)
+        Me.Label71.TabIndex = 669
+        Me.Label71.Text = "W4   :"
+        '
+        'Label70
+        '
+        Me.Label70.AutoSize = True
+        Me.Label70.Font = New System.Drawing.Font("Times New Roman", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label70.Location = New System.Drawing.Point(15, 70)
+        Me.Label70.Name = "Label70"
+        Me.Label70.Size = New System.Drawing.Size(47, 19)
+        Me.Label70.TabIndex = 666
+        Me.Label70.Text = "W2   :"
+        '
+        'GroupBox1
+        '
+        Me.GroupBox1.Controls.Add(Me.Label92)
+        Me.GroupBox1.Controls.Add(Me.Label91)
+        Me.GroupBox1.Controls.Add(Me.Label90)
+        Me.GroupBox1.Controls.Add(Me.Label89)
+        Me.GroupBox1.Controls.Add(Me.Label88)
+        Me.GroupBox1.Controls.Add(Me.Label87)
+        Me.GroupBox1.Controls.Add(Me.Label5)
+        Me.GroupBox1.Controls.Add(Me.TextBox79)
+        Me.GroupBox1.Controls.Add(Me.Label43)
+        Me.GroupBox1.Controls.Add(Me.TextBox72)
+        Me.GroupBox1.Controls.Add(Me.TextBox78)
+        Me.GroupBox1.Controls.Add(Me.TextBox71)
+        Me.GroupBox1.Controls.Add(Me.Label75)
+        Me.GroupBox1.Controls.Add(Me.TextBox69)
+        Me.GroupBox1.Controls.Add(Me.Label68)
+        Me.GroupBox1.Controls.Add(Me.Label66)
+        Me.GroupBox1.Controls.Add(Me.TextBox70)
+        Me.GroupBox1.Controls.Add(Me.Label67)
+        Me.GroupBox1.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.GroupBox1.Location = New System.Drawing.Point(342, 425)
+        Me.GroupBox1.Name = "GroupBox1"
+        Me.GroupBox1.Size = New System.Drawing.Size(231, 221)
+        Me.GroupBox1.TabIndex = 1007
+        Me.GroupBox1.TabStop = False
+        Me.GroupBox1.Text = "Concentrated load over column"
+        '
+        'Label92
+        '
+        Me.Label92.BackColor = System.Drawing.Color.Transparent
+        Me.Label92.Font = New System.Drawing.Font("Times New Roman", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label92.ForeColor = System.Drawing.Color.Black
+        Me.Label92.Location = New System.Drawing.Point(172, 167)
+        Me.Label92.Name = "Label92"
+        Me.Label92.Size = New System.Drawing.Size(48, 20)
+        Me.Label92.TabIndex = 1045
+        Me.Label92.Text = "( kip )"
+        '
+        'Label91
+        '
+        Me.Label91.BackColor = System.Drawing.Color.Transparent
+        Me.Label91.Font = New System.Drawing.Font("Times New Roman", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label91.ForeColor = System.Drawing.Color.Black
+        Me.Label91.Location = New System.Drawing.Point(172, 141)
+        Me.Label91.Name = "Label91"
+        Me.Label91.Size = New System.Drawing.Size(48, 20)
+        Me.Label91.TabIndex = 1044
+        Me.Label91.Text = "( kip )"
+        '
+        'Label90
+        '
+        Me.Label90.BackColor = System.Drawing.Color.Transparent
+        Me.Label90.Font = New System.Drawing.Font("Times New Roman", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label90.ForeColor = System.Drawing.Color.Black
+        Me.Label90.Location = New System.Drawing.Point(172, 115)
+        Me.Label90.Name = "Label90"
+        Me.Label90.Size = New System.Drawing.Size(48, 20)
+        Me.Label90.TabIndex = 1043
+        Me.Label90.Text = "( kip )"
+        '
+        'Label89
+        '
+        Me.Label89.BackColor = System.Drawing.Color.Transparent
+        Me.Label89.Font = New System.Drawing.Font("Times New Roman", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label89.ForeColor = System.Drawing.Color.Black
+        Me.Label89.Location = New System.Drawing.Point(172, 90)
+        Me.Label89.Name = "Label89"
+        Me.Label89.Size = New System.Drawing.Size(48, 20)
+        Me.Label89.TabIndex = 1042
+        Me.Label89.Text = "( kip )"
+        '
+        'Label88
+        '
+        Me.Label88.BackColor = System.Drawing.Color.Transparent
+        Me.Label88.Font = New System.Drawing.Font("Times New Roman", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label88.ForeColor = System.Drawing.Color.Black
+        Me.Label88.Location = New System.Drawing.Point(172, 64)
+        Me.Label88.Name = "Label88"
+        Me.Label88.Size = New System.Drawing.Size(48, 20)
+        Me.Label88.TabIndex = 1041
+        Me.Label88.Text = "( kip )"
+        '
+        'Label87
+        '
+        Me.Label87.BackColor = System.Drawing.Color.Transparent
+        Me.Label87.Font = New System.Drawing.Font("Times New Roman", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label87.ForeColor = System.Drawing.Color.Black
+        Me.Label87.Location = New System.Drawing.Point(172, 38)
+        Me.Label87.Name = "Label87"
+        Me.Label87.Size = New System.Drawing.Size(48, 20)
+        Me.Label87.TabIndex = 1040
+        Me.Label87.Text = "( kip )"
+        '
+        'Label5
+        '
+        Me.Label5.AutoSize = True
+        Me.Label5.Font = New System.Drawing.Font("Times New Roman", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label5.Location = New System.Drawing.Point(20, 37)
+        Me.Label5.Name = "Label5"
+        Me.Label5.Size = New System.Drawing.Size(40, 19)
+        Me.Label5.TabIndex = 657
+        Me.Label5.Text = "CS  :"
+        '
+        'TextBox79
+        '
+        Me.TextBox79.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TemplateBindingSource, "CE", True))
+        Me.TextBox79.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.TextBox79.Location = New System.Drawing.Point(66, 168)
+        Me.TextBox79.Name = "TextBox79"
+        Me.TextBox79.Size = New System.Drawing.Size(100, 20)
+        Me.TextBox79.TabIndex = 665
+        '
+        'Label43
+        '
+        Me.Label43.AutoSize = True
+        Me.Label43.Font = New System.Drawing.Font("Times New Roman", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label43.Location = New System.Drawing.Point(20, 63)
+        Me.Label43.Name = "Label43"
+        Me.Label43.Size = New System.Drawing.Size(39, 19)
+        Me.Label43.TabIndex = 657
+        Me.Label43.Text = "C1  :"
+        '
+        'TextBox72
+        '
+        Me.TextBox72.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TemplateBindingSource, "C4", True))
+        Me.TextBox72.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.TextBox72.Location = New System.Drawing.Point(66, 142)
+        Me.TextBox72.Name = "TextBox72"
+        Me.TextBox72.Size = New System.Drawing.Size(100, 20)
+        Me.TextBox72.TabIndex = 664
+        '
+        'TextBox78
+        '
+        Me.TextBox78.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TemplateBindingSource, "CS", True))
+        Me.TextBox78.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.TextBox78.Location = New System.Drawing.Point(66, 38)
+        Me.TextBox78.Name = "TextBox78"
+        Me.TextBox78.Size = New System.Drawing.Size(100, 20)
+        Me.TextBox78.TabIndex = 660
+        '
+        'TextBox71
+        '
+        Me.TextBox71.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TemplateBindingSource, "C3", True))
+        Me.TextBox71.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.TextBox71.Location = New System.Drawing.Point(66, 116)
+        Me.TextBox71.Name = "TextBox71"
+        Me.TextBox71.Size = New System.Drawing.Size(100, 20)
+        Me.TextBox71.TabIndex = 663
+        '
+        'Label75
+        '
+        Me.Label75.AutoSize = True
+        Me.Label75.Font = New System.Drawing.Font("Times New Roman", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label75.Location = New System.Drawing.Point(20, 167)
+        Me.Label75.Name = "Label75"
+        Me.Label75.Size = New System.Drawing.Size(40, 19)
+        Me.Label75.TabIndex = 661
+        Me.Label75.Text = "CE  :"
+        '
+        'TextBox69
+        '
+        Me.TextBox69.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TemplateBindingSource, "C1", True))
+        Me.TextBox69.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.TextBox69.Location = New System.Drawing.Point(66, 64)
+        Me.TextBox69.Name = "TextBox69"
+        Me.TextBox69.Size = New System.Drawing.Size(100, 20)
+        Me.TextBox69.TabIndex = 661
+        '
+        'Label68
+        '
+        Me.Label68.AutoSize = True
+        Me.Label68.Font = New System.Drawing.Font("Times New Roman", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label68.Location = New System.Drawing.Point(20, 115)
+        Me.Label68.Name = "Label68"
+        Me.Label68.Size = New System.Drawing.Size(39, 19)
+        Me.Label68.TabIndex = 659
+        Me.Label68.Text = "C3  :"
+        '
+        'Label66
+        '
+        Me.Label66.AutoSize = True
+        Me.Label66.Font = New System.Drawing.Font("Times New Roman", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label66.Location = New System.Drawing.Point(20, 89)
+        Me.Label66.Name = "Label66"
+        Me.Label66.Size = New System.Drawing.Size(39, 19)
+        Me.Label66.TabIndex = 658
+        Me.Label66.Text = "C2  :"
+        '
+        'TextBox70
+        '
+        Me.TextBox70.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TemplateBindingSource, "C2", True))
+        Me.TextBox70.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.TextBox70.Location = New System.Drawing.Point(66, 90)
+        Me.TextBox70.Name = "TextBox70"
+        Me.TextBox70.Size = New System.Drawing.Size(100, 20)
+        Me.TextBox70.TabIndex = 662
+        '
+        'Label67
+        '
+        Me.Label67.AutoSize = True
+        Me.Label67.Font = New System.Drawing.Font("Times New Roman", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label67.Location = New System.Drawing.Point(20, 141)
+        Me.Label67.Name = "Label67"
+        Me.Label67.Size = New System.Drawing.Size(39, 19)
+        Me.Label67.TabIndex = 661
+        Me.Label67.Text = "C4  :"
+        '
+        'Button14
+        '
+        Me.Button14.BackColor = System.Drawing.Color.LightCoral
+        Me.Button14.Font = New System.Drawing.Font("PMingLiU", 9.0!, System.Drawing.FontStyle.Bold)
+        Me.Button14.ForeColor = System.Drawing.Color.Black
+        Me.Button14.Location = New System.Drawing.Point(894, 75)
+        Me.Button14.Name = "Button14"
+        Me.Button14.Size = New System.Drawing.Size(84, 23)
+        Me.Button14.TabIndex = 1006
+        Me.Button14.Text = " Help"
+        Me.Button14.UseVisualStyleBackColor = False
+        '
+        'GroupBox10
+        '
+        Me.GroupBox10.Controls.Add(Me.ComboBox6)
+        Me.GroupBox10.Controls.Add(Me.Label79)
+        Me.GroupBox10.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.GroupBox10.Location = New System.Drawing.Point(54, 581)
+        Me.GroupBox10.Name = "GroupBox10"
+        Me.GroupBox10.Size = New System.Drawing.Size(258, 65)
+        Me.GroupBox10.TabIndex = 680
+        Me.GroupBox10.TabStop = False
+        Me.GroupBox10.Text = "Step Increment for Plotting Data"
+        '
+        'ComboBox6
+        '
+        Me.ComboBox6.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TemplateBindingSource, "I", True))
+        Me.ComboBox6.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.ComboBox6.FormattingEnabled = True
+        Me.ComboBox6.Items.AddRange(New Object() {"1", "2", "3"})
+        Me.ComboBox6.Location = New System.Drawing.Point(116, 26)
+        Me.ComboBox6.Name = "ComboBox6"
+        Me.ComboBox6.Size = New System.Drawing.Size(100, 22)
+        Me.ComboBox6.TabIndex = 682
+        '
+        'Label79
+        '
+        Me.Label79.AutoSize = True
+        Me.Label79.Font = New System.Drawing.Font("Times New Roman", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label79.Location = New System.Drawing.Point(24, 26)
+        Me.Label79.Name = "Label79"
+        Me.Label79.Size = New System.Drawing.Size(58, 19)
+        Me.Label79.TabIndex = 659
+        Me.Label79.Text = " dNxc  :"
+        '
+        'GroupBox8
+        '
+        Me.GroupBox8.Controls.Add(Me.Label6)
+        Me.GroupBox8.Controls.Add(Me.ComboBox5)
+        Me.GroupBox8.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.GroupBox8.Location = New System.Drawing.Point(54, 503)
+        Me.GroupBox8.Name = "GroupBox8"
+        Me.GroupBox8.Size = New System.Drawing.Size(258, 65)
+        Me.GroupBox8.TabIndex = 679
+        Me.GroupBox8.TabStop = False
+        Me.GroupBox8.Text = "Total Number of Incremental Steps"
+        '
+        'Label6
+        '
+        Me.Label6.AutoSize = True
+        Me.Label6.Font = New System.Drawing.Font("Times New Roman", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label6.Location = New System.Drawing.Point(36, 28)
+        Me.Label6.Name = "Label6"
+        Me.Label6.Size = New System.Drawing.Size(46, 19)
+        Me.Label6.TabIndex = 659
+        Me.Label6.Text = "Nxc  :"
+        '
+        'ComboBox5
+        '
+        Me.ComboBox5.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TemplateBindingSource, "N", True))
+        Me.ComboBox5.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.ComboBox5.FormattingEnabled = True
+        Me.ComboBox5.Items.AddRange(New Object() {"100", "200", "300", "500", "600", "900", "1000", "1500"})
+        Me.ComboBox5.Location = New System.Drawing.Point(116, 28)
+        Me.ComboBox5.Name = "ComboBox5"
+        Me.ComboBox5.Size = New System.Drawing.Size(100, 22)
+        Me.ComboBox5.TabIndex = 681
+        '
+        'GroupBox7
+        '
+        Me.GroupBox7.Controls.Add(Me.TextBox11)
+        Me.GroupBox7.Controls.Add(Me.Label74)
+        Me.GroupBox7.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.GroupBox7.Location = New System.Drawing.Point(54, 425)
+        Me.GroupBox7.Name = "GroupBox7"
+        Me.GroupBox7.Size = New System.Drawing.Size(258, 65)
+        Me.GroupBox7.TabIndex = 678
+        Me.GroupBox7.TabStop = False
+        Me.GroupBox7.Text = "User-Defined Maximum Pushover Displacement "
+        '
+        'TextBox11
+        '
+        Me.TextBox11.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TemplateBindingSource, "Xc", True))
+        Me.TextBox11.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.TextBox11.Location = New System.Drawing.Point(116, 26)
+        Me.TextBox11.Name = "TextBox11"
+        Me.TextBox11.Size = New System.Drawing.Size(100, 20)
+        Me.TextBox11.TabIndex = 663
+        '
+        'Label74
+        '
+        Me.Label74.AutoSize = True
+        Me.Label74.Font = New System.Drawing.Font("Times New Roman", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label74.Location = New System.Drawing.Point(36, 25)
+        Me.Label74.Name = "Label74"
+        Me.Label74.Size = New System.Drawing.Size(74, 19)
+        Me.Label74.TabIndex = 658
+        Me.Label74.Text = "Xc  ( in )  :"
+        '
+        'GroupBox6
+        '
+        Me.GroupBox6.Controls.Add(Me.DeadLoadDataGridView)
+        Me.GroupBox6.Controls.Add(Me.BindingNavigator1)
+        Me.GroupBox6.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.GroupBox6.Location = New System.Drawing.Point(522, 41)
+        Me.GroupBox6.Name = "GroupBox6"
+        Me.GroupBox6.Size = New System.Drawing.Size(334, 355)
+        Me.GroupBox6.TabIndex = 677
+        Me.GroupBox6.TabStop = False
+        Me.GroupBox6.Text = "Concentrated load on capbeam"
+        '
+        'DeadLoadDataGridView
+        '
+        Me.DeadLoadDataGridView.AutoGenerateColumns = False
+        Me.DeadLoadDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn48, Me.DataGridViewTextBoxColumn49, Me.DataGridViewTextBoxColumn51, Me.DataGridViewTextBoxColumn52})
+        Me.DeadLoadDataGridView.DataSource = Me.DeadLoadBindingSource
+        Me.DeadLoadDataGridView.Location = New System.Drawing.Point(35, 34)
+        Me.DeadLoadDataGridView.Name = "DeadLoadDataGridView"
+        Me.DeadLoadDataGridView.Size = New System.Drawing.Size(269, 272)
+        Me.DeadLoadDataGridView.TabIndex = 676
+        '
+        'DataGridViewTextBoxColumn48
+        '
+        Me.DataGridViewTextBoxColumn48.DataPropertyName = "ID"
+        Me.DataGridViewTextBoxColumn48.HeaderText = "ID"
+        Me.DataGridViewTextBoxColumn48.MinimumWidth = 2
+        Me.DataGridViewTextBoxColumn48.Name = "DataGridViewTextBoxColumn48"
+        Me.DataGridViewTextBoxColumn48.Visible = False
+        Me.DataGridViewTextBoxColumn48.Width = 2
+        '
+        'DataGridViewTextBoxColumn49
+        '
+        Me.DataGridViewTextBoxColumn49.DataPropertyName = "Project_Name"
+        Me.DataGridViewTextBoxColumn49.HeaderText = "Project_Name"
+        Me.DataGridViewTextBoxColumn49.MinimumWidth = 2
+        Me.DataGridViewTextBoxColumn49.Name = "DataGridViewTextBoxColumn49"
+        Me.DataGridViewTextBoxColumn49.Visible = False
+        Me.DataGridViewTextBoxColumn49.Width = 2
+        '
+        'DataGridViewTextBoxColumn51
+        '
+        Me.DataGridViewTextBoxColumn51.DataPropertyName = "Pi"
+        Me.DataGridViewTextBoxColumn51.HeaderText = "Magnitude Pi  (kip)"
+        Me.DataGridViewTextBoxColumn51.Name = "DataGridViewTextBoxColumn51"
+        '
+        'DataGridViewTextBoxColumn52
+        '
+        Me.DataGridViewTextBoxColumn52.DataPropertyName = "Ri"
+        Me.DataGridViewTextBoxColumn52.HeaderText = "Location Ri  (in)"
+        Me.DataGridViewTextBoxColumn52.Name = "DataGridViewTextBoxColumn52"
+        '
+        'DeadLoadBindingSource
+        '
+        Me.DeadLoadBindingSource.DataMember = "DeadLoad"
+        Me.DeadLoadBindingSource.DataSource = Me.AccessDatabase1DataSet
+        '
+        'BindingNavigator1
+        '
+        Me.BindingNavigator1.AddNewItem = Me.BindingNavigatorAddNewItem
+        Me.BindingNavigator1.BindingSource = Me.DeadLoadBindingSource
+        Me.BindingNavigator1.CountItem = Me.BindingNavigatorCountItem
+        Me.BindingNavigator1.DeleteItem = Me.BindingNavigatorDeleteItem
+        Me.BindingNavigator1.Dock = System.Windows.Forms.DockStyle.None
+        Me.BindingNavigator1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.BindingNavigatorMoveFirstItem, Me.BindingNavigatorMovePreviousItem, Me.BindingNavigatorSeparator, Me.BindingNavigatorPositionItem, Me.BindingNavigatorCountItem, Me.BindingNavigatorSeparator1, Me.BindingNavigatorMoveNextItem, Me.BindingNavigatorMoveLastItem, Me.BindingNavigatorSeparator2, Me.BindingNavigatorAddNewItem, Me.BindingNavigatorDeleteItem, Me.ToolStripSeparator1, Me.ToolStripSeparator2, Me.ToolStripSeparator3})
+        Me.BindingNavigator1.Location = New System.Drawing.Point(34, 309)
+        Me.BindingNavigator1.MoveFirstItem = Me.BindingNavigatorMoveFirstItem
+        Me.BindingNavigator1.MoveLastItem = Me.BindingNavigatorMoveLastItem
+        Me.BindingNavigator1.MoveNextItem = Me.BindingNavigatorMoveNextItem
+        Me.BindingNavigator1.MovePreviousItem = Me.BindingNavigatorMovePreviousItem
+        Me.BindingNavigator1.Name = "BindingNavigator1"
+        Me.BindingNavigator1.PositionItem = Me.BindingNavigatorPositionItem
+        Me.BindingNavigator1.RenderMode = System.Windows.Forms.ToolStripRenderMode.System
+        Me.BindingNavigator1.Size = New System.Drawing.Size(274, 25)
+        Me.BindingNavigator1.TabIndex = 36
+        Me.BindingNavigator1.Text = "BindingNavigator1"
+        '
+        'BindingNavigatorAddNewItem
+        '
+        Me.BindingNavigatorAddNewItem.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.BindingNavigatorAddNewItem.Image = CType(resources.GetObject("BindingNavigatorAddNewItem.Image"), System.Drawing.Image)
+        Me.BindingNavigatorAddNewItem.Name = "BindingNavigatorAddNewItem"
+        Me.BindingNavigatorAddNewItem.RightToLeftAutoMirrorImage = True
+        Me.BindingNavigatorAddNewItem.Size = New System.Drawing.Size(23, 22)
+        Me.BindingNavigatorAddNewItem.Text = "Add new"
+        '
+        'BindingNavigatorCountItem
+        '
+        Me.BindingNavigatorCountItem.Name = "BindingNavigatorCountItem"
+        Me.BindingNavigatorCountItem.Size = New System.Drawing.Size(36, 22)
+        Me.BindingNavigatorCountItem.Text = "of {0}"
+        Me.BindingNavigatorCountItem.ToolTipText = "Total number of items"
+        '
+        'BindingNavigatorDeleteItem
+        '
+        Me.BindingNavigatorDeleteItem.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.BindingNavigatorDeleteItem.Image = CType(resources.GetObject("BindingNavigatorDeleteItem.Image"), System.Drawing.Image)
+        Me.BindingNavigatorDeleteItem.Name = "BindingNavigatorDeleteItem"
+        Me.BindingNavigatorDeleteItem.RightToLeftAutoMirrorImage = True
+        Me.BindingNavigatorDeleteItem.Size = New System.Drawing.Size(23, 22)
+        Me.BindingNavigatorDeleteItem.Text = "Delete"
+        '
+        'BindingNavigatorMoveFirstItem
+        '
+        Me.BindingNavigatorMoveFirstItem.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.BindingNavigatorMoveFirstItem.Image = CType(resources.GetObject("BindingNavigatorMoveFirstItem.Image"), System.Drawing.Image)
+        Me.BindingNavigatorMoveFirstItem.Name = "BindingNavigatorMoveFirstItem"
+        Me.BindingNavigatorMoveFirstItem.RightToLeftAutoMirrorImage = True
+        Me.BindingNavigatorMoveFirstItem.Size = New System.Drawing.Size(23, 22)
+        Me.BindingNavigatorMoveFirstItem.Text = "Move first"
+        '
+        'BindingNavigatorMovePreviousItem
+        '
+        Me.BindingNavigatorMovePreviousItem.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.BindingNavigatorMovePreviousItem.Image = CType(resources.GetObject("BindingNavigatorMovePreviousItem.Image"), System.Drawing.Image)
+        Me.BindingNavigatorMovePreviousItem.Name = "BindingNavigatorMovePreviousItem"
+        Me.BindingNavigatorMovePreviousItem.RightToLeftAutoMirrorImage = True
+        Me.BindingNavigatorMovePreviousItem.Size = New System.Drawing.Size(23, 22)
+        Me.BindingNavigatorMovePreviousItem.Text = "Move previous"
+        '
+        'BindingNavigatorSeparator
+        '
+        Me.BindingNavigatorSeparator.Name = "BindingNavigatorSeparator"
+        Me.BindingNavigatorSeparator.Size = New System.Drawing.Size(6, 25)
+        '
+        'BindingNavigatorPositionItem
+        '
+        Me.BindingNavigatorPositionItem.AccessibleName = "Position"
+        Me.BindingNavigatorPositionItem.AutoSize = False
+        Me.BindingNavigatorPositionItem.Name = "BindingNavigatorPositionItem"
+        Me.BindingNavigatorPositionItem.Size = New System.Drawing.Size(50, 21)
+        Me.BindingNavigatorPositionItem.Text = "0"
+        Me.BindingNavigatorPositionItem.ToolTipText = "Current position"
+        '
+        'BindingNavigatorSeparator1
+        '
+        Me.BindingNavigatorSeparator1.Name = "BindingNavigatorSeparator1"
+        Me.BindingNavigatorSeparator1.Size = New System.Drawing.Size(6, 25)
+        '
+        'BindingNavigatorMoveNextItem
+        '
+        Me.BindingNavigatorMoveNextItem.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.BindingNavigatorMoveNextItem.Image = CType(resources.GetObject("BindingNavigatorMoveNextItem.Image"), System.Drawing.Image)
+        Me.BindingNavigatorMoveNextItem.Name = "BindingNavigatorMoveNextItem"
+        Me.BindingNavigatorMoveNextItem.RightToLeftAutoMirrorImage = True
+        Me.BindingNavigatorMoveNextItem.Size = New System.Drawing.Size(23, 22)
+        Me.BindingNavigatorMoveNextItem.Text = "Move next"
+        '
+        'BindingNavigatorMoveLastItem
+        '
+        Me.BindingNavigatorMoveLastItem.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.BindingNavigatorMoveLastItem.Image = CType(resources.GetObject("BindingNavigatorMoveLastItem.Image"), System.Drawing.Image)
+        Me.BindingNavigatorMoveLastItem.Name = "BindingNavigatorMoveLastItem"
+        Me.BindingNavigatorMoveLastItem.RightToLeftAutoMirrorImage = True
+        Me.BindingNavigatorMoveLastItem.Size = New System.Drawing.Size(23, 22)
+        Me.BindingNavigatorMoveLastItem.Text = "Move last"
+        '
+        'BindingNavigatorSeparator2
+        '
+        Me.BindingNavigatorSeparator2.Name = "BindingNavigatorSeparator2"
+        Me.BindingNavigatorSeparator2.Size = New System.Drawing.Size(6, 25)
+        '
+        'ToolStripSeparator1
+        '
+        Me.ToolStripSeparator1.Name = "ToolStripSeparator1"
+        Me.ToolStripSeparator1.Size = New System.Drawing.Size(6, 25)
+        '
+        'ToolStripSeparator2
+        '
+        Me.ToolStripSeparator2.Name = "ToolStripSeparator2"
+        Me.ToolStripSeparator2.Size = New System.Drawing.Size(6, 25)
+        '
+        'ToolStripSeparator3
+        '
+        Me.ToolStripSeparator3.Name = "ToolStripSeparator3"
+        Me.ToolStripSeparator3.Size = New System.Drawing.Size(6, 25)
+        '
+        'ComboBox3
+        '
+        Me.ComboBox3.FormattingEnabled = True
+        Me.ComboBox3.Location = New System.Drawing.Point(76, 829)
+        Me.ComboBox3.Name = "ComboBox3"
+        Me.ComboBox3.Size = New System.Drawing.Size(1, 22)
+        Me.ComboBox3.TabIndex = 34
+        '
+        'ComboBox2
+        '
+        Me.ComboBox2.FormattingEnabled = True
+        Me.ComboBox2.Location = New System.Drawing.Point(55, 829)
+        Me.ComboBox2.Name = "ComboBox2"
+        Me.ComboBox2.Size = New System.Drawing.Size(1, 22)
+        Me.ComboBox2.TabIndex = 33
+        '
+        'ComboBox1
+        '
+        Me.ComboBox1.FormattingEnabled = True
+        Me.ComboBox1.Location = New System.Drawing.Point(34, 829)
+        Me.ComboBox1.Name = "ComboBox1"
+        Me.ComboBox1.Size = New System.Drawing.Size(1, 22)
+        Me.ComboBox1.TabIndex = 32
+        '
+        'Button3
+        '
+        Me.Button3.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Button3.ForeColor = System.Drawing.SystemColors.ActiveCaption
+        Me.Button3.Location = New System.Drawing.Point(894, 178)
+        Me.Button3.Name = "Button3"
+        Me.Button3.Size = New System.Drawing.Size(84, 22)
+        Me.Button3.TabIndex = 1
+        Me.Button3.Text = "Next"
+        Me.Button3.UseVisualStyleBackColor = True
+        '
+        'Button2
+        '
+        Me.Button2.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Button2.ForeColor = System.Drawing.SystemColors.ActiveCaption
+        Me.Button2.Location = New System.Drawing.Point(894, 127)
+        Me.Button2.Name = "Button2"
+        Me.Button2.Size = New System.Drawing.Size(84, 22)
+        Me.Button2.TabIndex = 0
+        Me.Button2.Text = "Previous"
+        Me.Button2.UseVisualStyleBackColor = True
+        '
+        'Panel6
+        '
+        Me.Panel6.BackgroundImage = CType(resources.GetObject("Panel6.BackgroundImage"), System.Drawing.Image)
+        Me.Panel6.BackgroundImageLayout = System.Windows.Forms.ImageLayout.None
+        Me.Panel6.Controls.Add(Me.Label39)
+        Me.Panel6.Location = New System.Drawing.Point(54, 45)
+        Me.Panel6.Name = "Panel6"
+        Me.Panel6.Size = New System.Drawing.Size(447, 351)
+        Me.Panel6.TabIndex = 37
+        '
+        'Label39
+        '
+        Me.Label39.BackColor = System.Drawing.Color.Transparent
+        Me.Label39.Font = New System.Drawing.Font("Times New Roman", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label39.ForeColor = System.Drawing.Color.Red
+        Me.Label39.Location = New System.Drawing.Point(73, 320)
+        Me.Label39.Name = "Label39"
+        Me.Label39.Size = New System.Drawing.Size(330, 20)
+        Me.Label39.TabIndex = 681
+        Me.Label39.Text = "Note  :  All  vertical  loads  are  downward  positive ."
+        '
+        'TabPage3
+        '
+        Me.TabPage3.AutoScroll = True
+        Me.TabPage3.AutoScrollMinSize = New System.Drawing.Size(1, 1)
+        Me.TabPage3.BackColor = System.Drawing.Color.Linen
+        Me.TabPage3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.TabPage3.Controls.Add(Me.Label37)
+        Me.TabPage3.Controls.Add(Me.Label38)
+        Me.TabPage3.Controls.Add(Me.Label41)
+        Me.TabPage3.Controls.Add(Me.Label40)
+        Me.TabPage3.Controls.Add(Me.Label85)
+        Me.TabPage3.Controls.Add(Me.TextBox37)
+        Me.TabPage3.Controls.Add(Me.TextBox38)
+        Me.TabPage3.Controls.Add(Me.TextBox40)
+        Me.TabPage3.Controls.Add(Me.TextBox41)
+        Me.TabPage3.Controls.Add(Me.Label86)
+        Me.TabPage3.Controls.Add(Me.Button15)
+        Me.TabPage3.Controls.Add(Me.Button9)
+        Me.TabPage3.Controls.Add(Me.Button10)
+        Me.TabPage3.Controls.Add(Me.Panel8)
+        Me.TabPage3.Location = New System.Drawing.Point(4, 23)
+        Me.TabPage3.Name = "TabPage3"
+        Me.TabPage3.Padding = New System.Windows.Forms.Padding(3)
+        Me.TabPage3.Size = New System.Drawing.Size(1276, 909)
+        Me.TabPage3.TabIndex = 2
+        Me.TabPage3.Text = "   Capbeam Properties   "
+        '
+        'Label37
+        '
+        Me.Label37.BackColor = System.Drawing.Color.Transparent
+        Me.Label37.Font = New System.Drawing.Font("Times New Roman", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label37.ForeColor = System.Drawing.Color.Black
+        Me.Label37.Location = New System.Drawing.Point(230, 131)
+    End Sub
+
+End Class

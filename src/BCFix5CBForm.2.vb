@@ -1,0 +1,369 @@
+Imports System.Data.OleDb
+
+Partial Public Class BCFix5CBForm
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents DataGridViewTextBoxColumn190 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn191 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn192 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn193 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn194 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn195 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn196 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn197 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn198 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn199 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn200 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn201 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn202 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn203 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn204 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents C As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ALFA As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ENDI As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents PTII As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents HCI As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents BCI As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents HBI As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents BBI As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents PRESI As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ENDJ As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents PTIJ As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents HCJ As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents BCJ As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents HBJ As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents BBJ As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents PRESJ As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Value1 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Value2 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Value3 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Value4 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Value5 As System.Windows.Forms.DataGridViewTextBoxColumn
+
+    ''' <summary>
+    ''' One connection object is shared by every instance of this form. Each command opens it and
+    ''' closes it again, so it must be closed after every use or the next Open will fail.
+    ''' </summary>
+    Private Shared myConn As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0; Data Source=|DataDirectory|\AccessDatabase1.mdb")
+
+    ''' <summary>
+    ''' The form caption holds the project name. It is the only filter used for every fill, update
+    ''' and delete in this form.
+    ''' </summary>
+    Private Sub BCFix5CBForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        pn = Me.Text
+        Me.DeadLoadTableAdapter.FillByProjectName(Me.AccessDatabase1DataSet.DeadLoad, pn)
+        Me.InelasticTableAdapter.FillByProjectName(Me.AccessDatabase1DataSet.Inelastic, pn)
+        Me.TemplateTableAdapter.FillByProjectName(Me.AccessDatabase1DataSet.Template, pn)
+
+        ' This needs at least one Template row for the project, or reading row 0 fails. Cell
+        ' indices are column positions in the grid, so reordering Template columns changes which
+        ' box gets which value. DBNull cells show as empty text.
+        TextBox11.Text = TemplateDataGridView.Rows(0).Cells(36).Value.ToString()
+        ComboBox5.Text = TemplateDataGridView.Rows(0).Cells(37).Value.ToString()
+        ComboBox6.Text = TemplateDataGridView.Rows(0).Cells(38).Value.ToString()
+        TextBox78.Text = TemplateDataGridView.Rows(0).Cells(21).Value.ToString()
+        TextBox69.Text = TemplateDataGridView.Rows(0).Cells(22).Value.ToString()
+        TextBox70.Text = TemplateDataGridView.Rows(0).Cells(23).Value.ToString()
+        TextBox71.Text = TemplateDataGridView.Rows(0).Cells(24).Value.ToString()
+        TextBox72.Text = TemplateDataGridView.Rows(0).Cells(25).Value.ToString()
+        C5TextBox.Text = TemplateDataGridView.Rows(0).Cells(26).Value.ToString()
+        TextBox79.Text = TemplateDataGridView.Rows(0).Cells(28).Value.ToString()
+        TextBox73.Text = TemplateDataGridView.Rows(0).Cells(29).Value.ToString()
+        TextBox74.Text = TemplateDataGridView.Rows(0).Cells(30).Value.ToString()
+        TextBox75.Text = TemplateDataGridView.Rows(0).Cells(31).Value.ToString()
+        TextBox76.Text = TemplateDataGridView.Rows(0).Cells(32).Value.ToString()
+        TextBox77.Text = TemplateDataGridView.Rows(0).Cells(33).Value.ToString()
+        W6TextBox.Text = TemplateDataGridView.Rows(0).Cells(34).Value.ToString()
+        TextBox37.Text = TemplateDataGridView.Rows(0).Cells(39).Value.ToString()
+        TextBox38.Text = TemplateDataGridView.Rows(0).Cells(40).Value.ToString()
+        TextBox40.Text = TemplateDataGridView.Rows(0).Cells(42).Value.ToString()
+        TextBox41.Text = TemplateDataGridView.Rows(0).Cells(43).Value.ToString()
+
+        'if project runs is not finished, then dataGrid in study tab is enabled to be changeable, not eneabled for showing text by default.
+        If ComboBox4.Text = "" Then
+            GroupBox2.Enabled = False
+            GroupBox4.Enabled = False
+        End If
+        If ComboBox4.SelectedIndex = 0 Then
+            GroupBox2.Enabled = False
+            GroupBox4.Enabled = False
+        End If
+        ' Index 1 unlocks only GroupBox2, index 2 only GroupBox4, and index 3 both.
+        If ComboBox4.SelectedIndex = 1 Then
+            GroupBox2.Enabled = True
+            GroupBox4.Enabled = False
+        End If
+        If ComboBox4.SelectedIndex = 2 Then
+            GroupBox2.Enabled = False
+            GroupBox4.Enabled = True
+        End If
+        If ComboBox4.SelectedIndex = 3 Then
+            GroupBox2.Enabled = True
+            GroupBox4.Enabled = True
+        End If
+        ' Inelastic rows are shown for viewing only. This stops grid edits from reaching the
+        ' dataset.
+        For Each column As DataGridViewBand In InelasticDataGridView.Columns
+            column.ReadOnly = True
+        Next
+        ' The Template grid stays loaded as the data source for the boxes above, but it is not
+        ' shown. V1TextBox is hidden too, yet its text is still written back in templateUpdate.
+        Me.TemplateDataGridView.Visible = False
+        V1TextBox.Visible = False
+    End Sub
+#Region " Save Database"
+    ''' <summary>
+    ''' Closing the form is the only point where template values and dead load rows are saved.
+    ''' </summary>
+    Private Sub BCFix5CBForm_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        Call saveAll()
+    End Sub
+    Private Sub saveAll()
+        ' Any exception ends the whole save without a message. Because templateUpdate runs first,
+        ' a failure there also skips the Inelastic and DeadLoad saves.
+        Try
+
+            Call templateUpdate()
+            Call InelasticUpdate2()
+
+            '************************************ Save Database DeadLoad***********************************
+            Dim row As Integer
+
+            pn = Me.Text
+            ' The last grid row is left out, since that is the new-row placeholder when adding is
+            ' allowed. For example, 4 grid rows give 3 here, and rows 0 to 2 are stamped and
+            ' saved.
+            Dim intArrMainSub As Integer = Me.DeadLoadDataGridView.RowCount - 1
+
+            If intArrMainSub > 0 Then
+
+                ' Rows typed in by the user have no project name yet. Stamping column 1 ties them
+                ' to this project before the update.
+                For row = 0 To intArrMainSub - 1
+                    Me.DeadLoadDataGridView.Rows(row).Cells(1).Value = pn
+                Next
+                ' Pending cell edits must be committed to the dataset first, or Update would not
+                ' see them.
+                Me.Validate()
+                Me.DeadLoadBindingSource.EndEdit()
+                Me.DeadLoadTableAdapter.Update(Me.AccessDatabase1DataSet.DeadLoad)
+                ' The refill reloads the table, including any values the database assigned to new
+                ' rows.
+                Me.DeadLoadTableAdapter.FillByProjectName(Me.AccessDatabase1DataSet.DeadLoad, pn)
+
+            End If
+            '****************************************************************************************************
+            If intArrMainSub = 0 Then
+                Dim strDeleteQuery As String = "Delete * from DeadLoad Where Project_Name = ?"
+
+                Dim DeleteCommand As New OleDbCommand(strDeleteQuery, myConn)
+                DeleteCommand.Parameters.AddWithValue("@Project_Name", pn)
+                myConn.Open()
+                DeleteCommand.ExecuteNonQuery()
+                myConn.Close()
+            End If
+        Catch ex As Exception
+            ' This closes a connection that a failed command left open. Without it, the shared
+            ' connection's next Open would throw.
+            myConn.Close()
+        End Try
+    End Sub
+    ''' <summary>
+    ''' This writes every template box back to all Template rows that match the project name. If no
+    ''' row matches, nothing is changed and no error is raised.
+    ''' </summary>
+    Private Sub templateUpdate()
+
+        pn = Me.Text
+
+        Dim strText As String
+        Dim UpdateCommand As OleDbCommand
+
+        Dim L1Value As String
+        Dim L2Value As String
+        Dim L3Value As String
+        Dim L4Value As String
+        Dim L5Value As String
+        Dim S1Value As String
+        Dim S2Value As String
+        Dim S3Value As String
+        Dim S4Value As String
+        Dim S5Value As String
+        Dim S6Value As String
+        Dim Wc As String
+        Dim Xc As String
+        Dim NValue As String
+        Dim IValue As String
+
+        Dim D20Value As String
+        Dim D21Value As String
+        Dim D22Value As String
+        Dim D23Value As String
+        Dim D24Value As String
+
+        Dim C20Value As String
+        Dim G20Value As String
+        Dim F21Value As String
+        Dim F22Value As String
+        Dim F23Value As String
+        Dim F24Value As String
+        Dim F25Value As String
+
+        Dim C7Value As String
+        Dim EValue As String
+        Dim GValue As String
+        Dim IzzValue As String
+        Dim IyyValue As String
+        Dim AValue As String
+        Dim V1Value As String
+
+        Dim Model As String = ModelRichTextBox.Text
+        Dim Title As String = TitleRichTextBox.Text
+
+        L1Value = TextBox1.Text
+        L2Value = TextBox2.Text
+        L3Value = TextBox3.Text
+        L4Value = TextBox4.Text
+        L5Value = L5TextBox.Text
+        S1Value = TextBox5.Text
+        S2Value = TextBox6.Text
+        S3Value = TextBox7.Text
+        S4Value = TextBox8.Text
+        S5Value = TextBox9.Text
+        S6Value = S6TextBox.Text
+        Wc = TextBox10.Text
+
+
+        Xc = TextBox11.Text
+        NValue = ComboBox5.Text
+        IValue = ComboBox6.Text
+        D20Value = TextBox78.Text
+        D21Value = TextBox69.Text
+        D22Value = TextBox70.Text
+        D23Value = TextBox71.Text
+        D24Value = TextBox72.Text
+        C20Value = C5TextBox.Text
+        G20Value = TextBox79.Text
+        F21Value = TextBox73.Text
+        F22Value = TextBox74.Text
+        F23Value = TextBox75.Text
+        F24Value = TextBox76.Text
+        F25Value = TextBox77.Text
+        C7Value = W6TextBox.Text
+        EValue = TextBox37.Text
+        GValue = TextBox38.Text
+        IzzValue = TextBox40.Text
+        ' Izz and Iyy are both read from TextBox40.
+        IyyValue = TextBox40.Text
+        AValue = TextBox41.Text
+        V1Value = V1TextBox.Text
+
+
+        ' Each SET column is paired with one box. TextBox10 goes to D, and TextBox78 and TextBox69
+        ' to TextBox72 go to CS and C1 to C4.
+        strText = "UPDATE Template SET Model = ?, Title = ?, L1 = ?, L2 = ?, " & _
+                   "L3 = ?, L4 = ?, L5 = ?, " & _
+                   "S1 = ?, S2 = ?, S3 = ?, " & _
+                   "S4 = ?, S5 = ?, S6 = ?, " & _
+                   "D = ?, Xc = ?, N = ?, I = ?, " & _
+                   "CS = ?, C1 = ?, C2 = ?, " & _
+                   "C3 = ?, C4 = ?, C5 = ?, " & _
+                   "CE = ?, W1 = ?, W2 = ?, " & _
+                   "W3 = ?, W4 = ?, W5 = ?, " & _
+                   "W6 = ?, E = ?, G = ?, " & _
+                   "Izz = ?, Iyy = ?, A = ?, " & _
+                   "V1 = ? Where Project_Name = ?"
+
+        UpdateCommand = New OleDbCommand(strText, myConn)
+        UpdateCommand.CommandType = CommandType.Text
+        ' OleDb binds parameters by position, not by name. The order of these Add calls must match
+        ' the order of the ? marks in strText exactly.
+        UpdateCommand.Parameters.AddWithValue("@Model", Model)
+        UpdateCommand.Parameters.AddWithValue("@Title", Title)
+        UpdateCommand.Parameters.AddWithValue("@L1", L1Value)
+        UpdateCommand.Parameters.AddWithValue("@L2", L2Value)
+        UpdateCommand.Parameters.AddWithValue("@L3", L3Value)
+        UpdateCommand.Parameters.AddWithValue("@L4", L4Value)
+        UpdateCommand.Parameters.AddWithValue("@L5", L5Value)
+        UpdateCommand.Parameters.AddWithValue("@S1", S1Value)
+        UpdateCommand.Parameters.AddWithValue("@S2", S2Value)
+        UpdateCommand.Parameters.AddWithValue("@S3", S3Value)
+        UpdateCommand.Parameters.AddWithValue("@S4", S4Value)
+        UpdateCommand.Parameters.AddWithValue("@S5", S5Value)
+        UpdateCommand.Parameters.AddWithValue("@S6", S6Value)
+        UpdateCommand.Parameters.AddWithValue("@D", Wc)
+        UpdateCommand.Parameters.AddWithValue("@Xc", Xc)
+        UpdateCommand.Parameters.AddWithValue("@N", NValue)
+        UpdateCommand.Parameters.AddWithValue("@I", IValue)
+        UpdateCommand.Parameters.AddWithValue("@CS", D20Value)
+        UpdateCommand.Parameters.AddWithValue("@C1", D21Value)
+        UpdateCommand.Parameters.AddWithValue("@C2", D22Value)
+        UpdateCommand.Parameters.AddWithValue("@C3", D23Value)
+        UpdateCommand.Parameters.AddWithValue("@C4", D24Value)
+        UpdateCommand.Parameters.AddWithValue("@C5", C20Value)
+        UpdateCommand.Parameters.AddWithValue("@CE", G20Value)
+        UpdateCommand.Parameters.AddWithValue("@W1", F21Value)
+        UpdateCommand.Parameters.AddWithValue("@W2", F22Value)
+        UpdateCommand.Parameters.AddWithValue("@W3", F23Value)
+        UpdateCommand.Parameters.AddWithValue("@W4", F24Value)
+        UpdateCommand.Parameters.AddWithValue("@W5", F25Value)
+        UpdateCommand.Parameters.AddWithValue("@W6", C7Value)
+        UpdateCommand.Parameters.AddWithValue("@E", EValue)
+        UpdateCommand.Parameters.AddWithValue("@G", GValue)
+        UpdateCommand.Parameters.AddWithValue("@Izz", IzzValue)
+        UpdateCommand.Parameters.AddWithValue("@Iyy", IyyValue)
+        UpdateCommand.Parameters.AddWithValue("@A", AValue)
+        UpdateCommand.Parameters.AddWithValue("@V1", V1Value)
+        UpdateCommand.Parameters.AddWithValue("@Project_Name", pn)
+        ' If ExecuteNonQuery throws, the Close below is skipped. The catch in saveAll then closes
+        ' the connection.
+        myConn.Open()
+        UpdateCommand.ExecuteNonQuery()
+        myConn.Close()
+    End Sub
+
+
+#End Region
+
+#Region "Navigatation Button for Input & Output Tabs"
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        TabControl1.SelectTab(TabPage2)
+    End Sub
+
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+        TabControl1.SelectTab(TabPage1)
+    End Sub
+
+    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
+        TabControl1.SelectTab(TabPage3)
+        ' The focus call comes after the tab switch, so the box is on the visible page when it
+        ' takes focus.
+        TextBox37.Select()
+
+    End Sub
+    Private Sub Button9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button9.Click
+        TabControl1.SelectTab(TabPage2)
+    End Sub
+
+    Private Sub Button10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button10.Click
+        TabControl1.SelectTab(TabPage4)
+        TextBox42.Select()
+    End Sub
+
+    Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button8.Click
+        TabControl1.SelectTab(TabPage3)
+    End Sub
+
+#End Region
+#Region " Fill DataSet in Inelastic Table"
+    ''' <summary>
+    ''' This uses pn as it was last set from the caption, either in Load or during a save.
+    ''' </summary>
+    Private Sub InelasticFill()
+        Me.InelasticTableAdapter.FillByProjectName(Me.AccessDatabase1DataSet.Inelastic, pn)
+    End Sub
+
+#End Region
+
+End Class

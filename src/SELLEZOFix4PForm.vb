@@ -1,0 +1,27 @@
+Partial Public Class SELLEZOFix4PForm
+    Inherits System.Windows.Forms.Form
+
+    Private components As System.ComponentModel.IContainer
+    ''' <summary>
+    ''' Keep above ConnString, which reads this during field initialization.
+    ''' </summary>
+    Public DBLocation As String = "|DataDirectory|\AccessDatabase1.mdb"
+    ''' <summary>
+    ''' Built once when the form is created, so later changes to DBLocation never reach this string.
+    ''' </summary>
+    Public ConnString As String = "Provider=Microsoft.Jet.OLEDB.4.0; Data Source=" & DBLocation & ";"
+    Private saveNewFail As Integer = 0
+    Private saveOldFail As Integer = 0
+
+    Public Sub New()
+        InitializeComponent()
+    End Sub
+
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing AndAlso components IsNot Nothing Then
+            components.Dispose()
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+End Class

@@ -1,0 +1,34 @@
+Imports System.ComponentModel
+Imports System.Data.OleDb
+Imports Microsoft.Office.Interop
+
+Partial Public Class SELLEZOFix4PHForm
+    Inherits System.Windows.Forms.Form
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    Public DBLocation As String = "|DataDirectory|\AccessDatabase1.mdb" 'Location of database
+    ''' <summary>
+    ''' Built once at construction, so later changes to DBLocation aren't reflected; DBLocation must
+    ''' stay declared above this line.
+    ''' </summary>
+    Public ConnString As String = "Provider=Microsoft.Jet.OLEDB.4.0; Data Source=" + DBLocation + ";" 'Connetion String
+    Private saveNewFail As Integer = 0
+    Private saveOldFail As Integer = 0
+
+    Public Sub New()
+        InitializeComponent()
+    End Sub
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        ' components is Nothing unless the designer created any, hence the check.
+        If disposing AndAlso components IsNot Nothing Then
+            components.Dispose()
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
+End Class

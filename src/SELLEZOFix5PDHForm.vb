@@ -1,0 +1,27 @@
+Partial Public Class SELLEZOFix5PDHForm
+	Inherits System.Windows.Forms.Form
+
+	Private components As System.ComponentModel.IContainer
+	Public DBLocation As String = "|DataDirectory|\AccessDatabase1.mdb"
+	''' <summary>
+	''' Built once at construction, so later changes to DBLocation do not reach this string.
+	''' </summary>
+	Public ConnString As String = "Provider=Microsoft.Jet.OLEDB.4.0; Data Source=" & DBLocation & ";"
+	Private saveNewFail As Integer = 0
+	Private saveOldFail As Integer = 0
+
+	Public Sub New()
+		InitializeComponent()
+	End Sub
+
+	'Form overrides dispose to clean up the component list.
+	<System.Diagnostics.DebuggerNonUserCode()> _
+	Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+		' Components are released only on explicit disposal, not from the finalizer.
+		If disposing AndAlso components IsNot Nothing Then
+			components.Dispose()
+		End If
+		MyBase.Dispose(disposing)
+	End Sub
+
+End Class

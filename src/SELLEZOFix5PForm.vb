@@ -1,0 +1,32 @@
+Imports System.Data.OleDb
+
+Partial Public Class SELLEZOFix5PForm
+    Inherits System.Windows.Forms.Form
+
+    Private components As System.ComponentModel.IContainer
+
+    Public DBLocation As String = "|DataDirectory|\AccessDatabase1.mdb"
+    ''' <summary>
+    ''' Built once from DBLocation's initial value, so assigning DBLocation later leaves ConnString
+    ''' unchanged.
+    ''' </summary>
+    Public ConnString As String = "Provider=Microsoft.Jet.OLEDB.4.0; " & _
+      "Data Source=" & DBLocation & ";"
+
+    Private saveNewFail As Integer = 0
+    Private saveOldFail As Integer = 0
+
+    Public Sub New()
+        InitializeComponent()
+    End Sub
+
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        ' components stays Nothing when the form holds no designer components.
+        If disposing AndAlso components IsNot Nothing Then
+            components.Dispose()
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
+End Class

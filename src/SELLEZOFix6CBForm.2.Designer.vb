@@ -1,0 +1,859 @@
+Partial Class SELLEZOFix6CBForm
+    Inherits System.Windows.Forms.Form
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponentPart2()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(SELLEZOFix6CBForm))
+
+        Label104.Text = "( in )"
+        Label103.BackColor = System.Drawing.Color.Transparent
+        Label103.Font = New System.Drawing.Font("Times New Roman", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Label103.ForeColor = System.Drawing.Color.Black
+        Label103.Location = New System.Drawing.Point(797, 360)
+        Label103.Name = "Label103"
+        Label103.Size = New System.Drawing.Size(37, 20)
+        Label103.TabIndex = 1035
+        Label103.Text = "( in )"
+        Label102.BackColor = System.Drawing.Color.Transparent
+        Label102.Font = New System.Drawing.Font("Times New Roman", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Label102.ForeColor = System.Drawing.Color.Black
+        Label102.Location = New System.Drawing.Point(797, 334)
+        Label102.Name = "Label102"
+        Label102.Size = New System.Drawing.Size(37, 20)
+        Label102.TabIndex = 1034
+        Label102.Text = "( in )"
+        Label57.BackColor = System.Drawing.Color.Transparent
+        Label57.Font = New System.Drawing.Font("Times New Roman", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Label57.ForeColor = System.Drawing.Color.Black
+        Label57.Location = New System.Drawing.Point(797, 308)
+        Label57.Name = "Label57"
+        Label57.Size = New System.Drawing.Size(37, 20)
+        Label57.TabIndex = 1033
+        Label57.Text = "( in )"
+        'EsTextBox
+        Me.EsTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TemplateBindingSource, "Es", True))
+        Me.EsTextBox.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.EsTextBox.Location = New System.Drawing.Point(691, 698)
+        Me.EsTextBox.Name = "EsTextBox"
+        Me.EsTextBox.Size = New System.Drawing.Size(100, 20)
+        Me.EsTextBox.TabIndex = 16
+        'XsTextBox
+        Me.XsTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TemplateBindingSource, "Xs", True))
+        Me.XsTextBox.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.XsTextBox.Location = New System.Drawing.Point(691, 672)
+        Me.XsTextBox.Name = "XsTextBox"
+        Me.XsTextBox.Size = New System.Drawing.Size(100, 20)
+        Me.XsTextBox.TabIndex = 15
+        'EsLabel
+        Me.EsLabel.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.EsLabel.Location = New System.Drawing.Point(644, 698)
+        Me.EsLabel.Name = "EsLabel"
+        Me.EsLabel.Size = New System.Drawing.Size(32, 20)
+        Me.EsLabel.TabIndex = 1011
+        Me.EsLabel.Text = "Es"
+        Me.EsLabel.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+
+        'XsLabel
+        Me.XsLabel.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.XsLabel.Location = New System.Drawing.Point(644, 672)
+        Me.XsLabel.Name = "XsLabel"
+        Me.XsLabel.Size = New System.Drawing.Size(32, 20)
+        Me.XsLabel.TabIndex = 1010
+        Me.XsLabel.Text = "Xs"
+        Me.XsLabel.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Button4.BackColor = System.Drawing.Color.LightCoral
+        Button4.Font = New System.Drawing.Font("PMingLiU", 9.0!, System.Drawing.FontStyle.Bold)
+        Button4.ForeColor = System.Drawing.Color.Black
+        Button4.Location = New System.Drawing.Point(707, 58)
+        Button4.Name = "Button4"
+        Button4.Size = New System.Drawing.Size(84, 23)
+        Button4.TabIndex = 1007
+        Button4.Text = " Help"
+        Button4.UseVisualStyleBackColor = False
+        'S7Label
+        Me.S7Label.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.S7Label.Location = New System.Drawing.Point(644, 620)
+        Me.S7Label.Name = "S7Label"
+        Me.S7Label.Size = New System.Drawing.Size(32, 20)
+        Me.S7Label.TabIndex = 37
+        Me.S7Label.Text = "S7 :"
+        Me.S7Label.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        'S6Label
+        Me.S6Label.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.S6Label.Location = New System.Drawing.Point(644, 594)
+        Me.S6Label.Name = "S6Label"
+        Me.S6Label.Size = New System.Drawing.Size(32, 20)
+        Me.S6Label.TabIndex = 36
+        Me.S6Label.Text = "S6 :"
+        Me.S6Label.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        'L6Label
+        Me.L6Label.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.L6Label.Location = New System.Drawing.Point(644, 438)
+        Me.L6Label.Name = "L6Label"
+        Me.L6Label.Size = New System.Drawing.Size(32, 20)
+        Me.L6Label.TabIndex = 35
+        Me.L6Label.Text = "L6 :"
+        Me.L6Label.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        'L5Label
+        Me.L5Label.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.L5Label.Location = New System.Drawing.Point(644, 412)
+        Me.L5Label.Name = "L5Label"
+        Me.L5Label.Size = New System.Drawing.Size(32, 20)
+        Me.L5Label.TabIndex = 34
+        Me.L5Label.Text = "L5 :"
+        Me.L5Label.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        'S7TextBox
+        Me.S7TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TemplateBindingSource, "S7", True))
+        Me.S7TextBox.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.S7TextBox.Location = New System.Drawing.Point(691, 620)
+        Me.S7TextBox.Name = "S7TextBox"
+        Me.S7TextBox.Size = New System.Drawing.Size(100, 20)
+        Me.S7TextBox.TabIndex = 13
+        'S6TextBox
+        Me.S6TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TemplateBindingSource, "S6", True))
+        Me.S6TextBox.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.S6TextBox.Location = New System.Drawing.Point(691, 594)
+        Me.S6TextBox.Name = "S6TextBox"
+        Me.S6TextBox.Size = New System.Drawing.Size(100, 20)
+        Me.S6TextBox.TabIndex = 12
+        'L6TextBox
+        Me.L6TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TemplateBindingSource, "L6", True))
+        Me.L6TextBox.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.L6TextBox.Location = New System.Drawing.Point(691, 438)
+        Me.L6TextBox.Name = "L6TextBox"
+        Me.L6TextBox.Size = New System.Drawing.Size(100, 20)
+        Me.L6TextBox.TabIndex = 6
+        'L5TextBox
+        Me.L5TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TemplateBindingSource, "L5", True))
+        Me.L5TextBox.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.L5TextBox.Location = New System.Drawing.Point(691, 412)
+        Me.L5TextBox.Name = "L5TextBox"
+        Me.L5TextBox.Size = New System.Drawing.Size(100, 20)
+        Me.L5TextBox.TabIndex = 5
+        'V1TextBox
+        Me.V1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TemplateBindingSource, "V1", True))
+        Me.V1TextBox.Location = New System.Drawing.Point(83, 775)
+        Me.V1TextBox.Name = "V1TextBox"
+        Me.V1TextBox.ReadOnly = True
+        Me.V1TextBox.Size = New System.Drawing.Size(12, 20)
+        Me.V1TextBox.TabIndex = 29
+        'TemplateDataGridView
+        Me.TemplateDataGridView.AutoGenerateColumns = False
+        Me.TemplateDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn124, Me.DataGridViewTextBoxColumn125, Me.DataGridViewTextBoxColumn126, Me.DataGridViewTextBoxColumn127, Me.DataGridViewTextBoxColumn128, Me.DataGridViewTextBoxColumn129, Me.DataGridViewTextBoxColumn130, Me.DataGridViewTextBoxColumn131, Me.DataGridViewTextBoxColumn132, Me.DataGridViewTextBoxColumn133, Me.DataGridViewTextBoxColumn134, Me.DataGridViewTextBoxColumn135, Me.DataGridViewTextBoxColumn136, Me.DataGridViewTextBoxColumn137, Me.DataGridViewTextBoxColumn138, Me.DataGridViewTextBoxColumn139, Me.DataGridViewTextBoxColumn140, Me.DataGridViewTextBoxColumn141, Me.DataGridViewTextBoxColumn142, Me.DataGridViewTextBoxColumn143, Me.DataGridViewTextBoxColumn144, Me.DataGridViewTextBoxColumn145, Me.DataGridViewTextBoxColumn146, Me.DataGridViewTextBoxColumn147, Me.DataGridViewTextBoxColumn148, Me.DataGridViewTextBoxColumn149, Me.DataGridViewTextBoxColumn150, Me.DataGridViewTextBoxColumn151, Me.DataGridViewTextBoxColumn152, Me.DataGridViewTextBoxColumn153, Me.DataGridViewTextBoxColumn154, Me.DataGridViewTextBoxColumn155, Me.DataGridViewTextBoxColumn156, Me.DataGridViewTextBoxColumn157, Me.DataGridViewTextBoxColumn158, Me.DataGridViewTextBoxColumn159, Me.DataGridViewTextBoxColumn160, Me.DataGridViewTextBoxColumn161, Me.DataGridViewTextBoxColumn162, Me.DataGridViewTextBoxColumn163, Me.DataGridViewTextBoxColumn164, Me.DataGridViewTextBoxColumn165, Me.DataGridViewTextBoxColumn166, Me.DataGridViewTextBoxColumn167, Me.DataGridViewTextBoxColumn168, Me.DataGridViewTextBoxColumn169, Me.DataGridViewTextBoxColumn170, Me.DataGridViewTextBoxColumn171, Me.DataGridViewTextBoxColumn172, Me.DataGridViewTextBoxColumn173, Me.DataGridViewTextBoxColumn174, Me.DataGridViewTextBoxColumn175, Me.DataGridViewTextBoxColumn176, Me.DataGridViewTextBoxColumn177})
+        Me.TemplateDataGridView.DataSource = Me.TemplateBindingSource
+        Me.TemplateDataGridView.Location = New System.Drawing.Point(35, 770)
+        Me.TemplateDataGridView.Name = "TemplateDataGridView"
+        Me.TemplateDataGridView.Size = New System.Drawing.Size(42, 25)
+        Me.TemplateDataGridView.TabIndex = 28
+        'DataGridViewTextBoxColumn124
+        Me.DataGridViewTextBoxColumn124.DataPropertyName = "Template_ID"
+        Me.DataGridViewTextBoxColumn124.HeaderText = "Template_ID"
+        Me.DataGridViewTextBoxColumn124.Name = "DataGridViewTextBoxColumn124"
+        'DataGridViewTextBoxColumn125
+        Me.DataGridViewTextBoxColumn125.DataPropertyName = "Project_Name"
+        Me.DataGridViewTextBoxColumn125.HeaderText = "Project_Name"
+        Me.DataGridViewTextBoxColumn125.Name = "DataGridViewTextBoxColumn125"
+        'DataGridViewTextBoxColumn126
+        Me.DataGridViewTextBoxColumn126.DataPropertyName = "Template_Type"
+        Me.DataGridViewTextBoxColumn126.HeaderText = "Template_Type"
+        Me.DataGridViewTextBoxColumn126.Name = "DataGridViewTextBoxColumn126"
+        'DataGridViewTextBoxColumn127
+        Me.DataGridViewTextBoxColumn127.DataPropertyName = "Model"
+        Me.DataGridViewTextBoxColumn127.HeaderText = "Model"
+        Me.DataGridViewTextBoxColumn127.Name = "DataGridViewTextBoxColumn127"
+        'DataGridViewTextBoxColumn128
+        Me.DataGridViewTextBoxColumn128.DataPropertyName = "Title"
+        Me.DataGridViewTextBoxColumn128.HeaderText = "Title"
+        Me.DataGridViewTextBoxColumn128.Name = "DataGridViewTextBoxColumn128"
+        'DataGridViewTextBoxColumn129
+        Me.DataGridViewTextBoxColumn129.DataPropertyName = "L1"
+        Me.DataGridViewTextBoxColumn129.HeaderText = "L1"
+        Me.DataGridViewTextBoxColumn129.Name = "DataGridViewTextBoxColumn129"
+        'DataGridViewTextBoxColumn130
+        Me.DataGridViewTextBoxColumn130.DataPropertyName = "L2"
+        Me.DataGridViewTextBoxColumn130.HeaderText = "L2"
+        Me.DataGridViewTextBoxColumn130.Name = "DataGridViewTextBoxColumn130"
+        'DataGridViewTextBoxColumn131
+        Me.DataGridViewTextBoxColumn131.DataPropertyName = "L3"
+        Me.DataGridViewTextBoxColumn131.HeaderText = "L3"
+        Me.DataGridViewTextBoxColumn131.Name = "DataGridViewTextBoxColumn131"
+        'DataGridViewTextBoxColumn132
+        Me.DataGridViewTextBoxColumn132.DataPropertyName = "L4"
+        Me.DataGridViewTextBoxColumn132.HeaderText = "L4"
+        Me.DataGridViewTextBoxColumn132.Name = "DataGridViewTextBoxColumn132"
+        'DataGridViewTextBoxColumn133
+        Me.DataGridViewTextBoxColumn133.DataPropertyName = "L5"
+        Me.DataGridViewTextBoxColumn133.HeaderText = "L5"
+        Me.DataGridViewTextBoxColumn133.Name = "DataGridViewTextBoxColumn133"
+        'DataGridViewTextBoxColumn134
+        Me.DataGridViewTextBoxColumn134.DataPropertyName = "L6"
+        Me.DataGridViewTextBoxColumn134.HeaderText = "L6"
+        Me.DataGridViewTextBoxColumn134.Name = "DataGridViewTextBoxColumn134"
+        'DataGridViewTextBoxColumn135
+        Me.DataGridViewTextBoxColumn135.DataPropertyName = "Xs"
+        Me.DataGridViewTextBoxColumn135.HeaderText = "Xs"
+        Me.DataGridViewTextBoxColumn135.Name = "DataGridViewTextBoxColumn135"
+        'DataGridViewTextBoxColumn136
+        Me.DataGridViewTextBoxColumn136.DataPropertyName = "Es"
+        Me.DataGridViewTextBoxColumn136.HeaderText = "Es"
+        Me.DataGridViewTextBoxColumn136.Name = "DataGridViewTextBoxColumn136"
+        'DataGridViewTextBoxColumn137
+        Me.DataGridViewTextBoxColumn137.DataPropertyName = "S1"
+        Me.DataGridViewTextBoxColumn137.HeaderText = "S1"
+        Me.DataGridViewTextBoxColumn137.Name = "DataGridViewTextBoxColumn137"
+        'DataGridViewTextBoxColumn138
+        Me.DataGridViewTextBoxColumn138.DataPropertyName = "S2"
+        Me.DataGridViewTextBoxColumn138.HeaderText = "S2"
+        Me.DataGridViewTextBoxColumn138.Name = "DataGridViewTextBoxColumn138"
+        'DataGridViewTextBoxColumn139
+        Me.DataGridViewTextBoxColumn139.DataPropertyName = "S3"
+        Me.DataGridViewTextBoxColumn139.HeaderText = "S3"
+        Me.DataGridViewTextBoxColumn139.Name = "DataGridViewTextBoxColumn139"
+        'DataGridViewTextBoxColumn140
+        Me.DataGridViewTextBoxColumn140.DataPropertyName = "S4"
+        Me.DataGridViewTextBoxColumn140.HeaderText = "S4"
+        Me.DataGridViewTextBoxColumn140.Name = "DataGridViewTextBoxColumn140"
+        'DataGridViewTextBoxColumn141
+        Me.DataGridViewTextBoxColumn141.DataPropertyName = "S5"
+        Me.DataGridViewTextBoxColumn141.HeaderText = "S5"
+        Me.DataGridViewTextBoxColumn141.Name = "DataGridViewTextBoxColumn141"
+        'DataGridViewTextBoxColumn142
+        Me.DataGridViewTextBoxColumn142.DataPropertyName = "S6"
+        Me.DataGridViewTextBoxColumn142.HeaderText = "S6"
+        Me.DataGridViewTextBoxColumn142.Name = "DataGridViewTextBoxColumn142"
+        'DataGridViewTextBoxColumn143
+        Me.DataGridViewTextBoxColumn143.DataPropertyName = "S7"
+        Me.DataGridViewTextBoxColumn143.HeaderText = "S7"
+        Me.DataGridViewTextBoxColumn143.Name = "DataGridViewTextBoxColumn143"
+        'DataGridViewTextBoxColumn144
+        Me.DataGridViewTextBoxColumn144.DataPropertyName = "D"
+        Me.DataGridViewTextBoxColumn144.HeaderText = "D"
+        Me.DataGridViewTextBoxColumn144.Name = "DataGridViewTextBoxColumn144"
+        'DataGridViewTextBoxColumn145
+        Me.DataGridViewTextBoxColumn145.DataPropertyName = "CS"
+        Me.DataGridViewTextBoxColumn145.HeaderText = "CS"
+        Me.DataGridViewTextBoxColumn145.Name = "DataGridViewTextBoxColumn145"
+        'DataGridViewTextBoxColumn146
+        Me.DataGridViewTextBoxColumn146.DataPropertyName = "C1"
+        Me.DataGridViewTextBoxColumn146.HeaderText = "C1"
+        Me.DataGridViewTextBoxColumn146.Name = "DataGridViewTextBoxColumn146"
+        'DataGridViewTextBoxColumn147
+        Me.DataGridViewTextBoxColumn147.DataPropertyName = "C2"
+        Me.DataGridViewTextBoxColumn147.HeaderText = "C2"
+        Me.DataGridViewTextBoxColumn147.Name = "DataGridViewTextBoxColumn147"
+        'DataGridViewTextBoxColumn148
+        Me.DataGridViewTextBoxColumn148.DataPropertyName = "C3"
+        Me.DataGridViewTextBoxColumn148.HeaderText = "C3"
+        Me.DataGridViewTextBoxColumn148.Name = "DataGridViewTextBoxColumn148"
+        'DataGridViewTextBoxColumn149
+        Me.DataGridViewTextBoxColumn149.DataPropertyName = "C4"
+        Me.DataGridViewTextBoxColumn149.HeaderText = "C4"
+        Me.DataGridViewTextBoxColumn149.Name = "DataGridViewTextBoxColumn149"
+        'DataGridViewTextBoxColumn150
+        Me.DataGridViewTextBoxColumn150.DataPropertyName = "C5"
+        Me.DataGridViewTextBoxColumn150.HeaderText = "C5"
+        Me.DataGridViewTextBoxColumn150.Name = "DataGridViewTextBoxColumn150"
+        'DataGridViewTextBoxColumn151
+        Me.DataGridViewTextBoxColumn151.DataPropertyName = "C6"
+        Me.DataGridViewTextBoxColumn151.HeaderText = "C6"
+        Me.DataGridViewTextBoxColumn151.Name = "DataGridViewTextBoxColumn151"
+        'DataGridViewTextBoxColumn152
+        Me.DataGridViewTextBoxColumn152.DataPropertyName = "CE"
+        Me.DataGridViewTextBoxColumn152.HeaderText = "CE"
+        Me.DataGridViewTextBoxColumn152.Name = "DataGridViewTextBoxColumn152"
+        'DataGridViewTextBoxColumn153
+        Me.DataGridViewTextBoxColumn153.DataPropertyName = "W1"
+        Me.DataGridViewTextBoxColumn153.HeaderText = "W1"
+        Me.DataGridViewTextBoxColumn153.Name = "DataGridViewTextBoxColumn153"
+        'DataGridViewTextBoxColumn154
+        Me.DataGridViewTextBoxColumn154.DataPropertyName = "W2"
+        Me.DataGridViewTextBoxColumn154.HeaderText = "W2"
+        Me.DataGridViewTextBoxColumn154.Name = "DataGridViewTextBoxColumn154"
+        'DataGridViewTextBoxColumn155
+        Me.DataGridViewTextBoxColumn155.DataPropertyName = "W3"
+        Me.DataGridViewTextBoxColumn155.HeaderText = "W3"
+        Me.DataGridViewTextBoxColumn155.Name = "DataGridViewTextBoxColumn155"
+        'DataGridViewTextBoxColumn156
+        Me.DataGridViewTextBoxColumn156.DataPropertyName = "W4"
+        Me.DataGridViewTextBoxColumn156.HeaderText = "W4"
+        Me.DataGridViewTextBoxColumn156.Name = "DataGridViewTextBoxColumn156"
+        'DataGridViewTextBoxColumn157
+        Me.DataGridViewTextBoxColumn157.DataPropertyName = "W5"
+        Me.DataGridViewTextBoxColumn157.HeaderText = "W5"
+        Me.DataGridViewTextBoxColumn157.Name = "DataGridViewTextBoxColumn157"
+        'DataGridViewTextBoxColumn158
+        Me.DataGridViewTextBoxColumn158.DataPropertyName = "W6"
+        Me.DataGridViewTextBoxColumn158.HeaderText = "W6"
+        Me.DataGridViewTextBoxColumn158.Name = "DataGridViewTextBoxColumn158"
+        'DataGridViewTextBoxColumn159
+        Me.DataGridViewTextBoxColumn159.DataPropertyName = "W7"
+        Me.DataGridViewTextBoxColumn159.HeaderText = "W7"
+        Me.DataGridViewTextBoxColumn159.Name = "DataGridViewTextBoxColumn159"
+        'DataGridViewTextBoxColumn160
+        Me.DataGridViewTextBoxColumn160.DataPropertyName = "Xc"
+        Me.DataGridViewTextBoxColumn160.HeaderText = "Xc"
+        Me.DataGridViewTextBoxColumn160.Name = "DataGridViewTextBoxColumn160"
+        'DataGridViewTextBoxColumn161
+        Me.DataGridViewTextBoxColumn161.DataPropertyName = "N"
+        Me.DataGridViewTextBoxColumn161.HeaderText = "N"
+        Me.DataGridViewTextBoxColumn161.Name = "DataGridViewTextBoxColumn161"
+        'DataGridViewTextBoxColumn162
+        Me.DataGridViewTextBoxColumn162.DataPropertyName = "I"
+        Me.DataGridViewTextBoxColumn162.HeaderText = "I"
+        Me.DataGridViewTextBoxColumn162.Name = "DataGridViewTextBoxColumn162"
+        'DataGridViewTextBoxColumn163
+        Me.DataGridViewTextBoxColumn163.DataPropertyName = "E"
+        Me.DataGridViewTextBoxColumn163.HeaderText = "E"
+        Me.DataGridViewTextBoxColumn163.Name = "DataGridViewTextBoxColumn163"
+        'DataGridViewTextBoxColumn164
+        Me.DataGridViewTextBoxColumn164.DataPropertyName = "G"
+        Me.DataGridViewTextBoxColumn164.HeaderText = "G"
+        Me.DataGridViewTextBoxColumn164.Name = "DataGridViewTextBoxColumn164"
+        'DataGridViewTextBoxColumn165
+        Me.DataGridViewTextBoxColumn165.DataPropertyName = "Izz"
+        Me.DataGridViewTextBoxColumn165.HeaderText = "Izz"
+        Me.DataGridViewTextBoxColumn165.Name = "DataGridViewTextBoxColumn165"
+        'DataGridViewTextBoxColumn166
+        Me.DataGridViewTextBoxColumn166.DataPropertyName = "Iyy"
+        Me.DataGridViewTextBoxColumn166.HeaderText = "Iyy"
+        Me.DataGridViewTextBoxColumn166.Name = "DataGridViewTextBoxColumn166"
+        'DataGridViewTextBoxColumn167
+        Me.DataGridViewTextBoxColumn167.DataPropertyName = "A"
+        Me.DataGridViewTextBoxColumn167.HeaderText = "A"
+        Me.DataGridViewTextBoxColumn167.Name = "DataGridViewTextBoxColumn167"
+        'DataGridViewTextBoxColumn168
+        Me.DataGridViewTextBoxColumn168.DataPropertyName = "V1"
+        Me.DataGridViewTextBoxColumn168.HeaderText = "V1"
+        Me.DataGridViewTextBoxColumn168.Name = "DataGridViewTextBoxColumn168"
+        'DataGridViewTextBoxColumn169
+        Me.DataGridViewTextBoxColumn169.DataPropertyName = "V2"
+        Me.DataGridViewTextBoxColumn169.HeaderText = "V2"
+        Me.DataGridViewTextBoxColumn169.Name = "DataGridViewTextBoxColumn169"
+        'DataGridViewTextBoxColumn170
+        Me.DataGridViewTextBoxColumn170.DataPropertyName = "V3"
+        Me.DataGridViewTextBoxColumn170.HeaderText = "V3"
+        Me.DataGridViewTextBoxColumn170.Name = "DataGridViewTextBoxColumn170"
+        'DataGridViewTextBoxColumn171
+        Me.DataGridViewTextBoxColumn171.DataPropertyName = "V4"
+        Me.DataGridViewTextBoxColumn171.HeaderText = "V4"
+        Me.DataGridViewTextBoxColumn171.Name = "DataGridViewTextBoxColumn171"
+        'DataGridViewTextBoxColumn172
+        Me.DataGridViewTextBoxColumn172.DataPropertyName = "V5"
+        Me.DataGridViewTextBoxColumn172.HeaderText = "V5"
+        Me.DataGridViewTextBoxColumn172.Name = "DataGridViewTextBoxColumn172"
+        'DataGridViewTextBoxColumn173
+        Me.DataGridViewTextBoxColumn173.DataPropertyName = "V6"
+        Me.DataGridViewTextBoxColumn173.HeaderText = "V6"
+        Me.DataGridViewTextBoxColumn173.Name = "DataGridViewTextBoxColumn173"
+        'DataGridViewTextBoxColumn174
+        Me.DataGridViewTextBoxColumn174.DataPropertyName = "V7"
+        Me.DataGridViewTextBoxColumn174.HeaderText = "V7"
+        Me.DataGridViewTextBoxColumn174.Name = "DataGridViewTextBoxColumn174"
+        'DataGridViewTextBoxColumn175
+        Me.DataGridViewTextBoxColumn175.DataPropertyName = "V8"
+        Me.DataGridViewTextBoxColumn175.HeaderText = "V8"
+        Me.DataGridViewTextBoxColumn175.Name = "DataGridViewTextBoxColumn175"
+        'DataGridViewTextBoxColumn176
+        Me.DataGridViewTextBoxColumn176.DataPropertyName = "V9"
+        Me.DataGridViewTextBoxColumn176.HeaderText = "V9"
+        Me.DataGridViewTextBoxColumn176.Name = "DataGridViewTextBoxColumn176"
+        'DataGridViewTextBoxColumn177
+        Me.DataGridViewTextBoxColumn177.DataPropertyName = "V10"
+        Me.DataGridViewTextBoxColumn177.HeaderText = "V10"
+        Me.DataGridViewTextBoxColumn177.Name = "DataGridViewTextBoxColumn177"
+        'Label12
+        Me.Label12.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label12.Location = New System.Drawing.Point(644, 646)
+        Me.Label12.Name = "Label12"
+        Me.Label12.Size = New System.Drawing.Size(32, 20)
+        Me.Label12.TabIndex = 28
+        Me.Label12.Text = "D :"
+        Me.Label12.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        'GroupBox9
+        Me.GroupBox9.Controls.Add(Me.Label128)
+        Me.GroupBox9.Controls.Add(Me.Label76)
+        Me.GroupBox9.Controls.Add(Me.ModelRichTextBox)
+        Me.GroupBox9.Controls.Add(Me.TitleRichTextBox)
+        Me.GroupBox9.Controls.Add(Me.Label77)
+        Me.GroupBox9.Controls.Add(Me.Label78)
+        Me.GroupBox9.Font = New System.Drawing.Font("Times New Roman", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.GroupBox9.Location = New System.Drawing.Point(35, 21)
+        Me.GroupBox9.Name = "GroupBox9"
+        Me.GroupBox9.Size = New System.Drawing.Size(641, 262)
+        Me.GroupBox9.TabIndex = 0
+        Me.GroupBox9.TabStop = False
+        Me.GroupBox9.Text = "Define the structural model to be analyzed :"
+        'Label128
+        Me.Label128.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label128.Location = New System.Drawing.Point(225, 148)
+        Me.Label128.Name = "Label128"
+        Me.Label128.Size = New System.Drawing.Size(377, 20)
+        Me.Label128.TabIndex = 9
+        Me.Label128.Text = "(  Example : Project No. : 123456,  I - 40 Bridge over...Road. )" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10)
+
+        'Label76
+        Me.Label76.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label76.Location = New System.Drawing.Point(225, 40)
+        Me.Label76.Name = "Label76"
+        Me.Label76.Size = New System.Drawing.Size(374, 16)
+        Me.Label76.TabIndex = 8
+        Me.Label76.Text = "(  Example :  Six-Column Bent with AASHTO Girders. )"
+        'ModelRichTextBox
+        Me.ModelRichTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TemplateBindingSource, "Model", True))
+        Me.ModelRichTextBox.Font = New System.Drawing.Font("Courier New", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.ModelRichTextBox.Location = New System.Drawing.Point(29, 60)
+        Me.ModelRichTextBox.MaxLength = 80
+        Me.ModelRichTextBox.Name = "ModelRichTextBox"
+        Me.ModelRichTextBox.ScrollBars = System.Windows.Forms.RichTextBoxScrollBars.None
+        Me.ModelRichTextBox.Size = New System.Drawing.Size(583, 59)
+        Me.ModelRichTextBox.TabIndex = 0
+        Me.ModelRichTextBox.Text = ""
+        'TitleRichTextBox
+        Me.TitleRichTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TemplateBindingSource, "Title", True))
+        Me.TitleRichTextBox.Font = New System.Drawing.Font("Courier New", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.TitleRichTextBox.Location = New System.Drawing.Point(29, 171)
+        Me.TitleRichTextBox.MaxLength = 80
+        Me.TitleRichTextBox.Name = "TitleRichTextBox"
+        Me.TitleRichTextBox.ScrollBars = System.Windows.Forms.RichTextBoxScrollBars.None
+        Me.TitleRichTextBox.Size = New System.Drawing.Size(583, 59)
+        Me.TitleRichTextBox.TabIndex = 0
+        Me.TitleRichTextBox.Text = ""
+        'Label77
+        Me.Label77.Font = New System.Drawing.Font("Times New Roman", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label77.Location = New System.Drawing.Point(26, 37)
+        Me.Label77.Name = "Label77"
+        Me.Label77.Size = New System.Drawing.Size(189, 21)
+        Me.Label77.TabIndex = 0
+        Me.Label77.Text = "Name of  Structural  Model :"
+        'Label78
+        Me.Label78.Font = New System.Drawing.Font("Times New Roman", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label78.Location = New System.Drawing.Point(26, 148)
+        Me.Label78.Name = "Label78"
+        Me.Label78.Size = New System.Drawing.Size(146, 21)
+        Me.Label78.TabIndex = 0
+        Me.Label78.Text = "Project Title / Remark :" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10)
+
+        'Button1
+        Me.Button1.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Button1.ForeColor = System.Drawing.SystemColors.ActiveCaption
+        Me.Button1.Location = New System.Drawing.Point(707, 118)
+        Me.Button1.Name = "Button1"
+        Me.Button1.Size = New System.Drawing.Size(84, 22)
+        Me.Button1.TabIndex = 25
+        Me.Button1.Text = "Next"
+        Me.Button1.TextAlign = System.Drawing.ContentAlignment.TopCenter
+        Me.Button1.UseVisualStyleBackColor = True
+        'Panel1
+        Me.Panel1.BackgroundImage = CType(resources.GetObject("Panel1.BackgroundImage"), System.Drawing.Image)
+        Me.Panel1.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Center
+        Me.Panel1.Location = New System.Drawing.Point(35, 308)
+        Me.Panel1.Name = "Panel1"
+        Me.Panel1.Size = New System.Drawing.Size(580, 415)
+        Me.Panel1.TabIndex = 20
+        'TabPage2
+        Me.TabPage2.AutoScroll = True
+        Me.TabPage2.AutoScrollMinSize = New System.Drawing.Size(1, 1)
+        Me.TabPage2.BackColor = System.Drawing.Color.Linen
+        Me.TabPage2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.TabPage2.Controls.Add(Me.Button14)
+        Me.TabPage2.Controls.Add(Me.GroupBox10)
+        Me.TabPage2.Controls.Add(Me.GroupBox8)
+        Me.TabPage2.Controls.Add(Me.GroupBox7)
+        Me.TabPage2.Controls.Add(Me.GroupBox6)
+        Me.TabPage2.Controls.Add(Me.GroupBox5)
+        Me.TabPage2.Controls.Add(Me.GroupBox1)
+        Me.TabPage2.Controls.Add(Me.ComboBox3)
+        Me.TabPage2.Controls.Add(Me.ComboBox2)
+        Me.TabPage2.Controls.Add(Me.ComboBox1)
+        Me.TabPage2.Controls.Add(Me.Button3)
+        Me.TabPage2.Controls.Add(Me.Button2)
+        Me.TabPage2.Controls.Add(Me.Panel6)
+        Me.TabPage2.Location = New System.Drawing.Point(4, 23)
+        Me.TabPage2.Name = "TabPage2"
+        Me.TabPage2.Padding = New System.Windows.Forms.Padding(3)
+        Me.TabPage2.Size = New System.Drawing.Size(1268, 909)
+        Me.TabPage2.TabIndex = 1
+        Me.TabPage2.Text = "             Load             "
+        'Button14
+        Me.Button14.BackColor = System.Drawing.Color.LightCoral
+        Me.Button14.Font = New System.Drawing.Font("PMingLiU", 9.0!, System.Drawing.FontStyle.Bold)
+        Me.Button14.ForeColor = System.Drawing.Color.Black
+        Me.Button14.Location = New System.Drawing.Point(974, 75)
+        Me.Button14.Name = "Button14"
+        Me.Button14.Size = New System.Drawing.Size(84, 23)
+        Me.Button14.TabIndex = 1007
+        Me.Button14.Text = " Help"
+        Me.Button14.UseVisualStyleBackColor = False
+        'GroupBox10
+        Me.GroupBox10.Controls.Add(Me.ComboBox6)
+        Me.GroupBox10.Controls.Add(Me.Label79)
+        Me.GroupBox10.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.GroupBox10.Location = New System.Drawing.Point(54, 618)
+        Me.GroupBox10.Name = "GroupBox10"
+        Me.GroupBox10.Size = New System.Drawing.Size(258, 65)
+        Me.GroupBox10.TabIndex = 680
+        Me.GroupBox10.TabStop = False
+        Me.GroupBox10.Text = "Step Increment for Plotting Data"
+        'ComboBox6
+        Me.ComboBox6.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TemplateBindingSource, "I", True))
+        Me.ComboBox6.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.ComboBox6.FormattingEnabled = True
+        Me.ComboBox6.Items.AddRange(New Object() {"1", "2", "3"})
+        Me.ComboBox6.Location = New System.Drawing.Point(116, 26)
+        Me.ComboBox6.Name = "ComboBox6"
+        Me.ComboBox6.Size = New System.Drawing.Size(100, 22)
+        Me.ComboBox6.TabIndex = 682
+        'Label79
+        Me.Label79.AutoSize = True
+        Me.Label79.Font = New System.Drawing.Font("Times New Roman", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label79.Location = New System.Drawing.Point(24, 26)
+        Me.Label79.Name = "Label79"
+        Me.Label79.Size = New System.Drawing.Size(58, 19)
+        Me.Label79.TabIndex = 659
+        Me.Label79.Text = " dNxc  :"
+        'GroupBox8
+        Me.GroupBox8.Controls.Add(Me.Label6)
+        Me.GroupBox8.Controls.Add(Me.ComboBox5)
+        Me.GroupBox8.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.GroupBox8.Location = New System.Drawing.Point(54, 526)
+        Me.GroupBox8.Name = "GroupBox8"
+        Me.GroupBox8.Size = New System.Drawing.Size(258, 65)
+        Me.GroupBox8.TabIndex = 679
+        Me.GroupBox8.TabStop = False
+        Me.GroupBox8.Text = "Total Number of Incremental Steps"
+        'Label6
+        Me.Label6.AutoSize = True
+        Me.Label6.Font = New System.Drawing.Font("Times New Roman", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label6.Location = New System.Drawing.Point(36, 28)
+        Me.Label6.Name = "Label6"
+        Me.Label6.Size = New System.Drawing.Size(46, 19)
+        Me.Label6.TabIndex = 659
+        Me.Label6.Text = "Nxc  :"
+        'ComboBox5
+        Me.ComboBox5.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TemplateBindingSource, "N", True))
+        Me.ComboBox5.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.ComboBox5.FormattingEnabled = True
+        Me.ComboBox5.Items.AddRange(New Object() {"100", "200", "300", "500", "600", "900", "1000", "1500"})
+        Me.ComboBox5.Location = New System.Drawing.Point(116, 25)
+        Me.ComboBox5.Name = "ComboBox5"
+        Me.ComboBox5.Size = New System.Drawing.Size(100, 22)
+        Me.ComboBox5.TabIndex = 681
+        'GroupBox7
+        Me.GroupBox7.Controls.Add(Me.TextBox11)
+        Me.GroupBox7.Controls.Add(Me.Label74)
+        Me.GroupBox7.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.GroupBox7.Location = New System.Drawing.Point(54, 435)
+        Me.GroupBox7.Name = "GroupBox7"
+        Me.GroupBox7.Size = New System.Drawing.Size(258, 65)
+        Me.GroupBox7.TabIndex = 678
+        Me.GroupBox7.TabStop = False
+        Me.GroupBox7.Text = "User-Defined Maximum Pushover Displacement "
+        'TextBox11
+        Me.TextBox11.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TemplateBindingSource, "Xc", True))
+        Me.TextBox11.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.TextBox11.Location = New System.Drawing.Point(116, 26)
+        Me.TextBox11.Name = "TextBox11"
+        Me.TextBox11.Size = New System.Drawing.Size(100, 20)
+        Me.TextBox11.TabIndex = 663
+        'Label74
+        Me.Label74.AutoSize = True
+        Me.Label74.Font = New System.Drawing.Font("Times New Roman", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label74.Location = New System.Drawing.Point(36, 25)
+        Me.Label74.Name = "Label74"
+        Me.Label74.Size = New System.Drawing.Size(74, 19)
+        Me.Label74.TabIndex = 658
+        Me.Label74.Text = "Xc  ( in )  :"
+        'GroupBox6
+        Me.GroupBox6.Controls.Add(Me.DeadLoadDataGridView)
+        Me.GroupBox6.Controls.Add(Me.BindingNavigator1)
+        Me.GroupBox6.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.GroupBox6.Location = New System.Drawing.Point(639, 41)
+        Me.GroupBox6.Name = "GroupBox6"
+        Me.GroupBox6.Size = New System.Drawing.Size(310, 355)
+        Me.GroupBox6.TabIndex = 677
+        Me.GroupBox6.TabStop = False
+        Me.GroupBox6.Text = "Concentrated load on capbeam"
+        'DeadLoadDataGridView
+        Me.DeadLoadDataGridView.AutoGenerateColumns = False
+        Me.DeadLoadDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn48, Me.DataGridViewTextBoxColumn49, Me.DataGridViewTextBoxColumn51, Me.DataGridViewTextBoxColumn52})
+        Me.DeadLoadDataGridView.DataSource = Me.DeadLoadBindingSource
+        Me.DeadLoadDataGridView.Location = New System.Drawing.Point(20, 34)
+        Me.DeadLoadDataGridView.Name = "DeadLoadDataGridView"
+        Me.DeadLoadDataGridView.Size = New System.Drawing.Size(269, 272)
+        Me.DeadLoadDataGridView.TabIndex = 676
+        'DataGridViewTextBoxColumn48
+        Me.DataGridViewTextBoxColumn48.DataPropertyName = "ID"
+        Me.DataGridViewTextBoxColumn48.HeaderText = "ID"
+        Me.DataGridViewTextBoxColumn48.MinimumWidth = 2
+        Me.DataGridViewTextBoxColumn48.Name = "DataGridViewTextBoxColumn48"
+        Me.DataGridViewTextBoxColumn48.Visible = False
+        Me.DataGridViewTextBoxColumn48.Width = 2
+        'DataGridViewTextBoxColumn49
+        Me.DataGridViewTextBoxColumn49.DataPropertyName = "Project_Name"
+        Me.DataGridViewTextBoxColumn49.HeaderText = "Project_Name"
+        Me.DataGridViewTextBoxColumn49.MinimumWidth = 2
+        Me.DataGridViewTextBoxColumn49.Name = "DataGridViewTextBoxColumn49"
+        Me.DataGridViewTextBoxColumn49.Visible = False
+        Me.DataGridViewTextBoxColumn49.Width = 2
+        'DataGridViewTextBoxColumn51
+        Me.DataGridViewTextBoxColumn51.DataPropertyName = "Pi"
+        Me.DataGridViewTextBoxColumn51.HeaderText = "Magnitude Pi  (kip)"
+        Me.DataGridViewTextBoxColumn51.Name = "DataGridViewTextBoxColumn51"
+        'DataGridViewTextBoxColumn52
+        Me.DataGridViewTextBoxColumn52.DataPropertyName = "Ri"
+        Me.DataGridViewTextBoxColumn52.HeaderText = "Location Ri  (in)"
+        Me.DataGridViewTextBoxColumn52.Name = "DataGridViewTextBoxColumn52"
+        'DeadLoadBindingSource
+        Me.DeadLoadBindingSource.DataMember = "DeadLoad"
+        Me.DeadLoadBindingSource.DataSource = Me.AccessDatabase1DataSet
+        'BindingNavigator1
+        Me.BindingNavigator1.AddNewItem = Me.BindingNavigatorAddNewItem
+        Me.BindingNavigator1.BindingSource = Me.DeadLoadBindingSource
+        Me.BindingNavigator1.CountItem = Me.BindingNavigatorCountItem
+        Me.BindingNavigator1.DeleteItem = Me.BindingNavigatorDeleteItem
+        Me.BindingNavigator1.Dock = System.Windows.Forms.DockStyle.None
+        Me.BindingNavigator1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.BindingNavigatorMoveFirstItem, Me.BindingNavigatorMovePreviousItem, Me.BindingNavigatorSeparator, Me.BindingNavigatorPositionItem, Me.BindingNavigatorCountItem, Me.BindingNavigatorSeparator1, Me.BindingNavigatorMoveNextItem, Me.BindingNavigatorMoveLastItem, Me.BindingNavigatorSeparator2, Me.BindingNavigatorAddNewItem, Me.BindingNavigatorDeleteItem, Me.ToolStripSeparator1, Me.ToolStripSeparator2, Me.ToolStripSeparator3})
+        Me.BindingNavigator1.Location = New System.Drawing.Point(20, 309)
+        Me.BindingNavigator1.MoveFirstItem = Me.BindingNavigatorMoveFirstItem
+        Me.BindingNavigator1.MoveLastItem = Me.BindingNavigatorMoveLastItem
+        Me.BindingNavigator1.MoveNextItem = Me.BindingNavigatorMoveNextItem
+        Me.BindingNavigator1.MovePreviousItem = Me.BindingNavigatorMovePreviousItem
+        Me.BindingNavigator1.Name = "BindingNavigator1"
+        Me.BindingNavigator1.PositionItem = Me.BindingNavigatorPositionItem
+        Me.BindingNavigator1.RenderMode = System.Windows.Forms.ToolStripRenderMode.System
+        Me.BindingNavigator1.Size = New System.Drawing.Size(274, 25)
+        Me.BindingNavigator1.TabIndex = 36
+        Me.BindingNavigator1.Text = "BindingNavigator1"
+        'BindingNavigatorAddNewItem
+        Me.BindingNavigatorAddNewItem.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.BindingNavigatorAddNewItem.Image = CType(resources.GetObject("BindingNavigatorAddNewItem.Image"), System.Drawing.Image)
+        Me.BindingNavigatorAddNewItem.Name = "BindingNavigatorAddNewItem"
+        Me.BindingNavigatorAddNewItem.RightToLeftAutoMirrorImage = True
+        Me.BindingNavigatorAddNewItem.Size = New System.Drawing.Size(23, 22)
+        Me.BindingNavigatorAddNewItem.Text = "Add new"
+        'BindingNavigatorCountItem
+        Me.BindingNavigatorCountItem.Name = "BindingNavigatorCountItem"
+        Me.BindingNavigatorCountItem.Size = New System.Drawing.Size(36, 22)
+        Me.BindingNavigatorCountItem.Text = "of {0}"
+        Me.BindingNavigatorCountItem.ToolTipText = "Total number of items"
+        'BindingNavigatorDeleteItem
+        Me.BindingNavigatorDeleteItem.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.BindingNavigatorDeleteItem.Image = CType(resources.GetObject("BindingNavigatorDeleteItem.Image"), System.Drawing.Image)
+        Me.BindingNavigatorDeleteItem.Name = "BindingNavigatorDeleteItem"
+        Me.BindingNavigatorDeleteItem.RightToLeftAutoMirrorImage = True
+        Me.BindingNavigatorDeleteItem.Size = New System.Drawing.Size(23, 22)
+        Me.BindingNavigatorDeleteItem.Text = "Delete"
+        'BindingNavigatorMoveFirstItem
+        Me.BindingNavigatorMoveFirstItem.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.BindingNavigatorMoveFirstItem.Image = CType(resources.GetObject("BindingNavigatorMoveFirstItem.Image"), System.Drawing.Image)
+        Me.BindingNavigatorMoveFirstItem.Name = "BindingNavigatorMoveFirstItem"
+        Me.BindingNavigatorMoveFirstItem.RightToLeftAutoMirrorImage = True
+        Me.BindingNavigatorMoveFirstItem.Size = New System.Drawing.Size(23, 22)
+        Me.BindingNavigatorMoveFirstItem.Text = "Move first"
+        'BindingNavigatorMovePreviousItem
+        Me.BindingNavigatorMovePreviousItem.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.BindingNavigatorMovePreviousItem.Image = CType(resources.GetObject("BindingNavigatorMovePreviousItem.Image"), System.Drawing.Image)
+        Me.BindingNavigatorMovePreviousItem.Name = "BindingNavigatorMovePreviousItem"
+        Me.BindingNavigatorMovePreviousItem.RightToLeftAutoMirrorImage = True
+        Me.BindingNavigatorMovePreviousItem.Size = New System.Drawing.Size(23, 22)
+        Me.BindingNavigatorMovePreviousItem.Text = "Move previous"
+        'BindingNavigatorSeparator
+        Me.BindingNavigatorSeparator.Name = "BindingNavigatorSeparator"
+        Me.BindingNavigatorSeparator.Size = New System.Drawing.Size(6, 25)
+        'BindingNavigatorPositionItem
+        Me.BindingNavigatorPositionItem.AccessibleName = "Position"
+        Me.BindingNavigatorPositionItem.AutoSize = False
+        Me.BindingNavigatorPositionItem.Name = "BindingNavigatorPositionItem"
+        Me.BindingNavigatorPositionItem.Size = New System.Drawing.Size(50, 21)
+        Me.BindingNavigatorPositionItem.Text = "0"
+        Me.BindingNavigatorPositionItem.ToolTipText = "Current position"
+        'BindingNavigatorSeparator1
+        Me.BindingNavigatorSeparator1.Name = "BindingNavigatorSeparator1"
+        Me.BindingNavigatorSeparator1.Size = New System.Drawing.Size(6, 25)
+        'BindingNavigatorMoveNextItem
+        Me.BindingNavigatorMoveNextItem.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.BindingNavigatorMoveNextItem.Image = CType(resources.GetObject("BindingNavigatorMoveNextItem.Image"), System.Drawing.Image)
+        Me.BindingNavigatorMoveNextItem.Name = "BindingNavigatorMoveNextItem"
+        Me.BindingNavigatorMoveNextItem.RightToLeftAutoMirrorImage = True
+        Me.BindingNavigatorMoveNextItem.Size = New System.Drawing.Size(23, 22)
+        Me.BindingNavigatorMoveNextItem.Text = "Move next"
+        'BindingNavigatorMoveLastItem
+        Me.BindingNavigatorMoveLastItem.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.BindingNavigatorMoveLastItem.Image = CType(resources.GetObject("BindingNavigatorMoveLastItem.Image"), System.Drawing.Image)
+        Me.BindingNavigatorMoveLastItem.Name = "BindingNavigatorMoveLastItem"
+        Me.BindingNavigatorMoveLastItem.RightToLeftAutoMirrorImage = True
+        Me.BindingNavigatorMoveLastItem.Size = New System.Drawing.Size(23, 22)
+        Me.BindingNavigatorMoveLastItem.Text = "Move last"
+        'BindingNavigatorSeparator2
+        Me.BindingNavigatorSeparator2.Name = "BindingNavigatorSeparator2"
+        Me.BindingNavigatorSeparator2.Size = New System.Drawing.Size(6, 25)
+        'ToolStripSeparator1
+        Me.ToolStripSeparator1.Name = "ToolStripSeparator1"
+        Me.ToolStripSeparator1.Size = New System.Drawing.Size(6, 25)
+        'ToolStripSeparator2
+        Me.ToolStripSeparator2.Name = "ToolStripSeparator2"
+        Me.ToolStripSeparator2.Size = New System.Drawing.Size(6, 25)
+        'ToolStripSeparator3
+        Me.ToolStripSeparator3.Name = "ToolStripSeparator3"
+        Me.ToolStripSeparator3.Size = New System.Drawing.Size(6, 25)
+        'GroupBox5
+        Me.GroupBox5.Controls.Add(Me.Label101)
+        Me.GroupBox5.Controls.Add(Me.Label100)
+        Me.GroupBox5.Controls.Add(Me.Label99)
+        Me.GroupBox5.Controls.Add(Me.Label98)
+        Me.GroupBox5.Controls.Add(Me.Label97)
+        Me.GroupBox5.Controls.Add(Me.Label96)
+        Me.GroupBox5.Controls.Add(Me.Label95)
+        Me.GroupBox5.Controls.Add(Me.W7TextBox)
+        Me.GroupBox5.Controls.Add(Me.W7Label)
+        Me.GroupBox5.Controls.Add(Me.W6TextBox)
+        Me.GroupBox5.Controls.Add(Me.W6Label)
+        Me.GroupBox5.Controls.Add(Me.Label69)
+        Me.GroupBox5.Controls.Add(Me.TextBox76)
+        Me.GroupBox5.Controls.Add(Me.Label73)
+        Me.GroupBox5.Controls.Add(Me.TextBox75)
+        Me.GroupBox5.Controls.Add(Me.TextBox77)
+        Me.GroupBox5.Controls.Add(Me.Label72)
+        Me.GroupBox5.Controls.Add(Me.TextBox74)
+        Me.GroupBox5.Controls.Add(Me.TextBox73)
+        Me.GroupBox5.Controls.Add(Me.Label71)
+        Me.GroupBox5.Controls.Add(Me.Label70)
+        Me.GroupBox5.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.GroupBox5.Location = New System.Drawing.Point(680, 435)
+        Me.GroupBox5.Name = "GroupBox5"
+        Me.GroupBox5.Size = New System.Drawing.Size(270, 248)
+        Me.GroupBox5.TabIndex = 676
+        Me.GroupBox5.TabStop = False
+        Me.GroupBox5.Text = "Distributed load on capbeam"
+        'Label101
+        Me.Label101.BackColor = System.Drawing.Color.Transparent
+        Me.Label101.Font = New System.Drawing.Font("Times New Roman", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label101.ForeColor = System.Drawing.Color.Black
+        Me.Label101.Location = New System.Drawing.Point(188, 190)
+        Me.Label101.Name = "Label101"
+        Me.Label101.Size = New System.Drawing.Size(61, 20)
+        Me.Label101.TabIndex = 1036
+        Me.Label101.Text = "( kip/in )"
+        'Label100
+        Me.Label100.BackColor = System.Drawing.Color.Transparent
+        Me.Label100.Font = New System.Drawing.Font("Times New Roman", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label100.ForeColor = System.Drawing.Color.Black
+        Me.Label100.Location = New System.Drawing.Point(188, 164)
+        Me.Label100.Name = "Label100"
+        Me.Label100.Size = New System.Drawing.Size(61, 20)
+        Me.Label100.TabIndex = 1036
+        Me.Label100.Text = "( kip/in )"
+        'Label99
+        Me.Label99.BackColor = System.Drawing.Color.Transparent
+        Me.Label99.Font = New System.Drawing.Font("Times New Roman", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label99.ForeColor = System.Drawing.Color.Black
+        Me.Label99.Location = New System.Drawing.Point(188, 138)
+        Me.Label99.Name = "Label99"
+        Me.Label99.Size = New System.Drawing.Size(61, 20)
+        Me.Label99.TabIndex = 1039
+        Me.Label99.Text = "( kip/in )"
+        'Label98
+        Me.Label98.BackColor = System.Drawing.Color.Transparent
+        Me.Label98.Font = New System.Drawing.Font("Times New Roman", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label98.ForeColor = System.Drawing.Color.Black
+        Me.Label98.Location = New System.Drawing.Point(188, 112)
+        Me.Label98.Name = "Label98"
+        Me.Label98.Size = New System.Drawing.Size(61, 20)
+        Me.Label98.TabIndex = 1038
+        Me.Label98.Text = "( kip/in )"
+        'Label97
+        Me.Label97.BackColor = System.Drawing.Color.Transparent
+        Me.Label97.Font = New System.Drawing.Font("Times New Roman", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label97.ForeColor = System.Drawing.Color.Black
+        Me.Label97.Location = New System.Drawing.Point(188, 86)
+        Me.Label97.Name = "Label97"
+        Me.Label97.Size = New System.Drawing.Size(61, 20)
+        Me.Label97.TabIndex = 1037
+        Me.Label97.Text = "( kip/in )"
+        'Label96
+        Me.Label96.BackColor = System.Drawing.Color.Transparent
+        Me.Label96.Font = New System.Drawing.Font("Times New Roman", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label96.ForeColor = System.Drawing.Color.Black
+        Me.Label96.Location = New System.Drawing.Point(188, 60)
+        Me.Label96.Name = "Label96"
+        Me.Label96.Size = New System.Drawing.Size(61, 20)
+        Me.Label96.TabIndex = 1036
+        Me.Label96.Text = "( kip/in )"
+        'Label95
+        Me.Label95.BackColor = System.Drawing.Color.Transparent
+        Me.Label95.Font = New System.Drawing.Font("Times New Roman", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label95.ForeColor = System.Drawing.Color.Black
+        Me.Label95.Location = New System.Drawing.Point(188, 36)
+        Me.Label95.Name = "Label95"
+        Me.Label95.Size = New System.Drawing.Size(61, 20)
+        Me.Label95.TabIndex = 1035
+        Me.Label95.Text = "( kip/in )"
+        'W7TextBox
+        Me.W7TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TemplateBindingSource, "W7", True))
+        Me.W7TextBox.Location = New System.Drawing.Point(77, 191)
+        Me.W7TextBox.Name = "W7TextBox"
+        Me.W7TextBox.Size = New System.Drawing.Size(100, 20)
+        Me.W7TextBox.TabIndex = 676
+        'W7Label
+        Me.W7Label.AutoSize = True
+        Me.W7Label.Font = New System.Drawing.Font("Times New Roman", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.W7Label.Location = New System.Drawing.Point(24, 190)
+        Me.W7Label.Name = "W7Label"
+        Me.W7Label.Size = New System.Drawing.Size(47, 19)
+        Me.W7Label.TabIndex = 686
+        Me.W7Label.Text = "W7   :"
+        'W6TextBox
+        Me.W6TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TemplateBindingSource, "W6", True))
+        Me.W6TextBox.Location = New System.Drawing.Point(77, 165)
+        Me.W6TextBox.Name = "W6TextBox"
+        Me.W6TextBox.Size = New System.Drawing.Size(100, 20)
+        Me.W6TextBox.TabIndex = 675
+        'W6Label
+        Me.W6Label.AutoSize = True
+        Me.W6Label.Font = New System.Drawing.Font("Times New Roman", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.W6Label.Location = New System.Drawing.Point(24, 164)
+        Me.W6Label.Name = "W6Label"
+        Me.W6Label.Size = New System.Drawing.Size(47, 19)
+        Me.W6Label.TabIndex = 685
+        Me.W6Label.Text = "W6   :"
+        'Label69
+        Me.Label69.AutoSize = True
+        Me.Label69.Font = New System.Drawing.Font("Times New Roman", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label69.Location = New System.Drawing.Point(24, 36)
+        Me.Label69.Name = "Label69"
+        Me.Label69.Size = New System.Drawing.Size(47, 19)
+        Me.Label69.TabIndex = 665
+        Me.Label69.Text = "W1   :"
+        'TextBox76
+        Me.TextBox76.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TemplateBindingSource, "W4", True))
+        Me.TextBox76.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.TextBox76.Location = New System.Drawing.Point(77, 113)
+        Me.TextBox76.Name = "TextBox76"
+        Me.TextBox76.Size = New System.Drawing.Size(100, 20)
+        Me.TextBox76.TabIndex = 672
+        'Label73
+        Me.Label73.AutoSize = True
+        Me.Label73.Font = New System.Drawing.Font("Times New Roman", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label73.Location = New System.Drawing.Point(24, 138)
+        Me.Label73.Name = "Label73"
+        Me.Label73.Size = New System.Drawing.Size(47, 19)
+        Me.Label73.TabIndex = 673
+        Me.Label73.Text = "W5   :"
+        'TextBox75
+        Me.TextBox75.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TemplateBindingSource, "W3", True))
+        Me.TextBox75.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.TextBox75.Location = New System.Drawing.Point(77, 87)
+        Me.TextBox75.Name = "TextBox75"
+        Me.TextBox75.Size = New System.Drawing.Size(100, 20)
+        Me.TextBox75.TabIndex = 671
+        'TextBox77
+        Me.TextBox77.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TemplateBindingSource, "W5", True))
+        Me.TextBox77.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.TextBox77.Location = New System.Drawing.Point(77, 139)
+        Me.TextBox77.Name = "TextBox77"
+    End Sub
+
+End Class

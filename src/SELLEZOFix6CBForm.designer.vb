@@ -1,0 +1,947 @@
+Partial Class SELLEZOFix6CBForm
+    Inherits System.Windows.Forms.Form
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container
+        Me.TextBox1 = New System.Windows.Forms.TextBox
+        Me.TemplateBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.AccessDatabase1DataSet = New Instruct.AccessDatabase1DataSet
+        Me.TextBox2 = New System.Windows.Forms.TextBox
+        Me.TextBox3 = New System.Windows.Forms.TextBox
+        Me.TextBox4 = New System.Windows.Forms.TextBox
+        Me.TextBox5 = New System.Windows.Forms.TextBox
+        Me.TextBox6 = New System.Windows.Forms.TextBox
+        Me.TextBox7 = New System.Windows.Forms.TextBox
+        Me.TextBox8 = New System.Windows.Forms.TextBox
+        Me.TextBox9 = New System.Windows.Forms.TextBox
+        Me.TextBox10 = New System.Windows.Forms.TextBox
+        Me.Label1 = New System.Windows.Forms.Label
+        Me.Label2 = New System.Windows.Forms.Label
+        Me.Label3 = New System.Windows.Forms.Label
+        Me.Label4 = New System.Windows.Forms.Label
+        Me.Label7 = New System.Windows.Forms.Label
+        Me.Label8 = New System.Windows.Forms.Label
+        Me.Label9 = New System.Windows.Forms.Label
+        Me.Label10 = New System.Windows.Forms.Label
+        Me.Label11 = New System.Windows.Forms.Label
+        Me.TabControl1 = New System.Windows.Forms.TabControl
+        Me.TabPage1 = New System.Windows.Forms.TabPage
+        Me.Label116 = New System.Windows.Forms.Label
+        Me.Label115 = New System.Windows.Forms.Label
+        Me.Label114 = New System.Windows.Forms.Label
+        Me.Label113 = New System.Windows.Forms.Label
+        Me.Label112 = New System.Windows.Forms.Label
+        Me.Label111 = New System.Windows.Forms.Label
+        Me.Label110 = New System.Windows.Forms.Label
+        Me.Label109 = New System.Windows.Forms.Label
+        Me.Label108 = New System.Windows.Forms.Label
+        Me.Label107 = New System.Windows.Forms.Label
+        Me.Label106 = New System.Windows.Forms.Label
+        Me.Label105 = New System.Windows.Forms.Label
+        Me.Label104 = New System.Windows.Forms.Label
+        Me.Label103 = New System.Windows.Forms.Label
+        Me.Label102 = New System.Windows.Forms.Label
+        Me.Label57 = New System.Windows.Forms.Label
+        Me.EsTextBox = New System.Windows.Forms.TextBox
+        Me.XsTextBox = New System.Windows.Forms.TextBox
+        Me.EsLabel = New System.Windows.Forms.Label
+        Me.XsLabel = New System.Windows.Forms.Label
+        Me.Button4 = New System.Windows.Forms.Button
+        Me.S7Label = New System.Windows.Forms.Label
+        Me.S6Label = New System.Windows.Forms.Label
+        Me.L6Label = New System.Windows.Forms.Label
+        Me.L5Label = New System.Windows.Forms.Label
+        Me.S7TextBox = New System.Windows.Forms.TextBox
+        Me.S6TextBox = New System.Windows.Forms.TextBox
+        Me.L6TextBox = New System.Windows.Forms.TextBox
+        Me.L5TextBox = New System.Windows.Forms.TextBox
+        Me.V1TextBox = New System.Windows.Forms.TextBox
+        Me.TemplateDataGridView = New System.Windows.Forms.DataGridView
+        Me.DataGridViewTextBoxColumn124 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.DataGridViewTextBoxColumn125 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.DataGridViewTextBoxColumn126 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.DataGridViewTextBoxColumn127 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.DataGridViewTextBoxColumn128 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.DataGridViewTextBoxColumn129 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.DataGridViewTextBoxColumn130 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.DataGridViewTextBoxColumn131 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.DataGridViewTextBoxColumn132 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.DataGridViewTextBoxColumn133 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.DataGridViewTextBoxColumn134 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.DataGridViewTextBoxColumn135 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.DataGridViewTextBoxColumn136 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.DataGridViewTextBoxColumn137 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.DataGridViewTextBoxColumn138 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.DataGridViewTextBoxColumn139 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.DataGridViewTextBoxColumn140 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.DataGridViewTextBoxColumn141 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.DataGridViewTextBoxColumn142 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.DataGridViewTextBoxColumn143 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.DataGridViewTextBoxColumn144 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.DataGridViewTextBoxColumn145 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.DataGridViewTextBoxColumn146 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.DataGridViewTextBoxColumn147 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.DataGridViewTextBoxColumn148 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.DataGridViewTextBoxColumn149 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.DataGridViewTextBoxColumn150 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.DataGridViewTextBoxColumn151 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.DataGridViewTextBoxColumn152 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.DataGridViewTextBoxColumn153 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.DataGridViewTextBoxColumn154 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.DataGridViewTextBoxColumn155 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.DataGridViewTextBoxColumn156 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.DataGridViewTextBoxColumn157 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.DataGridViewTextBoxColumn158 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.DataGridViewTextBoxColumn159 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.DataGridViewTextBoxColumn160 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.DataGridViewTextBoxColumn161 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.DataGridViewTextBoxColumn162 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.DataGridViewTextBoxColumn163 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.DataGridViewTextBoxColumn164 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.DataGridViewTextBoxColumn165 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.DataGridViewTextBoxColumn166 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.DataGridViewTextBoxColumn167 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.DataGridViewTextBoxColumn168 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.DataGridViewTextBoxColumn169 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.DataGridViewTextBoxColumn170 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.DataGridViewTextBoxColumn171 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.DataGridViewTextBoxColumn172 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.DataGridViewTextBoxColumn173 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.DataGridViewTextBoxColumn174 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.DataGridViewTextBoxColumn175 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.DataGridViewTextBoxColumn176 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.DataGridViewTextBoxColumn177 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.Label12 = New System.Windows.Forms.Label
+        Me.GroupBox9 = New System.Windows.Forms.GroupBox
+        Me.Label128 = New System.Windows.Forms.Label
+        Me.Label76 = New System.Windows.Forms.Label
+        Me.ModelRichTextBox = New System.Windows.Forms.RichTextBox
+        Me.TitleRichTextBox = New System.Windows.Forms.RichTextBox
+        Me.Label77 = New System.Windows.Forms.Label
+        Me.Label78 = New System.Windows.Forms.Label
+        Me.Button1 = New System.Windows.Forms.Button
+        Me.Panel1 = New System.Windows.Forms.Panel
+        Me.TabPage2 = New System.Windows.Forms.TabPage
+        Me.Button14 = New System.Windows.Forms.Button
+        Me.GroupBox10 = New System.Windows.Forms.GroupBox
+        Me.ComboBox6 = New System.Windows.Forms.ComboBox
+        Me.Label79 = New System.Windows.Forms.Label
+        Me.GroupBox8 = New System.Windows.Forms.GroupBox
+        Me.Label6 = New System.Windows.Forms.Label
+        Me.ComboBox5 = New System.Windows.Forms.ComboBox
+        Me.GroupBox7 = New System.Windows.Forms.GroupBox
+        Me.TextBox11 = New System.Windows.Forms.TextBox
+        Me.Label74 = New System.Windows.Forms.Label
+        Me.GroupBox6 = New System.Windows.Forms.GroupBox
+        Me.DeadLoadDataGridView = New System.Windows.Forms.DataGridView
+        Me.DataGridViewTextBoxColumn48 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.DataGridViewTextBoxColumn49 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.DataGridViewTextBoxColumn51 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.DataGridViewTextBoxColumn52 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.DeadLoadBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.BindingNavigator1 = New System.Windows.Forms.BindingNavigator(Me.components)
+        Me.BindingNavigatorAddNewItem = New System.Windows.Forms.ToolStripButton
+        Me.BindingNavigatorCountItem = New System.Windows.Forms.ToolStripLabel
+        Me.BindingNavigatorDeleteItem = New System.Windows.Forms.ToolStripButton
+        Me.BindingNavigatorMoveFirstItem = New System.Windows.Forms.ToolStripButton
+        Me.BindingNavigatorMovePreviousItem = New System.Windows.Forms.ToolStripButton
+        Me.BindingNavigatorSeparator = New System.Windows.Forms.ToolStripSeparator
+        Me.BindingNavigatorPositionItem = New System.Windows.Forms.ToolStripTextBox
+        Me.BindingNavigatorSeparator1 = New System.Windows.Forms.ToolStripSeparator
+        Me.BindingNavigatorMoveNextItem = New System.Windows.Forms.ToolStripButton
+        Me.BindingNavigatorMoveLastItem = New System.Windows.Forms.ToolStripButton
+        Me.BindingNavigatorSeparator2 = New System.Windows.Forms.ToolStripSeparator
+        Me.ToolStripSeparator1 = New System.Windows.Forms.ToolStripSeparator
+        Me.ToolStripSeparator2 = New System.Windows.Forms.ToolStripSeparator
+        Me.ToolStripSeparator3 = New System.Windows.Forms.ToolStripSeparator
+        Me.GroupBox5 = New System.Windows.Forms.GroupBox
+        Me.Label101 = New System.Windows.Forms.Label
+        Me.Label100 = New System.Windows.Forms.Label
+        Me.Label99 = New System.Windows.Forms.Label
+        Me.Label98 = New System.Windows.Forms.Label
+        Me.Label97 = New System.Windows.Forms.Label
+        Me.Label96 = New System.Windows.Forms.Label
+        Me.Label95 = New System.Windows.Forms.Label
+        Me.W7TextBox = New System.Windows.Forms.TextBox
+        Me.W7Label = New System.Windows.Forms.Label
+        Me.W6TextBox = New System.Windows.Forms.TextBox
+        Me.W6Label = New System.Windows.Forms.Label
+        Me.Label69 = New System.Windows.Forms.Label
+        Me.TextBox76 = New System.Windows.Forms.TextBox
+        Me.Label73 = New System.Windows.Forms.Label
+        Me.TextBox75 = New System.Windows.Forms.TextBox
+        Me.TextBox77 = New System.Windows.Forms.TextBox
+        Me.Label72 = New System.Windows.Forms.Label
+        Me.TextBox74 = New System.Windows.Forms.TextBox
+        Me.TextBox73 = New System.Windows.Forms.TextBox
+        Me.Label71 = New System.Windows.Forms.Label
+        Me.Label70 = New System.Windows.Forms.Label
+        Me.GroupBox1 = New System.Windows.Forms.GroupBox
+        Me.Label94 = New System.Windows.Forms.Label
+        Me.Label93 = New System.Windows.Forms.Label
+        Me.Label92 = New System.Windows.Forms.Label
+        Me.Label91 = New System.Windows.Forms.Label
+        Me.Label90 = New System.Windows.Forms.Label
+        Me.Label89 = New System.Windows.Forms.Label
+        Me.Label88 = New System.Windows.Forms.Label
+        Me.Label87 = New System.Windows.Forms.Label
+        Me.TextBox79 = New System.Windows.Forms.TextBox
+        Me.C6Label = New System.Windows.Forms.Label
+        Me.Label75 = New System.Windows.Forms.Label
+        Me.Label5 = New System.Windows.Forms.Label
+        Me.C5Label = New System.Windows.Forms.Label
+        Me.Label43 = New System.Windows.Forms.Label
+        Me.TextBox72 = New System.Windows.Forms.TextBox
+        Me.TextBox78 = New System.Windows.Forms.TextBox
+        Me.TextBox71 = New System.Windows.Forms.TextBox
+        Me.TextBox69 = New System.Windows.Forms.TextBox
+        Me.Label68 = New System.Windows.Forms.Label
+        Me.C6TextBox = New System.Windows.Forms.TextBox
+        Me.Label66 = New System.Windows.Forms.Label
+        Me.TextBox70 = New System.Windows.Forms.TextBox
+        Me.C5TextBox = New System.Windows.Forms.TextBox
+        Me.Label67 = New System.Windows.Forms.Label
+        Me.ComboBox3 = New System.Windows.Forms.ComboBox
+        Me.ComboBox2 = New System.Windows.Forms.ComboBox
+        Me.ComboBox1 = New System.Windows.Forms.ComboBox
+        Me.Button3 = New System.Windows.Forms.Button
+        Me.Button2 = New System.Windows.Forms.Button
+        Me.Panel6 = New System.Windows.Forms.Panel
+        Me.Label39 = New System.Windows.Forms.Label
+        Me.TabPage3 = New System.Windows.Forms.TabPage
+        Me.Label37 = New System.Windows.Forms.Label
+        Me.Label38 = New System.Windows.Forms.Label
+        Me.Label41 = New System.Windows.Forms.Label
+        Me.Label40 = New System.Windows.Forms.Label
+        Me.Label85 = New System.Windows.Forms.Label
+        Me.TextBox37 = New System.Windows.Forms.TextBox
+        Me.TextBox38 = New System.Windows.Forms.TextBox
+        Me.TextBox40 = New System.Windows.Forms.TextBox
+        Me.TextBox41 = New System.Windows.Forms.TextBox
+        Me.Label86 = New System.Windows.Forms.Label
+        Me.Button15 = New System.Windows.Forms.Button
+        Me.Panel7 = New System.Windows.Forms.Panel
+        Me.Button9 = New System.Windows.Forms.Button
+        Me.Button10 = New System.Windows.Forms.Button
+        Me.TabPage4 = New System.Windows.Forms.TabPage
+        Me.Button17 = New System.Windows.Forms.Button
+        Me.Button18 = New System.Windows.Forms.Button
+        Me.Panel5 = New System.Windows.Forms.Panel
+        Me.Label84 = New System.Windows.Forms.Label
+        Me.Label62 = New System.Windows.Forms.Label
+        Me.Label129 = New System.Windows.Forms.Label
+        Me.Label130 = New System.Windows.Forms.Label
+        Me.Label42 = New System.Windows.Forms.Label
+        Me.Label44 = New System.Windows.Forms.Label
+        Me.GroupBox4 = New System.Windows.Forms.GroupBox
+        Me.Label82 = New System.Windows.Forms.Label
+        Me.Label83 = New System.Windows.Forms.Label
+        Me.Label122 = New System.Windows.Forms.Label
+        Me.Label123 = New System.Windows.Forms.Label
+        Me.Label124 = New System.Windows.Forms.Label
+        Me.Label125 = New System.Windows.Forms.Label
+        Me.TextBox55 = New System.Windows.Forms.TextBox
+        Me.InelasticBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.Button13 = New System.Windows.Forms.Button
+        Me.Label55 = New System.Windows.Forms.Label
+        Me.TextBox54 = New System.Windows.Forms.TextBox
+        Me.Label56 = New System.Windows.Forms.Label
+        Me.TextBox53 = New System.Windows.Forms.TextBox
+        Me.Label80 = New System.Windows.Forms.Label
+        Me.Label81 = New System.Windows.Forms.Label
+        Me.TextBox52 = New System.Windows.Forms.TextBox
+        Me.GroupBox2 = New System.Windows.Forms.GroupBox
+        Me.Label120 = New System.Windows.Forms.Label
+        Me.Label121 = New System.Windows.Forms.Label
+        Me.Label119 = New System.Windows.Forms.Label
+        Me.Label118 = New System.Windows.Forms.Label
+        Me.Label117 = New System.Windows.Forms.Label
+        Me.Button7 = New System.Windows.Forms.Button
+        Me.Label51 = New System.Windows.Forms.Label
+        Me.TextBox51 = New System.Windows.Forms.TextBox
+        Me.Label52 = New System.Windows.Forms.Label
+        Me.Label54 = New System.Windows.Forms.Label
+        Me.TextBox66 = New System.Windows.Forms.TextBox
+        Me.Label53 = New System.Windows.Forms.Label
+        Me.TextBox50 = New System.Windows.Forms.TextBox
+        Me.TextBox67 = New System.Windows.Forms.TextBox
+        Me.Label47 = New System.Windows.Forms.Label
+        Me.Label49 = New System.Windows.Forms.Label
+        Me.Label63 = New System.Windows.Forms.Label
+        Me.Label61 = New System.Windows.Forms.Label
+        Me.Label60 = New System.Windows.Forms.Label
+        Me.Label45 = New System.Windows.Forms.Label
+        Me.Label50 = New System.Windows.Forms.Label
+        Me.Label46 = New System.Windows.Forms.Label
+        Me.Label48 = New System.Windows.Forms.Label
+        Me.Label157 = New System.Windows.Forms.Label
+        Me.Label59 = New System.Windows.Forms.Label
+        Me.Label64 = New System.Windows.Forms.Label
+        Me.Button16 = New System.Windows.Forms.Button
+        Me.Button11 = New System.Windows.Forms.Button
+        Me.Button8 = New System.Windows.Forms.Button
+        Me.BindingNavigator2 = New System.Windows.Forms.BindingNavigator(Me.components)
+        Me.BindingNavigatorCountItem1 = New System.Windows.Forms.ToolStripLabel
+        Me.BindingNavigatorMoveFirstItem1 = New System.Windows.Forms.ToolStripButton
+        Me.BindingNavigatorMovePreviousItem1 = New System.Windows.Forms.ToolStripButton
+        Me.BindingNavigatorSeparator3 = New System.Windows.Forms.ToolStripSeparator
+        Me.BindingNavigatorPositionItem1 = New System.Windows.Forms.ToolStripTextBox
+        Me.BindingNavigatorSeparator4 = New System.Windows.Forms.ToolStripSeparator
+        Me.BindingNavigatorMoveNextItem1 = New System.Windows.Forms.ToolStripButton
+        Me.BindingNavigatorMoveLastItem1 = New System.Windows.Forms.ToolStripButton
+        Me.BindingNavigatorSeparator5 = New System.Windows.Forms.ToolStripSeparator
+        Me.ToolStripLabel25 = New System.Windows.Forms.ToolStripLabel
+        Me.ToolStripSeparator4 = New System.Windows.Forms.ToolStripSeparator
+        Me.ToolStripButton131 = New System.Windows.Forms.ToolStripButton
+        Me.ToolStripSeparator5 = New System.Windows.Forms.ToolStripSeparator
+        Me.Panel4 = New System.Windows.Forms.Panel
+        Me.ComboBox4 = New System.Windows.Forms.ComboBox
+        Me.Label58 = New System.Windows.Forms.Label
+        Me.TextBox44 = New System.Windows.Forms.TextBox
+        Me.TextBox43 = New System.Windows.Forms.TextBox
+        Me.TextBox49 = New System.Windows.Forms.TextBox
+        Me.TextBox45 = New System.Windows.Forms.TextBox
+        Me.TextBox47 = New System.Windows.Forms.TextBox
+        Me.TextBox48 = New System.Windows.Forms.TextBox
+        Me.TextBox42 = New System.Windows.Forms.TextBox
+        Me.TextBox46 = New System.Windows.Forms.TextBox
+        Me.Button12 = New System.Windows.Forms.Button
+        Me.TextBox68 = New System.Windows.Forms.TextBox
+        Me.Label65 = New System.Windows.Forms.Label
+        Me.Label13 = New System.Windows.Forms.Label
+        Me.Label14 = New System.Windows.Forms.Label
+        Me.Label15 = New System.Windows.Forms.Label
+        Me.Button5 = New System.Windows.Forms.Button
+        Me.Label16 = New System.Windows.Forms.Label
+        Me.Label17 = New System.Windows.Forms.Label
+        Me.TextBox13 = New System.Windows.Forms.TextBox
+        Me.Label18 = New System.Windows.Forms.Label
+        Me.TextBox14 = New System.Windows.Forms.TextBox
+        Me.Label19 = New System.Windows.Forms.Label
+        Me.TextBox15 = New System.Windows.Forms.TextBox
+        Me.Label20 = New System.Windows.Forms.Label
+        Me.TextBox16 = New System.Windows.Forms.TextBox
+        Me.Label21 = New System.Windows.Forms.Label
+        Me.TextBox17 = New System.Windows.Forms.TextBox
+        Me.Label22 = New System.Windows.Forms.Label
+        Me.TextBox18 = New System.Windows.Forms.TextBox
+        Me.TextBox19 = New System.Windows.Forms.TextBox
+        Me.Label23 = New System.Windows.Forms.Label
+        Me.TextBox20 = New System.Windows.Forms.TextBox
+        Me.TextBox21 = New System.Windows.Forms.TextBox
+        Me.Label24 = New System.Windows.Forms.Label
+        Me.TextBox22 = New System.Windows.Forms.TextBox
+        Me.TextBox23 = New System.Windows.Forms.TextBox
+        Me.TextBox24 = New System.Windows.Forms.TextBox
+        Me.Label25 = New System.Windows.Forms.Label
+        Me.Label26 = New System.Windows.Forms.Label
+        Me.Label27 = New System.Windows.Forms.Label
+        Me.Button6 = New System.Windows.Forms.Button
+        Me.Label28 = New System.Windows.Forms.Label
+        Me.Label29 = New System.Windows.Forms.Label
+        Me.TextBox25 = New System.Windows.Forms.TextBox
+        Me.Label30 = New System.Windows.Forms.Label
+        Me.TextBox26 = New System.Windows.Forms.TextBox
+        Me.Label31 = New System.Windows.Forms.Label
+        Me.TextBox27 = New System.Windows.Forms.TextBox
+        Me.Label32 = New System.Windows.Forms.Label
+        Me.TextBox28 = New System.Windows.Forms.TextBox
+        Me.Label33 = New System.Windows.Forms.Label
+        Me.TextBox29 = New System.Windows.Forms.TextBox
+        Me.Label34 = New System.Windows.Forms.Label
+        Me.TextBox30 = New System.Windows.Forms.TextBox
+        Me.TextBox31 = New System.Windows.Forms.TextBox
+        Me.Label35 = New System.Windows.Forms.Label
+        Me.TextBox32 = New System.Windows.Forms.TextBox
+        Me.TextBox33 = New System.Windows.Forms.TextBox
+        Me.Label36 = New System.Windows.Forms.Label
+        Me.TextBox34 = New System.Windows.Forms.TextBox
+        Me.TextBox35 = New System.Windows.Forms.TextBox
+        Me.TextBox36 = New System.Windows.Forms.TextBox
+        Me.Panel2 = New System.Windows.Forms.Panel
+        Me.Panel3 = New System.Windows.Forms.Panel
+        Me.InelasticTableAdapter = New Instruct.AccessDatabase1DataSetTableAdapters.InelasticTableAdapter
+        Me.DeadLoadTableAdapter = New Instruct.AccessDatabase1DataSetTableAdapters.DeadLoadTableAdapter
+        Me.TemplateTableAdapter = New Instruct.AccessDatabase1DataSetTableAdapters.TemplateTableAdapter
+        Me.Project_InfoBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.Project_InfoTableAdapter = New Instruct.AccessDatabase1DataSetTableAdapters.Project_InfoTableAdapter
+        Me.CoordinatesBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.CoordinatesTableAdapter = New Instruct.AccessDatabase1DataSetTableAdapters.CoordinatesTableAdapter
+        Me.CosinesBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.CosinesTableAdapter = New Instruct.AccessDatabase1DataSetTableAdapters.CosinesTableAdapter
+        Me.RestraintsBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.RestraintsTableAdapter = New Instruct.AccessDatabase1DataSetTableAdapters.RestraintsTableAdapter
+        Me.MaterialBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.MaterialTableAdapter = New Instruct.AccessDatabase1DataSetTableAdapters.MaterialTableAdapter
+        Me.InelasticDataGridView = New System.Windows.Forms.DataGridView
+        Me.DataGridViewTextBoxColumn1 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.DataGridViewTextBoxColumn2 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.DataGridViewTextBoxColumn3 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.DataGridViewTextBoxColumn4 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.DataGridViewTextBoxColumn5 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.DataGridViewTextBoxColumn50 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.DataGridViewTextBoxColumn53 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.DataGridViewTextBoxColumn55 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.DataGridViewTextBoxColumn56 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.DataGridViewTextBoxColumn57 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.DataGridViewTextBoxColumn58 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.DataGridViewTextBoxColumn60 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.DataGridViewTextBoxColumn61 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.DataGridViewTextBoxColumn62 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.DataGridViewTextBoxColumn63 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.DataGridViewTextBoxColumn71 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.DataGridViewTextBoxColumn72 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.DataGridViewTextBoxColumn73 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.DataGridViewTextBoxColumn74 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.DataGridViewTextBoxColumn75 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.DataGridViewTextBoxColumn76 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.DataGridViewTextBoxColumn77 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.DataGridViewTextBoxColumn78 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.DataGridViewTextBoxColumn79 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.DataGridViewTextBoxColumn80 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.DataGridViewTextBoxColumn81 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.DataGridViewTextBoxColumn82 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.DataGridViewTextBoxColumn83 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.DataGridViewTextBoxColumn84 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.DataGridViewTextBoxColumn85 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.DataGridViewTextBoxColumn86 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.DataGridViewTextBoxColumn87 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.DataGridViewTextBoxColumn88 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.DataGridViewTextBoxColumn89 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.DataGridViewTextBoxColumn90 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.DataGridViewTextBoxColumn91 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.DataGridViewTextBoxColumn92 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.DataGridViewTextBoxColumn93 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.DataGridViewTextBoxColumn94 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.DataGridViewTextBoxColumn95 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.DataGridViewTextBoxColumn96 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.DataGridViewTextBoxColumn97 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.DataGridViewTextBoxColumn98 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.DataGridViewTextBoxColumn99 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.DataGridViewTextBoxColumn100 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.DataGridViewTextBoxColumn101 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.DataGridViewTextBoxColumn102 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.DataGridViewTextBoxColumn103 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.DataGridViewTextBoxColumn104 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.DataGridViewTextBoxColumn105 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.DataGridViewTextBoxColumn106 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.DataGridViewTextBoxColumn107 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.DataGridViewTextBoxColumn108 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.DataGridViewTextBoxColumn109 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.DataGridViewTextBoxColumn110 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.DataGridViewTextBoxColumn111 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.DataGridViewTextBoxColumn112 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.DataGridViewTextBoxColumn113 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.DataGridViewTextBoxColumn114 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.DataGridViewTextBoxColumn115 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.DataGridViewTextBoxColumn116 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.DataGridViewTextBoxColumn117 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.DataGridViewTextBoxColumn118 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.DataGridViewTextBoxColumn119 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.DataGridViewTextBoxColumn120 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.DataGridViewTextBoxColumn121 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.DataGridViewTextBoxColumn122 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.DataGridViewTextBoxColumn123 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.DataGridViewTextBoxColumn178 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.DataGridViewTextBoxColumn179 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.DataGridViewTextBoxColumn180 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.DataGridViewTextBoxColumn181 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.DataGridViewTextBoxColumn182 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.DataGridViewTextBoxColumn183 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.DataGridViewTextBoxColumn184 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.DataGridViewTextBoxColumn185 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.DataGridViewTextBoxColumn186 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.DataGridViewTextBoxColumn187 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.DataGridViewTextBoxColumn188 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.DataGridViewTextBoxColumn189 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.DataGridViewTextBoxColumn190 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.DataGridViewTextBoxColumn191 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.DataGridViewTextBoxColumn192 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.DataGridViewTextBoxColumn193 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.DataGridViewTextBoxColumn194 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.DataGridViewTextBoxColumn195 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.DataGridViewTextBoxColumn196 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.DataGridViewTextBoxColumn197 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.DataGridViewTextBoxColumn198 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.DataGridViewTextBoxColumn199 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.DataGridViewTextBoxColumn200 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.DataGridViewTextBoxColumn201 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.DataGridViewTextBoxColumn202 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.DataGridViewTextBoxColumn203 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.DataGridViewTextBoxColumn204 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.C = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.ALFA = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.ENDI = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.PTII = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.HCI = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.BCI = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.HBI = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.BBI = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.PRESI = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.ENDJ = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.PTIJ = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.HCJ = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.BCJ = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.HBJ = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.BBJ = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.PRESJ = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.Value1 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.Value2 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.Value3 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.Value4 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.Value5 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        CType(Me.TemplateBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.AccessDatabase1DataSet, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.TabControl1.SuspendLayout()
+        Me.TabPage1.SuspendLayout()
+        CType(Me.TemplateDataGridView, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.GroupBox9.SuspendLayout()
+        Me.TabPage2.SuspendLayout()
+        Me.GroupBox10.SuspendLayout()
+        Me.GroupBox8.SuspendLayout()
+        Me.GroupBox7.SuspendLayout()
+        Me.GroupBox6.SuspendLayout()
+        CType(Me.DeadLoadDataGridView, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.DeadLoadBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.BindingNavigator1, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.BindingNavigator1.SuspendLayout()
+        Me.GroupBox5.SuspendLayout()
+        Me.GroupBox1.SuspendLayout()
+        Me.Panel6.SuspendLayout()
+        Me.TabPage3.SuspendLayout()
+        Me.TabPage4.SuspendLayout()
+        Me.GroupBox4.SuspendLayout()
+        CType(Me.InelasticBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.GroupBox2.SuspendLayout()
+        CType(Me.BindingNavigator2, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.BindingNavigator2.SuspendLayout()
+        CType(Me.Project_InfoBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.CoordinatesBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.CosinesBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.RestraintsBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.MaterialBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.InelasticDataGridView, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'TextBox1
+        '
+        Me.TextBox1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TemplateBindingSource, "L1", True))
+        Me.TextBox1.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.TextBox1.Location = New System.Drawing.Point(691, 308)
+        Me.TextBox1.Name = "TextBox1"
+        Me.TextBox1.Size = New System.Drawing.Size(100, 20)
+        Me.TextBox1.TabIndex = 1
+        '
+        'TemplateBindingSource
+        '
+        Me.TemplateBindingSource.DataMember = "Template"
+        Me.TemplateBindingSource.DataSource = Me.AccessDatabase1DataSet
+        '
+        'AccessDatabase1DataSet
+        '
+        Me.AccessDatabase1DataSet.DataSetName = "AccessDatabase1DataSet"
+        Me.AccessDatabase1DataSet.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
+        '
+        'TextBox2
+        '
+        Me.TextBox2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TemplateBindingSource, "L2", True))
+        Me.TextBox2.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.TextBox2.Location = New System.Drawing.Point(691, 334)
+        Me.TextBox2.Name = "TextBox2"
+        Me.TextBox2.Size = New System.Drawing.Size(100, 20)
+        Me.TextBox2.TabIndex = 2
+        '
+        'TextBox3
+        '
+        Me.TextBox3.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TemplateBindingSource, "L3", True))
+        Me.TextBox3.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.TextBox3.Location = New System.Drawing.Point(691, 360)
+        Me.TextBox3.Name = "TextBox3"
+        Me.TextBox3.Size = New System.Drawing.Size(100, 20)
+        Me.TextBox3.TabIndex = 3
+        '
+        'TextBox4
+        '
+        Me.TextBox4.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TemplateBindingSource, "L4", True))
+        Me.TextBox4.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.TextBox4.Location = New System.Drawing.Point(691, 386)
+        Me.TextBox4.Name = "TextBox4"
+        Me.TextBox4.Size = New System.Drawing.Size(100, 20)
+        Me.TextBox4.TabIndex = 4
+        '
+        'TextBox5
+        '
+        Me.TextBox5.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TemplateBindingSource, "S1", True))
+        Me.TextBox5.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.TextBox5.Location = New System.Drawing.Point(691, 464)
+        Me.TextBox5.Name = "TextBox5"
+        Me.TextBox5.Size = New System.Drawing.Size(100, 20)
+        Me.TextBox5.TabIndex = 7
+        '
+        'TextBox6
+        '
+        Me.TextBox6.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TemplateBindingSource, "S2", True))
+        Me.TextBox6.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.TextBox6.Location = New System.Drawing.Point(691, 490)
+        Me.TextBox6.Name = "TextBox6"
+        Me.TextBox6.Size = New System.Drawing.Size(100, 20)
+        Me.TextBox6.TabIndex = 8
+        '
+        'TextBox7
+        '
+        Me.TextBox7.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TemplateBindingSource, "S3", True))
+        Me.TextBox7.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.TextBox7.Location = New System.Drawing.Point(691, 516)
+        Me.TextBox7.Name = "TextBox7"
+        Me.TextBox7.Size = New System.Drawing.Size(100, 20)
+        Me.TextBox7.TabIndex = 9
+        '
+        'TextBox8
+        '
+        Me.TextBox8.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TemplateBindingSource, "S4", True))
+        Me.TextBox8.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.TextBox8.Location = New System.Drawing.Point(691, 542)
+        Me.TextBox8.Name = "TextBox8"
+        Me.TextBox8.Size = New System.Drawing.Size(100, 20)
+        Me.TextBox8.TabIndex = 10
+        '
+        'TextBox9
+        '
+        Me.TextBox9.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TemplateBindingSource, "S5", True))
+        Me.TextBox9.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.TextBox9.Location = New System.Drawing.Point(691, 568)
+        Me.TextBox9.Name = "TextBox9"
+        Me.TextBox9.Size = New System.Drawing.Size(100, 20)
+        Me.TextBox9.TabIndex = 11
+        '
+        'TextBox10
+        '
+        Me.TextBox10.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TemplateBindingSource, "D", True))
+        Me.TextBox10.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.TextBox10.Location = New System.Drawing.Point(691, 646)
+        Me.TextBox10.Name = "TextBox10"
+        Me.TextBox10.Size = New System.Drawing.Size(100, 20)
+        Me.TextBox10.TabIndex = 14
+        '
+        'Label1
+        '
+        Me.Label1.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label1.Location = New System.Drawing.Point(644, 308)
+        Me.Label1.Name = "Label1"
+        Me.Label1.Size = New System.Drawing.Size(32, 20)
+        Me.Label1.TabIndex = 13
+        Me.Label1.Text = "L1 :"
+        Me.Label1.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Label2
+        '
+        Me.Label2.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label2.Location = New System.Drawing.Point(644, 334)
+        Me.Label2.Name = "Label2"
+        Me.Label2.Size = New System.Drawing.Size(32, 20)
+        Me.Label2.TabIndex = 14
+        Me.Label2.Text = "L2 :"
+        Me.Label2.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Label3
+        '
+        Me.Label3.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label3.Location = New System.Drawing.Point(644, 360)
+        Me.Label3.Name = "Label3"
+        Me.Label3.Size = New System.Drawing.Size(32, 20)
+        Me.Label3.TabIndex = 15
+        Me.Label3.Text = "L3 :"
+        Me.Label3.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Label4
+        '
+        Me.Label4.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label4.Location = New System.Drawing.Point(644, 386)
+        Me.Label4.Name = "Label4"
+        Me.Label4.Size = New System.Drawing.Size(32, 20)
+        Me.Label4.TabIndex = 16
+        Me.Label4.Text = "L4 :"
+        Me.Label4.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Label7
+        '
+        Me.Label7.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label7.Location = New System.Drawing.Point(644, 464)
+        Me.Label7.Name = "Label7"
+        Me.Label7.Size = New System.Drawing.Size(32, 20)
+        Me.Label7.TabIndex = 19
+        Me.Label7.Text = "S1 :"
+        Me.Label7.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Label8
+        '
+        Me.Label8.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label8.Location = New System.Drawing.Point(644, 490)
+        Me.Label8.Name = "Label8"
+        Me.Label8.Size = New System.Drawing.Size(32, 20)
+        Me.Label8.TabIndex = 20
+        Me.Label8.Text = "S2 :"
+        Me.Label8.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Label9
+        '
+        Me.Label9.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label9.Location = New System.Drawing.Point(644, 516)
+        Me.Label9.Name = "Label9"
+        Me.Label9.Size = New System.Drawing.Size(32, 20)
+        Me.Label9.TabIndex = 21
+        Me.Label9.Text = "S3 :"
+        Me.Label9.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Label10
+        '
+        Me.Label10.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label10.Location = New System.Drawing.Point(644, 542)
+        Me.Label10.Name = "Label10"
+        Me.Label10.Size = New System.Drawing.Size(32, 20)
+        Me.Label10.TabIndex = 22
+        Me.Label10.Text = "S4 :"
+        Me.Label10.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Label11
+        '
+        Me.Label11.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label11.Location = New System.Drawing.Point(644, 568)
+        Me.Label11.Name = "Label11"
+        Me.Label11.Size = New System.Drawing.Size(32, 20)
+        Me.Label11.TabIndex = 23
+        Me.Label11.Text = "S5 :"
+        Me.Label11.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'TabControl1
+        '
+        Me.TabControl1.Controls.Add(Me.TabPage1)
+        Me.TabControl1.Controls.Add(Me.TabPage2)
+        Me.TabControl1.Controls.Add(Me.TabPage3)
+        Me.TabControl1.Controls.Add(Me.TabPage4)
+        Me.TabControl1.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.TabControl1.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.TabControl1.Location = New System.Drawing.Point(0, 0)
+        Me.TabControl1.Name = "TabControl1"
+        Me.TabControl1.SelectedIndex = 0
+        Me.TabControl1.Size = New System.Drawing.Size(1276, 936)
+        Me.TabControl1.TabIndex = 25
+        '
+        'TabPage1
+        '
+        Me.TabPage1.AutoScroll = True
+        Me.TabPage1.AutoScrollMinSize = New System.Drawing.Size(1, 1)
+        Me.TabPage1.BackColor = System.Drawing.Color.Linen
+        Me.TabPage1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.TabPage1.Controls.Add(Me.Label116)
+        Me.TabPage1.Controls.Add(Me.Label115)
+        Me.TabPage1.Controls.Add(Me.Label114)
+        Me.TabPage1.Controls.Add(Me.Label113)
+        Me.TabPage1.Controls.Add(Me.Label112)
+        Me.TabPage1.Controls.Add(Me.Label111)
+        Me.TabPage1.Controls.Add(Me.Label110)
+        Me.TabPage1.Controls.Add(Me.Label109)
+        Me.TabPage1.Controls.Add(Me.Label108)
+        Me.TabPage1.Controls.Add(Me.Label107)
+        Me.TabPage1.Controls.Add(Me.Label106)
+        Me.TabPage1.Controls.Add(Me.Label105)
+        Me.TabPage1.Controls.Add(Me.Label104)
+        Me.TabPage1.Controls.Add(Me.Label103)
+        Me.TabPage1.Controls.Add(Me.Label102)
+        Me.TabPage1.Controls.Add(Me.Label57)
+        Me.TabPage1.Controls.Add(Me.EsTextBox)
+        Me.TabPage1.Controls.Add(Me.XsTextBox)
+        Me.TabPage1.Controls.Add(Me.EsLabel)
+        Me.TabPage1.Controls.Add(Me.XsLabel)
+        Me.TabPage1.Controls.Add(Me.Button4)
+        Me.TabPage1.Controls.Add(Me.S7Label)
+        Me.TabPage1.Controls.Add(Me.S6Label)
+        Me.TabPage1.Controls.Add(Me.L6Label)
+        Me.TabPage1.Controls.Add(Me.L5Label)
+        Me.TabPage1.Controls.Add(Me.S7TextBox)
+        Me.TabPage1.Controls.Add(Me.S6TextBox)
+        Me.TabPage1.Controls.Add(Me.L6TextBox)
+        Me.TabPage1.Controls.Add(Me.L5TextBox)
+        Me.TabPage1.Controls.Add(Me.V1TextBox)
+        Me.TabPage1.Controls.Add(Me.TemplateDataGridView)
+        Me.TabPage1.Controls.Add(Me.Label12)
+        Me.TabPage1.Controls.Add(Me.GroupBox9)
+        Me.TabPage1.Controls.Add(Me.Button1)
+        Me.TabPage1.Controls.Add(Me.Panel1)
+        Me.TabPage1.Controls.Add(Me.Label1)
+        Me.TabPage1.Controls.Add(Me.Label11)
+        Me.TabPage1.Controls.Add(Me.TextBox1)
+        Me.TabPage1.Controls.Add(Me.Label10)
+        Me.TabPage1.Controls.Add(Me.TextBox2)
+        Me.TabPage1.Controls.Add(Me.Label9)
+        Me.TabPage1.Controls.Add(Me.TextBox3)
+        Me.TabPage1.Controls.Add(Me.Label8)
+        Me.TabPage1.Controls.Add(Me.TextBox4)
+        Me.TabPage1.Controls.Add(Me.Label7)
+        Me.TabPage1.Controls.Add(Me.TextBox5)
+        Me.TabPage1.Controls.Add(Me.TextBox6)
+        Me.TabPage1.Controls.Add(Me.TextBox7)
+        Me.TabPage1.Controls.Add(Me.Label4)
+        Me.TabPage1.Controls.Add(Me.TextBox8)
+        Me.TabPage1.Controls.Add(Me.Label3)
+        Me.TabPage1.Controls.Add(Me.TextBox9)
+        Me.TabPage1.Controls.Add(Me.Label2)
+        Me.TabPage1.Controls.Add(Me.TextBox10)
+        Me.TabPage1.Location = New System.Drawing.Point(4, 23)
+        Me.TabPage1.Name = "TabPage1"
+        Me.TabPage1.Padding = New System.Windows.Forms.Padding(3)
+        Me.TabPage1.Size = New System.Drawing.Size(1268, 909)
+        Me.TabPage1.TabIndex = 0
+        Me.TabPage1.Text = "   Structural Dimensions   "
+        '
+        'Label116
+        '
+        Me.Label116.BackColor = System.Drawing.Color.Transparent
+        Me.Label116.Font = New System.Drawing.Font("Times New Roman", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label116.ForeColor = System.Drawing.Color.Black
+        Me.Label116.Location = New System.Drawing.Point(797, 697)
+        Me.Label116.Name = "Label116"
+        Me.Label116.Size = New System.Drawing.Size(37, 20)
+        Me.Label116.TabIndex = 1048
+        Me.Label116.Text = "( in )"
+        '
+        'Label115
+        '
+        Me.Label115.BackColor = System.Drawing.Color.Transparent
+        Me.Label115.Font = New System.Drawing.Font("Times New Roman", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label115.ForeColor = System.Drawing.Color.Black
+        Me.Label115.Location = New System.Drawing.Point(797, 672)
+        Me.Label115.Name = "Label115"
+        Me.Label115.Size = New System.Drawing.Size(37, 20)
+        Me.Label115.TabIndex = 1047
+        Me.Label115.Text = "( in )"
+        '
+        'Label114
+        '
+        Me.Label114.BackColor = System.Drawing.Color.Transparent
+        Me.Label114.Font = New System.Drawing.Font("Times New Roman", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label114.ForeColor = System.Drawing.Color.Black
+        Me.Label114.Location = New System.Drawing.Point(797, 645)
+        Me.Label114.Name = "Label114"
+        Me.Label114.Size = New System.Drawing.Size(37, 20)
+        Me.Label114.TabIndex = 1046
+        Me.Label114.Text = "( in )"
+        '
+        'Label113
+        '
+        Me.Label113.BackColor = System.Drawing.Color.Transparent
+        Me.Label113.Font = New System.Drawing.Font("Times New Roman", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label113.ForeColor = System.Drawing.Color.Black
+        Me.Label113.Location = New System.Drawing.Point(797, 620)
+        Me.Label113.Name = "Label113"
+        Me.Label113.Size = New System.Drawing.Size(37, 20)
+        Me.Label113.TabIndex = 1045
+        Me.Label113.Text = "( in )"
+        '
+        'Label112
+        '
+        Me.Label112.BackColor = System.Drawing.Color.Transparent
+        Me.Label112.Font = New System.Drawing.Font("Times New Roman", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label112.ForeColor = System.Drawing.Color.Black
+        Me.Label112.Location = New System.Drawing.Point(797, 593)
+        Me.Label112.Name = "Label112"
+        Me.Label112.Size = New System.Drawing.Size(37, 20)
+        Me.Label112.TabIndex = 1044
+        Me.Label112.Text = "( in )"
+        '
+        'Label111
+        '
+        Me.Label111.BackColor = System.Drawing.Color.Transparent
+        Me.Label111.Font = New System.Drawing.Font("Times New Roman", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label111.ForeColor = System.Drawing.Color.Black
+        Me.Label111.Location = New System.Drawing.Point(797, 568)
+        Me.Label111.Name = "Label111"
+        Me.Label111.Size = New System.Drawing.Size(37, 20)
+        Me.Label111.TabIndex = 1043
+        Me.Label111.Text = "( in )"
+        '
+        'Label110
+        '
+        Me.Label110.BackColor = System.Drawing.Color.Transparent
+        Me.Label110.Font = New System.Drawing.Font("Times New Roman", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label110.ForeColor = System.Drawing.Color.Black
+        Me.Label110.Location = New System.Drawing.Point(797, 541)
+        Me.Label110.Name = "Label110"
+        Me.Label110.Size = New System.Drawing.Size(37, 20)
+        Me.Label110.TabIndex = 1042
+        Me.Label110.Text = "( in )"
+        '
+        'Label109
+        '
+        Me.Label109.BackColor = System.Drawing.Color.Transparent
+        Me.Label109.Font = New System.Drawing.Font("Times New Roman", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label109.ForeColor = System.Drawing.Color.Black
+        Me.Label109.Location = New System.Drawing.Point(797, 515)
+        Me.Label109.Name = "Label109"
+        Me.Label109.Size = New System.Drawing.Size(37, 20)
+        Me.Label109.TabIndex = 1041
+        Me.Label109.Text = "( in )"
+        '
+        'Label108
+        '
+        Me.Label108.BackColor = System.Drawing.Color.Transparent
+        Me.Label108.Font = New System.Drawing.Font("Times New Roman", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label108.ForeColor = System.Drawing.Color.Black
+        Me.Label108.Location = New System.Drawing.Point(797, 490)
+        Me.Label108.Name = "Label108"
+        Me.Label108.Size = New System.Drawing.Size(37, 20)
+        Me.Label108.TabIndex = 1040
+        Me.Label108.Text = "( in )"
+        '
+        'Label107
+        '
+        Me.Label107.BackColor = System.Drawing.Color.Transparent
+        Me.Label107.Font = New System.Drawing.Font("Times New Roman", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label107.ForeColor = System.Drawing.Color.Black
+        Me.Label107.Location = New System.Drawing.Point(797, 464)
+        Me.Label107.Name = "Label107"
+        Me.Label107.Size = New System.Drawing.Size(37, 20)
+        Me.Label107.TabIndex = 1039
+        Me.Label107.Text = "( in )"
+        '
+        'Label106
+        '
+        Me.Label106.BackColor = System.Drawing.Color.Transparent
+        Me.Label106.Font = New System.Drawing.Font("Times New Roman", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label106.ForeColor = System.Drawing.Color.Black
+        Me.Label106.Location = New System.Drawing.Point(797, 438)
+        Me.Label106.Name = "Label106"
+        Me.Label106.Size = New System.Drawing.Size(37, 20)
+        Me.Label106.TabIndex = 1038
+        Me.Label106.Text = "( in )"
+        '
+        'Label105
+        '
+        Me.Label105.BackColor = System.Drawing.Color.Transparent
+        Me.Label105.Font = New System.Drawing.Font("Times New Roman", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label105.ForeColor = System.Drawing.Color.Black
+        Me.Label105.Location = New System.Drawing.Point(797, 412)
+        Me.Label105.Name = "Label105"
+        Me.Label105.Size = New System.Drawing.Size(37, 20)
+        Me.Label105.TabIndex = 1037
+        Me.Label105.Text = "( in )"
+        '
+        'Label104
+        '
+        Me.Label104.BackColor = System.Drawing.Color.Transparent
+        Me.Label104.Font = New System.Drawing.Font("Times New Roman", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label104.ForeColor = System.Drawing.Color.Black
+        Me.Label104.Location = New System.Drawing.Point(797, 386)
+        Me.Label104.Name = "Label104"
+        Me.Label104.Size = New System.Drawing.Size(37, 20)
+        Me.Label104.TabIndex = 1036
+        InitializeComponentPart2()
+        InitializeComponentPart3()
+        InitializeComponentPart4()
+        InitializeComponentPart5()
+    End Sub
+End Class

@@ -1,0 +1,30 @@
+Partial Public Class SELLEZOFix6CBForm
+    Inherits System.Windows.Forms.Form
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    Public DBLocation As String = "|DataDirectory|\AccessDatabase1.mdb"
+    ''' <summary>
+    ''' Built once when the form is constructed, so setting DBLocation afterwards leaves this string
+    ''' pointing at the old file.
+    ''' </summary>
+    Public ConnString As String = "Provider=Microsoft.Jet.OLEDB.4.0; Data Source=" + DBLocation + ";"
+    Private saveNewFail As Integer = 0
+    Private saveOldFail As Integer = 0
+
+    Public Sub New()
+        InitializeComponent()
+    End Sub
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        ' components stays Nothing when the designer added none.
+        If disposing AndAlso components IsNot Nothing Then
+            components.Dispose()
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
+End Class
