@@ -5,7 +5,7 @@ Partial Public Class AccessDatabase1DataSet
     Inherits Global.System.Data.DataSet
     
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-    Friend Sub InitVars(ByVal initTable As Boolean)
+    Friend Overloads Sub InitVars(ByVal initTable As Boolean)
         Me.tableSOL01_Element = CType(MyBase.Tables("SOL01_Element"),SOL01_ElementDataTable)
         If (initTable = true) Then
             If (Not (Me.tableSOL01_Element) Is Nothing) Then

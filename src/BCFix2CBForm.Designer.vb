@@ -1062,4 +1062,10 @@ Partial Class BCFix2CBForm
         Me.Label27.Name = "Label27"
     End Sub
 
+    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents Button10 As System.Windows.Forms.Button
+    Friend WithEvents Button2 As System.Windows.Forms.Button
+    Friend WithEvents Button3 As System.Windows.Forms.Button
+    Friend WithEvents Button9 As System.Windows.Forms.Button
+    Friend WithEvents ToolStripButton131 As System.Windows.Forms.ToolStripButton
 End Class

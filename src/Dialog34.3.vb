@@ -4,7 +4,6 @@ Imports System.Data
 Partial Public Class Dialog34
     Inherits System.Windows.Forms.Form
 
-    Dim fType As String
     Private Sub findType()
         Dim projectname As String = Me.Text
         Dim queryString As String = "Select * from Template " & _

@@ -1101,4 +1101,12 @@ Partial Class SELLEZOFix2CBForm
     End Sub
 
 
+    Friend WithEvents Button10 As System.Windows.Forms.Button
+    Friend WithEvents Button14 As System.Windows.Forms.Button
+    Friend WithEvents Button15 As System.Windows.Forms.Button
+    Friend WithEvents Button16 As System.Windows.Forms.Button
+    Friend WithEvents Button4 As System.Windows.Forms.Button
+    Friend WithEvents Button8 As System.Windows.Forms.Button
+    Friend WithEvents Button9 As System.Windows.Forms.Button
+    Friend WithEvents ToolStripButton131 As System.Windows.Forms.ToolStripButton
 End Class
