@@ -11,11 +11,11 @@ Partial Public Class Struct
 
     'Shows the inelastic force-deformation properties of the current frame model
     Private Sub InelasticPropertiesToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InelasticPropertiesToolStripMenuItem.Click
-        ' frame holds the class name of the current model's form, so each Case string must match a
+        ' f holds the class name of the current model's form, so each Case string must match a
         ' form name exactly. A value that matches no Case does nothing: no window is shown and the
         ' active child is left as it is. Every branch runs the same five steps and differs only in
         ' the form and the tab index.
-        Select Case frame
+        Select Case f
             Case "SELLEZOFlex5PDHForm"
                 ' This compares against the m_ backing field instead of the My.Forms property, so
                 ' the check itself never creates a new default instance of the form. When the

@@ -25,29 +25,7 @@ Partial Public Class Struct
                 f = "RectMCForm"
             End If
 
-            Dialog16.TextBox1.Text = Nothing
-            Dialog16.ListBox1.Items.Clear()
-            ' Only rows with Col_Num '1' are listed, so each project name shows once, sorted
-            ' by name.
-            Dim s As String = "Select * from Inelastic Where Col_Num = '1' Order by Project_Name"
-            Dim cmd As New OleDbCommand(s, myConn)
-            ' The shared connection is opened here and closed in Finally, even when reading
-            ' fails.
-            myConn.Open()
-            Dim reader As OleDbDataReader = cmd.ExecuteReader()
-            Dim ls As String
-            Try
-                ' A read error ends the loop without a message, and the list keeps only the
-                ' names read so far.
-                While reader.Read()
-                    ls = CStr(reader("Project_Name"))
-                    Dialog16.ListBox1.Items.Add(ls)
-                End While
-            Catch ex As Exception
-            Finally
-                reader.Close()
-                myConn.Close()
-            End Try
+            listProjects()
 
             Dialog16.ShowDialog()
             If Dialog16.DialogResult = Windows.Forms.DialogResult.OK Then
@@ -147,6 +125,94 @@ Partial Public Class Struct
             End If
         End If
 
+    End Sub
+
+    ''' <summary>
+    ''' Clears Dialog16 and lists the names of the saved projects in it.
+    ''' </summary>
+    Private Sub listProjects()
+        Dialog16.TextBox1.Text = Nothing
+        Dialog16.ListBox1.Items.Clear()
+        ' Only rows with Col_Num '1' are listed, so each project name shows once, sorted
+        ' by name.
+        Dim s As String = "Select * from Inelastic Where Col_Num = '1' Order by Project_Name"
+        Dim cmd As New OleDbCommand(s, myConn)
+        ' The shared connection is opened here and closed in Finally, even when reading
+        ' fails.
+        myConn.Open()
+        Dim reader As OleDbDataReader = cmd.ExecuteReader()
+        Dim ls As String
+        Try
+            ' A read error ends the loop without a message, and the list keeps only the
+            ' names read so far.
+            While reader.Read()
+                ls = CStr(reader("Project_Name"))
+                Dialog16.ListBox1.Items.Add(ls)
+            End While
+        Catch ex As Exception
+        Finally
+            reader.Close()
+            myConn.Close()
+        End Try
+    End Sub
+
+    Private Sub showConcreteSelection()
+        ' A steel choice left in Dialog3 would overwrite this one in fForm.
+        My.Forms.Dialog3 = Nothing
+        Dialog30.ShowDialog()
+        If Dialog30.DialogResult = Windows.Forms.DialogResult.OK Then
+            newModel()
+        End If
+    End Sub
+
+    Private Sub showSteelSelection()
+        Dialog3.ShowDialog()
+        If Dialog3.DialogResult = Windows.Forms.DialogResult.OK Then
+            newModel()
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Names a new bent model of the type fForm reads from Dialog30 or Dialog3, stores its Template
+    ''' row and one Inelastic row per column, and opens its form.
+    ''' </summary>
+    Private Sub newModel()
+        fForm()
+        listProjects()
+        Dialog16.ShowDialog()
+        If Dialog16.DialogResult <> Windows.Forms.DialogResult.OK Then
+            Exit Sub
+        End If
+        If Dialog16.TextBox1.Text = "" Then
+            MsgBox("                    Please enter a Project Name.                    ", MsgBoxStyle.Information)
+            Exit Sub
+        End If
+        projectName = Dialog16.TextBox1.Text
+        If Dialog16.ListBox1.Items.Contains(projectName) Then
+            MsgBox("                    It's an existing file. Please change file name.                    ", MsgBoxStyle.OkOnly)
+            Exit Sub
+        End If
+
+        ' The frame code starts with the number of columns: 1CB to 6CB, 4P to 4PDH, 5P to 5PDH.
+        Dim columns As Integer = CInt(Val(fType.Substring(fType.IndexOfAny("0123456789".ToCharArray()))))
+        Dim data As New AccessDatabase1DataSet
+        Dim template As AccessDatabase1DataSet.TemplateRow = data.Template.NewTemplateRow()
+        template.Project_Name = projectName
+        template.Template_Type = fType
+        data.Template.AddTemplateRow(template)
+        For col As Integer = 1 To columns
+            Dim inelastic As AccessDatabase1DataSet.InelasticRow = data.Inelastic.NewInelasticRow()
+            inelastic.Project_Name = projectName
+            inelastic.Template_Type = fType
+            inelastic.Col_Num = CStr(col)
+            data.Inelastic.AddInelasticRow(inelastic)
+        Next
+        Call New AccessDatabase1DataSetTableAdapters.TemplateTableAdapter().Update(data.Template)
+        Call New AccessDatabase1DataSetTableAdapters.InelasticTableAdapter().Update(data.Inelastic)
+
+        showModelForm()
+        ToolStrip.Enabled = True
+        ToolStripDropDownButton6.Enabled = False
     End Sub
 
 End Class

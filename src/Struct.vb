@@ -38,6 +38,7 @@ Partial Public Class Struct
     Private f As String
     Private fType As String
     Private projectName As String
+    Private fName As String
 
     ''' <summary>
     ''' This connection is shared by every instance of the form, so Open fails while another call

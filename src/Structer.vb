@@ -7,16 +7,16 @@ Partial Public Class Struct
    Inherits System.Windows.Forms.Form
 
    ''' <summary>
-   ''' Routes the dead-load command to whichever calculation form StructVariable names. Each branch
+   ''' Routes the dead-load command to whichever calculation form f names. Each branch
    ''' hides the other active child, docks the chosen form in this window, titles it with the
    ''' project name and opens it on its load tab. Every branch follows the same steps, so a change
    ''' to one branch normally belongs in all of them.
    ''' </summary>
    Private Sub DeadLoadToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DeadLoadToolStripMenuItem.Click
 
-      ' The Case strings must match the values stored in StructVariable exactly. There is no Case
+      ' The Case strings must match the values stored in f exactly. There is no Case
       ' Else, so an unknown or empty value does nothing: no form is shown and no child is hidden.
-      Select Case StructVariable
+      Select Case f
          Case "SELLEZOFlex5PDHForm"
             ' This compares against the My.Forms backing field (m_ prefix), not the
             ' default-instance property. Reading the property would create the form just to make
