@@ -1,0 +1,97 @@
+Imports System.IO
+
+''' <summary>
+''' What the tests share: a fresh project database for each test, and answers for the modal
+''' windows (dialogs and message boxes) that the program's own handlers show.
+''' </summary>
+Friend Module TestSupport
+
+    ''' <summary>
+    ''' Points |DataDirectory| at a new empty folder, so the program's connections make a fresh
+    ''' database there from the shipped schema.
+    ''' </summary>
+    Friend Function FreshDatabase() As String
+        Dim folder As String = Path.Combine(Path.GetTempPath(), "instruct-tests", Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(folder)
+        AppDomain.CurrentDomain.SetData("DataDirectory", folder)
+        Return folder
+    End Function
+
+    ''' <summary>
+    ''' Runs the action on a window thread with a message loop, as the program's own handlers run.
+    ''' </summary>
+    Friend Sub OnUiThread(action As Action)
+        Dim failure As Exception = Nothing
+        Dim t As New Threading.Thread(Sub()
+                                          Try
+                                              action()
+                                          Catch ex As Exception
+                                              failure = ex
+                                          End Try
+                                      End Sub)
+        t.SetApartmentState(Threading.ApartmentState.STA)
+        t.Start()
+        If Not t.Join(TimeSpan.FromMinutes(2)) Then Throw New TimeoutException("The window thread did not finish.")
+        If failure IsNot Nothing Then Throw New Exception(failure.Message, failure)
+    End Sub
+
+    ''' <summary>
+    ''' Answers the next modal windows in turn: each answer gets the window that came up and must
+    ''' close it (for example by clicking OK). Message boxes that no answer is left for are closed,
+    ''' and every message box text is kept in Messages.
+    ''' </summary>
+    Friend Class ModalAnswers
+        Implements IDisposable
+
+        Private ReadOnly answers As New Queue(Of Action(Of Form))
+        Private ReadOnly seen As New HashSet(Of Form)
+        Private WithEvents timer As New Timer With {.Interval = 50}
+        Public ReadOnly Messages As New List(Of String)
+
+        Public Sub New(ParamArray answers As Action(Of Form)())
+            For Each a In answers
+                Me.answers.Enqueue(a)
+            Next
+            timer.Start()
+        End Sub
+
+        Private Sub Tick(sender As Object, e As EventArgs) Handles timer.Tick
+            Dim top As Form = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(f) f.Visible AndAlso f.Modal AndAlso Not seen.Contains(f))
+            If top Is Nothing Then Return
+            seen.Add(top)
+            If top.GetType().Name.Contains("MessageBox") Then
+                Messages.Add(MessageText(top).Trim())
+                If answers.Count = 0 OrElse answers.Peek() IsNot Nothing Then
+                    top.DialogResult = DialogResult.OK
+                    Return
+                End If
+            End If
+            If answers.Count = 0 Then
+                top.DialogResult = DialogResult.Cancel
+                Return
+            End If
+            Dim answer = answers.Dequeue()
+            If answer Is Nothing Then
+                top.DialogResult = DialogResult.OK
+            Else
+                answer(top)
+            End If
+        End Sub
+
+        Private Shared Function MessageText(box As Form) As String
+            Dim field = box.GetType().GetField("msgbox_text", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
+            Return If(field Is Nothing, "", CStr(field.GetValue(box)))
+        End Function
+
+        Public Sub Dispose() Implements IDisposable.Dispose
+            timer.Stop()
+            timer.Dispose()
+        End Sub
+    End Class
+
+    ''' <summary>Calls a Private handler of the program's own class by name.</summary>
+    Friend Sub Handler(target As Object, name As String)
+        target.GetType().GetMethod(name, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public).Invoke(target, New Object() {target, EventArgs.Empty})
+    End Sub
+
+End Module
