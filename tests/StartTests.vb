@@ -3,14 +3,29 @@ Imports Instruct
 Public Class StartTests
 
     <Fact>
-    Public Sub MainWindowBuildsItsMenusAndStrips()
-        Dim main As New Struct()
-        Dim names = main.MenuStrip.Items.Cast(Of ToolStripItem)().Select(Function(i) i.Text.Replace("&", "")).ToList()
-        Assert.Equal(New String() {"File", "Edit", "View", "Tools", "Help"}, names)
-        Assert.True(main.IsMdiContainer)
-        Assert.Contains(main.SaveAsToolStripMenuItem, main.FileMenu.DropDownItems.Cast(Of ToolStripItem)())
-        Assert.Contains(main.FundationSpringsToolStripMenuItem, main.ToolStripDropDownButton5.DropDownItems.Cast(Of ToolStripItem)())
-        main.Dispose()
+    Public Sub MainWindowStartsWithItsMenusStripsAndStartScreen()
+        FreshDatabase()
+        OnUiThread(Sub()
+                       Dim main As New Struct()
+                       main.Show()
+                       Application.DoEvents()
+                       Dim menus = main.MenuStrip.Items.Cast(Of ToolStripItem)().Select(Function(i) i.Text.Replace("&", "")).ToArray()
+                       Assert.Equal(New String() {"File", "Edit", "View", "Tools", "Help"}, menus)
+                       Assert.True(main.IsMdiContainer)
+                       Assert.Equal("Start", main.MdiChildren.Single().Text)
+                       Assert.False(main.ToolStrip.Enabled)
+
+                       ' View > Toolbar and View > Status Bar hide and show their strips.
+                       main.ToolBarToolStripMenuItem.PerformClick()
+                       main.StatusBarToolStripMenuItem.PerformClick()
+                       Assert.False(main.ToolStrip.Visible)
+                       Assert.False(main.StatusStrip.Visible)
+                       main.ToolBarToolStripMenuItem.PerformClick()
+                       main.StatusBarToolStripMenuItem.PerformClick()
+                       Assert.True(main.ToolStrip.Visible)
+                       Assert.True(main.StatusStrip.Visible)
+                       main.Dispose()
+                   End Sub)
     End Sub
 
 End Class

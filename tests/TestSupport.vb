@@ -37,8 +37,8 @@ Friend Module TestSupport
 
     ''' <summary>
     ''' Answers the next modal windows in turn: each answer gets the window that came up and must
-    ''' close it (for example by clicking OK). Message boxes that no answer is left for are closed,
-    ''' and every message box text is kept in Messages.
+    ''' close it (for example by clicking OK); windows past the last answer are cancelled. Message boxes
+    ''' are answered with MessageAnswer, and their texts are kept in Messages.
     ''' </summary>
     Friend Class ModalAnswers
         Implements IDisposable
@@ -47,6 +47,7 @@ Friend Module TestSupport
         Private ReadOnly seen As New HashSet(Of Form)
         Private WithEvents timer As New Timer With {.Interval = 50}
         Public ReadOnly Messages As New List(Of String)
+        Public MessageAnswer As DialogResult = DialogResult.Yes
 
         Public Sub New(ParamArray answers As Action(Of Form)())
             For Each a In answers
@@ -56,26 +57,20 @@ Friend Module TestSupport
         End Sub
 
         Private Sub Tick(sender As Object, e As EventArgs) Handles timer.Tick
+            seen.RemoveWhere(Function(f) Not f.Visible)
             Dim top As Form = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(f) f.Visible AndAlso f.Modal AndAlso Not seen.Contains(f))
             If top Is Nothing Then Return
             seen.Add(top)
             If top.GetType().Name.Contains("MessageBox") Then
                 Messages.Add(MessageText(top).Trim())
-                If answers.Count = 0 OrElse answers.Peek() IsNot Nothing Then
-                    top.DialogResult = DialogResult.OK
-                    Return
-                End If
+                top.DialogResult = MessageAnswer
+                Return
             End If
             If answers.Count = 0 Then
                 top.DialogResult = DialogResult.Cancel
                 Return
             End If
-            Dim answer = answers.Dequeue()
-            If answer Is Nothing Then
-                top.DialogResult = DialogResult.OK
-            Else
-                answer(top)
-            End If
+            answers.Dequeue()(top)
         End Sub
 
         Private Shared Function MessageText(box As Form) As String
