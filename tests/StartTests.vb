@@ -6,7 +6,7 @@ Public Class StartTests
     Public Sub MainWindowStartsWithItsMenusStripsAndStartScreen()
         FreshDatabase()
         OnUiThread(Sub()
-                       Dim main As New Struct()
+                       Dim main As Struct = Global.Instruct.My.MyProject.Forms.Struct
                        main.Show()
                        Application.DoEvents()
                        Dim menus = main.MenuStrip.Items.Cast(Of ToolStripItem)().Select(Function(i) i.Text.Replace("&", "")).ToArray()

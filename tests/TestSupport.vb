@@ -1,5 +1,7 @@
 Imports System.IO
 
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
 ''' <summary>
 ''' What the tests share: a fresh project database for each test, and answers for the modal
 ''' windows (dialogs and message boxes) that the program's own handlers show.
