@@ -1,0 +1,119 @@
+Imports System.Data.OleDb
+Imports Instruct
+
+Public Class ProjectCommandsTests
+
+    Private Shared Function Rows(table As String, project As String) As List(Of String)
+        Dim found As New List(Of String)
+        Using conn As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0; Data Source=|DataDirectory|\AccessDatabase1.mdb")
+            Dim cmd As New OleDbCommand("Select * from " & table & " Where Project_Name = ?", conn)
+            cmd.Parameters.AddWithValue("@Project_Name", project)
+            conn.Open()
+            Using reader = cmd.ExecuteReader()
+                While reader.Read()
+                    found.Add(reader("Template_Type").ToString())
+                End While
+            End Using
+        End Using
+        Return found
+    End Function
+
+    Private Shared Sub NewBent(main As Struct, name As String, chooseType As Action(Of Form))
+        Using New ModalAnswers(Sub(d)
+                                   DirectCast(d, Dialog41).RadioButton1.Checked = TypeOf d Is Dialog41 AndAlso chooseType IsNot Nothing AndAlso name.StartsWith("P")
+                                   DirectCast(d, Dialog41).RadioButton2.Checked = Not DirectCast(d, Dialog41).RadioButton1.Checked
+                                   d.DialogResult = DialogResult.OK
+                               End Sub,
+                               Sub(d)
+                                   chooseType(d)
+                                   d.DialogResult = DialogResult.OK
+                               End Sub,
+                               Sub(d)
+                                   DirectCast(d, Dialog16).TextBox1.Text = name
+                                   d.DialogResult = DialogResult.OK
+                               End Sub)
+            main.NewToolStripMenuItem.PerformClick()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub NewOpenSaveAsAndDeleteKeepEachProjectsRows()
+        FreshDatabase()
+        OnUiThread(Sub()
+                       Dim main As Struct = Global.Instruct.My.MyProject.Forms.Struct
+                       main.Show()
+
+                       ' File > New > concrete bent > BC, Fix, 1CB > P1
+                       NewBent(main, "P1", Sub(d)
+                                               Dim c = DirectCast(d, Dialog30)
+                                               c.RadioButton1.Checked = True
+                                               c.RadioButton7.Checked = True
+                                               c.RadioButton9.Checked = True
+                                           End Sub)
+                       Assert.IsType(Of BCFix1CBForm)(main.ActiveMdiChild)
+                       Assert.Equal("P1", main.ActiveMdiChild.Text)
+                       Assert.Equal({"BCFix1CB"}, Rows("Template", "P1"))
+                       Assert.Equal({"BCFix1CB"}, Rows("Inelastic", "P1"))
+
+                       ' File > New > steel pile bent > BC, Fix, 4P > S1: one Inelastic row per pile.
+                       NewBent(main, "S1", Sub(d)
+                                               Dim s = DirectCast(d, Dialog3)
+                                               s.RadioButton1.Checked = True
+                                               s.RadioButton7.Checked = True
+                                               s.RadioButton9.Checked = True
+                                           End Sub)
+                       Assert.IsType(Of BCFix4PForm)(main.ActiveMdiChild)
+                       Assert.Equal(4, Rows("Inelastic", "S1").Count)
+
+                       ' An existing name and an empty name are refused and create nothing.
+                       Using answers As New ModalAnswers(Sub(d)
+                                                             DirectCast(d, Dialog41).RadioButton2.Checked = True
+                                                             d.DialogResult = DialogResult.OK
+                                                         End Sub,
+                                                         Sub(d) d.DialogResult = DialogResult.OK,
+                                                         Sub(d)
+                                                             DirectCast(d, Dialog16).TextBox1.Text = "S1"
+                                                             d.DialogResult = DialogResult.OK
+                                                         End Sub)
+                           main.NewToolStripMenuItem.PerformClick()
+                           Assert.Contains("It's an existing file. Please change file name.", answers.Messages)
+                       End Using
+                       Assert.Equal(4, Rows("Inelastic", "S1").Count)
+
+                       ' File > Open lists both and reopens P1 in its own form.
+                       Using New ModalAnswers(Sub(d)
+                                                  Dim open = DirectCast(d, Dialog15)
+                                                  Assert.Equal({"P1", "S1"}, open.ComboBox1.Items.Cast(Of Object).Select(Function(i) i.ToString()))
+                                                  open.ComboBox1.SelectedItem = "P1"
+                                                  d.DialogResult = DialogResult.OK
+                                              End Sub)
+                           main.OpenToolStripMenuItem.PerformClick()
+                       End Using
+                       Assert.IsType(Of BCFix1CBForm)(main.ActiveMdiChild)
+                       Assert.Equal("P1", main.ActiveMdiChild.Text)
+
+                       ' Save As copies P1 to P2.
+                       Using New ModalAnswers(Sub(d)
+                                                  DirectCast(d, Dialog16).TextBox1.Text = "P2"
+                                                  d.DialogResult = DialogResult.OK
+                                              End Sub)
+                           main.SaveAsToolStripMenuItem.PerformClick()
+                       End Using
+                       Assert.Equal({"BCFix1CB"}, Rows("Template", "P2"))
+                       Assert.Equal("P2", main.ActiveMdiChild.Text)
+
+                       ' Delete removes P2 from every table.
+                       Using New ModalAnswers(Sub(d)
+                                                  DirectCast(d, Dialog18).ComboBox1.SelectedItem = "P2"
+                                                  d.DialogResult = DialogResult.OK
+                                              End Sub)
+                           main.DeleteToolStripMenuItem.PerformClick()
+                       End Using
+                       Assert.Empty(Rows("Template", "P2"))
+                       Assert.Empty(Rows("Inelastic", "P2"))
+                       Assert.Single(Rows("Template", "P1"))
+                       main.Dispose()
+                   End Sub)
+    End Sub
+
+End Class
