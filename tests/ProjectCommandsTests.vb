@@ -18,10 +18,12 @@ Public Class ProjectCommandsTests
         Return found
     End Function
 
-    Private Shared Sub NewBent(main As Struct, name As String, chooseType As Action(Of Form))
+    ''' <summary>File > New: Dialog41 gets the kind (1 concrete, 2 steel), then the type and the name.</summary>
+    Private Shared Sub NewBent(main As Struct, kind As Integer, name As String, chooseType As Action(Of Form))
         Using New ModalAnswers(Sub(d)
-                                   DirectCast(d, Dialog41).RadioButton1.Checked = TypeOf d Is Dialog41 AndAlso chooseType IsNot Nothing AndAlso name.StartsWith("P")
-                                   DirectCast(d, Dialog41).RadioButton2.Checked = Not DirectCast(d, Dialog41).RadioButton1.Checked
+                                   Dim what = DirectCast(d, Dialog41)
+                                   what.RadioButton1.Checked = (kind = 1)
+                                   what.RadioButton2.Checked = (kind = 2)
                                    d.DialogResult = DialogResult.OK
                                End Sub,
                                Sub(d)
@@ -44,7 +46,7 @@ Public Class ProjectCommandsTests
                        main.Show()
 
                        ' File > New > concrete bent > BC, Fix, 1CB > P1
-                       NewBent(main, "P1", Sub(d)
+                       NewBent(main, 1, "P1", Sub(d)
                                                Dim c = DirectCast(d, Dialog30)
                                                c.RadioButton1.Checked = True
                                                c.RadioButton7.Checked = True
@@ -56,7 +58,7 @@ Public Class ProjectCommandsTests
                        Assert.Equal({"BCFix1CB"}, Rows("Inelastic", "P1"))
 
                        ' File > New > steel pile bent > BC, Fix, 4P > S1: one Inelastic row per pile.
-                       NewBent(main, "S1", Sub(d)
+                       NewBent(main, 2, "S1", Sub(d)
                                                Dim s = DirectCast(d, Dialog3)
                                                s.RadioButton1.Checked = True
                                                s.RadioButton7.Checked = True
