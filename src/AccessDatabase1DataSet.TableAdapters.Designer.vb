@@ -817,6 +817,11 @@ Namespace AccessDatabase1DataSetTableAdapters
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Private Sub InitAdapter()
             Me._adapter = New Global.System.Data.OleDb.OleDbDataAdapter
+            Me._adapter.DeleteCommand = New Global.System.Data.OleDb.OleDbCommand
+            Me._adapter.DeleteCommand.Connection = Me.Connection
+            Me._adapter.DeleteCommand.CommandText = "DELETE FROM `Inelastic` WHERE (`Inelastic_ID` = ?)"
+            Me._adapter.DeleteCommand.CommandType = Global.System.Data.CommandType.Text
+            Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("Original_Inelastic_ID", Global.System.Data.OleDb.OleDbType.[Integer], 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "Inelastic_ID", Global.System.Data.DataRowVersion.Original, false, Nothing))
             Me._adapter.InsertCommand = New Global.System.Data.OleDb.OleDbCommand
             Me._adapter.InsertCommand.Connection = Me.Connection
             Me._adapter.InsertCommand.CommandText = "INSERT INTO `Inelastic` (`Project_Name`, `Template_Type`, `Col_Num`, `Lp`, `Jn`, `Mn`, `Ju`, `Mu`, `PRC`, `EA`, `JG`, `Interaction`, `A0`, `A1`, `A2`, `A3`, `B0`, `B1`, `B2`, `B3`, `PA1`, `PA2`, `PA3`, `PA4`, `PA5`, `PA6`, `PA7`, `PB1`, `PB2`, `PB3`, `PB4`, `PB5`, `PB6`, `PB7`, `M1`, `M2`, `M3`, `M4`, `M5`, `M6`, `M7`, `Qp1`, `Qp2`, `Qp3`, `Qp4`, `Qp5`, `Qp6`, `Qp7`, `HH`, `UU`, `ST`, `G`, `IREV4`, `NLBAR`, `YS`, `IREV1`, `IREV2`, `YSHOOP`, `EM`, `RATIO3`, `PRC_replace`, `PHL_replace`, `SMAT31`, `NLBARB`, `SMAT33`, `NLBARS`, `SMAT35`, `ECU`, `ESU`, `RHOOPDIA`, `RHOOPSPA`, `STRPERIOD`, `SPLICELT`, `f1`, `f2`, `f3`, `f4`, `f5`, `f6`, `f7`, `f8`, `f9`, `f10`, `f11`, `f12`, `f13`, `f14`, `kx`, `kz`, `kry`, `ICHOICE3`, `VCI`, `VCF`, `VS`, `C`, `ALFA`, `ENDI`, `PTII`, `HCI`, `BCI`, `HBI`, `BBI`, `PRESI`, `ENDJ`, `PTIJ`, `HCJ`, `BCJ`, `HBJ`, `BBJ`, `PRESJ`, `Value1`, `Value2`, `Value3`, `Value4`, `Value5`) VALUES (?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?)"
@@ -936,6 +941,126 @@ Namespace AccessDatabase1DataSetTableAdapters
             Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("Value3", Global.System.Data.OleDb.OleDbType.WChar, 0, "Value3"))
             Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("Value4", Global.System.Data.OleDb.OleDbType.WChar, 0, "Value4"))
             Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("Value5", Global.System.Data.OleDb.OleDbType.WChar, 0, "Value5"))
+            Me._adapter.UpdateCommand = New Global.System.Data.OleDb.OleDbCommand
+            Me._adapter.UpdateCommand.Connection = Me.Connection
+            Me._adapter.UpdateCommand.CommandText = "UPDATE `Inelastic` SET `Project_Name` = ?, `Template_Type` = ?, `Col_Num` = ?, `Lp` = ?, `Jn` = ?, `Mn` = ?, `Ju` = ?, `Mu` = ?, `PRC` = ?, `EA` = ?, `JG` = ?, `Interaction` = ?, `A0` = ?, `A1` = ?, `A2` = ?, `A3` = ?, `B0` = ?, `B1` = ?, `B2` = ?, `B3` = ?, `PA1` = ?, `PA2` = ?, `PA3` = ?, `PA4` = ?, `PA5` = ?, `PA6` = ?, `PA7` = ?, `PB1` = ?, `PB2` = ?, `PB3` = ?, `PB4` = ?, `PB5` = ?, `PB6` = ?, `PB7` = ?, `M1` = ?, `M2` = ?, `M3` = ?, `M4` = ?, `M5` = ?, `M6` = ?, `M7` = ?, `Qp1` = ?, `Qp2` = ?, `Qp3` = ?, `Qp4` = ?, `Qp5` = ?, `Qp6` = ?, `Qp7` = ?, `HH` = ?, `UU` = ?, `ST` = ?, `G` = ?, `IREV4` = ?, `NLBAR` = ?, `YS` = ?, `IREV1` = ?, `IREV2` = ?, `YSHOOP` = ?, `EM` = ?, `RATIO3` = ?, `PRC_replace` = ?, `PHL_replace` = ?, `SMAT31` = ?, `NLBARB` = ?, `SMAT33` = ?, `NLBARS` = ?, `SMAT35` = ?, `ECU` = ?, `ESU` = ?, `RHOOPDIA` = ?, `RHOOPSPA` = ?, `STRPERIOD` = ?, `SPLICELT` = ?, `f1` = ?, `f2` = ?, `f3` = ?, `f4` = ?, `f5` = ?, `f6` = ?, `f7` = ?, `f8` = ?, `f9` = ?, `f10` = ?, `f11` = ?, `f12` = ?, `f13` = ?, `f14` = ?, `kx` = ?, `kz` = ?, `kry` = ?, `ICHOICE3` = ?, `VCI` = ?, `VCF` = ?, `VS` = ?, `C` = ?, `ALFA` = ?, `ENDI` = ?, `PTII` = ?, `HCI` = ?, `BCI` = ?, `HBI` = ?, `BBI` = ?, `PRESI` = ?, `ENDJ` = ?, `PTIJ` = ?, `HCJ` = ?, `BCJ` = ?, `HBJ` = ?, `BBJ` = ?, `PRESJ` = ?, `Value1` = ?, `Value2` = ?, `Value3` = ?, `Value4` = ?, `Value5` = ? WHERE (`Inelastic_ID` = ?)"
+            Me._adapter.UpdateCommand.CommandType = Global.System.Data.CommandType.Text
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("Project_Name", Global.System.Data.OleDb.OleDbType.WChar, 0, "Project_Name"))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("Template_Type", Global.System.Data.OleDb.OleDbType.WChar, 0, "Template_Type"))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("Col_Num", Global.System.Data.OleDb.OleDbType.WChar, 0, "Col_Num"))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("Lp", Global.System.Data.OleDb.OleDbType.WChar, 0, "Lp"))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("Jn", Global.System.Data.OleDb.OleDbType.WChar, 0, "Jn"))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("Mn", Global.System.Data.OleDb.OleDbType.WChar, 0, "Mn"))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("Ju", Global.System.Data.OleDb.OleDbType.WChar, 0, "Ju"))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("Mu", Global.System.Data.OleDb.OleDbType.WChar, 0, "Mu"))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("PRC", Global.System.Data.OleDb.OleDbType.WChar, 0, "PRC"))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("EA", Global.System.Data.OleDb.OleDbType.WChar, 0, "EA"))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("JG", Global.System.Data.OleDb.OleDbType.WChar, 0, "JG"))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("Interaction", Global.System.Data.OleDb.OleDbType.WChar, 0, "Interaction"))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("A0", Global.System.Data.OleDb.OleDbType.WChar, 0, "A0"))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("A1", Global.System.Data.OleDb.OleDbType.WChar, 0, "A1"))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("A2", Global.System.Data.OleDb.OleDbType.WChar, 0, "A2"))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("A3", Global.System.Data.OleDb.OleDbType.WChar, 0, "A3"))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("B0", Global.System.Data.OleDb.OleDbType.WChar, 0, "B0"))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("B1", Global.System.Data.OleDb.OleDbType.WChar, 0, "B1"))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("B2", Global.System.Data.OleDb.OleDbType.WChar, 0, "B2"))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("B3", Global.System.Data.OleDb.OleDbType.WChar, 0, "B3"))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("PA1", Global.System.Data.OleDb.OleDbType.WChar, 0, "PA1"))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("PA2", Global.System.Data.OleDb.OleDbType.WChar, 0, "PA2"))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("PA3", Global.System.Data.OleDb.OleDbType.WChar, 0, "PA3"))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("PA4", Global.System.Data.OleDb.OleDbType.WChar, 0, "PA4"))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("PA5", Global.System.Data.OleDb.OleDbType.WChar, 0, "PA5"))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("PA6", Global.System.Data.OleDb.OleDbType.WChar, 0, "PA6"))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("PA7", Global.System.Data.OleDb.OleDbType.WChar, 0, "PA7"))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("PB1", Global.System.Data.OleDb.OleDbType.WChar, 0, "PB1"))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("PB2", Global.System.Data.OleDb.OleDbType.WChar, 0, "PB2"))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("PB3", Global.System.Data.OleDb.OleDbType.WChar, 0, "PB3"))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("PB4", Global.System.Data.OleDb.OleDbType.WChar, 0, "PB4"))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("PB5", Global.System.Data.OleDb.OleDbType.WChar, 0, "PB5"))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("PB6", Global.System.Data.OleDb.OleDbType.WChar, 0, "PB6"))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("PB7", Global.System.Data.OleDb.OleDbType.WChar, 0, "PB7"))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("M1", Global.System.Data.OleDb.OleDbType.WChar, 0, "M1"))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("M2", Global.System.Data.OleDb.OleDbType.WChar, 0, "M2"))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("M3", Global.System.Data.OleDb.OleDbType.WChar, 0, "M3"))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("M4", Global.System.Data.OleDb.OleDbType.WChar, 0, "M4"))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("M5", Global.System.Data.OleDb.OleDbType.WChar, 0, "M5"))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("M6", Global.System.Data.OleDb.OleDbType.WChar, 0, "M6"))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("M7", Global.System.Data.OleDb.OleDbType.WChar, 0, "M7"))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("Qp1", Global.System.Data.OleDb.OleDbType.WChar, 0, "Qp1"))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("Qp2", Global.System.Data.OleDb.OleDbType.WChar, 0, "Qp2"))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("Qp3", Global.System.Data.OleDb.OleDbType.WChar, 0, "Qp3"))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("Qp4", Global.System.Data.OleDb.OleDbType.WChar, 0, "Qp4"))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("Qp5", Global.System.Data.OleDb.OleDbType.WChar, 0, "Qp5"))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("Qp6", Global.System.Data.OleDb.OleDbType.WChar, 0, "Qp6"))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("Qp7", Global.System.Data.OleDb.OleDbType.WChar, 0, "Qp7"))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("HH", Global.System.Data.OleDb.OleDbType.WChar, 0, "HH"))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("UU", Global.System.Data.OleDb.OleDbType.WChar, 0, "UU"))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("ST", Global.System.Data.OleDb.OleDbType.WChar, 0, "ST"))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("G", Global.System.Data.OleDb.OleDbType.WChar, 0, "G"))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("IREV4", Global.System.Data.OleDb.OleDbType.WChar, 0, "IREV4"))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("NLBAR", Global.System.Data.OleDb.OleDbType.WChar, 0, "NLBAR"))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("YS", Global.System.Data.OleDb.OleDbType.WChar, 0, "YS"))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("IREV1", Global.System.Data.OleDb.OleDbType.WChar, 0, "IREV1"))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("IREV2", Global.System.Data.OleDb.OleDbType.WChar, 0, "IREV2"))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("YSHOOP", Global.System.Data.OleDb.OleDbType.WChar, 0, "YSHOOP"))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("EM", Global.System.Data.OleDb.OleDbType.WChar, 0, "EM"))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("RATIO3", Global.System.Data.OleDb.OleDbType.WChar, 0, "RATIO3"))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("PRC_replace", Global.System.Data.OleDb.OleDbType.WChar, 0, "PRC_replace"))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("PHL_replace", Global.System.Data.OleDb.OleDbType.WChar, 0, "PHL_replace"))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("SMAT31", Global.System.Data.OleDb.OleDbType.WChar, 0, "SMAT31"))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("NLBARB", Global.System.Data.OleDb.OleDbType.WChar, 0, "NLBARB"))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("SMAT33", Global.System.Data.OleDb.OleDbType.WChar, 0, "SMAT33"))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("NLBARS", Global.System.Data.OleDb.OleDbType.WChar, 0, "NLBARS"))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("SMAT35", Global.System.Data.OleDb.OleDbType.WChar, 0, "SMAT35"))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("ECU", Global.System.Data.OleDb.OleDbType.WChar, 0, "ECU"))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("ESU", Global.System.Data.OleDb.OleDbType.WChar, 0, "ESU"))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("RHOOPDIA", Global.System.Data.OleDb.OleDbType.WChar, 0, "RHOOPDIA"))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("RHOOPSPA", Global.System.Data.OleDb.OleDbType.WChar, 0, "RHOOPSPA"))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("STRPERIOD", Global.System.Data.OleDb.OleDbType.WChar, 0, "STRPERIOD"))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("SPLICELT", Global.System.Data.OleDb.OleDbType.WChar, 0, "SPLICELT"))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("f1", Global.System.Data.OleDb.OleDbType.WChar, 0, "f1"))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("f2", Global.System.Data.OleDb.OleDbType.WChar, 0, "f2"))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("f3", Global.System.Data.OleDb.OleDbType.WChar, 0, "f3"))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("f4", Global.System.Data.OleDb.OleDbType.WChar, 0, "f4"))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("f5", Global.System.Data.OleDb.OleDbType.WChar, 0, "f5"))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("f6", Global.System.Data.OleDb.OleDbType.WChar, 0, "f6"))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("f7", Global.System.Data.OleDb.OleDbType.WChar, 0, "f7"))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("f8", Global.System.Data.OleDb.OleDbType.WChar, 0, "f8"))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("f9", Global.System.Data.OleDb.OleDbType.WChar, 0, "f9"))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("f10", Global.System.Data.OleDb.OleDbType.WChar, 0, "f10"))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("f11", Global.System.Data.OleDb.OleDbType.WChar, 0, "f11"))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("f12", Global.System.Data.OleDb.OleDbType.WChar, 0, "f12"))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("f13", Global.System.Data.OleDb.OleDbType.WChar, 0, "f13"))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("f14", Global.System.Data.OleDb.OleDbType.WChar, 0, "f14"))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("kx", Global.System.Data.OleDb.OleDbType.WChar, 0, "kx"))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("kz", Global.System.Data.OleDb.OleDbType.WChar, 0, "kz"))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("kry", Global.System.Data.OleDb.OleDbType.WChar, 0, "kry"))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("ICHOICE3", Global.System.Data.OleDb.OleDbType.WChar, 0, "ICHOICE3"))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("VCI", Global.System.Data.OleDb.OleDbType.WChar, 0, "VCI"))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("VCF", Global.System.Data.OleDb.OleDbType.WChar, 0, "VCF"))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("VS", Global.System.Data.OleDb.OleDbType.WChar, 0, "VS"))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("C", Global.System.Data.OleDb.OleDbType.WChar, 0, "C"))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("ALFA", Global.System.Data.OleDb.OleDbType.WChar, 0, "ALFA"))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("ENDI", Global.System.Data.OleDb.OleDbType.WChar, 0, "ENDI"))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("PTII", Global.System.Data.OleDb.OleDbType.WChar, 0, "PTII"))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("HCI", Global.System.Data.OleDb.OleDbType.WChar, 0, "HCI"))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("BCI", Global.System.Data.OleDb.OleDbType.WChar, 0, "BCI"))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("HBI", Global.System.Data.OleDb.OleDbType.WChar, 0, "HBI"))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("BBI", Global.System.Data.OleDb.OleDbType.WChar, 0, "BBI"))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("PRESI", Global.System.Data.OleDb.OleDbType.WChar, 0, "PRESI"))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("ENDJ", Global.System.Data.OleDb.OleDbType.WChar, 0, "ENDJ"))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("PTIJ", Global.System.Data.OleDb.OleDbType.WChar, 0, "PTIJ"))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("HCJ", Global.System.Data.OleDb.OleDbType.WChar, 0, "HCJ"))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("BCJ", Global.System.Data.OleDb.OleDbType.WChar, 0, "BCJ"))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("HBJ", Global.System.Data.OleDb.OleDbType.WChar, 0, "HBJ"))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("BBJ", Global.System.Data.OleDb.OleDbType.WChar, 0, "BBJ"))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("PRESJ", Global.System.Data.OleDb.OleDbType.WChar, 0, "PRESJ"))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("Value1", Global.System.Data.OleDb.OleDbType.WChar, 0, "Value1"))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("Value2", Global.System.Data.OleDb.OleDbType.WChar, 0, "Value2"))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("Value3", Global.System.Data.OleDb.OleDbType.WChar, 0, "Value3"))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("Value4", Global.System.Data.OleDb.OleDbType.WChar, 0, "Value4"))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("Value5", Global.System.Data.OleDb.OleDbType.WChar, 0, "Value5"))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("Original_Inelastic_ID", Global.System.Data.OleDb.OleDbType.[Integer], 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "Inelastic_ID", Global.System.Data.DataRowVersion.Original, false, Nothing))
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
@@ -995,6 +1120,11 @@ Namespace AccessDatabase1DataSetTableAdapters
             End If
             Dim returnValue As Integer = Me.Adapter.Fill(dataTable)
             Return returnValue
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overridable Overloads Function Update(ByVal dataTable As AccessDatabase1DataSet.InelasticDataTable) As Integer
+            Return Me.Adapter.Update(dataTable)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -3184,6 +3314,11 @@ Namespace AccessDatabase1DataSetTableAdapters
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Private Sub InitAdapter()
             Me._adapter = New Global.System.Data.OleDb.OleDbDataAdapter
+            Me._adapter.DeleteCommand = New Global.System.Data.OleDb.OleDbCommand
+            Me._adapter.DeleteCommand.Connection = Me.Connection
+            Me._adapter.DeleteCommand.CommandText = "DELETE FROM `Template` WHERE (`Template_ID` = ?)"
+            Me._adapter.DeleteCommand.CommandType = Global.System.Data.CommandType.Text
+            Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("Original_Template_ID", Global.System.Data.OleDb.OleDbType.[Integer], 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "Template_ID", Global.System.Data.DataRowVersion.Original, false, Nothing))
             Me._adapter.InsertCommand = New Global.System.Data.OleDb.OleDbCommand
             Me._adapter.InsertCommand.Connection = Me.Connection
             Me._adapter.InsertCommand.CommandText = "INSERT INTO `Template` (`Project_Name`, `Template_Type`, `Model`, `Title`, `L1`, `L2`, `L3`, `L4`, `L5`, `L6`, `Xs`, `Es`, `S1`, `S2`, `S3`, `S4`, `S5`, `S6`, `S7`, `D`, `CS`, `C1`, `C2`, `C3`, `C4`, `C5`, `C6`, `CE`, `W1`, `W2`, `W3`, `W4`, `W5`, `W6`, `W7`, `Xc`, `N`, `I`, `E`, `G`, `Izz`, `Iyy`, `A`, `V1`, `V2`, `V3`, `V4`, `V5`, `V6`, `V7`, `V8`, `V9`, `V10`) VALUES (?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?)"
@@ -3241,6 +3376,64 @@ Namespace AccessDatabase1DataSetTableAdapters
             Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("V8", Global.System.Data.OleDb.OleDbType.WChar, 0, "V8"))
             Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("V9", Global.System.Data.OleDb.OleDbType.WChar, 0, "V9"))
             Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("V10", Global.System.Data.OleDb.OleDbType.WChar, 0, "V10"))
+            Me._adapter.UpdateCommand = New Global.System.Data.OleDb.OleDbCommand
+            Me._adapter.UpdateCommand.Connection = Me.Connection
+            Me._adapter.UpdateCommand.CommandText = "UPDATE `Template` SET `Project_Name` = ?, `Template_Type` = ?, `Model` = ?, `Title` = ?, `L1` = ?, `L2` = ?, `L3` = ?, `L4` = ?, `L5` = ?, `L6` = ?, `Xs` = ?, `Es` = ?, `S1` = ?, `S2` = ?, `S3` = ?, `S4` = ?, `S5` = ?, `S6` = ?, `S7` = ?, `D` = ?, `CS` = ?, `C1` = ?, `C2` = ?, `C3` = ?, `C4` = ?, `C5` = ?, `C6` = ?, `CE` = ?, `W1` = ?, `W2` = ?, `W3` = ?, `W4` = ?, `W5` = ?, `W6` = ?, `W7` = ?, `Xc` = ?, `N` = ?, `I` = ?, `E` = ?, `G` = ?, `Izz` = ?, `Iyy` = ?, `A` = ?, `V1` = ?, `V2` = ?, `V3` = ?, `V4` = ?, `V5` = ?, `V6` = ?, `V7` = ?, `V8` = ?, `V9` = ?, `V10` = ? WHERE (`Template_ID` = ?)"
+            Me._adapter.UpdateCommand.CommandType = Global.System.Data.CommandType.Text
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("Project_Name", Global.System.Data.OleDb.OleDbType.WChar, 0, "Project_Name"))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("Template_Type", Global.System.Data.OleDb.OleDbType.WChar, 0, "Template_Type"))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("Model", Global.System.Data.OleDb.OleDbType.WChar, 0, "Model"))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("Title", Global.System.Data.OleDb.OleDbType.WChar, 0, "Title"))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("L1", Global.System.Data.OleDb.OleDbType.WChar, 0, "L1"))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("L2", Global.System.Data.OleDb.OleDbType.WChar, 0, "L2"))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("L3", Global.System.Data.OleDb.OleDbType.WChar, 0, "L3"))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("L4", Global.System.Data.OleDb.OleDbType.WChar, 0, "L4"))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("L5", Global.System.Data.OleDb.OleDbType.WChar, 0, "L5"))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("L6", Global.System.Data.OleDb.OleDbType.WChar, 0, "L6"))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("Xs", Global.System.Data.OleDb.OleDbType.WChar, 0, "Xs"))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("Es", Global.System.Data.OleDb.OleDbType.WChar, 0, "Es"))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("S1", Global.System.Data.OleDb.OleDbType.WChar, 0, "S1"))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("S2", Global.System.Data.OleDb.OleDbType.WChar, 0, "S2"))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("S3", Global.System.Data.OleDb.OleDbType.WChar, 0, "S3"))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("S4", Global.System.Data.OleDb.OleDbType.WChar, 0, "S4"))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("S5", Global.System.Data.OleDb.OleDbType.WChar, 0, "S5"))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("S6", Global.System.Data.OleDb.OleDbType.WChar, 0, "S6"))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("S7", Global.System.Data.OleDb.OleDbType.WChar, 0, "S7"))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("D", Global.System.Data.OleDb.OleDbType.WChar, 0, "D"))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("CS", Global.System.Data.OleDb.OleDbType.WChar, 0, "CS"))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("C1", Global.System.Data.OleDb.OleDbType.WChar, 0, "C1"))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("C2", Global.System.Data.OleDb.OleDbType.WChar, 0, "C2"))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("C3", Global.System.Data.OleDb.OleDbType.WChar, 0, "C3"))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("C4", Global.System.Data.OleDb.OleDbType.WChar, 0, "C4"))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("C5", Global.System.Data.OleDb.OleDbType.WChar, 0, "C5"))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("C6", Global.System.Data.OleDb.OleDbType.WChar, 0, "C6"))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("CE", Global.System.Data.OleDb.OleDbType.WChar, 0, "CE"))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("W1", Global.System.Data.OleDb.OleDbType.WChar, 0, "W1"))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("W2", Global.System.Data.OleDb.OleDbType.WChar, 0, "W2"))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("W3", Global.System.Data.OleDb.OleDbType.WChar, 0, "W3"))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("W4", Global.System.Data.OleDb.OleDbType.WChar, 0, "W4"))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("W5", Global.System.Data.OleDb.OleDbType.WChar, 0, "W5"))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("W6", Global.System.Data.OleDb.OleDbType.WChar, 0, "W6"))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("W7", Global.System.Data.OleDb.OleDbType.WChar, 0, "W7"))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("Xc", Global.System.Data.OleDb.OleDbType.WChar, 0, "Xc"))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("N", Global.System.Data.OleDb.OleDbType.WChar, 0, "N"))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("I", Global.System.Data.OleDb.OleDbType.WChar, 0, "I"))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("E", Global.System.Data.OleDb.OleDbType.WChar, 0, "E"))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("G", Global.System.Data.OleDb.OleDbType.WChar, 0, "G"))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("Izz", Global.System.Data.OleDb.OleDbType.WChar, 0, "Izz"))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("Iyy", Global.System.Data.OleDb.OleDbType.WChar, 0, "Iyy"))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("A", Global.System.Data.OleDb.OleDbType.WChar, 0, "A"))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("V1", Global.System.Data.OleDb.OleDbType.WChar, 0, "V1"))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("V2", Global.System.Data.OleDb.OleDbType.WChar, 0, "V2"))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("V3", Global.System.Data.OleDb.OleDbType.WChar, 0, "V3"))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("V4", Global.System.Data.OleDb.OleDbType.WChar, 0, "V4"))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("V5", Global.System.Data.OleDb.OleDbType.WChar, 0, "V5"))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("V6", Global.System.Data.OleDb.OleDbType.WChar, 0, "V6"))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("V7", Global.System.Data.OleDb.OleDbType.WChar, 0, "V7"))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("V8", Global.System.Data.OleDb.OleDbType.WChar, 0, "V8"))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("V9", Global.System.Data.OleDb.OleDbType.WChar, 0, "V9"))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("V10", Global.System.Data.OleDb.OleDbType.WChar, 0, "V10"))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("Original_Template_ID", Global.System.Data.OleDb.OleDbType.[Integer], 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "Template_ID", Global.System.Data.DataRowVersion.Original, false, Nothing))
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
@@ -3273,6 +3466,11 @@ Namespace AccessDatabase1DataSetTableAdapters
             End If
             Dim returnValue As Integer = Me.Adapter.Fill(dataTable)
             Return returnValue
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overridable Overloads Function Update(ByVal dataTable As AccessDatabase1DataSet.TemplateDataTable) As Integer
+            Return Me.Adapter.Update(dataTable)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _

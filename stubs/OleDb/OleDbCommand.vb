@@ -91,7 +91,10 @@ Namespace Global.System.Data.OleDb
             If update.Success Then sql = Regex.Replace(sql, "\b" & update.Groups(1).Value & "\.", "", RegexOptions.IgnoreCase)
             Dim command As New SqliteCommand(sql, _connection.Sqlite)
             For Each parameter As OleDbParameter In _parameters
-                command.Parameters.Add(New SqliteParameter() With {.Value = parameter.Value})
+                ' Jet writes a number into a text column as Visual Basic shows it (3, not 3.0).
+                Dim value As Object = parameter.Value
+                If TypeOf value Is Double OrElse TypeOf value Is Single Then value = CStr(value)
+                command.Parameters.Add(New SqliteParameter() With {.Value = value})
             Next
             Return command
         End Function

@@ -58,7 +58,9 @@ Namespace Global.System.Data.OleDb
             If Not IO.File.Exists(file) Then
                 schema = IO.File.ReadAllText(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, Path.GetFileNameWithoutExtension(file) & ".sql"))
             End If
-            Dim connection As New SqliteConnection("Data Source=" & file)
+            ' Jet lets one connection write while another reads, as Save As does; SQLite does so
+            ' in WAL mode.
+            Dim connection As New SqliteConnection("Data Source=" & file & ";Journal Mode=WAL")
             connection.Open()
             If schema IsNot Nothing Then
                 Using create As New SqliteCommand(schema, connection)

@@ -1,4 +1,4 @@
-' Stand-in for System.Data.OleDb.OleDbDataAdapter and OleDbRowUpdatedEventArgs: the framework's
+' Stand-in for System.Data.OleDb.OleDbDataAdapter and its RowUpdated event: the framework's
 ' DbDataAdapter fills and updates tables through the stand-in OleDbCommand (see OleDbCommand.vb),
 ' and RowUpdated tells of each row it has saved.
 Imports System.Data.Common
@@ -8,7 +8,7 @@ Namespace Global.System.Data.OleDb
     Public Class OleDbDataAdapter
         Inherits DbDataAdapter
 
-        Public Event RowUpdated As EventHandler(Of OleDbRowUpdatedEventArgs)
+        Public Event RowUpdated As OleDbRowUpdatedEventHandler
 
         Protected Overrides Function CreateRowUpdatedEvent(ByVal dataRow As DataRow, ByVal command As IDbCommand, ByVal statementType As StatementType, ByVal tableMapping As DataTableMapping) As RowUpdatedEventArgs
             Return New OleDbRowUpdatedEventArgs(dataRow, command, statementType, tableMapping)
@@ -19,6 +19,8 @@ Namespace Global.System.Data.OleDb
         End Sub
 
     End Class
+
+    Public Delegate Sub OleDbRowUpdatedEventHandler(ByVal sender As Object, ByVal e As OleDbRowUpdatedEventArgs)
 
     Public Class OleDbRowUpdatedEventArgs
         Inherits RowUpdatedEventArgs
