@@ -1,21 +1,17 @@
-Imports System.Data.OleDb
+Imports System.Data
 Imports Instruct
 
 Public Class ProjectCommandsTests
 
+    ''' <summary>The Template_Type of each of the project's rows in Template or Inelastic.</summary>
     Private Shared Function Rows(table As String, project As String) As List(Of String)
-        Dim found As New List(Of String)
-        Using conn As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0; Data Source=|DataDirectory|\AccessDatabase1.mdb")
-            Dim cmd As New OleDbCommand("Select * from " & table & " Where Project_Name = ?", conn)
-            cmd.Parameters.AddWithValue("@Project_Name", project)
-            conn.Open()
-            Using reader = cmd.ExecuteReader()
-                While reader.Read()
-                    found.Add(reader("Template_Type").ToString())
-                End While
-            End Using
-        End Using
-        Return found
+        Dim data As New AccessDatabase1DataSet
+        If table = "Template" Then
+            Call New AccessDatabase1DataSetTableAdapters.TemplateTableAdapter().FillByProjectName(data.Template, project)
+        Else
+            Call New AccessDatabase1DataSetTableAdapters.InelasticTableAdapter().FillByProjectName(data.Inelastic, project)
+        End If
+        Return data.Tables(table).Rows.Cast(Of DataRow)().Select(Function(r) r("Template_Type").ToString()).ToList()
     End Function
 
     ''' <summary>File > New: Dialog41 gets the kind (1 concrete, 2 steel), then the type and the name.</summary>
