@@ -8,7 +8,7 @@ Partial Public Class SELLEZOFix1CBForm
     ''' Each step opens and closes this connection around a single command. The connection must
     ''' be closed whenever a step starts, or Open throws.
     ''' </summary>
-    Private Shared myConn As OleDbConnection
+    Private Shared myConn As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0; Data Source=|DataDirectory|\AccessDatabase1.mdb")
 
     Friend WithEvents Value1 As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents Value2 As System.Windows.Forms.DataGridViewTextBoxColumn
@@ -74,7 +74,7 @@ Partial Public Class SELLEZOFix1CBForm
             If Loc_Ri > Pu_X Then
                 Loc_Ri2 = Pu_X
                 MsgBox("                            The value of Location Ri on 'Dead Load' page cannot be greater than " & Loc_Ri2 & ".  Please change the value and try again!                               ", MsgBoxStyle.Information)
-                saveNewFail = 1
+                saveOldFail = 1
                 Exit Sub
             End If
         Next

@@ -5,7 +5,7 @@ Partial Public Class SELLEZOFix2CBForm
 
     ''' <summary>
     ''' Writes the form's bent model into the project database, keyed by the form caption. If
-    ''' any dead-load location exceeds Ad0 + Ad1, it sets saveNewFail = 1 and jumps to the end
+    ''' any dead-load location exceeds Ad0 + Ad1, it sets saveOldFail = 1 and jumps to the end
     ''' before any statement runs.
     ''' </summary>
     Private Sub saveOld()
@@ -74,7 +74,7 @@ Partial Public Class SELLEZOFix2CBForm
             If RiLoc > Ad0 + Ad1 Then
                 RiMax = Ad0 + Ad1
                 MsgBox("                            The value of Location Ri on 'Dead Load' page cannot be greater than " & RiMax & ".  Please change the value and try again!                               ", MsgBoxStyle.Information)
-                saveNewFail = 1
+                saveOldFail = 1
                 GoTo noPeelForPlate
             End If
         Next
@@ -788,7 +788,7 @@ Partial Public Class SELLEZOFix2CBForm
         cmd5.ExecuteNonQuery()
         myConn.Close()
 
-' Reached both after a rejected location and after a full save. saveNewFail is only ever set here,
+' Reached both after a rejected location and after a full save. saveOldFail is only ever set here,
 ' never cleared.
 noPeelForPlate:
     End Sub

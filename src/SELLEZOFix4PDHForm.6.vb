@@ -73,9 +73,9 @@ Partial Public Class SELLEZOFix4PDHForm
                 Dim maxbtm As Double = rectLen + rectWidth + diameter + skewAngleD
                 MsgBox("                            The value of Location Ri on 'Dead Load' page cannot be greater than " & maxbtm & ".  Please change the value and try again!                               ", MsgBoxStyle.Information)
                 ' This validation runs before any database write, so a rejected row leaves every
-                ' table untouched. saveNewFail is only ever set to 1 in this method and is never
+                ' table untouched. saveOldFail is only ever set to 1 in this method and is never
                 ' cleared, so the caller has to reset it.
-                saveNewFail = 1
+                saveOldFail = 1
                 GoTo LL
             End If
             I3 += 1

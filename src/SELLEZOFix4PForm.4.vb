@@ -81,9 +81,9 @@ Partial Public Class SELLEZOFix4PForm
                 RY_value = Span1 + Span2 + Span3 + Span4
                 MsgBox("                            The value of Location Ri on 'Dead Load' page cannot be greater than " & RY_value & ".  Please change the value and try again!                               ", MsgBoxStyle.Information)
                 ' Tells the caller the save failed. This check runs before any database write, so
-                ' nothing has been changed when it exits. saveNewFail is set only here and never
+                ' nothing has been changed when it exits. saveOldFail is set only here and never
                 ' cleared in this method.
-                saveNewFail = 1
+                saveOldFail = 1
                 Exit Sub
             End If
         Next

@@ -1161,6 +1161,7 @@ Partial Class SELLEZOFix4PForm
     Friend WithEvents DataGridViewTextBoxColumn202 As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents DataGridViewTextBoxColumn203 As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents DataGridViewTextBoxColumn204 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents C As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents ALFA As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents ENDI As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents PTII As System.Windows.Forms.DataGridViewTextBoxColumn

@@ -61,7 +61,7 @@ Partial Public Class SELLEZOFix4PHForm
                 Dim LRiCheck As Double = W2 + W3 + W4 + W5
                 MsgBox("                            " & "The value of Location Ri" & " on 'Dead Load' page " & "cannot be greater than" & " " & LRiCheck & ".  Please change the value and try again!" & "                               ", MsgBoxStyle.Information)
                 ' This method only ever sets the flag to 1; it never clears it.
-                saveNewFail = 1
+                saveOldFail = 1
 
                 Exit Sub
             End If

@@ -1130,6 +1130,22 @@ Partial Class SELLEZOFix4PHForm
     Friend WithEvents DataGridViewTextBoxColumn202 As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents DataGridViewTextBoxColumn203 As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents DataGridViewTextBoxColumn204 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents C As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ALFA As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ENDI As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents PTII As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents HCI As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents BCI As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents HBI As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents BBI As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents PRESI As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ENDJ As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents PTIJ As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents HCJ As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents BCJ As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents HBJ As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents BBJ As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents PRESJ As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents Label13 As System.Windows.Forms.Label
     Friend WithEvents Label14 As System.Windows.Forms.Label
     Friend WithEvents Label15 As System.Windows.Forms.Label

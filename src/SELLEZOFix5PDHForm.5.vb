@@ -72,8 +72,8 @@ Partial Public Class SELLEZOFix5PDHForm
                 Ls = s5Val + s6Val + s7Val + s8Val + s9Val
                 MsgBox("                            The value of Location Ri on 'Dead Load' page cannot be greater than " & Ls & ".  Please change the value and try again!                               ", MsgBoxStyle.Information)
                 ' The check runs before any database write, so a rejected location leaves the
-                ' project unchanged. This method only ever sets saveNewFail to 1, never back to 0.
-                saveNewFail = 1
+                ' project unchanged. This method only ever sets saveOldFail to 1, never back to 0.
+                saveOldFail = 1
                 Exit Sub
             End If
         Next i

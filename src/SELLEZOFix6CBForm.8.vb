@@ -81,7 +81,7 @@ Partial Public Class SELLEZOFix6CBForm
                 MsgBox("                            The value of Location Ri on 'Dead Load' page cannot be " & _
                                        "greater than " & dtemp & ".  Please change the value and try again!                               ", MsgBoxStyle.Information)
                 ' This flag is the only signal that the save was refused.
-                saveNewFail = 1
+                saveOldFail = 1
                 Exit Sub
             End If
         Next
