@@ -4,7 +4,7 @@ Partial Public Class SELLEZOFix1CBForm
 
 #Region "Code"
 
-    Private Sub Button17_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button17_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button17.Click
         Dim CFem, CMom, DeadLoad As Double
         ' Val reads only the leading number with a period as the decimal mark; blank or
         ' non-numeric boxes count as 0.
@@ -23,7 +23,7 @@ Partial Public Class SELLEZOFix1CBForm
         Dialog39.ShowDialog()
     End Sub
 
-    Private Sub Button18_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button18_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button18.Click
         Dialog40.TextBox15.Text = TextBox68.Text
         Dialog40.TextBox16.Text = V1TextBox.Text
         Dialog40.Text = Me.Text

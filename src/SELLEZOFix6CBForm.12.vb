@@ -25,7 +25,7 @@ Partial Public Class SELLEZOFix6CBForm
 
     End Sub
 
-    Private Sub Button17_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button17_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button17.Click
 
         ' Val turns a blank or non-numeric box into 0, so an empty field drops out of this sum.
         Dim M1 As Double = (Val(TextBox69.Text) + Val(TextBox70.Text) + Val(TextBox71.Text) + Val(TextBox72.Text) + Val(C5TextBox.Text) + Val(C6TextBox.Text) + Val(TextBox78.Text) + Val(TextBox79.Text))
@@ -56,7 +56,7 @@ Partial Public Class SELLEZOFix6CBForm
         Dialog39.ShowDialog()
     End Sub
 
-    Private Sub Button18_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button18_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button18.Click
         Dialog40.TextBox15.Text = TextBox68.Text
         Dialog40.TextBox16.Text = V1TextBox.Text
         Dialog40.Text = Text
