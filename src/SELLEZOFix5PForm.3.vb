@@ -437,4 +437,25 @@ Partial Public Class SELLEZOFix5PForm
 
     End Sub
 
+    ''' <summary>
+    ''' Deletes the scratch files the solver leaves in the run folder, as the other five-pile
+    ''' forms do; a file that is not there is skipped.
+    ''' </summary>
+    Private Sub tempFileDelete()
+        Dim outputPath As String = Dialog17.DirectoryTextBox.Text
+        Dim names As New List(Of String)
+        For i As Integer = 10 To 47
+            names.Add("temp" & i)
+        Next
+        For i As Integer = 51 To 60
+            names.Add("temp" & i)
+        Next
+        names.AddRange(New String() {"tempShear", "tempControlPoints", "tempPMCurve"})
+        For Each name As String In names
+            If System.IO.File.Exists(outputPath & "\" & name & ".out") Then
+                My.Computer.FileSystem.DeleteFile(outputPath & "\" & name & ".out")
+            End If
+        Next
+    End Sub
+
 End Class
