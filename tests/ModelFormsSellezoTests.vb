@@ -1,0 +1,102 @@
+Imports System.Data
+Imports System.Reflection
+Imports Instruct
+
+''' <summary>
+''' The SELLEZO fixed-link model forms: each opens from File > New, keeps what is typed on its
+''' pages through a close and File > Open, and its run button stops on a missing input.
+''' </summary>
+Public Class ModelFormsSellezoTests
+
+    ''' <summary>File > New: Dialog41 (1 concrete, 2 steel), then the frame, Fix (7) and SELLEZO (10), then the name.</summary>
+    Private Shared Function NewModel(main As Struct, kind As Integer, frame As Integer, name As String) As Form
+        Using New ModalAnswers(Sub(d)
+                                   DirectCast(d, Dialog41).RadioButton1.Checked = (kind = 1)
+                                   DirectCast(d, Dialog41).RadioButton2.Checked = (kind = 2)
+                                   d.DialogResult = DialogResult.OK
+                               End Sub,
+                               Sub(d)
+                                   For Each n In {frame, 7, 10}
+                                       DirectCast(d.Controls.Find("RadioButton" & n, True)(0), RadioButton).Checked = True
+                                   Next
+                                   d.DialogResult = DialogResult.OK
+                               End Sub,
+                               Sub(d)
+                                   DirectCast(d, Dialog16).TextBox1.Text = name
+                                   d.DialogResult = DialogResult.OK
+                               End Sub)
+            main.NewToolStripMenuItem.PerformClick()
+        End Using
+        Return main.ActiveMdiChild
+    End Function
+
+    ''' <summary>A control or component of the model form, by its field name.</summary>
+    Private Shared Function Part(form As Form, name As String) As Object
+        Return form.GetType().GetProperty(name, BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic).GetValue(form)
+    End Function
+
+    <Theory>
+    <InlineData(1, 1, "SELLEZOFix1CBForm")>
+    <InlineData(1, 2, "SELLEZOFix2CBForm")>
+    <InlineData(1, 6, "SELLEZOFix6CBForm")>
+    <InlineData(2, 1, "SELLEZOFix4PForm")>
+    <InlineData(2, 2, "SELLEZOFix4PHForm")>
+    <InlineData(2, 3, "SELLEZOFix4PDHForm")>
+    <InlineData(2, 4, "SELLEZOFix5PForm")>
+    <InlineData(2, 5, "SELLEZOFix5PHForm")>
+    <InlineData(2, 6, "SELLEZOFix5PDHForm")>
+    Public Sub NewModelKeepsItsPagesThroughCloseAndOpen(kind As Integer, frame As Integer, formName As String)
+        FreshDatabase()
+        OnUiThread(Sub()
+                       Dim main As Struct = Global.Instruct.My.MyProject.Forms.Struct
+                       main.Show()
+                       Dim model As Form = NewModel(main, kind, frame, "S1")
+                       Assert.Equal(formName, model.GetType().Name)
+                       Assert.Equal("S1", model.Text)
+
+                       ' Structural dimensions, then one dead load on its own page.
+                       DirectCast(Part(model, "ModelRichTextBox"), Control).Text = "Bent A"
+                       DirectCast(Part(model, "TextBox1"), Control).Text = "12"
+                       DirectCast(Part(model, "XsTextBox"), Control).Text = "3.5"
+                       DirectCast(Part(model, "TabControl1"), TabControl).SelectTab(1)
+                       Dim load = DirectCast(DirectCast(Part(model, "DeadLoadBindingSource"), BindingSource).AddNew(), DataRowView)
+                       load("Pi") = "10"
+                       load("Ri") = "1"
+                       DirectCast(Part(model, "DeadLoadBindingSource"), BindingSource).EndEdit()
+
+                       ' Closing saves; File > Open reads it all back into a new form.
+                       model.Close()
+                       Using New ModalAnswers(Sub(d)
+                                                  DirectCast(d, Dialog15).ComboBox1.SelectedItem = "S1"
+                                                  d.DialogResult = DialogResult.OK
+                                              End Sub)
+                           main.OpenToolStripMenuItem.PerformClick()
+                       End Using
+                       model = main.ActiveMdiChild
+                       Assert.Equal(formName, model.GetType().Name)
+                       Assert.Equal("Bent A", DirectCast(Part(model, "ModelRichTextBox"), Control).Text)
+                       Assert.Equal("12", DirectCast(Part(model, "TextBox1"), Control).Text)
+                       Assert.Equal("3.5", DirectCast(Part(model, "XsTextBox"), Control).Text)
+                       Dim loads = DirectCast(Part(model, "AccessDatabase1DataSet"), AccessDatabase1DataSet).DeadLoad
+                       Assert.Equal(1, loads.Rows.Count)
+                       Assert.Equal("10", loads.Rows(0)("Pi").ToString())
+                       main.Dispose()
+                   End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub RunStopsAtTheFirstMissingInput()
+        FreshDatabase()
+        OnUiThread(Sub()
+                       Dim main As Struct = Global.Instruct.My.MyProject.Forms.Struct
+                       main.Show()
+                       Dim model = DirectCast(NewModel(main, 1, 1, "R1"), SELLEZOFix1CBForm)
+                       Using answers As New ModalAnswers()
+                           model.ToolStripButton131.PerformClick()
+                           Assert.Equal({"Missing ' Name of Structural Model ' data ! Please enter data then try again !"}, answers.Messages)
+                       End Using
+                       main.Dispose()
+                   End Sub)
+    End Sub
+
+End Class
