@@ -14,6 +14,19 @@ Namespace Global.System.Data.OleDb
             Return New OleDbRowUpdatedEventArgs(dataRow, command, statementType, tableMapping)
         End Function
 
+        ''' <summary>
+        ''' Fills the table a row at a time, so that grids bound to it through a BindingSource show the
+        ''' rows: under Mono, the base Fill loads in BeginLoadData mode, which tells bound views nothing.
+        ''' </summary>
+        Public Overloads Function Fill(ByVal dataTable As DataTable) As Integer
+            Dim loaded As DataTable = dataTable.Clone()
+            Dim count As Integer = MyBase.Fill(loaded)
+            For Each row As DataRow In loaded.Rows
+                dataTable.LoadDataRow(row.ItemArray, True)
+            Next
+            Return count
+        End Function
+
         Protected Overrides Sub OnRowUpdated(ByVal value As RowUpdatedEventArgs)
             RaiseEvent RowUpdated(Me, CType(value, OleDbRowUpdatedEventArgs))
         End Sub
