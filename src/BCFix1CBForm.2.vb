@@ -207,6 +207,27 @@ Partial Public Class BCFix1CBForm
 
     End Sub
 
+    ''' <summary>
+    ''' Saves the inelastic values shown in the edit boxes onto the Inelastic row of this project
+    ''' and of the column in TextBox68. The other fields of that row stay as stored.
+    ''' </summary>
+    Private Sub InelasticUpdate2()
+        pn = Me.Text
+        Dim mySqlString As String = "UPDATE Inelastic SET Lp = ?, Jn = ?, Mn = ?, Ju = ?, Mu = ?, PRC = ?, EA = ?, JG = ?" & _
+            ", Interaction = ?, A0 = ?, A1 = ?, A2 = ?, A3 = ?, B0 = ?, B1 = ?, B2 = ?, B3 = ? Where Project_Name = ? AND Col_Num = ?"
+        ' OLE DB binds ? by position: the values follow the SET list, then the two WHERE values.
+        Dim updateValues As String() = {TextBox42.Text, TextBox43.Text, TextBox44.Text, TextBox45.Text, TextBox46.Text, _
+            TextBox47.Text, TextBox48.Text, TextBox49.Text, ComboBox4.Text, TextBox50.Text, TextBox51.Text, TextBox66.Text, _
+            TextBox67.Text, TextBox52.Text, TextBox53.Text, TextBox54.Text, TextBox55.Text, pn, TextBox68.Text}
+        Dim myCommand3 As New OleDbCommand(mySqlString, myConn)
+        For Each updateValue As String In updateValues
+            myCommand3.Parameters.AddWithValue("?", updateValue)
+        Next
+        myConn.Open()
+        myCommand3.ExecuteNonQuery()
+        myConn.Close()
+    End Sub
+
 #End Region
 
 End Class

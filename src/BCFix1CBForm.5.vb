@@ -13,6 +13,7 @@ Partial Public Class BCFix1CBForm
 #End Region
 
     Dim saveNewFail As Integer
+    Dim saveOldFail As Integer
     ''' <summary>
     ''' Writes the whole model under the project name pn, taken from the form caption; every
     ''' inserted row carries pn as its first field. No existing rows are deleted here.

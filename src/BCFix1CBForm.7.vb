@@ -180,4 +180,68 @@ Partial Public Class BCFix1CBForm
 
     End Sub
 
+    ''' <summary>
+    ''' Runs only on a choice the user commits. Index 0 uses neither coefficient set, 1 the A set
+    ''' (GroupBox2), 2 the B set (GroupBox4) and 3 both; the values of a set the choice leaves out
+    ''' are removed on OK, those of a set it keeps may be reset.
+    ''' </summary>
+    Private Sub ComboBox4_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox4.SelectionChangeCommitted
+        Dim aBoxes As TextBox() = {TextBox50, TextBox51, TextBox66, TextBox67}
+        Dim bBoxes As TextBox() = {TextBox52, TextBox53, TextBox54, TextBox55}
+        Select Case ComboBox4.SelectedIndex
+            Case 0
+                If TextBox50.Text = "" And TextBox52.Text = "" OrElse MsgBox("                            Click 'OK' the values of A0, A1, A2, A3  and/or  B0, B1, B2, B3 will be removed !                               ", MsgBoxStyle.OkCancel) = MsgBoxResult.Ok Then
+                    For Each t As TextBox In aBoxes.Concat(bBoxes) : t.Text = "" : Next
+                    GroupBox2.Enabled = False
+                    GroupBox4.Enabled = False
+                End If
+            Case 1, 2
+                Dim kept As TextBox() = If(ComboBox4.SelectedIndex = 1, aBoxes, bBoxes)
+                Dim left As TextBox() = If(ComboBox4.SelectedIndex = 1, bBoxes, aBoxes)
+                Dim keptNames As String = If(ComboBox4.SelectedIndex = 1, "A0, A1, A2 and A3", "B0, B1, B2 and B3")
+                Dim leftNames As String = If(ComboBox4.SelectedIndex = 1, "B0, B1, B2, B3", "A0, A1, A2, A3")
+                If left(0).Text <> "" AndAlso MsgBox("                            Click 'OK' the values of " & leftNames & " will be removed !                               ", MsgBoxStyle.OkCancel) = MsgBoxResult.Ok Then
+                    For Each t As TextBox In left : t.Text = "" : Next
+                End If
+                GroupBox2.Enabled = (ComboBox4.SelectedIndex = 1)
+                GroupBox4.Enabled = (ComboBox4.SelectedIndex = 2)
+                If kept(0).Text <> "" AndAlso MsgBox("                            Would you like to reset the values of " & keptNames & " ?                               ", MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
+                    For Each t As TextBox In kept : t.Text = "" : Next
+                End If
+            Case 3
+                GroupBox2.Enabled = True
+                GroupBox4.Enabled = True
+                If (TextBox50.Text <> "" Or TextBox52.Text <> "") AndAlso MsgBox("                            Would you like to reset the values of A0, A1, A2, A3  and/or  B0, B1, B2, B3 ?                               ", MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
+                    For Each t As TextBox In aBoxes.Concat(bBoxes) : t.Text = "" : Next
+                    ' The coefficients worked out in Dialog32 (A set) and Dialog34 (B set) go too.
+                    For Each t As TextBox In {Dialog32.TextBox1, Dialog32.TextBox2, Dialog32.TextBox3, Dialog32.TextBox4, Dialog32.TextBox5, Dialog32.TextBox6, Dialog32.TextBox7, _
+                            Dialog32.TextBox8, Dialog32.TextBox9, Dialog32.TextBox10, Dialog32.TextBox11, Dialog32.TextBox12, Dialog32.TextBox13, Dialog32.TextBox14, _
+                            Dialog34.TextBox1, Dialog34.TextBox2, Dialog34.TextBox3, Dialog34.TextBox4, Dialog34.TextBox5, Dialog34.TextBox6, Dialog34.TextBox7, _
+                            Dialog34.TextBox8, Dialog34.TextBox9, Dialog34.TextBox10, Dialog34.TextBox11, Dialog34.TextBox12, Dialog34.TextBox13, Dialog34.TextBox14}
+                        t.Text = ""
+                    Next
+                End If
+        End Select
+    End Sub
+
+    ''' <summary>
+    ''' Another column's row shown: the groups follow its interaction choice, with no prompt.
+    ''' </summary>
+    Private Sub TextBox68_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox68.TextChanged
+        Dim i As Integer = If(ComboBox4.Text = "", 0, ComboBox4.SelectedIndex)
+        If i < 0 Or i > 3 Then Exit Sub
+        GroupBox2.Enabled = (i = 1 Or i = 3)
+        GroupBox4.Enabled = (i = 2 Or i = 3)
+    End Sub
+
+    ''' <summary>
+    ''' Enter moves on to the next field, as Tab does.
+    ''' </summary>
+    Private Sub TextBox42_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TextBox42.KeyDown, TextBox43.KeyDown, TextBox44.KeyDown, TextBox45.KeyDown, TextBox46.KeyDown, TextBox47.KeyDown, TextBox48.KeyDown
+        Try
+            If e.KeyCode = Keys.Enter Then SendKeys.Send("{TAB}")
+        Catch ex As Exception
+        End Try
+    End Sub
+
 End Class
