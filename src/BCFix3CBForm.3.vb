@@ -352,5 +352,93 @@ Partial Public Class BCFix3CBForm
         Me.InelasticTableAdapter.FillByProjectName(Me.AccessDatabase1DataSet.Inelastic, pn)
     End Sub
 
+    ''' <summary>
+    ''' Saves the inelastic values shown in the edit boxes onto the Inelastic row of this project
+    ''' and of the column in TextBox68. The other fields of that row stay as stored.
+    ''' </summary>
+    Private Sub InelasticUpdate2()
+        pn = Me.Text
+        Dim mySqlString As String = "UPDATE Inelastic SET Lp = ?, Jn = ?, Mn = ?, Ju = ?, Mu = ?, PRC = ?, EA = ?, JG = ?" & _
+            ", Interaction = ?, A0 = ?, A1 = ?, A2 = ?, A3 = ?, B0 = ?, B1 = ?, B2 = ?, B3 = ? Where Project_Name = ? AND Col_Num = ?"
+        ' OLE DB binds ? by position: the values follow the SET list, then the two WHERE values.
+        Dim updateValues As String() = {TextBox42.Text, TextBox43.Text, TextBox44.Text, TextBox45.Text, TextBox46.Text, _
+            TextBox47.Text, TextBox48.Text, TextBox49.Text, ComboBox4.Text, TextBox50.Text, TextBox51.Text, TextBox66.Text, _
+            TextBox67.Text, TextBox52.Text, TextBox53.Text, TextBox54.Text, TextBox55.Text, pn, TextBox68.Text}
+        Dim myCommand3 As New OleDbCommand(mySqlString, myConn)
+        For Each updateValue As String In updateValues
+            myCommand3.Parameters.AddWithValue("?", updateValue)
+        Next
+        myConn.Open()
+        myCommand3.ExecuteNonQuery()
+        myConn.Close()
+    End Sub
+
+    ''' <summary>
+    ''' Copies every inelastic property of the column picked in Dialog33 onto the column in
+    ''' TextBox68 of this project.
+    ''' </summary>
+    Private Sub InelasticUpdate1()
+        pn = Me.Text
+        Dim fields As String() = {"Lp", "Jn", "Mn", "Ju", "Mu", "PRC", "EA", "JG", "Interaction", "A0", "A1", "A2", "A3", _
+            "B0", "B1", "B2", "B3", "PA1", "PA2", "PA3", "PA4", "PA5", "PA6", "PA7", "M1", "M2", "M3", "M4", "M5", "M6", "M7", _
+            "PB1", "PB2", "PB3", "PB4", "PB5", "PB6", "PB7", "Qp1", "Qp2", "Qp3", "Qp4", "Qp5", "Qp6", "Qp7", "HH", "UU", "ST", _
+            "G", "IREV4", "NLBAR", "YS", "IREV1", "IREV2", "YSHOOP", "EM", "RATIO3", "PRC_replace", "PHL_replace", "SMAT31", _
+            "NLBARB", "SMAT33", "NLBARS", "SMAT35", "ECU", "ESU", "RHOOPDIA", "RHOOPSPA", "STRPERIOD", "SPLICELT", "f1", "f2", _
+            "f3", "f4", "f5", "f6", "f7", "f8", "f9", "f10", "f11", "f12", "f13", "f14", "ICHOICE3", "VCI", "VCF", "VS", "C", _
+            "ALFA", "ENDI", "PTII", "HCI", "BCI", "HBI", "BBI", "PRESI", "ENDJ", "PTIJ", "HCJ", "BCJ", "HBJ", "BBJ", "PRESJ", "Value1"}
+        Dim values As New List(Of Object)
+        Dim myCommand As New OleDbCommand("Select * from Inelastic Where Project_Name = ? AND Col_Num = ?", myConn)
+        myCommand.Parameters.AddWithValue("?", pn)
+        myCommand.Parameters.AddWithValue("?", Dialog33.ComboBox1.Text)
+        myConn.Open()
+        Dim myReader As OleDbDataReader = myCommand.ExecuteReader()
+        Try
+            If myReader.Read() Then
+                For Each field As String In fields
+                    values.Add(myReader(field))
+                Next
+            End If
+        Finally
+            myReader.Close()
+            myConn.Close()
+        End Try
+        If values.Count = 0 Then Exit Sub
+        Dim myCommand2 As New OleDbCommand("UPDATE Inelastic SET " & String.Join(" = ?, ", fields) & " = ? Where Project_Name = ? AND Col_Num = ?", myConn)
+        For Each value As Object In values
+            myCommand2.Parameters.AddWithValue("?", value)
+        Next
+        myCommand2.Parameters.AddWithValue("?", pn)
+        myCommand2.Parameters.AddWithValue("?", TextBox68.Text)
+        myConn.Open()
+        myCommand2.ExecuteNonQuery()
+        myConn.Close()
+    End Sub
+
+    ''' <summary>
+    ''' Copies another column's inelastic data onto the column shown, after saving the values
+    ''' typed for it, and reloads the grid on the same row.
+    ''' </summary>
+    Private Sub Button12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button12.Click
+        pn = Me.Text
+        Dialog33.ComboBox1.Items.Clear()
+        For i As Integer = 1 To 3
+            Dialog33.ComboBox1.Items.Add(i)
+        Next
+        Dialog33.ComboBox1.SelectedIndex = 0
+        Dialog33.Text = Me.Text
+        Dialog33.ShowDialog()
+        If Dialog33.DialogResult = Windows.Forms.DialogResult.OK Then
+            If Val(Dialog33.ComboBox1.Text) = Val(TextBox68.Text) Then
+                MsgBox("                            Please select another column number !                               ", MsgBoxStyle.Information)
+                Exit Sub
+            End If
+            Dim rowIndex As Integer = InelasticDataGridView.CurrentRow.Index
+            InelasticUpdate2()
+            InelasticUpdate1()
+            InelasticTableAdapter.FillByProjectName(AccessDatabase1DataSet.Inelastic, pn)
+            InelasticDataGridView.CurrentCell = InelasticDataGridView.Rows(rowIndex).Cells(0)
+        End If
+    End Sub
+
 
 End Class
