@@ -517,6 +517,96 @@ Partial Public Class BCFix5CBForm
         End Try
     End Sub
 
+    ''' <summary>
+    ''' Reads the cross-section type stored for this project (V1); with none stored, Dialog37 asks
+    ''' for it. A circular section opens Dialog31 and a rectangular one Dialog36.
+    ''' </summary>
+    Private Sub Button11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button11.Click
+        Dim myCommand As New OleDbCommand("Select * from Template Where Project_Name = ?", myConn)
+        myCommand.Parameters.AddWithValue("?", Me.Text)
+        myConn.Open()
+        Dim myReader As OleDbDataReader = myCommand.ExecuteReader
+        Try
+            While myReader.Read
+                V1TextBox.Text = myReader.Item("V1").ToString
+            End While
+        Catch ex As Exception
+        Finally
+            myReader.Close()
+            myConn.Close()
+        End Try
+        If V1TextBox.Text = "" Then
+            Dialog37.Text = Me.Text
+            Dialog37.ShowDialog()
+            If Dialog37.DialogResult <> Windows.Forms.DialogResult.OK Then Exit Sub
+            If Dialog37.RadioButton1.Checked Then
+                If MsgBox("                            Click  'OK'  to  select  Circular  Cross  Section .                               ", MsgBoxStyle.OkCancel) <> MsgBoxResult.Ok Then Exit Sub
+                V1TextBox.Text = "Circular Section with Steel Rebars"
+            ElseIf Dialog37.RadioButton2.Checked Then
+                If MsgBox("                            Click  'OK'  to  select  Rectangular  Cross  Section .                               ", MsgBoxStyle.OkCancel) <> MsgBoxResult.Ok Then Exit Sub
+                V1TextBox.Text = "Rectangular Concrete Section"
+            End If
+        End If
+        If V1TextBox.Text = "Circular Section with Steel Rebars" Then
+            showDialog31()
+        ElseIf V1TextBox.Text = "Rectangular Concrete Section" Then
+            showDialog36()
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' The bent's dead load shared by its five columns: cap beam and end loads, spans times their
+    ''' unit loads, and the loads of the dead load grid.
+    ''' </summary>
+    Private Function columnDeadLoad() As Double
+        Dim total As Double = Val(TextBox78.Text) + Val(TextBox69.Text) + Val(TextBox70.Text) + Val(TextBox71.Text) + _
+            Val(TextBox72.Text) + Val(C5TextBox.Text) + Val(TextBox79.Text)
+        total += Val(TextBox5.Text) * Val(TextBox73.Text) + Val(TextBox6.Text) * Val(TextBox74.Text) + Val(TextBox7.Text) * Val(TextBox75.Text) + _
+            Val(TextBox8.Text) * Val(TextBox76.Text) + Val(TextBox9.Text) * Val(TextBox77.Text) + Val(S6TextBox.Text) * Val(W6TextBox.Text)
+        For iRow As Integer = 0 To DeadLoadDataGridView.RowCount - 1
+            total += DeadLoadDataGridView.Rows(iRow).Cells(2).Value
+        Next
+        Return total / 5
+    End Function
+
+    ''' <summary>
+    ''' The length of the column whose number is in TextBox68.
+    ''' </summary>
+    Private Function columnLength() As String
+        Dim lengths As TextBox() = {TextBox1, TextBox2, TextBox3, TextBox4, L5TextBox}
+        Dim i As Integer = CInt(Val(TextBox68.Text))
+        Return If(i >= 1 And i <= 5, lengths(i - 1).Text, "")
+    End Function
+
+    Private Sub saveV1()
+        Dim myCommand As New OleDbCommand("UPDATE Template SET V1 = ? Where Project_Name = ?", myConn)
+        myCommand.Parameters.AddWithValue("?", V1TextBox.Text)
+        myCommand.Parameters.AddWithValue("?", Me.Text)
+        myConn.Open()
+        myCommand.ExecuteNonQuery()
+        myConn.Close()
+    End Sub
+
+    Private Sub showDialog31()
+        saveV1()
+        Dialog31.TextBox16.Text = columnDeadLoad()
+        Dialog31.LTextBox.Text = columnLength()
+        Dialog31.TextBox13.Text = "1"
+        Dialog31.TextBox14.Text = TextBox68.Text
+        Dialog31.Text = Me.Text
+        Dialog31.ShowDialog()
+    End Sub
+
+    Private Sub showDialog36()
+        saveV1()
+        Dialog36.TextBox16.Text = columnDeadLoad()
+        Dialog36.LTextBox.Text = columnLength()
+        Dialog36.TextBox13.Text = "1"
+        Dialog36.TextBox14.Text = TextBox68.Text
+        Dialog36.Text = Me.Text
+        Dialog36.ShowDialog()
+    End Sub
+
 #End Region
 
 End Class
