@@ -1251,4 +1251,5 @@ Partial Public Class BCFlex2CBForm
     Friend WithEvents DataGridViewTextBoxColumn173 As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents DataGridViewTextBoxColumn174 As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents DataGridViewTextBoxColumn175 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents C As System.Windows.Forms.DataGridViewTextBoxColumn
 End Class

@@ -1333,4 +1333,5 @@ Partial Class BCFlex6CBForm
     Friend WithEvents DataGridViewTextBoxColumn191 As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents DataGridViewTextBoxColumn246 As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents DataGridViewTextBoxColumn247 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Value1 As System.Windows.Forms.DataGridViewTextBoxColumn
 End Class

@@ -1331,4 +1331,9 @@ Partial Class SELLEZOFlex6CBForm
     Friend WithEvents DataGridViewTextBoxColumn186 As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents DataGridViewTextBoxColumn187 As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents DataGridViewTextBoxColumn188 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Value1 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Value2 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Value3 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Value4 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Value5 As System.Windows.Forms.DataGridViewTextBoxColumn
 End Class
