@@ -4,7 +4,7 @@ Partial Public Class SELLEZOFlex2CBForm
     Inherits System.Windows.Forms.Form
 
     Dim pn As String
-    Private Shared myConn As OleDbConnection
+    Private Shared myConn As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0; Data Source=|DataDirectory|\AccessDatabase1.mdb")
 
     Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
     Friend WithEvents TextBox2 As System.Windows.Forms.TextBox
