@@ -3,6 +3,68 @@ Partial Public Class BCFlex2CBForm
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
+    ''' Opens the bilinear-parameter calculation for the section stored in V1, asking for the
+    ''' section first (Dialog37) when none is stored yet.
+    ''' </summary>
+    Private Sub Button11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button11.Click
+        Dim myCommand As New OleDbCommand("Select * from Template Where Project_Name = ?", myConn)
+        myCommand.Parameters.AddWithValue("@Project_Name", Me.Text)
+        myConn.Open()
+        Dim myReader As OleDbDataReader = myCommand.ExecuteReader()
+        Try
+            While myReader.Read
+                V1TextBox.Text = myReader("V1").ToString
+            End While
+        Finally
+            myReader.Close()
+            myConn.Close()
+        End Try
+
+        If V1TextBox.Text = "" Then
+            Dialog37.Text = Me.Text
+            Dialog37.ShowDialog()
+            If Dialog37.DialogResult <> Windows.Forms.DialogResult.OK Then Exit Sub
+            If Dialog37.RadioButton1.Checked Then
+                If MsgBox("                            Click  'OK'  to  select  Circular  Cross  Section .                               ", MsgBoxStyle.OkCancel) <> MsgBoxResult.Ok Then Exit Sub
+                V1TextBox.Text = "Circular Section with Steel Rebars"
+            ElseIf Dialog37.RadioButton2.Checked Then
+                If MsgBox("                            Click  'OK'  to  select  Rectangular  Cross  Section .                               ", MsgBoxStyle.OkCancel) <> MsgBoxResult.Ok Then Exit Sub
+                V1TextBox.Text = "Rectangular Concrete Section"
+            End If
+        End If
+
+        If V1TextBox.Text = "Circular Section with Steel Rebars" Then showSectionDialog(Dialog31)
+        If V1TextBox.Text = "Rectangular Concrete Section" Then showSectionDialog(Dialog36)
+    End Sub
+
+    ''' <summary>
+    ''' Saves the section choice, then hands the dialog the mean axial load per column (loads over
+    ''' the columns, on the capbeam and along it, over two columns) and the height of the column
+    ''' shown in TextBox68.
+    ''' </summary>
+    Private Sub showSectionDialog(ByVal dialog As Object)
+        Dim v1Command As New OleDbCommand("UPDATE Template SET V1 = ? Where Project_Name = ?", myConn)
+        v1Command.Parameters.AddWithValue("@V1", V1TextBox.Text)
+        v1Command.Parameters.AddWithValue("@Project_Name", Me.Text)
+        myConn.Open()
+        v1Command.ExecuteNonQuery()
+        myConn.Close()
+
+        Dim load As Double = Val(TextBox69.Text) + Val(TextBox70.Text) + Val(TextBox78.Text) + Val(TextBox79.Text) + _
+            Val(TextBox5.Text) * Val(TextBox73.Text) + Val(TextBox6.Text) * Val(TextBox74.Text) + Val(TextBox7.Text) * Val(TextBox75.Text)
+        For i As Integer = 0 To DeadLoadDataGridView.RowCount - 1
+            load += Val(DeadLoadDataGridView.Rows(i).Cells(2).Value & "")
+        Next
+        dialog.TextBox16.Text = load / 2
+        If TextBox68.Text = "1" Then dialog.LTextBox.Text = TextBox1.Text
+        If TextBox68.Text = "2" Then dialog.LTextBox.Text = TextBox2.Text
+        dialog.TextBox13.Text = "1"
+        dialog.TextBox14.Text = TextBox68.Text
+        dialog.Text = Me.Text
+        dialog.ShowDialog()
+    End Sub
+
+    ''' <summary>
     ''' Saves the model, checks the inputs in order (the first missing one is named), asks Dialog17
     ''' for the folder, stores the model new or over the old one, writes the data file and runs it.
     ''' </summary>

@@ -8,6 +8,74 @@ Partial Public Class BCFlex6CBForm
     Dim pn As String
 
     ''' <summary>
+    ''' Copies the properties of the column picked in Dialog33 onto the column shown; the grid is
+    ''' refilled and returns to the row that was current.
+    ''' </summary>
+    Private Sub Button12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button12.Click
+        pn = Me.Text
+        Dialog33.ComboBox1.Items.Clear()
+        For n As Integer = 1 To 6
+            Dialog33.ComboBox1.Items.Add(n)
+        Next
+        Dialog33.ComboBox1.SelectedIndex = 0
+        Dialog33.Text = Me.Text
+        Dialog33.ShowDialog()
+
+        If Dialog33.DialogResult = Windows.Forms.DialogResult.OK Then
+            If Val(Dialog33.ComboBox1.Text) = Val(TextBox68.Text) Then
+                MsgBox("                            Please select another column number !                               ", MsgBoxStyle.Information)
+                Exit Sub
+            End If
+            Dim w As Integer = InelasticDataGridView.CurrentRow.Index
+            InelasticUpdate2()
+            InelasticUpdate1()
+            Me.InelasticTableAdapter.FillByProjectName(Me.AccessDatabase1DataSet.Inelastic, pn)
+            InelasticDataGridView.CurrentCell = InelasticDataGridView.Rows(w).Cells(0)
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Copies column 1's foundation springs (kx, kz, kry) to columns 2 to 6 and saves them.
+    ''' </summary>
+    Private Sub Button14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button14.Click
+        InelasticDataGridView1.EndEdit()
+        For i As Integer = 1 To 5
+            For k As Integer = 88 To 90
+                InelasticDataGridView1.Rows(i).Cells(k).Value = InelasticDataGridView1.Rows(0).Cells(k).Value
+            Next
+        Next
+        InelasticUpdate3()
+    End Sub
+
+    ''' <summary>
+    ''' Enables the coefficient groups that the interaction of the column shown asks for: A0 to A3
+    ''' for index 1, B0 to B3 for index 2, both for index 3.
+    ''' </summary>
+    Private Sub TextBox68_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox68.TextChanged
+        If ComboBox4.Text = "" Then
+            GroupBox2.Enabled = False
+            GroupBox4.Enabled = False
+        ElseIf ComboBox4.SelectedIndex >= 0 Then
+            GroupBox2.Enabled = ComboBox4.SelectedIndex = 1 OrElse ComboBox4.SelectedIndex = 3
+            GroupBox4.Enabled = ComboBox4.SelectedIndex = 2 OrElse ComboBox4.SelectedIndex = 3
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Enter moves on to the next field.
+    ''' </summary>
+    Private Sub TextBox42_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles _
+        S6TextBox.KeyDown, S7TextBox.KeyDown, TextBox42.KeyDown, TextBox43.KeyDown, TextBox44.KeyDown, TextBox45.KeyDown, _
+        TextBox46.KeyDown, TextBox47.KeyDown, TextBox48.KeyDown
+        Try
+            If e.KeyCode = Keys.Enter Then
+                SendKeys.Send("{TAB}")
+            End If
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    ''' <summary>
     ''' Saves the model, checks the inputs in order (the first missing one is named), asks Dialog17
     ''' for the folder, stores the model new or over the old one, writes the data file and runs it.
     ''' </summary>
