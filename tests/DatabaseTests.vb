@@ -6,12 +6,7 @@ Imports Instruct.AccessDatabase1DataSetTableAdapters
 ' AccessDatabase1.mdb, made by the OleDb stand-in from the shipped schema.
 Public Class DatabaseTests
 
-    Private Const ConnectionString As String = "Provider=Microsoft.Jet.OLEDB.4.0; Data Source=|DataDirectory|\AccessDatabase1.mdb"
 
-    ' The program's System.Data.OleDb classes: late bound, as System.Data holds the same names.
-    Private Shared Function NewOleDb(ByVal name As String, ByVal ParamArray args() As Object) As Object
-        Return Activator.CreateInstance(GetType(InelasticTableAdapter).Assembly.GetType("System.Data.OleDb." & name), args)
-    End Function
 
     ' As Struct starts a section project: an Inelastic row whose other columns stay empty.
     Private Shared Sub InsertInelastic(ByVal projectName As String, ByVal colNum As String)

@@ -1,4 +1,3 @@
-Imports System.Data.OleDb
 Imports Instruct
 
 ''' <summary>
@@ -7,33 +6,33 @@ Imports Instruct
 ''' </summary>
 Public Class ModelFormsFlexTests
 
-    Private Shared Function Conn() As OleDbConnection
-        Return New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0; Data Source=|DataDirectory|\AccessDatabase1.mdb")
+    Private Shared Function Conn() As Object
+        Return NewOleDb("OleDbConnection", ConnectionString)
     End Function
 
     ''' <summary>
     ''' The rows a new project starts with: its Template row and one Inelastic row per column.
     ''' </summary>
     Private Shared Sub NewProject(ByVal name As String, ByVal type As String, ByVal columns As Integer)
-        Using c = Conn()
-            c.Open()
-            For Each table As String In New String() {"Template", "Inelastic", "DeadLoad", "Project_Info"}
-                Dim delete As New OleDbCommand("Delete * from " & table & " Where Project_Name = ?", c)
-                delete.Parameters.AddWithValue("?", name)
-                delete.ExecuteNonQuery()
-            Next
-            Dim template As New OleDbCommand("INSERT INTO Template (Project_Name, Template_Type) VALUES (?, ?)", c)
-            template.Parameters.AddWithValue("?", name)
-            template.Parameters.AddWithValue("?", type)
-            template.ExecuteNonQuery()
-            For col As Integer = 1 To columns
-                Dim inelastic As New OleDbCommand("INSERT INTO Inelastic (Project_Name, Template_Type, Col_Num) VALUES (?, ?, ?)", c)
-                inelastic.Parameters.AddWithValue("?", name)
-                inelastic.Parameters.AddWithValue("?", type)
-                inelastic.Parameters.AddWithValue("?", CStr(col))
-                inelastic.ExecuteNonQuery()
-            Next
-        End Using
+        Dim c As Object = Conn()
+        c.Open()
+        For Each table As String In New String() {"Template", "Inelastic", "DeadLoad", "Project_Info"}
+            Dim delete As Object = NewOleDb("OleDbCommand", "Delete * from " & table & " Where Project_Name = ?", c)
+            delete.Parameters.AddWithValue("?", name)
+            delete.ExecuteNonQuery()
+        Next
+        Dim template As Object = NewOleDb("OleDbCommand", "INSERT INTO Template (Project_Name, Template_Type) VALUES (?, ?)", c)
+        template.Parameters.AddWithValue("?", name)
+        template.Parameters.AddWithValue("?", type)
+        template.ExecuteNonQuery()
+        For col As Integer = 1 To columns
+            Dim inelastic As Object = NewOleDb("OleDbCommand", "INSERT INTO Inelastic (Project_Name, Template_Type, Col_Num) VALUES (?, ?, ?)", c)
+            inelastic.Parameters.AddWithValue("?", name)
+            inelastic.Parameters.AddWithValue("?", type)
+            inelastic.Parameters.AddWithValue("?", CStr(col))
+            inelastic.ExecuteNonQuery()
+        Next
+        c.Close()
     End Sub
 
     Private Shared Function Open(ByVal formType As Type, ByVal name As String) As Form
@@ -101,12 +100,12 @@ Public Class ModelFormsFlexTests
         closer.Stop()
 
         Assert.Contains("Missing 'L1' data", message)
-        Using c = Conn()
-            c.Open()
-            Dim count As New OleDbCommand("Select Count(*) from Project_Info Where Project_Name = ?", c)
-            count.Parameters.AddWithValue("?", name)
-            Assert.Equal(0, CInt(count.ExecuteScalar()))
-        End Using
+        Dim c As Object = Conn()
+        c.Open()
+        Dim count As Object = NewOleDb("OleDbCommand", "Select Count(*) from Project_Info Where Project_Name = ?", c)
+        count.Parameters.AddWithValue("?", name)
+        Assert.Equal(0, CInt(count.ExecuteScalar()))
+        c.Close()
         form.Close()
     End Sub
 

@@ -86,6 +86,16 @@ Friend Module TestSupport
         End Sub
     End Class
 
+    Friend Const ConnectionString As String = "Provider=Microsoft.Jet.OLEDB.4.0; Data Source=|DataDirectory|\AccessDatabase1.mdb"
+
+    ''' <summary>
+    ''' Makes one of the program's own OleDb classes (the stand-in compiled into Instruct.exe), which
+    ''' the tests cannot name: System.Data holds classes of the same names.
+    ''' </summary>
+    Friend Function NewOleDb(ByVal name As String, ByVal ParamArray args() As Object) As Object
+        Return Activator.CreateInstance(GetType(Instruct.Struct).Assembly.GetType("System.Data.OleDb." & name), args)
+    End Function
+
     ''' <summary>Calls a Private handler of the program's own class by name.</summary>
     Friend Sub Handler(target As Object, name As String)
         target.GetType().GetMethod(name, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public).Invoke(target, New Object() {target, EventArgs.Empty})
