@@ -9,7 +9,7 @@ Public Class StartTests
                        Dim main As Struct = Global.Instruct.My.MyProject.Forms.Struct
                        main.Show()
                        Application.DoEvents()
-                       Dim menus = main.MenuStrip.Items.Cast(Of ToolStripItem)().Select(Function(i) i.Text.Replace("&", "")).ToArray()
+                       Dim menus = main.MenuStrip.Items.OfType(Of ToolStripMenuItem)().Where(Function(i) i.Text IsNot Nothing).Select(Function(i) i.Text.Replace("&", "")).ToArray()
                        Assert.Equal(New String() {"File", "Edit", "View", "Tools", "Help"}, menus)
                        Assert.True(main.IsMdiContainer)
                        Assert.Equal("Start", main.MdiChildren.Single().Text)
