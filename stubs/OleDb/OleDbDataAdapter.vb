@@ -15,17 +15,29 @@ Namespace Global.System.Data.OleDb
         End Function
 
         ''' <summary>
-        ''' Fills the table a row at a time, so that grids bound to it through a BindingSource show the
-        ''' rows: under Mono, the base Fill loads in BeginLoadData mode, which tells bound views nothing.
+        ''' Fills the table as the base adapter does, then lets the grids bound to it show the rows.
         ''' </summary>
         Public Overloads Function Fill(ByVal dataTable As DataTable) As Integer
-            Dim loaded As DataTable = dataTable.Clone()
-            Dim count As Integer = MyBase.Fill(loaded)
-            For Each row As DataRow In loaded.Rows
-                dataTable.LoadDataRow(row.ItemArray, True)
-            Next
+            Dim count As Integer = MyBase.Fill(dataTable)
+            ShowFilledRows(dataTable, Application.OpenForms.Cast(Of Control)())
             Return count
         End Function
+
+        ''' <summary>
+        ''' Under Mono, a grid that keeps a blank row for new entries shows none of the rows that reach
+        ''' its table while that blank row is there; taking the blank row away and back lets it show them.
+        ''' </summary>
+        Private Shared Sub ShowFilledRows(ByVal table As DataTable, ByVal controls As IEnumerable(Of Control))
+            For Each c As Control In controls
+                Dim grid As DataGridView = TryCast(c, DataGridView)
+                Dim source As BindingSource = If(grid Is Nothing, Nothing, TryCast(grid.DataSource, BindingSource))
+                If source IsNot Nothing AndAlso grid.AllowUserToAddRows AndAlso source.DataSource Is table.DataSet AndAlso source.DataMember = table.TableName Then
+                    grid.AllowUserToAddRows = False
+                    grid.AllowUserToAddRows = True
+                End If
+                ShowFilledRows(table, c.Controls.Cast(Of Control)())
+            Next
+        End Sub
 
         Protected Overrides Sub OnRowUpdated(ByVal value As RowUpdatedEventArgs)
             RaiseEvent RowUpdated(Me, CType(value, OleDbRowUpdatedEventArgs))
