@@ -126,6 +126,7 @@ Partial Class Dialog32
         'Label1
         '
         Me.Label1.AutoSize = True
+        Me.Label1.Font = New System.Drawing.Font("Times New Roman", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label1.Location = New System.Drawing.Point(40, 24)
         Me.Label1.Name = "Label1"
         Me.Label1.Size = New System.Drawing.Size(140, 19)
@@ -135,6 +136,7 @@ Partial Class Dialog32
         'Label2
         '
         Me.Label2.AutoSize = True
+        Me.Label2.Font = New System.Drawing.Font("Times New Roman", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label2.Location = New System.Drawing.Point(230, 24)
         Me.Label2.Name = "Label2"
         Me.Label2.Size = New System.Drawing.Size(147, 19)

@@ -96,6 +96,7 @@ Partial Class Dialog40
         'Label1
         '
         Me.Label1.AutoSize = True
+        Me.Label1.Font = New System.Drawing.Font("Times New Roman", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label1.Location = New System.Drawing.Point(40, 20)
         Me.Label1.Name = "Label1"
         Me.Label1.Size = New System.Drawing.Size(420, 19)
@@ -137,6 +138,7 @@ Partial Class Dialog40
         'Label3
         '
         Me.Label3.AutoSize = True
+        Me.Label3.Font = New System.Drawing.Font("Times New Roman", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label3.Location = New System.Drawing.Point(21, 28)
         Me.Label3.Name = "Label3"
         Me.Label3.Size = New System.Drawing.Size(343, 19)
@@ -153,6 +155,7 @@ Partial Class Dialog40
         'Label4
         '
         Me.Label4.AutoSize = True
+        Me.Label4.Font = New System.Drawing.Font("Times New Roman", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label4.Location = New System.Drawing.Point(21, 54)
         Me.Label4.Name = "Label4"
         Me.Label4.Size = New System.Drawing.Size(154, 19)
@@ -169,6 +172,7 @@ Partial Class Dialog40
         'Label5
         '
         Me.Label5.AutoSize = True
+        Me.Label5.Font = New System.Drawing.Font("Times New Roman", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label5.Location = New System.Drawing.Point(21, 80)
         Me.Label5.Name = "Label5"
         Me.Label5.Size = New System.Drawing.Size(154, 19)
@@ -185,6 +189,7 @@ Partial Class Dialog40
         'Label6
         '
         Me.Label6.AutoSize = True
+        Me.Label6.Font = New System.Drawing.Font("Times New Roman", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label6.Location = New System.Drawing.Point(21, 106)
         Me.Label6.Name = "Label6"
         Me.Label6.Size = New System.Drawing.Size(119, 19)
@@ -201,6 +206,7 @@ Partial Class Dialog40
         'Label7
         '
         Me.Label7.AutoSize = True
+        Me.Label7.Font = New System.Drawing.Font("Times New Roman", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label7.Location = New System.Drawing.Point(21, 132)
         Me.Label7.Name = "Label7"
         Me.Label7.Size = New System.Drawing.Size(119, 19)
@@ -217,6 +223,7 @@ Partial Class Dialog40
         'Label8
         '
         Me.Label8.AutoSize = True
+        Me.Label8.Font = New System.Drawing.Font("Times New Roman", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label8.Location = New System.Drawing.Point(21, 158)
         Me.Label8.Name = "Label8"
         Me.Label8.Size = New System.Drawing.Size(217, 19)
@@ -233,6 +240,7 @@ Partial Class Dialog40
         'Label2
         '
         Me.Label2.AutoSize = True
+        Me.Label2.Font = New System.Drawing.Font("Times New Roman", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label2.Location = New System.Drawing.Point(40, 254)
         Me.Label2.Name = "Label2"
         Me.Label2.Size = New System.Drawing.Size(399, 19)
@@ -274,6 +282,7 @@ Partial Class Dialog40
         'Label9
         '
         Me.Label9.AutoSize = True
+        Me.Label9.Font = New System.Drawing.Font("Times New Roman", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label9.Location = New System.Drawing.Point(21, 28)
         Me.Label9.Name = "Label9"
         Me.Label9.Size = New System.Drawing.Size(343, 19)
@@ -290,6 +299,7 @@ Partial Class Dialog40
         'Label10
         '
         Me.Label10.AutoSize = True
+        Me.Label10.Font = New System.Drawing.Font("Times New Roman", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label10.Location = New System.Drawing.Point(21, 54)
         Me.Label10.Name = "Label10"
         Me.Label10.Size = New System.Drawing.Size(154, 19)
@@ -306,6 +316,7 @@ Partial Class Dialog40
         'Label11
         '
         Me.Label11.AutoSize = True
+        Me.Label11.Font = New System.Drawing.Font("Times New Roman", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label11.Location = New System.Drawing.Point(21, 80)
         Me.Label11.Name = "Label11"
         Me.Label11.Size = New System.Drawing.Size(154, 19)
@@ -322,6 +333,7 @@ Partial Class Dialog40
         'Label12
         '
         Me.Label12.AutoSize = True
+        Me.Label12.Font = New System.Drawing.Font("Times New Roman", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label12.Location = New System.Drawing.Point(21, 106)
         Me.Label12.Name = "Label12"
         Me.Label12.Size = New System.Drawing.Size(140, 19)
@@ -338,6 +350,7 @@ Partial Class Dialog40
         'Label13
         '
         Me.Label13.AutoSize = True
+        Me.Label13.Font = New System.Drawing.Font("Times New Roman", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label13.Location = New System.Drawing.Point(21, 132)
         Me.Label13.Name = "Label13"
         Me.Label13.Size = New System.Drawing.Size(140, 19)
@@ -354,6 +367,7 @@ Partial Class Dialog40
         'Label14
         '
         Me.Label14.AutoSize = True
+        Me.Label14.Font = New System.Drawing.Font("Times New Roman", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label14.Location = New System.Drawing.Point(21, 158)
         Me.Label14.Name = "Label14"
         Me.Label14.Size = New System.Drawing.Size(238, 19)

@@ -81,6 +81,7 @@ Partial Class Dialog42
         'Label1
         '
         Me.Label1.AutoSize = True
+        Me.Label1.Font = New System.Drawing.Font("Times New Roman", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label1.Location = New System.Drawing.Point(40, 24)
         Me.Label1.Name = "Label1"
         Me.Label1.Size = New System.Drawing.Size(231, 19)
@@ -98,6 +99,7 @@ Partial Class Dialog42
         'Label2
         '
         Me.Label2.AutoSize = True
+        Me.Label2.Font = New System.Drawing.Font("Times New Roman", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label2.Location = New System.Drawing.Point(40, 50)
         Me.Label2.Name = "Label2"
         Me.Label2.Size = New System.Drawing.Size(210, 19)
@@ -147,6 +149,7 @@ Partial Class Dialog42
         'Label3
         '
         Me.Label3.AutoSize = True
+        Me.Label3.Font = New System.Drawing.Font("Times New Roman", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label3.Location = New System.Drawing.Point(30, 30)
         Me.Label3.Name = "Label3"
         Me.Label3.Size = New System.Drawing.Size(35, 19)
@@ -163,6 +166,7 @@ Partial Class Dialog42
         'Label4
         '
         Me.Label4.AutoSize = True
+        Me.Label4.Font = New System.Drawing.Font("Times New Roman", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label4.Location = New System.Drawing.Point(250, 30)
         Me.Label4.Name = "Label4"
         Me.Label4.Size = New System.Drawing.Size(84, 19)
@@ -172,6 +176,7 @@ Partial Class Dialog42
         'Label5
         '
         Me.Label5.AutoSize = True
+        Me.Label5.Font = New System.Drawing.Font("Times New Roman", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label5.Location = New System.Drawing.Point(30, 58)
         Me.Label5.Name = "Label5"
         Me.Label5.Size = New System.Drawing.Size(35, 19)
@@ -188,6 +193,7 @@ Partial Class Dialog42
         'Label6
         '
         Me.Label6.AutoSize = True
+        Me.Label6.Font = New System.Drawing.Font("Times New Roman", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label6.Location = New System.Drawing.Point(250, 58)
         Me.Label6.Name = "Label6"
         Me.Label6.Size = New System.Drawing.Size(98, 19)
@@ -197,6 +203,7 @@ Partial Class Dialog42
         'Label7
         '
         Me.Label7.AutoSize = True
+        Me.Label7.Font = New System.Drawing.Font("Times New Roman", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label7.Location = New System.Drawing.Point(30, 86)
         Me.Label7.Name = "Label7"
         Me.Label7.Size = New System.Drawing.Size(35, 19)
@@ -213,6 +220,7 @@ Partial Class Dialog42
         'Label8
         '
         Me.Label8.AutoSize = True
+        Me.Label8.Font = New System.Drawing.Font("Times New Roman", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label8.Location = New System.Drawing.Point(250, 86)
         Me.Label8.Name = "Label8"
         Me.Label8.Size = New System.Drawing.Size(84, 19)
@@ -222,6 +230,7 @@ Partial Class Dialog42
         'Label9
         '
         Me.Label9.AutoSize = True
+        Me.Label9.Font = New System.Drawing.Font("Times New Roman", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label9.Location = New System.Drawing.Point(30, 114)
         Me.Label9.Name = "Label9"
         Me.Label9.Size = New System.Drawing.Size(35, 19)
@@ -238,6 +247,7 @@ Partial Class Dialog42
         'Label10
         '
         Me.Label10.AutoSize = True
+        Me.Label10.Font = New System.Drawing.Font("Times New Roman", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label10.Location = New System.Drawing.Point(250, 114)
         Me.Label10.Name = "Label10"
         Me.Label10.Size = New System.Drawing.Size(91, 19)
