@@ -128,11 +128,6 @@ Public Class PrintForm
     ''' closes this window.
     ''' </summary>
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        ' With no printer installed the pages go to the print preview instead.
-        If PrinterSettings.InstalledPrinters.Count = 0 Then
-            Button2_Click(sender, e)
-            Exit Sub
-        End If
         If ComboBox1.Text <> "" Then
             Try
                 ' Initialize the PrintDialog and PrintDocument objects. 
