@@ -8,7 +8,7 @@ Partial Public Class Dialog31
     ''' <summary>
     ''' Reads the control points from PMCurve\tempControlPoints.out and picks the 1.00, yield and
     ''' ultimate lines. Depending on reRun, it either starts another analysis pass or shows the
-    ''' results in Dialog38 and, on OK, copies them into the form named by subformName. If the file
+    ''' results in Dialog38 and, on OK, copies them into the form named by f (findType). If the file
     ''' does not exist the method does nothing and shows no message.
     ''' </summary>
     Private Sub readTemp1()
@@ -201,8 +201,8 @@ Partial Public Class Dialog31
             Dialog38.Text = Me.Text
 
             ' The dialog is modal, so the lines below run only after Dialog38 closes. Only OK
-            ' copies anything. Any other result leaves the target form untouched, and so does a
-            ' subformName not listed in the cases.
+            ' copies anything. Any other result leaves the target form untouched, and so does an
+            ' f not listed in the cases.
             Dialog38.ShowDialog()
             If Dialog38.DialogResult = Windows.Forms.DialogResult.OK Then
 
@@ -212,7 +212,7 @@ Partial Public Class Dialog31
                 ' values into TextBox48 and TextBox49. The cases differ only in the target form,
                 ' in how many span boxes TextBox14 may pick, and in the length term for the
                 ' one-column forms.
-                Select Case subformName
+                Select Case f
                     Case "SELLEZOFix6CBForm"
                         ' Recomputed from the parsed fields, not read back from Dialog38's boxes.
                         SELLEZOFix6CBForm.TextBox43.Text = String.Format("{0:0.000000E+00}", Val(dataline) / Val(M) * Val(MM))
