@@ -612,30 +612,14 @@ Partial Public Class Dialog31
     End Sub
 
     ''' <summary>
-    ''' Writes PMCurve7.dat, the input of the plastic rotation against axial load run (TextBox13 "7"),
-    ''' from DefaultPMCurve1.dat: the material record takes the same fields as in replaceMaterial1,
-    ''' and the load block seven columns, joints 1 to 7 (positions 0 to 6 in readTemp7), under
-    ''' axial loads of 0, 0.1 ... 0.6 f'c Ag, each pushed to its own curvature limit: Value1 on the
-    ''' first pass, tv1 to tv7 on the second.
+    ''' Writes PMCurve7.dat for mode "7": the record takes the same fields as in replaceMaterial1, and
+    ''' the seven columns run to Value1 on the first pass, to tv1 to tv7 on the second.
     ''' </summary>
     Private Sub replaceMaterial7()
-        Dim direct As String = My.Application.Info.DirectoryPath & "\PMCurve"
-        Dim sr As New System.IO.StreamReader(direct & "\DefaultPMCurve1.dat")
-        Dim sw As New System.IO.StreamWriter(direct & "\PMCurve7.dat", False)
-        Dim sp As String = "   "
-        Dim v As New List(Of String)
-        Do While Not sr.EndOfStream
-            Dim line As String = sr.ReadLine()
-            sw.WriteLine(line)
-            If line.IndexOf("|NMAT") > 0 Then
-                ' The record: an optional quoted name, then 42 values on as many lines as they take.
-                Dim rec As String = sr.ReadLine().Trim()
-                If rec.StartsWith("'") Then rec = rec.Substring(rec.IndexOf("'"c, 1) + 1)
-                Do
-                    v.AddRange(rec.Split(New Char() {" "c}, StringSplitOptions.RemoveEmptyEntries))
-                    If v.Count >= 42 Then Exit Do
-                    rec = sr.ReadLine()
-                Loop
+        Dim limits As String() = {tv1, tv2, tv3, tv4, tv5, tv6, tv7}
+        If reRun = 0 Then limits = Enumerable.Repeat(Value1TextBox.Text, 7).ToArray()
+        PMCurveInput.WriteSevenColumns(
+            Sub(v)
                 v(4) = TextBox1.Text : v(5) = TextBox2.Text : v(10) = TextBox3.Text * 1000
                 v(24) = TextBox4.Text * 1000 : v(14) = TextBox5.Text : v(27) = TextBox6.Text
                 v(1) = TextBox7.Text * 1000 : v(11) = TextBox8.Text : v(12) = TextBox9.Text
@@ -643,35 +627,7 @@ Partial Public Class Dialog31
                 v(19) = String.Format("{0:0.00}", Math.PI * v(4) * v(4) / 4)
                 v(36) = "-1" : v(37) = "-1" : v(38) = "-1" : v(39) = "-1"
                 v(40) = STRPERIODTextBox.Text : v(41) = SPLICELTTextBox.Text
-                sw.WriteLine("'R/CONCRETE1   MAT#1'" & sp & String.Join(sp, v.GetRange(0, 11)) & sp)
-                sw.WriteLine(String.Join(sp, v.GetRange(11, 14)) & sp)
-                sw.WriteLine(String.Join(sp, v.GetRange(25, 17)) & sp)
-            End If
-            If line.IndexOf("|SOL01_VALUE") > 0 Then
-                ' As in replaceMaterial1, twelve template lines follow the marker: the first gives
-                ' way to the axial loads, seven are copied, the last four give way to the limits.
-                sr.ReadLine()
-                For j As Integer = 1 To 7
-                    sw.WriteLine(j & sp & "1   0   0   'FX'" & sp & (0.1 * (j - 1) * v(10) * v(19)) & sp & "| Joint Load")
-                Next
-                For j As Integer = 1 To 7
-                    sw.WriteLine(sr.ReadLine().Trim())
-                Next
-                Dim limits() As String = {tv1, tv2, tv3, tv4, tv5, tv6, tv7}
-                For j As Integer = 1 To 7
-                    Dim limit As String = If(reRun = 1, limits(j - 1), Value1TextBox.Text)
-                    sw.WriteLine(j & sp & "1   0   0   'MY'" & sp & limit & sp & "| Joint Load")
-                    sw.WriteLine(j & sp & "2   0   0   'MY'" & sp & "-" & limit & sp & "| Joint Load")
-                Next
-                sw.WriteLine("0   0   0   0   'END'   0   | Joint Load")
-                sw.WriteLine("'disp. from  0  to  " & Value1TextBox.Text & "'   1   0   0   2000")
-                For j As Integer = 1 To 4
-                    sr.ReadLine()
-                Next
-            End If
-        Loop
-        sw.Close()
-        sr.Close()
+            End Sub, limits, Value1TextBox.Text)
     End Sub
 
 End Class

@@ -14,8 +14,8 @@ Namespace AxOWC10
         Public Property DataSource As Object
         ''' <summary>The designer's saved control state; kept as given.</summary>
         Public Property OcxState As AxHost.State
-        ''' <summary>The named constants of the chart; the code only keeps a reference to it.</summary>
-        Public ReadOnly Property Constants As Object = Me
+        ''' <summary>The chart's named constants: the code only takes it, and there are none here.</summary>
+        Public ReadOnly Property Constants As Object
 
         Public Sub Clear()
             Charts.Clear()
