@@ -611,4 +611,23 @@ Partial Public Class Dialog31
 
     End Sub
 
+    ''' <summary>
+    ''' Writes PMCurve7.dat for mode "7": the record takes the same fields as in replaceMaterial1, and
+    ''' the seven columns run to Value1 on the first pass, to tv1 to tv7 on the second.
+    ''' </summary>
+    Private Sub replaceMaterial7()
+        Dim limits As String() = {tv1, tv2, tv3, tv4, tv5, tv6, tv7}
+        If reRun = 0 Then limits = Enumerable.Repeat(Value1TextBox.Text, 7).ToArray()
+        PMCurveInput.WriteSevenColumns(
+            Sub(v)
+                v(4) = TextBox1.Text : v(5) = TextBox2.Text : v(10) = TextBox3.Text * 1000
+                v(24) = TextBox4.Text * 1000 : v(14) = TextBox5.Text : v(27) = TextBox6.Text
+                v(1) = TextBox7.Text * 1000 : v(11) = TextBox8.Text : v(12) = TextBox9.Text
+                v(33) = TextBox10.Text * 1000 : v(2) = TextBox11.Text * 1000 : v(22) = TextBox12.Text
+                v(19) = String.Format("{0:0.00}", Math.PI * v(4) * v(4) / 4)
+                v(36) = "-1" : v(37) = "-1" : v(38) = "-1" : v(39) = "-1"
+                v(40) = STRPERIODTextBox.Text : v(41) = SPLICELTTextBox.Text
+            End Sub, limits, Value1TextBox.Text)
+    End Sub
+
 End Class

@@ -373,4 +373,27 @@ Partial Public Class Dialog36
         destinationStream.Close()
         sr.Close()
     End Sub
+
+    ''' <summary>
+    ''' Writes PMCurve7.dat for mode "7": the record takes the same fields as in replaceMaterial1, and
+    ''' the seven columns run to Value1 on the first pass, to tv1 to tv7 on the second.
+    ''' </summary>
+    Private Sub replaceMaterial7()
+        Dim limits As String() = {tv1, tv2, tv3, tv4, tv5, tv6, tv7}
+        If reRun = 0 Then limits = Enumerable.Repeat(Value1TextBox.Text, 7).ToArray()
+        PMCurveInput.WriteSevenColumns(
+            Sub(v)
+                v(4) = TextBox1.Text : v(5) = TextBox2.Text : v(14) = TextBox3.Text
+                v(10) = TextBox4.Text * 1000.0 : v(24) = TextBox5.Text * 1000.0
+                v(28) = TextBox6.Text : v(27) = TextBox7.Text : v(30) = TextBox8.Text : v(29) = TextBox9.Text
+                v(32) = TextBox10.Text : v(31) = TextBox11.Text
+                v(1) = TextBox22.Text * 1000.0 : v(11) = TextBox23.Text : v(12) = TextBox24.Text
+                v(33) = TextBox25.Text * 1000.0 : v(2) = TextBox26.Text * 1000.0 : v(22) = TextBox27.Text
+                v(19) = String.Format("{0:0.00}", v(4) * v(5))
+                v(3) = "3" : v(13) = "0.75" : v(21) = "3" : v(36) = "-1" : v(37) = "-1"
+                v(38) = RHOOPDIATextBox.Text : v(39) = RHOOPSPATextBox.Text
+                v(40) = STRPERIODTextBox.Text : v(41) = SPLICELTTextBox.Text
+            End Sub, limits, Value1TextBox.Text)
+    End Sub
+
 End Class
