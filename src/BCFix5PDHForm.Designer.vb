@@ -1176,4 +1176,5 @@ Partial Class BCFix5PDHForm
     Friend WithEvents TextBox36 As System.Windows.Forms.TextBox
     Friend WithEvents Panel2 As System.Windows.Forms.Panel
     Friend WithEvents Panel3 As System.Windows.Forms.Panel
+    Friend WithEvents C As System.Windows.Forms.DataGridViewTextBoxColumn
 End Class
