@@ -1,0 +1,117 @@
+Imports Instruct
+
+''' <summary>
+''' The steel pile bent forms with fixed links: BCFix4P, 4PH, 4PDH, 5P, 5PH and 5PDH.
+''' </summary>
+Public Class ModelFormsFixPTests
+
+    ''' <summary>The rows File > New writes for a bent: its Template row and one Inelastic row per pile.</summary>
+    Private Shared Sub NewProject(name As String, type As String, piles As Integer)
+        Dim data As New AccessDatabase1DataSet
+        Dim template = data.Template.NewTemplateRow()
+        template.Project_Name = name
+        template.Template_Type = type
+        data.Template.AddTemplateRow(template)
+        For col As Integer = 1 To piles
+            Dim inelastic = data.Inelastic.NewInelasticRow()
+            inelastic.Project_Name = name
+            inelastic.Template_Type = type
+            inelastic.Col_Num = CStr(col)
+            data.Inelastic.AddInelasticRow(inelastic)
+        Next
+        Call New AccessDatabase1DataSetTableAdapters.TemplateTableAdapter().Update(data.Template)
+        Call New AccessDatabase1DataSetTableAdapters.InelasticTableAdapter().Update(data.Inelastic)
+    End Sub
+
+    Private Shared Function Field(form As Form, name As String) As Control
+        Return form.Controls.Find(name, True).Single()
+    End Function
+
+    ''' <summary>Types into a field as a user does: on its page, once the page is shown.</summary>
+    Private Shared Sub TypeInto(form As Form, name As String, text As String)
+        Dim box = Field(form, name)
+        Dim page = box.Parent
+        While page IsNot Nothing AndAlso Not TypeOf page Is TabPage
+            page = page.Parent
+        End While
+        If page IsNot Nothing Then DirectCast(page.Parent, TabControl).SelectedTab = DirectCast(page, TabPage)
+        Application.DoEvents()
+        box.Text = text
+    End Sub
+
+    ''' <summary>Opens the form of a project as Struct does: captioned with the project's name.</summary>
+    Private Shared Function Open(Of T As {Form, New})(name As String) As T
+        Dim f As New T()
+        f.Text = name
+        f.Show()
+        Application.DoEvents()
+        Return f
+    End Function
+
+    ''' <summary>One field or more on each page: dimensions, dead loads, elastic, inelastic, pushover.</summary>
+    Private Shared ReadOnly Entries As String()() = {
+        New String() {"ModelRichTextBox", "Bent 7"}, New String() {"TextBox1", "12.5"}, New String() {"TextBox6", "8"},
+        New String() {"TextBox78", "40"}, New String() {"TextBox73", "2.5"}, New String() {"TextBox37", "29000"},
+        New String() {"TextBox44", "1500"}, New String() {"TextBox11", "6"}}
+
+    Private Shared Sub FillSaveReopen(Of T As {Form, New})(type As String, piles As Integer)
+        FreshDatabase()
+        OnUiThread(Sub()
+                       NewProject("M1", type, piles)
+                       Dim f = Open(Of T)("M1")
+                       For Each entry In Entries
+                           TypeInto(f, entry(0), entry(1))
+                       Next
+                       ' A dead load row as the grid commits one: Pi 15 at Ri 3. Mono's grid can't start a
+                       ' record in its new row on a bound list, so the row goes in with the new row left out.
+                       Dim grid = DirectCast(Field(f, "DeadLoadDataGridView"), DataGridView)
+                       Dim deadLoads = DirectCast(grid.DataSource, BindingSource)
+                       Dim table = DirectCast(deadLoads.DataSource, DataSet).Tables(deadLoads.DataMember)
+                       grid.AllowUserToAddRows = False
+                       table.Rows.Add(Nothing, Nothing, "15", "3")
+                       grid.AllowUserToAddRows = True
+                       f.Close()
+
+                       Dim again = Open(Of T)("M1")
+                       For Each entry In Entries
+                           Assert.Equal(entry(1), Field(again, entry(0)).Text)
+                       Next
+                       grid = DirectCast(Field(again, "DeadLoadDataGridView"), DataGridView)
+                       Assert.Equal(2, grid.RowCount)
+                       Assert.Equal("15", grid.Rows(0).Cells(2).Value.ToString())
+                       Assert.Equal("3", grid.Rows(0).Cells(3).Value.ToString())
+                       again.Close()
+                   End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub BCFix4PKeepsItsPagesOverSaveAndReopen()
+        FillSaveReopen(Of BCFix4PForm)("BCFix4P", 4)
+    End Sub
+
+    <Fact>
+    Public Sub BCFix4PHKeepsItsPagesOverSaveAndReopen()
+        FillSaveReopen(Of BCFix4PHForm)("BCFix4PH", 4)
+    End Sub
+
+    <Fact>
+    Public Sub BCFix4PDHKeepsItsPagesOverSaveAndReopen()
+        FillSaveReopen(Of BCFix4PDHForm)("BCFix4PDH", 4)
+    End Sub
+
+    <Fact>
+    Public Sub BCFix5PKeepsItsPagesOverSaveAndReopen()
+        FillSaveReopen(Of BCFix5PForm)("BCFix5P", 5)
+    End Sub
+
+    <Fact>
+    Public Sub BCFix5PHKeepsItsPagesOverSaveAndReopen()
+        FillSaveReopen(Of BCFix5PHForm)("BCFix5PH", 5)
+    End Sub
+
+    <Fact>
+    Public Sub BCFix5PDHKeepsItsPagesOverSaveAndReopen()
+        FillSaveReopen(Of BCFix5PDHForm)("BCFix5PDH", 5)
+    End Sub
+
+End Class
