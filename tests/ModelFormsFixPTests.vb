@@ -1,3 +1,4 @@
+Imports System.Reflection
 Imports Instruct
 
 ''' <summary>
@@ -112,6 +113,88 @@ Public Class ModelFormsFixPTests
     <Fact>
     Public Sub BCFix5PDHKeepsItsPagesOverSaveAndReopen()
         FillSaveReopen(Of BCFix5PDHForm)("BCFix5PDH", 5)
+    End Sub
+
+    ''' <summary>Rows the query finds, read through the program's own OleDb classes (late bound, as
+    ''' System.Data holds the same names).</summary>
+    Private Shared Function Query(sql As String, project As String) As List(Of String())
+        Dim oleDb = Function(name As String, args As Object()) Activator.CreateInstance(GetType(AccessDatabase1DataSet).Assembly.GetType("System.Data.OleDb." & name), args)
+        Dim conn As Object = oleDb("OleDbConnection", {"Provider=Microsoft.Jet.OLEDB.4.0; Data Source=|DataDirectory|\AccessDatabase1.mdb"})
+        Dim rows As New List(Of String())
+        conn.Open()
+        Dim cmd As Object = oleDb("OleDbCommand", {sql, conn})
+        cmd.Parameters.AddWithValue("?", project)
+        Dim reader As Object = cmd.ExecuteReader()
+        While reader.Read()
+            Dim row(sql.Substring(0, sql.IndexOf(" from ")).Split(","c).Length - 1) As String
+            For i As Integer = 0 To row.Length - 1
+                row(i) = reader(i).ToString()
+            Next
+            rows.Add(row)
+        End While
+        reader.Close()
+        conn.Close()
+        Return rows
+    End Function
+
+    <Fact>
+    Public Sub RunStopsAtTheFirstMissingInput()
+        FreshDatabase()
+        OnUiThread(Sub()
+                       NewProject("R1", "BCFix5PH", 5)
+                       Dim f = Open(Of BCFix5PHForm)("R1")
+                       TypeInto(f, "ModelRichTextBox", "Bent 7")
+                       TypeInto(f, "TitleRichTextBox", "Run check")
+                       TypeInto(f, "TextBox1", "10")
+                       Using answers As New ModalAnswers()
+                           f.ToolStripButton131.PerformClick()
+                           Assert.Equal({"Missing 'L2' data ! Please enter data then try again !"}, answers.Messages)
+                       End Using
+                       f.Close()
+                   End Sub)
+    End Sub
+
+    ''' <summary>
+    ''' BCFix5PHForm's model as its run saves it: the joints and members of its bent, a dead load on the
+    ''' span that holds it; saved again after a change without doubling a row; refused past the cap.
+    ''' </summary>
+    <Fact>
+    Public Sub RunSavesTheBentModelAndSavesItAgainAfterAChange()
+        FreshDatabase()
+        OnUiThread(Sub()
+                       NewProject("B1", "BCFix5PH", 5)
+                       Dim f = Open(Of BCFix5PHForm)("B1")
+                       For Each entry In {"TextBox1=10", "TextBox2=4", "TextBox5=2", "TextBox6=5", "TextBox7=5", "TextBox8=5", "TextBox9=5", "S6TextBox=2",
+                                          "TextBox10=1", "TextBox44=1500", "TextBox45=0.01", "TextBox49=0.02"}
+                           TypeInto(f, entry.Split("="c)(0), entry.Split("="c)(1))
+                       Next
+                       Dim table = f.AccessDatabase1DataSet.DeadLoad
+                       f.DeadLoadDataGridView.AllowUserToAddRows = False
+                       table.Rows.Add(Nothing, "B1", "15", "7")
+                       f.DeadLoadDataGridView.AllowUserToAddRows = True
+                       Dim save = Sub(name As String) GetType(BCFix5PHForm).GetMethod(name, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(f, Nothing)
+
+                       save("saveNew")
+                       Dim joints = Query("Select Joint_ID, X, Z from Coordinates Where Project_Name = ? Order by Joint_ID", "B1")
+                       Assert.Equal({"1", "2", "3", "4", "5", "11", "12", "13", "14", "15", "16", "17", "22", "23", "24", "25", "26"}, joints.Select(Function(j) j(0)))
+                       Assert.Equal({"23", "5", "-6"}, joints(13))
+                       Assert.Equal({"BRACE", "8", "22", "23"}, Query("Select Element_Type, MAT_Num, Value1, Value2 from Element Where Project_Name = ? And ELE_Num = '17'", "B1").Single())
+                       Assert.Equal({"8", "-15", "0.4000"}, Query("Select SOL01Ele_IELE, VALUE1, VALUE2 from SOL01_Element Where Project_Name = ? And TYPEOpt = 'Concentrated Load'", "B1").Single())
+
+                       TypeInto(f, "TextBox1", "12")
+                       save("saveOld")
+                       joints = Query("Select Joint_ID, X, Z from Coordinates Where Project_Name = ? Order by Joint_ID", "B1")
+                       Assert.Equal(17, joints.Count)
+                       Assert.Equal({"1", "0", "-12"}, joints(0))
+
+                       table.Rows(0)("Ri") = "100"
+                       Using answers As New ModalAnswers()
+                           save("saveOld")
+                           Assert.Equal({"The value of Location Ri on 'Dead Load' page cannot be greater than 22.  Please change the value and try again!"}, answers.Messages)
+                       End Using
+                       Assert.Equal({"1", "0", "-12"}, Query("Select Joint_ID, X, Z from Coordinates Where Project_Name = ? Order by Joint_ID", "B1")(0))
+                       f.Close()
+                   End Sub)
     End Sub
 
 End Class
