@@ -115,14 +115,12 @@ Public Class ModelFormsFixPTests
         FillSaveReopen(Of BCFix5PDHForm)("BCFix5PDH", 5)
     End Sub
 
-    ''' <summary>Rows the query finds, read through the program's own OleDb classes (late bound, as
-    ''' System.Data holds the same names).</summary>
+    ''' <summary>Rows the query finds for a project, through the program's own OleDb classes.</summary>
     Private Shared Function Query(sql As String, project As String) As List(Of String())
-        Dim oleDb = Function(name As String, args As Object()) Activator.CreateInstance(GetType(AccessDatabase1DataSet).Assembly.GetType("System.Data.OleDb." & name), args)
-        Dim conn As Object = oleDb("OleDbConnection", {"Provider=Microsoft.Jet.OLEDB.4.0; Data Source=|DataDirectory|\AccessDatabase1.mdb"})
+        Dim conn As Object = NewOleDb("OleDbConnection", ConnectionString)
         Dim rows As New List(Of String())
         conn.Open()
-        Dim cmd As Object = oleDb("OleDbCommand", {sql, conn})
+        Dim cmd As Object = NewOleDb("OleDbCommand", sql, conn)
         cmd.Parameters.AddWithValue("?", project)
         Dim reader As Object = cmd.ExecuteReader()
         While reader.Read()
