@@ -1,4 +1,3 @@
-Imports System.Data.OleDb
 Imports System.IO
 Imports Instruct
 
@@ -25,15 +24,9 @@ Public Class DialogTests
     End Function
 
     Private Shared Function Column(project As String, name As String) As String
-        Using conn As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0; Data Source=|DataDirectory|\AccessDatabase1.mdb")
-            Dim cmd As New OleDbCommand("Select * from Inelastic Where Project_Name = ? AND Col_Num = '1'", conn)
-            cmd.Parameters.AddWithValue("@Project_Name", project)
-            conn.Open()
-            Using reader = cmd.ExecuteReader()
-                reader.Read()
-                Return reader(name).ToString()
-            End Using
-        End Using
+        Dim data As New AccessDatabase1DataSet
+        Call New AccessDatabase1DataSetTableAdapters.InelasticTableAdapter().FillByColNum(data.Inelastic, project, "1")
+        Return data.Inelastic.Rows(0)(name).ToString()
     End Function
 
     Private Shared Function Coefficients(form As Form) As String()
