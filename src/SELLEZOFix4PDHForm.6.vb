@@ -21,6 +21,299 @@ Partial Public Class SELLEZOFix4PDHForm
     Friend WithEvents F3TextBox As System.Windows.Forms.TextBox
 
     ''' <summary>
+    ''' Writes a new project's model: the 19 joints of the braced bent (joints 1 to 18 and the
+    ''' displacement-controlled joint 21), its restraints and the constraint that ties the cap
+    ''' joints 5 to 10 to joint 21, 9 materials, 26 members, the dead loads and the pushover
+    ''' settings. Dead-load positions are checked first, so a rejected save writes nothing.
+    ''' </summary>
+    Private Sub saveNew()
+        ' Every row written below is keyed by this title.
+        pn = Me.Text
+
+        Dim dims As Double = Val(TextBox1.Text)
+        Dim bend As Double = Val(TextBox2.Text)
+        Dim dconc As Double = Val(TextBox5.Text)
+        Dim Lb1 As Double = Val(TextBox6.Text)
+        Dim Lb2 As Double = Val(TextBox7.Text)
+        Dim Lb3 As Double = Val(TextBox8.Text)
+        Dim Lb4 As Double = Val(TextBox9.Text)
+        Dim Xs As Double = Val(XsTextBox.Text)
+        Dim Es As Double = Val(EsTextBox.Text)
+        Dim i, nj0, nlp2 As Integer
+
+        ' The last grid row is left out of both the position check and the load rows below.
+        Dim nelm As Integer = DeadLoadDataGridView.RowCount - 1
+        Dim deadld As Double
+        For i = 0 To nelm - 1
+            deadld = DeadLoadDataGridView.Rows(i).Cells(3).Value
+            If deadld > Lb1 + Lb2 + Lb3 + Lb4 Then
+                MsgBox("                            The value of Location Ri on 'Dead Load' page cannot be greater than " & Lb1 + Lb2 + Lb3 + Lb4 & ".  Please change the value and try again!                               ", MsgBoxStyle.Information)
+                saveNewFail = 1
+                Exit Sub
+            End If
+        Next
+
+        'Insert record into Project_Info Database Table
+        ' 19 joints, 3 restraint rows, 1 constraint, 9 materials and 26 members, as written below.
+        ' The element load count is one concentrated load per dead-load row plus five uniform loads.
+        Dim projectInfoAdapter As New Instruct.AccessDatabase1DataSetTableAdapters.Project_InfoTableAdapter
+        projectInfoAdapter.Insert(pn, ModelRichTextBox.Text, TitleRichTextBox.Text, "19", "1", "3", "0", "1", 1, "9", "26", "2", "1", "1", ".TRUE.", "Yes", "1", "APPLY DEAD LOADS AT MASS CENTER", "1", (nelm + 5).ToString, "1", "INCREMEMTAL DISPLACEMENT CONTROL AT MASS CENTER", "0", "50000", ComboBox6.Text, ".TRUE.", "Yes", "0")
+
+        'Create record into Coordiante Database Table
+        ' Joints 1-4 sit at the base, joint 5 is the overhang end, joints 6-10 lie on the cap,
+        ' joints 11-14 at the brace level and joints 15-18 between the braces. The 19th pass writes
+        ' joint 21 at (Xs, 0, Es), the joint saveOld and the SOL04 rows name.
+        Dim LOC1, LOC3 As Double
+        Dim coordinatesAdapter As New Instruct.AccessDatabase1DataSetTableAdapters.CoordinatesTableAdapter
+        For i = 1 To 19
+            nj0 = i
+            Select Case i
+                Case 1 To 4
+                    LOC3 = -dims
+                Case 5 To 10
+                    LOC3 = 0
+                Case 11 To 14
+                    LOC3 = -(dims - bend)
+                Case 15
+                    LOC3 = -(dims - bend) * (Lb2 + Lb3) / (Lb1 + Lb2 + Lb3)
+                Case 16
+                    LOC3 = -(dims - bend) * Lb1 / (Lb1 + Lb2 + Lb3)
+                Case 17
+                    LOC3 = -(dims - bend) * (Lb1 + Lb2) / (Lb1 + Lb2 + Lb3)
+                Case 18
+                    LOC3 = -(dims - bend) * Lb3 / (Lb1 + Lb2 + Lb3)
+                Case 19
+                    nj0 = 21
+                    LOC3 = Es
+            End Select
+            Select Case i
+                Case 1, 6, 11
+                    LOC1 = 0
+                Case 2, 7, 12, 15, 16
+                    LOC1 = Lb1
+                Case 3, 8, 13, 17, 18
+                    LOC1 = Lb1 + Lb2
+                Case 4, 9, 14
+                    LOC1 = Lb1 + Lb2 + Lb3
+                Case 5
+                    LOC1 = -dconc
+                Case 10
+                    LOC1 = Lb1 + Lb2 + Lb3 + Lb4
+                Case 19
+                    LOC1 = Xs
+            End Select
+            coordinatesAdapter.Insert(pn, nj0, LOC1.ToString, "0", LOC3.ToString, "1", "0", Nothing, Nothing, Nothing, Nothing)
+        Next
+
+        'Create reocrd into Cosines Database Table
+        Dim cosinesAdapter As New Instruct.AccessDatabase1DataSetTableAdapters.CosinesTableAdapter
+        cosinesAdapter.Insert(pn, "1", "0", "0", "0", "1", "0")
+
+        'Create record into Restraints Database Table
+        ' The bases 1-4 are fixed, joint 21 carries the overhang end's restraint and the brace
+        ' level 11-14 is held in the plane. The cap joints 5-10 follow joint 21 through the
+        ' constraint instead of a restraint row.
+        Dim restraintsAdapter As New Instruct.AccessDatabase1DataSetTableAdapters.RestraintsTableAdapter
+        restraintsAdapter.Insert(pn, 1, "1", "1", "1", "1", "1", "1", "3", "1")
+        restraintsAdapter.Insert(pn, 21, "1", "1", "0", "1", "0", "1", "0", "0")
+        restraintsAdapter.Insert(pn, 11, "0", "1", "0", "1", "0", "1", "3", "1")
+
+        Dim constraintsAdapter As New Instruct.AccessDatabase1DataSetTableAdapters.ConstraintsTableAdapter
+        constraintsAdapter.Insert(pn, "0", "21", "5", "5", "1")
+
+        'Create record into Material Database Table
+        Dim dat10 As Double = Val(TextBox40.Text)
+        Dim dat11 As Double = Val(TextBox40.Text)
+        Dim materialAdapter As New Instruct.AccessDatabase1DataSetTableAdapters.MaterialTableAdapter
+        materialAdapter.Insert(pn, "3D-BEAM", "1", TextBox37.Text, TextBox38.Text, TextBox41.Text, "0", "0", (dat10 + dat11).ToString, dat10.ToString, dat11.ToString, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing)
+
+        'Insert record into MaterialProperty Database Table
+        Dim n1, mat1 As String
+        n1 = Nothing
+        mat1 = Nothing
+        If ComboBox4.Text = "No Interaction" Then
+            n1 = "1"
+            mat1 = "Bilinear Material Property"
+        End If
+        If ComboBox4.Text = "Plastic Moment-Axial Load Interaction" Then
+            n1 = "4"
+            mat1 = "Reduced Plastic Moment (based on interaction P-My curve)"
+        End If
+        For i = 2 To 3
+            materialAdapter.Insert(pn, "IA_BILN", i.ToString, n1, TextBox43.Text, TextBox44.Text, TextBox45.Text, TextBox46.Text, "-1", "-1", TextBox47.Text, TextBox50.Text, TextBox51.Text, TextBox66.Text, TextBox67.Text, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, mat1, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing)
+        Next
+
+        ' The elastic rows 4-7 differ only in their stiffness.
+        Dim dat9 As Single
+        For i = 4 To 7
+            If i = 4 Or i = 5 Then
+                dat9 = TextBox44.Text * TextBox45.Text
+            End If
+            If i = 6 Then
+                dat9 = 2 * TextBox44.Text * TextBox45.Text
+            End If
+            If i = 7 Then
+                dat9 = TextBox44.Text * TextBox49.Text
+            End If
+            materialAdapter.Insert(pn, "IA_BILN", i.ToString, "0", "0", "1", dat9.ToString, "0", "0", "0", "-1", Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, "Elastic Material Property", Nothing, Nothing, Nothing, Nothing, Nothing, Nothing)
+        Next
+
+        ' BRACE 8 is the diagonal bracing (F1-F5, ComboBox7) and BRACE 9 the horizontal one
+        ' (F8-F12, ComboBox8). Indexes 0 and 1 both give "1"; with no selection f01 keeps its
+        ' earlier value.
+        Dim f01 As String = Nothing
+        If ComboBox7.SelectedIndex = 0 Or ComboBox7.SelectedIndex = 1 Then f01 = "1"
+        If ComboBox7.SelectedIndex = 2 Then f01 = "2"
+        materialAdapter.Insert(pn, "BRACE", "8", F1TextBox.Text, F2TextBox.Text, F3TextBox.Text, F4TextBox.Text, f01, F5TextBox.Text, "-1", Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing)
+        If ComboBox8.SelectedIndex = 0 Or ComboBox8.SelectedIndex = 1 Then f01 = "1"
+        If ComboBox8.SelectedIndex = 2 Then f01 = "2"
+        materialAdapter.Insert(pn, "BRACE", "9", F8TextBox.Text, F9TextBox.Text, F10TextBox.Text, F11TextBox.Text, f01, F12TextBox.Text, "-1", Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing)
+
+        'Add records into Database table "Element"
+        ' Members 1-4 run from joints 11, 16, 18 and 14 up to the cap joints 6-9; only they take
+        ' half of TextBox10, the value saveOld updates.
+        Dim blp1 As Double = Val(TextBox10.Text) / 2
+        Dim elementAdapter As New Instruct.AccessDatabase1DataSetTableAdapters.ElementTableAdapter
+        nlp2 = 6
+        For i = 1 To 4
+            If i = 1 Then nj0 = 11
+            If i = 2 Then nj0 = 16
+            If i = 3 Then nj0 = 18
+            If i = 4 Then nj0 = 14
+            elementAdapter.Insert(pn, i.ToString, "IE3DBEAM", "Member " & i, "2", "3", "4", "5", "6", "7", nj0.ToString, nlp2.ToString, "0", "1", "0", "0", blp1.ToString, "0", "0", Nothing)
+            nlp2 = nlp2 + 1
+        Next
+
+        ' The cap chains joints 5-6 to 9-10; member 5 is the overhang.
+        nj0 = 5
+        nlp2 = 6
+        For i = 5 To 9
+            elementAdapter.Insert(pn, i.ToString, "3D-BEAM", "Member " & i, "1", nj0.ToString, nlp2.ToString, "0", "1", "0", "0", "0", "0", "000000", "0", Nothing, Nothing, Nothing, Nothing, Nothing)
+            nj0 = nj0 + 1
+            nlp2 = nlp2 + 1
+        Next
+
+        ' Members 10-17 run from the bases 1-4 and the joints 12, 15, 13 and 17 up to joints 11-18.
+        nlp2 = 11
+        For i = 10 To 17
+            If i = 10 Then nj0 = 1
+            If i = 11 Then nj0 = 2
+            If i = 12 Then nj0 = 3
+            If i = 13 Then nj0 = 4
+            If i = 14 Then nj0 = 12
+            If i = 15 Then nj0 = 15
+            If i = 16 Then nj0 = 13
+            If i = 17 Then nj0 = 17
+            elementAdapter.Insert(pn, i.ToString, "IE3DBEAM", "Member " & i, "2", "3", "4", "5", "6", "7", nj0.ToString, nlp2.ToString, "0", "1", "0", "0", "0", "0", "0", Nothing)
+            nlp2 = nlp2 + 1
+        Next
+
+        ' Braces 18-23 (material 8) zigzag 6-16-17-14 and 11-15-18-9; braces 24-26 (material 9)
+        ' tie the brace level 11-12-13-14.
+        Dim sect6 As String = Nothing
+        For i = 18 To 26
+            If i = 18 Then sect6 = "8" : nj0 = 6 : nlp2 = 16
+            If i = 19 Then sect6 = "8" : nj0 = 16 : nlp2 = 17
+            If i = 20 Then sect6 = "8" : nj0 = 17 : nlp2 = 14
+            If i = 21 Then sect6 = "8" : nj0 = 11 : nlp2 = 15
+            If i = 22 Then sect6 = "8" : nj0 = 15 : nlp2 = 18
+            If i = 23 Then sect6 = "8" : nj0 = 18 : nlp2 = 9
+            If i = 24 Then sect6 = "9" : nj0 = 11 : nlp2 = 12
+            If i = 25 Then sect6 = "9" : nj0 = 12 : nlp2 = 13
+            If i = 26 Then sect6 = "9" : nj0 = 13 : nlp2 = 14
+            elementAdapter.Insert(pn, i.ToString, "BRACE", "Member " & i, sect6, nj0.ToString, nlp2.ToString, "1", "1", "0", "1", "0", "0", "0", "0", Nothing, Nothing, Nothing, Nothing, Nothing)
+        Next
+
+        'Add rec into sol01_joint
+        ' Cap joints 5-10 each get one FZ load, stored negated.
+        Dim jointAdapter As New Instruct.AccessDatabase1DataSetTableAdapters.SOL01_JointTableAdapter
+        Dim LOC As String = Nothing
+        For i = 5 To 10
+            Select Case i
+                Case 5
+                    LOC = (-Val(TextBox78.Text)).ToString
+                Case 6
+                    LOC = (-Val(TextBox69.Text)).ToString
+                Case 7
+                    LOC = (-Val(TextBox70.Text)).ToString
+                Case 8
+                    LOC = (-Val(TextBox71.Text)).ToString
+                Case 9
+                    LOC = (-Val(TextBox72.Text)).ToString
+                Case 10
+                    LOC = (-Val(TextBox79.Text)).ToString
+            End Select
+            jointAdapter.Insert(pn, "1", i.ToString, "0", "0", "'FZ'", LOC, "Force in JCS Z direction")
+        Next
+
+        'Insert records into '01_Element
+        ' Each dead load goes on the cap member that holds it, at the fraction of its length.
+        Dim n15 As Integer
+        Dim load1 As Double
+        Dim LOC4 As String = Nothing
+        Dim d016 As String = "Force in laocal element's Z direction"
+        Dim elementLoadAdapter As New Instruct.AccessDatabase1DataSetTableAdapters.SOL01_ElementTableAdapter
+        For i = 0 To nelm - 1
+            load1 = DeadLoadDataGridView.Rows(i).Cells(3).Value
+            If load1 < 0 Then
+                n15 = 5
+                LOC = (-DeadLoadDataGridView.Rows(i).Cells(2).Value).ToString
+                LOC4 = String.Format("{0:0.0000}", ((dconc + load1) / dconc))
+            End If
+            If load1 > 0 And load1 < Lb1 Then
+                n15 = 6
+                LOC = (-DeadLoadDataGridView.Rows(i).Cells(2).Value).ToString
+                LOC4 = String.Format("{0:0.0000}", load1 / Lb1)
+            End If
+            If load1 > Lb1 And load1 < Lb1 + Lb2 Then
+                n15 = 7
+                LOC = (-DeadLoadDataGridView.Rows(i).Cells(2).Value).ToString
+                LOC4 = String.Format("{0:0.0000}", (load1 - Lb1) / Lb2)
+            End If
+            If load1 > Lb1 + Lb2 And load1 < Lb1 + Lb2 + Lb3 Then
+                n15 = 8
+                LOC = (-DeadLoadDataGridView.Rows(i).Cells(2).Value).ToString
+                LOC4 = String.Format("{0:0.0000}", (load1 - Lb1 - Lb2) / Lb3)
+            End If
+            If load1 > Lb1 + Lb2 + Lb3 And load1 < Lb1 + Lb2 + Lb3 + Lb4 Then
+                n15 = 9
+                LOC = (-DeadLoadDataGridView.Rows(i).Cells(2).Value).ToString
+                LOC4 = String.Format("{0:0.0000}", (load1 - Lb1 - Lb2 - Lb3) / Lb4)
+            End If
+            elementLoadAdapter.Insert(pn, 1, n15, 0, 0, "'CONC'", "Concentrated Load", "'FZ'", d016, LOC, LOC4, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing)
+        Next
+
+        ' One uniform load on each cap member 5-9: the "+ 5" in Project_Info.
+        For i = 5 To 9
+            If i = 5 Then LOC = (-Val(TextBox73.Text)).ToString
+            If i = 6 Then LOC = (-Val(TextBox74.Text)).ToString
+            If i = 7 Then LOC = (-Val(TextBox75.Text)).ToString
+            If i = 8 Then LOC = (-Val(TextBox76.Text)).ToString
+            If i = 9 Then LOC = (-Val(TextBox77.Text)).ToString
+            elementLoadAdapter.Insert(pn, 1, i, 0, 0, "'UNIF'", "Uniform Load", "'FZ'", d016, LOC, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing)
+        Next
+
+        'Insert elements into sol04_Output_opt
+        ' Row 1 asks for joint 21 in X, rows 2-27 for members 1-26, numbered 11 to 37.
+        Dim outputAdapter As New Instruct.AccessDatabase1DataSetTableAdapters.SOL04_OutputOptTableAdapter
+        For i = 1 To 27
+            If i = 1 Then
+                outputAdapter.Insert(pn, "'JOINT FX'", "JCS X Translation of a specific Joint", "21", (10 + i).ToString, "0", "0", "0", Nothing, "No")
+            Else
+                outputAdapter.Insert(pn, "'ELE     '", "Element Data", (i - 1).ToString, (10 + i).ToString, "0", "0", "0", Nothing, "No")
+            End If
+        Next
+
+        'Insert records into sol04 joint and sol04 factor
+        ' The pushover drives joint 21 in JCS X up to the displacement in TextBox11.
+        Dim sol04JointAdapter As New Instruct.AccessDatabase1DataSetTableAdapters.SOL04_JointTableAdapter
+        sol04JointAdapter.Insert(pn, "1", "21", "0", "0", "'FX'", "Force in JCS X direction", TextBox11.Text)
+        Dim factorAdapter As New Instruct.AccessDatabase1DataSetTableAdapters.SOL04_FactorTableAdapter
+        factorAdapter.Insert(pn, "DISP. FROM 0 TO " & TextBox11.Text, "1", "0", "0", ComboBox5.Text)
+
+    End Sub
+
+    ''' <summary>
     ''' Validates the dead-load locations, then updates project info, coordinates, materials,
     ''' elements and loads, and finally the displacement settings. Each step is written in its own
     ''' statement.

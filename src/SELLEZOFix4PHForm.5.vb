@@ -20,6 +20,248 @@ Partial Public Class SELLEZOFix4PHForm
     Friend WithEvents F3TextBox As System.Windows.Forms.TextBox
 
     ''' <summary>
+    ''' Writes a new project's model: the 15 joints of the bent braced at one level (joints 1 to 14
+    ''' and the displacement-controlled joint 21), its restraints and the constraint that ties the
+    ''' cap joints 5 to 10 to joint 21, 8 materials, 16 members, the dead loads and the pushover
+    ''' settings. Dead-load positions are checked first, so a rejected save writes nothing.
+    ''' </summary>
+    Private Sub saveNew()
+
+        pn = Me.Text
+
+        Dim RoofDL As Double = Val(TextBox1.Text)
+        Dim RoofSDL As Double = Val(TextBox2.Text)
+        Dim W1 As Double = Val(TextBox5.Text)
+        Dim W2 As Double = Val(TextBox6.Text)
+        Dim W3 As Double = Val(TextBox7.Text)
+        Dim W4 As Double = Val(TextBox8.Text)
+        Dim W5 As Double = Val(TextBox9.Text)
+        Dim Xs As Double = Val(XsTextBox.Text)
+        Dim Es As Double = Val(EsTextBox.Text)
+        Dim intf, JointID, JointJ As Int32
+
+        ' Only rows 0 to n-1 are read, as in saveOld.
+        Dim n As Int32 = DeadLoadDataGridView.RowCount - 1
+        Dim LoadLocation As Double
+        For intf = 0 To (n - 1)
+            LoadLocation = DeadLoadDataGridView.Rows(intf).Cells(3).Value
+            If LoadLocation > W2 + W3 + W4 + W5 Then
+                MsgBox("                            " & "The value of Location Ri" & " on 'Dead Load' page " & "cannot be greater than" & " " & W2 + W3 + W4 + W5 & ".  Please change the value and try again!" & "                               ", MsgBoxStyle.Information)
+                saveNewFail = 1
+                Exit Sub
+            End If
+        Next
+
+        ' 15 joints, 3 restraint rows, 1 constraint, 8 materials and 16 members, as written below.
+        ' The element load count is one concentrated load per dead-load row plus five uniform loads.
+        Dim ProjectInfoManager As New AccessDatabase1DataSetTableAdapters.Project_InfoTableAdapter
+        ProjectInfoManager.Insert(pn, ModelRichTextBox.Text, TitleRichTextBox.Text, "15", "1", "3", "0", "1", 1, "8", "16", "2", "1", "1", ".TRUE.", "Yes", "1", "APPLY DEAD LOADS AT MASS CENTER", "1", (n + 5).ToString, "1", "INCREMEMTAL DISPLACEMENT CONTROL AT MASS CENTER", "0", "50000", ComboBox6.Text, ".TRUE.", "Yes", "0")
+
+        ' Joints 1-4 sit at z = -RoofDL, joint 5 is the overhang end, joints 6-10 lie on the cap and
+        ' joints 11-14 at the brace level z = -(RoofDL - RoofSDL). The 15th pass writes joint 21 at
+        ' (Xs, 0, Es), the displacement-controlled joint.
+        Dim X1, sz As Double
+        Dim CoordinateManager As New AccessDatabase1DataSetTableAdapters.CoordinatesTableAdapter
+        For intf = 1 To 15
+            JointID = intf
+            Select Case intf
+                Case 1, 6, 11
+                    X1 = 0
+                Case 2, 7, 12
+                    X1 = W2
+                Case 3, 8, 13
+                    X1 = W2 + W3
+                Case 4, 9, 14
+                    X1 = W2 + W3 + W4
+                Case 5
+                    X1 = -W1
+                Case 10
+                    X1 = W2 + W3 + W4 + W5
+                Case 15
+                    JointID = 21
+                    X1 = Xs
+            End Select
+            Select Case intf
+                Case 1 To 4
+                    sz = -RoofDL
+                Case 5 To 10
+                    sz = 0
+                Case 11 To 14
+                    sz = -(RoofDL - RoofSDL)
+                Case 15
+                    sz = Es
+            End Select
+            CoordinateManager.Insert(pn, JointID, X1.ToString, "0", sz.ToString, "1", "0", Nothing, Nothing, Nothing, Nothing)
+        Next
+
+        Dim CosineManager As New AccessDatabase1DataSetTableAdapters.CosinesTableAdapter
+        CosineManager.Insert(pn, "1", "0", "0", "0", "1", "0")
+
+        ' The bases 1-4 are fixed, joint 21 carries the overhang end's restraint and the brace
+        ' level 11-14 is held in the plane. The cap joints 5-10 follow joint 21 through the
+        ' constraint.
+        Dim RestraintManager As New AccessDatabase1DataSetTableAdapters.RestraintsTableAdapter
+        RestraintManager.Insert(pn, 1, "1", "1", "1", "1", "1", "1", "3", "1")
+        RestraintManager.Insert(pn, 21, "1", "1", "0", "1", "0", "1", "0", "0")
+        RestraintManager.Insert(pn, 11, "0", "1", "0", "1", "0", "1", "3", "1")
+
+        Dim ConstraintManager As New AccessDatabase1DataSetTableAdapters.ConstraintsTableAdapter
+        ConstraintManager.Insert(pn, "0", "21", "5", "5", "1")
+
+        'For Frame member bottom beam (to simulate composite slab)
+        Dim WriteItemID1 As Double = Val(TextBox40.Text)
+        Dim WriteItemID2 As Double = Val(TextBox40.Text)
+        Dim MaterialManager As New AccessDatabase1DataSetTableAdapters.MaterialTableAdapter
+        MaterialManager.Insert(pn, "3D-BEAM", "1", TextBox37.Text, TextBox38.Text, TextBox41.Text, "0", "0", (WriteItemID1 + WriteItemID2).ToString, WriteItemID1.ToString, WriteItemID2.ToString, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing)
+
+        'column, material IA_BILN
+        Dim Value_1, Value_37 As String
+        Value_1 = Nothing
+        Value_37 = Nothing
+        If ComboBox4.Text = "No Interaction" Then
+            Value_1 = "1"
+            Value_37 = "Bilinear Material Property"
+        End If
+        If ComboBox4.Text = "Plastic Moment-Axial Load Interaction" Then
+            Value_1 = "4"
+            Value_37 = "Reduced Plastic Moment (based on interaction P-My curve)"
+        End If
+        Dim MaterialProperty As Int32
+        For MaterialProperty = 2 To 3
+            MaterialManager.Insert(pn, "IA_BILN", MaterialProperty.ToString, Value_1, TextBox43.Text, TextBox44.Text, TextBox45.Text, TextBox46.Text, "-1", "-1", TextBox47.Text, TextBox50.Text, TextBox51.Text, TextBox66.Text, TextBox67.Text, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Value_37, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing)
+        Next
+
+        'for material , IA_BILN
+        Dim EMod As Single
+        For MaterialProperty = 4 To 7
+            If MaterialProperty = 4 Or MaterialProperty = 5 Then
+                EMod = CDbl(TextBox44.Text) * CDbl(TextBox45.Text)
+            End If
+            If MaterialProperty = 6 Then
+                EMod = 2.0 * CDbl(TextBox44.Text) * CDbl(TextBox45.Text)
+            End If
+            If MaterialProperty = 7 Then
+                EMod = CDbl(TextBox44.Text) * CDbl(TextBox49.Text)
+            End If
+            MaterialManager.Insert(pn, "IA_BILN", MaterialProperty.ToString, "0", "0", "1", EMod.ToString, "0", "0", "0", "-1", Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, "Elastic Material Property", Nothing, Nothing, Nothing, Nothing, Nothing, Nothing)
+        Next
+
+        'For Bracing member
+        ' Indexes 0 and 1 both give "1"; with no selection Value_45 stays Nothing.
+        Dim Value_45 As String = Nothing
+        If ComboBox7.SelectedIndex = 0 Or ComboBox7.SelectedIndex = 1 Then Value_45 = "1"
+        If ComboBox7.SelectedIndex = 2 Then Value_45 = "2"
+        MaterialManager.Insert(pn, "BRACE", "8", F1TextBox.Text, F2TextBox.Text, F3TextBox.Text, F4TextBox.Text, Value_45, F5TextBox.Text, "-1", Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing)
+
+        'Element property table
+        ' Members 1-4 run from the brace level 11-14 up to the cap joints 6-9 and take half of
+        ' TextBox10, the value saveOld updates. Members 5-9 are the cap, 10-13 run from the bases
+        ' 1-4 up to the brace level and 14-16 are the braces 11-12, 12-13 and 13-14.
+        Dim JA3 As Double = Val(TextBox10.Text) / 2.0
+        Dim ElementManager As New AccessDatabase1DataSetTableAdapters.ElementTableAdapter
+        Dim ElementProperty As Int32
+        For ElementProperty = 1 To 4
+            JointID = ElementProperty + 10
+            JointJ = ElementProperty + 5
+            ElementManager.Insert(pn, ElementProperty.ToString, "IE3DBEAM", "Member " & ElementProperty, "2", "3", "4", "5", "6", "7", JointID.ToString, JointJ.ToString, "0", "1", "0", "0", JA3.ToString, "0", "0", Nothing)
+        Next
+        For ElementProperty = 5 To 9
+            JointID = ElementProperty
+            JointJ = ElementProperty + 1
+            ElementManager.Insert(pn, ElementProperty.ToString, "3D-BEAM", "Member " & ElementProperty, "1", JointID.ToString, JointJ.ToString, "0", "1", "0", "0", "0", "0", "000000", "0", Nothing, Nothing, Nothing, Nothing, Nothing)
+        Next
+        For ElementProperty = 10 To 13
+            JointID = ElementProperty - 9
+            JointJ = ElementProperty + 1
+            ElementManager.Insert(pn, ElementProperty.ToString, "IE3DBEAM", "Member " & ElementProperty, "2", "3", "4", "5", "6", "7", JointID.ToString, JointJ.ToString, "0", "1", "0", "0", "0", "0", "0", Nothing)
+        Next
+        For ElementProperty = 14 To 16
+            JointID = ElementProperty - 3
+            JointJ = ElementProperty - 2
+            ElementManager.Insert(pn, ElementProperty.ToString, "BRACE", "Member " & ElementProperty, "8", JointID.ToString, JointJ.ToString, "1", "1", "0", "1", "0", "0", "0", "0", Nothing, Nothing, Nothing, Nothing, Nothing)
+        Next
+
+        'load case dead load applied at the cap joints 5-10, stored negated
+        Dim jointValue As String = Nothing
+        Dim SOL01JointManager As New AccessDatabase1DataSetTableAdapters.SOL01_JointTableAdapter
+        For intf = 5 To 10
+            If intf = 5 Then jointValue = (-Val(TextBox78.Text)).ToString
+            If intf = 6 Then jointValue = (-Val(TextBox69.Text)).ToString
+            If intf = 7 Then jointValue = (-Val(TextBox70.Text)).ToString
+            If intf = 8 Then jointValue = (-Val(TextBox71.Text)).ToString
+            If intf = 9 Then jointValue = (-Val(TextBox72.Text)).ToString
+            If intf = 10 Then jointValue = (-Val(TextBox79.Text)).ToString
+            SOL01JointManager.Insert(pn, "1", intf.ToString, "0", "0", "'FZ'", jointValue, "Force in JCS Z direction")
+        Next
+
+        'SOL01_Element table
+        ' Each dead load goes on the cap member that holds it, at the fraction of its length.
+        Dim GeneralLoadCase, GeneralLoadScale As String
+        GeneralLoadCase = Nothing
+        GeneralLoadScale = Nothing
+        Dim DataEntryMethod As String = "Force in laocal element's Z direction"
+        Dim ItemManager As New AccessDatabase1DataSetTableAdapters.SOL01_ElementTableAdapter
+        Dim LoadType As Int32 = 0
+        Dim LoadNumber As Int32
+        For LoadNumber = 0 To (n - 1)
+            LoadLocation = DeadLoadDataGridView.Rows(LoadNumber).Cells(3).Value
+            If LoadLocation < 0 Then
+                LoadType = 5
+                GeneralLoadCase = (-DeadLoadDataGridView.Rows(LoadNumber).Cells(2).Value).ToString
+                GeneralLoadScale = String.Format("{0:0.0000}", (W1 + LoadLocation) / W1)
+            End If
+            If LoadLocation > 0 And LoadLocation < W2 Then
+                LoadType = 6
+                GeneralLoadCase = (-DeadLoadDataGridView.Rows(LoadNumber).Cells(2).Value).ToString
+                GeneralLoadScale = String.Format("{0:0.0000}", LoadLocation / W2)
+            End If
+            If LoadLocation > W2 And LoadLocation < W2 + W3 Then
+                LoadType = 7
+                GeneralLoadCase = (-DeadLoadDataGridView.Rows(LoadNumber).Cells(2).Value).ToString
+                GeneralLoadScale = String.Format("{0:0.0000}", (LoadLocation - W2) / W3)
+            End If
+            If LoadLocation > W2 + W3 And LoadLocation < W2 + W3 + W4 Then
+                LoadType = 8
+                GeneralLoadCase = (-DeadLoadDataGridView.Rows(LoadNumber).Cells(2).Value).ToString
+                GeneralLoadScale = String.Format("{0:0.0000}", (LoadLocation - W2 - W3) / W4)
+            End If
+            If LoadLocation > W2 + W3 + W4 And LoadLocation < W2 + W3 + W4 + W5 Then
+                LoadType = 9
+                GeneralLoadCase = (-DeadLoadDataGridView.Rows(LoadNumber).Cells(2).Value).ToString
+                GeneralLoadScale = String.Format("{0:0.0000}", (LoadLocation - W2 - W3 - W4) / W5)
+            End If
+            ItemManager.Insert(pn, 1, LoadType, 0, 0, "'CONC'", "Concentrated Load", "'FZ'", DataEntryMethod, GeneralLoadCase, GeneralLoadScale, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing)
+        Next
+
+        ' One uniform load on each cap member 5-9: the "+ 5" in Project_Info.
+        For LoadNumber = 5 To 9
+            If LoadNumber = 5 Then GeneralLoadCase = (-Val(TextBox73.Text)).ToString
+            If LoadNumber = 6 Then GeneralLoadCase = (-Val(TextBox74.Text)).ToString
+            If LoadNumber = 7 Then GeneralLoadCase = (-Val(TextBox75.Text)).ToString
+            If LoadNumber = 8 Then GeneralLoadCase = (-Val(TextBox76.Text)).ToString
+            If LoadNumber = 9 Then GeneralLoadCase = (-Val(TextBox77.Text)).ToString
+            ItemManager.Insert(pn, 1, LoadNumber, 0, 0, "'UNIF'", "Uniform Load", "'FZ'", DataEntryMethod, GeneralLoadCase, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing)
+        Next
+
+        ' Row 1 asks for joint 21 in X, rows 2-17 for members 1-16, numbered 11 to 27.
+        Dim OutputManager As New AccessDatabase1DataSetTableAdapters.SOL04_OutputOptTableAdapter
+        For intf = 1 To 17
+            If intf = 1 Then
+                OutputManager.Insert(pn, "'JOINT FX'", "JCS X Translation of a specific Joint", "21", (10 + intf).ToString, "0", "0", "0", Nothing, "No")
+            Else
+                OutputManager.Insert(pn, "'ELE     '", "Element Data", (intf - 1).ToString, (10 + intf).ToString, "0", "0", "0", Nothing, "No")
+            End If
+        Next
+
+        'save SOL04_Joint table: the pushover drives joint 21 in JCS X up to TextBox11
+        Dim Sol04JointManager As New AccessDatabase1DataSetTableAdapters.SOL04_JointTableAdapter
+        Sol04JointManager.Insert(pn, "1", "21", "0", "0", "'FX'", "Force in JCS X direction", TextBox11.Text)
+        Dim Sol04FactorManager As New AccessDatabase1DataSetTableAdapters.SOL04_FactorTableAdapter
+        Sol04FactorManager.Insert(pn, "DISP. FROM 0 TO " & TextBox11.Text, "1", "0", "0", ComboBox5.Text)
+
+    End Sub
+
+    ''' <summary>
     ''' Saves the form inputs into the project's existing rows, mostly by UPDATE. Rows for each
     ''' joint, material and element number must already exist; an update that matches no row changes
     ''' nothing. Only SOL01_Element is rebuilt, by delete and insert. Validation runs before any

@@ -22,6 +22,315 @@ Partial Public Class SELLEZOFix5PDHForm
     ' Save data into Access Database
 
     ''' <summary>
+    ''' Writes a new project's model: the 23 joints of the five-pile braced bent (joints 1-5,
+    ''' 11-17, 22-31 and the displacement-controlled joint 21), its restraints and the constraint
+    ''' that ties the cap joints 11 to 17 to joint 21, 9 materials, 33 members, the dead loads and
+    ''' the pushover settings. Dead-load positions are checked first, so a rejected save writes
+    ''' nothing.
+    ''' </summary>
+    Private Sub saveNew()
+        ' Every row written below is keyed by pn, the form's caption.
+        pn = Me.Text
+        Dim S1Val As Double = Val(TextBox1.Text)
+        Dim S2Val As Double = Val(TextBox2.Text)
+        Dim s5Val As Double = Val(TextBox6.Text)
+        Dim s6Val As Double = Val(TextBox7.Text)
+        Dim s7Val As Double = Val(TextBox8.Text)
+        Dim s8Val As Double = Val(TextBox9.Text)
+        Dim s9Val As Double = Val(S6TextBox.Text)
+        Dim s10val As Double = Val(TextBox5.Text)
+        Dim x10val As Double = Val(XsTextBox.Text)
+        Dim E5Val As Double = Val(EsTextBox.Text)
+        Dim jointNum, jointValue, ja As Integer
+
+        ' RowCount - 1 leaves out the last grid row, as in saveOld.
+        Dim r As Integer = DeadLoadDataGridView.RowCount - 1
+        Dim dLoc As Double
+        For jointValue = 0 To r - 1
+            dLoc = CType(DeadLoadDataGridView.Rows(jointValue).Cells(3).Value, Double)
+            If dLoc > s5Val + s6Val + s7Val + s8Val + s9Val Then
+                MsgBox("                            The value of Location Ri on 'Dead Load' page cannot be greater than " & s5Val + s6Val + s7Val + s8Val + s9Val & ".  Please change the value and try again!                               ", MsgBoxStyle.Information)
+                saveNewFail = 1
+                Exit Sub
+            End If
+        Next
+
+        ' 23 joints, 3 restraint rows, 1 constraint, 9 materials and 33 members, as written below.
+        ' The element load count is one concentrated load per dead-load row plus six uniform loads.
+        Dim da As New AccessDatabase1DataSetTableAdapters.Project_InfoTableAdapter
+        da.Insert(pn, ModelRichTextBox.Text, TitleRichTextBox.Text, "23", "1", "3", "0", "1", 1, "9", "33", "2", "1", "1", ".TRUE.", "Yes", "1", "APPLY DEAD LOADS AT MASS CENTER", "1", (r + 6).ToString, "1", "INCREMEMTAL DISPLACEMENT CONTROL AT MASS CENTER", "0", "50000", ComboBox6.Text, ".TRUE.", "Yes", "0")
+
+        '  FILLING THE COORDINATE TABLE
+        ' Joints 1-5 lie at depth -S1 and joints 22-26 at -(S1 - S2), at running sums of s5 to s8.
+        ' Joints 11-17 lie at depth 0, from -s10 through the sum of s5 to s9. Joints 27-31 sit
+        ' between the braces. The 23rd pass writes joint 21 at (Xs, 0, Es).
+        Dim xValueNum, zValueNum As Double
+        Dim L As Double = s5Val + s6Val + s7Val + s8Val
+        Dim da1 As New AccessDatabase1DataSetTableAdapters.CoordinatesTableAdapter
+        For jointValue = 1 To 23
+            Select Case jointValue
+                Case 1 To 5
+                    jointNum = jointValue
+                    zValueNum = -S1Val
+                Case 6 To 12
+                    jointNum = jointValue + 5
+                    zValueNum = 0
+                Case 13 To 17
+                    jointNum = jointValue + 9
+                    zValueNum = -(S1Val - S2Val)
+                Case 18 To 22
+                    jointNum = jointValue + 9
+                Case 23
+                    jointNum = 21
+                    zValueNum = E5Val
+            End Select
+            Select Case jointNum
+                Case 1, 12, 22
+                    xValueNum = 0
+                Case 2, 13, 23, 27, 28
+                    xValueNum = s5Val
+                Case 3, 14, 24, 29
+                    xValueNum = s5Val + s6Val
+                Case 4, 15, 25, 30, 31
+                    xValueNum = s5Val + s6Val + s7Val
+                Case 5, 16, 26
+                    xValueNum = L
+                Case 11
+                    xValueNum = -s10val
+                Case 17
+                    xValueNum = L + s9Val
+                Case 21
+                    xValueNum = x10val
+            End Select
+            Select Case jointNum
+                Case 27
+                    zValueNum = -(S1Val - S2Val) * (s6Val + s7Val + s8Val) / L
+                Case 28
+                    zValueNum = -(S1Val - S2Val) * s5Val / L
+                Case 29
+                    zValueNum = -(S1Val - S2Val) * (s5Val + s6Val) / L
+                Case 30
+                    zValueNum = -(S1Val - S2Val) * (s5Val + s6Val + s7Val) / L
+                Case 31
+                    zValueNum = -(S1Val - S2Val) * s8Val / L
+            End Select
+            da1.Insert(pn, CType(jointNum, Short), xValueNum.ToString, "0", zValueNum.ToString, "1", "0", Nothing, Nothing, Nothing, Nothing)
+        Next
+
+        Dim da2 As New AccessDatabase1DataSetTableAdapters.CosinesTableAdapter
+        da2.Insert(pn, "1", "0", "0", "0", "1", "0")
+
+        '******************************************* restraints tables ******************************************************
+        ' The bases 1-5 are fixed, joint 21 carries the overhang end's restraint and the brace
+        ' level 22-26 is held in the plane. The cap joints 11-17 follow joint 21 through the
+        ' constraint.
+        Dim da3 As New AccessDatabase1DataSetTableAdapters.RestraintsTableAdapter
+        da3.Insert(pn, CShort("1"), "1", "1", "1", "1", "1", "1", "4", "1")
+        da3.Insert(pn, CType(21, Short), "1", "1", "0", "1", "0", "1", "0", "0")
+        da3.Insert(pn, CType(22, Short), "0", "1", "0", "1", "0", "1", "4", "1")
+
+        Dim da3a As New AccessDatabase1DataSetTableAdapters.ConstraintsTableAdapter
+        da3a.Insert(pn, "0", "21", "11", "6", "1")
+
+        '******************************************* material tables ******************************************************
+        Dim E1 As Double = Val(TextBox40.Text)
+        Dim pr As Double = Val(TextBox40.Text)
+        Dim da4 As New AccessDatabase1DataSetTableAdapters.MaterialTableAdapter
+        da4.Insert(pn, "3D-BEAM", "1", TextBox37.Text, TextBox38.Text, TextBox41.Text, "0", "0", (E1 + pr).ToString, E1.ToString, pr.ToString, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing)
+
+        Dim V1Val, V2f As String
+        V1Val = Nothing
+        V2f = Nothing
+        If (ComboBox4.Text = "No Interaction") Then
+            V1Val = "1"
+            V2f = "Bilinear Material Property"
+        End If
+        If (ComboBox4.Text = "Plastic Moment-Axial Load Interaction") Then
+            V1Val = "4"
+            V2f = "Reduced Plastic Moment (based on interaction P-My curve)"
+        End If
+        Dim matDatasheet As Integer
+        For matDatasheet = 2 To 3
+            da4.Insert(pn, "IA_BILN", matDatasheet.ToString, V1Val, TextBox43.Text, TextBox44.Text, TextBox45.Text, TextBox46.Text, "-1", "-1", TextBox47.Text, TextBox50.Text, TextBox51.Text, TextBox66.Text, TextBox67.Text, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, V2f, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing)
+        Next
+
+        Dim varValue3 As Single
+        For matDatasheet = 4 To 7
+            If matDatasheet = 4 Or matDatasheet = 5 Then
+                varValue3 = TextBox44.Text * TextBox45.Text
+            End If
+            If matDatasheet = 6 Then
+                varValue3 = 2 * TextBox44.Text * TextBox45.Text
+            End If
+            If matDatasheet = 7 Then
+                varValue3 = TextBox44.Text * TextBox49.Text
+            End If
+            da4.Insert(pn, "IA_BILN", matDatasheet.ToString, "0", "0", "1", varValue3.ToString, "0", "0", "0", "-1", Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, "Elastic Material Property", Nothing, Nothing, Nothing, Nothing, Nothing, Nothing)
+        Next
+
+        ' BRACE 8 is the diagonal bracing (F1-F5, ComboBox7) and BRACE 9 the horizontal one
+        ' (F8-F12, ComboBox8). Indexes 0 and 1 both give 1; with no selection V5e keeps its
+        ' earlier value.
+        Dim V5e As String = Nothing
+        If ComboBox7.SelectedIndex = 0 Or ComboBox7.SelectedIndex = 1 Then V5e = "1"
+        If ComboBox7.SelectedIndex = 2 Then V5e = "2"
+        da4.Insert(pn, "BRACE", "8", F1TextBox.Text, F2TextBox.Text, F3TextBox.Text, F4TextBox.Text, V5e, F5TextBox.Text, "-1", Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing)
+        If ComboBox8.SelectedIndex = 0 Or ComboBox8.SelectedIndex = 1 Then V5e = "1"
+        If ComboBox8.SelectedIndex = 2 Then V5e = "2"
+        da4.Insert(pn, "BRACE", "9", F8TextBox.Text, F9TextBox.Text, F10TextBox.Text, F11TextBox.Text, V5e, F12TextBox.Text, "-1", Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing)
+
+        '******************************************* Elements tables ******************************************************
+        ' Members 1-5 join joints 22, 28, 29, 31 and 26 to the cap joints 12-16; only they take
+        ' half of TextBox10, the value saveOld updates.
+        Dim diru As Double = Val(TextBox10.Text) / 2
+        Dim elenum As Integer
+        Dim da15 As New AccessDatabase1DataSetTableAdapters.ElementTableAdapter
+        ja = 12
+        For elenum = 1 To 5
+            If elenum = 1 Then jointNum = 22
+            If elenum = 2 Then jointNum = 28
+            If elenum = 3 Then jointNum = 29
+            If elenum = 4 Then jointNum = 31
+            If elenum = 5 Then jointNum = 26
+            da15.Insert(pn, elenum.ToString, "IE3DBEAM", "Member " & elenum, "2", "3", "4", "5", "6", "7", jointNum.ToString, ja.ToString, "0", "1", "0", "0", diru.ToString, "0", "0", Nothing)
+            ja = ja + 1
+        Next
+
+        ' Members 6-11 form the cap beam, from joints 11-12 up to 16-17.
+        jointNum = 11
+        ja = 12
+        For elenum = 6 To 11
+            da15.Insert(pn, elenum.ToString, "3D-BEAM", "Member " & elenum, "1", jointNum.ToString, ja.ToString, "0", "1", "0", "0", "0", "0", "000000", "0", Nothing, Nothing, Nothing, Nothing, Nothing)
+            jointNum = jointNum + 1
+            ja = ja + 1
+        Next
+
+        ' Members 12-21 take their first joints from this list and their second joints from 22
+        ' upward: 1-22, 2-23, ... 23-27, 27-28, 24-29, 25-30 and 30-31.
+        ja = 22
+        For elenum = 12 To 21
+            If elenum = 12 Then jointNum = 1
+            If elenum = 13 Then jointNum = 2
+            If elenum = 14 Then jointNum = 3
+            If elenum = 15 Then jointNum = 4
+            If elenum = 16 Then jointNum = 5
+            If elenum = 17 Then jointNum = 23
+            If elenum = 18 Then jointNum = 27
+            If elenum = 19 Then jointNum = 24
+            If elenum = 20 Then jointNum = 25
+            If elenum = 21 Then jointNum = 30
+            da15.Insert(pn, elenum.ToString, "IE3DBEAM", "Member " & elenum, "2", "3", "4", "5", "6", "7", jointNum.ToString, ja.ToString, "0", "1", "0", "0", "0", "0", "0", Nothing)
+            ja = ja + 1
+        Next
+
+        ' Braces 22-29 use material 8 and braces 30-33 use material 9.
+        Dim matID As String = Nothing
+        For elenum = 22 To 33
+            If elenum = 22 Then matID = "8" : jointNum = 12 : ja = 28
+            If elenum = 23 Then matID = "8" : jointNum = 28 : ja = 29
+            If elenum = 24 Then matID = "8" : jointNum = 29 : ja = 30
+            If elenum = 25 Then matID = "8" : jointNum = 30 : ja = 26
+            If elenum = 26 Then matID = "8" : jointNum = 22 : ja = 27
+            If elenum = 27 Then matID = "8" : jointNum = 27 : ja = 29
+            If elenum = 28 Then matID = "8" : jointNum = 29 : ja = 31
+            If elenum = 29 Then matID = "8" : jointNum = 31 : ja = 16
+            If elenum = 30 Then matID = "9" : jointNum = 22 : ja = 23
+            If elenum = 31 Then matID = "9" : jointNum = 23 : ja = 24
+            If elenum = 32 Then matID = "9" : jointNum = 24 : ja = 25
+            If elenum = 33 Then matID = "9" : jointNum = 25 : ja = 26
+            da15.Insert(pn, elenum.ToString, "BRACE", "Member " & elenum, matID, jointNum.ToString, ja.ToString, "1", "1", "0", "1", "0", "0", "0", "0", Nothing, Nothing, Nothing, Nothing, Nothing)
+        Next
+
+        '==============================================================
+        '  Write SOL01_Joint Section
+        ' Joint loads go on the cap joints 11-17, each stored negated.
+        Dim VariSol1 As String = Nothing
+        Dim da24 As New AccessDatabase1DataSetTableAdapters.SOL01_JointTableAdapter
+        For jointNum = 11 To 17
+            If jointNum = 11 Then VariSol1 = (-Val(TextBox78.Text)).ToString
+            If jointNum = 12 Then VariSol1 = (-Val(TextBox69.Text)).ToString
+            If jointNum = 13 Then VariSol1 = (-Val(TextBox70.Text)).ToString
+            If jointNum = 14 Then VariSol1 = (-Val(TextBox71.Text)).ToString
+            If jointNum = 15 Then VariSol1 = (-Val(TextBox72.Text)).ToString
+            If jointNum = 16 Then VariSol1 = (-Val(C5TextBox.Text)).ToString
+            If jointNum = 17 Then VariSol1 = (-Val(TextBox79.Text)).ToString
+            da24.Insert(pn, "1", jointNum.ToString, "0", "0", "'FZ'", VariSol1, "Force in JCS Z direction")
+        Next
+
+        '  Write SOL01_Element Section
+        ' Each dead load goes on the cap member that holds it, at the fraction of its length:
+        ' member 6 for a negative location, members 7-11 for the spans s5 to s9.
+        Dim actionValue, faxValue As String
+        actionValue = Nothing
+        faxValue = Nothing
+        Dim iqmainjoint As Integer
+        Dim varComment As String = "Force in laocal element's Z direction"
+        Dim da25 As New AccessDatabase1DataSetTableAdapters.SOL01_ElementTableAdapter
+        For jointValue = 0 To r - 1
+            dLoc = CType(DeadLoadDataGridView.Rows(jointValue).Cells(3).Value, Double)
+            If dLoc < 0 Then
+                iqmainjoint = 6
+                actionValue = (-DeadLoadDataGridView.Rows(jointValue).Cells(2).Value).ToString()
+                faxValue = String.Format("{0:0.0000}", (s10val + dLoc) / (s10val))
+            End If
+            If dLoc > 0 And dLoc < s5Val Then
+                iqmainjoint = 7
+                actionValue = (-DeadLoadDataGridView.Rows(jointValue).Cells(2).Value).ToString()
+                faxValue = String.Format("{0:0.0000}", (dLoc) / (s5Val))
+            End If
+            If dLoc > s5Val And dLoc < s5Val + s6Val Then
+                iqmainjoint = 8
+                actionValue = (-DeadLoadDataGridView.Rows(jointValue).Cells(2).Value).ToString()
+                faxValue = String.Format("{0:0.0000}", (dLoc - s5Val) / (s6Val))
+            End If
+            If dLoc > s5Val + s6Val And dLoc < s5Val + s6Val + s7Val Then
+                iqmainjoint = 9
+                actionValue = (-DeadLoadDataGridView.Rows(jointValue).Cells(2).Value).ToString()
+                faxValue = String.Format("{0:0.0000}", (dLoc - s5Val - s6Val) / (s7Val))
+            End If
+            If dLoc > s5Val + s6Val + s7Val And dLoc < L Then
+                iqmainjoint = 10
+                actionValue = (-DeadLoadDataGridView.Rows(jointValue).Cells(2).Value).ToString()
+                faxValue = String.Format("{0:0.0000}", (dLoc - s5Val - s6Val - s7Val) / (s8Val))
+            End If
+            If dLoc > L And dLoc < L + s9Val Then
+                iqmainjoint = 11
+                actionValue = (-DeadLoadDataGridView.Rows(jointValue).Cells(2).Value).ToString()
+                faxValue = String.Format("{0:0.0000}", (dLoc - L) / (s9Val))
+            End If
+            da25.Insert(pn, 1, iqmainjoint, 0, 0, "'CONC'", "Concentrated Load", "'FZ'", varComment, actionValue, faxValue, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing)
+        Next
+
+        ' One uniform load on each cap member 6-11: the "+ 6" in Project_Info.
+        For elenum = 6 To 11
+            If elenum = 6 Then actionValue = (-Val(TextBox73.Text)).ToString()
+            If elenum = 7 Then actionValue = (-Val(TextBox74.Text)).ToString()
+            If elenum = 8 Then actionValue = (-Val(TextBox75.Text)).ToString()
+            If elenum = 9 Then actionValue = (-Val(TextBox76.Text)).ToString()
+            If elenum = 10 Then actionValue = (-Val(TextBox77.Text)).ToString()
+            If elenum = 11 Then actionValue = (-Val(W6TextBox.Text)).ToString()
+            da25.Insert(pn, 1, elenum, 0, 0, "'UNIF'", "Uniform Load", "'FZ'", varComment, actionValue, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing)
+        Next
+
+        ' Row 1 asks for joint 21 in X, rows 2-34 for members 1-33, numbered 11 to 44.
+        Dim da32 As New AccessDatabase1DataSetTableAdapters.SOL04_OutputOptTableAdapter
+        For elenum = 1 To 34
+            If elenum = 1 Then
+                da32.Insert(pn, "'JOINT FX'", "JCS X Translation of a specific Joint", "21", (10 + elenum).ToString, "0", "0", "0", Nothing, "No")
+            Else
+                da32.Insert(pn, "'ELE     '", "Element Data", (elenum - 1).ToString, (10 + elenum).ToString, "0", "0", "0", Nothing, "No")
+            End If
+        Next
+
+        ' The pushover drives joint 21 in JCS X up to the displacement in TextBox11.
+        Dim da33 As New AccessDatabase1DataSetTableAdapters.SOL04_JointTableAdapter
+        da33.Insert(pn, "1", "21", "0", "0", "'FX'", "Force in JCS X direction", TextBox11.Text)
+        Dim da34 As New AccessDatabase1DataSetTableAdapters.SOL04_FactorTableAdapter
+        da34.Insert(pn, "DISP. FROM 0 TO " & TextBox11.Text, "1", "0", "0", ComboBox5.Text)
+
+    End Sub
+
+    ''' <summary>
     ''' Checks the dead-load locations against the total span, then overwrites this project's rows
     ''' in Project_Info, Coordinates, Material, Element, SOL01_Joint, SOL01_Element, SOL04_Joint and
     ''' SOL04_Factor. Every table except SOL01_Element is only updated, so the rows for each joint,

@@ -672,4 +672,394 @@ Partial Public Class SELLEZOFix5PHForm
         ColumnPropertiesForm.WebBrowser1.Show()
     End Sub
 
+    ''' <summary>
+    ''' Writes a new project's model: the 18 joints of the five-pile bent braced at one level
+    ''' (joints 1-5, the cap joints 11-17, the brace level 22-26 and the displacement-controlled
+    ''' joint 21), its restraints and the constraint that ties the cap joints to joint 21, 8
+    ''' materials, 20 members, the dead loads and the pushover settings. Dead-load positions are
+    ''' checked first, so a rejected save writes nothing.
+    ''' </summary>
+    Private Sub saveNew()
+        ' Every row written below is keyed by pn, the form's caption.
+        pn = Me.Text
+        Dim L As Double = Val(TextBox6.Text) + Val(TextBox7.Text) + Val(TextBox8.Text) + Val(TextBox9.Text) + Val(S6TextBox.Text)
+        Dim jointNum, jointValue, elenum As Integer
+
+        ' RowCount - 1 leaves out the last grid row, as in saveOld.
+        Dim r As Integer = DeadLoadDataGridView.RowCount - 1
+        Dim dLoc As Double
+        For jointValue = 0 To r - 1
+            dLoc = CType(DeadLoadDataGridView.Rows(jointValue).Cells(3).Value, Double)
+            If dLoc > L Then
+                MsgBox("                            The value of Location Ri on 'Dead Load' page cannot be greater than " & L & ".  Please change the value and try again!                               ", MsgBoxStyle.Information)
+                saveNewFail = 1
+                Exit Sub
+            End If
+        Next
+
+        ' 18 joints, 3 restraint rows, 1 constraint, 8 materials and 20 members, as written below.
+        ' The element load count is one concentrated load per dead-load row plus six uniform loads.
+        Dim da As New AccessDatabase1DataSetTableAdapters.Project_InfoTableAdapter
+        da.Insert(pn, ModelRichTextBox.Text, TitleRichTextBox.Text, "18", "1", "3", "0", "1", 1, "8", "20", "2", "1", "1", ".TRUE.", "Yes", "1", "APPLY DEAD LOADS AT MASS CENTER", "1", (r + 6).ToString, "1", "INCREMEMTAL DISPLACEMENT CONTROL AT MASS CENTER", "0", "50000", ComboBox6.Text, ".TRUE.", "Yes", "0")
+
+        '  FILLING THE COORDINATE TABLE
+        Dim xValueNum, zValueNum As Double
+        Dim da1 As New AccessDatabase1DataSetTableAdapters.CoordinatesTableAdapter
+        For jointValue = 1 To 18
+            jointAt(jointValue, jointNum, xValueNum, zValueNum)
+            da1.Insert(pn, CType(jointNum, Short), xValueNum.ToString, "0", zValueNum.ToString, "1", "0", Nothing, Nothing, Nothing, Nothing)
+        Next
+
+        Dim da2 As New AccessDatabase1DataSetTableAdapters.CosinesTableAdapter
+        da2.Insert(pn, "1", "0", "0", "0", "1", "0")
+
+        ' The bases 1-5 are fixed, joint 21 carries the overhang end's restraint and the brace
+        ' level 22-26 is held in the plane; the cap joints 11-17 follow joint 21 through the
+        ' constraint.
+        Dim da3 As New AccessDatabase1DataSetTableAdapters.RestraintsTableAdapter
+        da3.Insert(pn, CShort("1"), "1", "1", "1", "1", "1", "1", "4", "1")
+        da3.Insert(pn, CType(21, Short), "1", "1", "0", "1", "0", "1", "0", "0")
+        da3.Insert(pn, CType(22, Short), "0", "1", "0", "1", "0", "1", "4", "1")
+
+        Dim da3a As New AccessDatabase1DataSetTableAdapters.ConstraintsTableAdapter
+        da3a.Insert(pn, "0", "21", "11", "6", "1")
+
+        ' Write Material Section
+        Dim E1 As Double = Val(TextBox40.Text)
+        Dim pr As Double = Val(TextBox40.Text)
+        Dim da4 As New AccessDatabase1DataSetTableAdapters.MaterialTableAdapter
+        da4.Insert(pn, "3D-BEAM", "1", TextBox37.Text, TextBox38.Text, TextBox41.Text, "0", "0", (E1 + pr).ToString, E1.ToString, pr.ToString, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing)
+
+        Dim V1Val, V2f As String
+        V1Val = Nothing
+        V2f = Nothing
+        If (ComboBox4.Text = "No Interaction") Then
+            V1Val = "1"
+            V2f = "Bilinear Material Property"
+        End If
+        If (ComboBox4.Text = "Plastic Moment-Axial Load Interaction") Then
+            V1Val = "4"
+            V2f = "Reduced Plastic Moment (based on interaction P-My curve)"
+        End If
+        Dim matDatasheet As Integer
+        For matDatasheet = 2 To 3
+            da4.Insert(pn, "IA_BILN", matDatasheet.ToString, V1Val, TextBox43.Text, TextBox44.Text, TextBox45.Text, TextBox46.Text, "-1", "-1", TextBox47.Text, TextBox50.Text, TextBox51.Text, TextBox66.Text, TextBox67.Text, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, V2f, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing)
+        Next
+
+        Dim varValue3 As Single
+        For matDatasheet = 4 To 7
+            If matDatasheet = 4 Or matDatasheet = 5 Then
+                varValue3 = TextBox44.Text * TextBox45.Text
+            End If
+            If matDatasheet = 6 Then
+                varValue3 = 2 * TextBox44.Text * TextBox45.Text
+            End If
+            If matDatasheet = 7 Then
+                varValue3 = TextBox44.Text * TextBox49.Text
+            End If
+            da4.Insert(pn, "IA_BILN", matDatasheet.ToString, "0", "0", "1", varValue3.ToString, "0", "0", "0", "-1", Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, "Elastic Material Property", Nothing, Nothing, Nothing, Nothing, Nothing, Nothing)
+        Next
+
+        ' Indexes 0 and 1 both give 1; with no selection the code stays empty.
+        Dim V5e As String = Nothing
+        If ComboBox7.SelectedIndex = 0 Or ComboBox7.SelectedIndex = 1 Then V5e = "1"
+        If ComboBox7.SelectedIndex = 2 Then V5e = "2"
+        da4.Insert(pn, "BRACE", "8", F1TextBox.Text, F2TextBox.Text, F3TextBox.Text, F4TextBox.Text, V5e, F5TextBox.Text, "-1", Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing)
+
+        'ELEMENT TABLE
+        ' Members 1-5 run from the brace level 22-26 up to the cap joints 12-16 and take half of
+        ' TextBox10, the value saveOld updates. Members 6-11 form the cap beam, from joints 11-12
+        ' up to 16-17, members 12-16 run from the bases 1-5 up to the brace level and 17-20 are
+        ' the braces 22-23 to 25-26.
+        Dim diru As Double = Val(TextBox10.Text) / 2
+        Dim da15 As New AccessDatabase1DataSetTableAdapters.ElementTableAdapter
+        For elenum = 1 To 5
+            da15.Insert(pn, elenum.ToString, "IE3DBEAM", "Member " & elenum, "2", "3", "4", "5", "6", "7", (elenum + 21).ToString, (elenum + 11).ToString, "0", "1", "0", "0", diru.ToString, "0", "0", Nothing)
+        Next
+        For elenum = 6 To 11
+            da15.Insert(pn, elenum.ToString, "3D-BEAM", "Member " & elenum, "1", (elenum + 5).ToString, (elenum + 6).ToString, "0", "1", "0", "0", "0", "0", "000000", "0", Nothing, Nothing, Nothing, Nothing, Nothing)
+        Next
+        For elenum = 12 To 16
+            da15.Insert(pn, elenum.ToString, "IE3DBEAM", "Member " & elenum, "2", "3", "4", "5", "6", "7", (elenum - 11).ToString, (elenum + 10).ToString, "0", "1", "0", "0", "0", "0", "0", Nothing)
+        Next
+        For elenum = 17 To 20
+            da15.Insert(pn, elenum.ToString, "BRACE", "Member " & elenum, "8", (elenum + 5).ToString, (elenum + 6).ToString, "1", "1", "0", "1", "0", "0", "0", "0", Nothing, Nothing, Nothing, Nothing, Nothing)
+        Next
+
+        '  Write SOL01_Joint Section
+        ' Joint loads go on the cap joints 11-17, each stored negated.
+        Dim VariSol1 As String = Nothing
+        Dim da24 As New AccessDatabase1DataSetTableAdapters.SOL01_JointTableAdapter
+        For jointNum = 11 To 17
+            If jointNum = 11 Then VariSol1 = (-Val(TextBox78.Text)).ToString
+            If jointNum = 12 Then VariSol1 = (-Val(TextBox69.Text)).ToString
+            If jointNum = 13 Then VariSol1 = (-Val(TextBox70.Text)).ToString
+            If jointNum = 14 Then VariSol1 = (-Val(TextBox71.Text)).ToString
+            If jointNum = 15 Then VariSol1 = (-Val(TextBox72.Text)).ToString
+            If jointNum = 16 Then VariSol1 = (-Val(C5TextBox.Text)).ToString
+            If jointNum = 17 Then VariSol1 = (-Val(TextBox79.Text)).ToString
+            da24.Insert(pn, "1", jointNum.ToString, "0", "0", "'FZ'", VariSol1, "Force in JCS Z direction")
+        Next
+
+        '  Write SOL01_Element Section
+        saveElementLoads()
+
+        ' Row 1 asks for joint 21 in X, rows 2-21 for members 1-20, numbered 11 to 31.
+        Dim da32 As New AccessDatabase1DataSetTableAdapters.SOL04_OutputOptTableAdapter
+        For elenum = 1 To 21
+            If elenum = 1 Then
+                da32.Insert(pn, "'JOINT FX'", "JCS X Translation of a specific Joint", "21", (10 + elenum).ToString, "0", "0", "0", Nothing, "No")
+            Else
+                da32.Insert(pn, "'ELE     '", "Element Data", (elenum - 1).ToString, (10 + elenum).ToString, "0", "0", "0", Nothing, "No")
+            End If
+        Next
+
+        ' The pushover drives joint 21 in JCS X up to the displacement in TextBox11.
+        Dim da33 As New AccessDatabase1DataSetTableAdapters.SOL04_JointTableAdapter
+        da33.Insert(pn, "1", "21", "0", "0", "'FX'", "Force in JCS X direction", TextBox11.Text)
+        Dim da34 As New AccessDatabase1DataSetTableAdapters.SOL04_FactorTableAdapter
+        da34.Insert(pn, "DISP. FROM 0 TO " & TextBox11.Text, "1", "0", "0", ComboBox5.Text)
+
+    End Sub
+
+    ''' <summary>
+    ''' Checks the dead-load locations against the total span, then writes the form's values into
+    ''' the rows saveNew wrote: Project_Info, Coordinates, Material, Element, SOL01_Joint,
+    ''' SOL04_Joint and SOL04_Factor are updated by their keys, and SOL01_Element is deleted and
+    ''' written anew. Each statement opens and closes the shared connection on its own.
+    ''' </summary>
+    Private Sub saveOld()
+        pn = Me.Text
+        Dim L As Double = Val(TextBox6.Text) + Val(TextBox7.Text) + Val(TextBox8.Text) + Val(TextBox9.Text) + Val(S6TextBox.Text)
+
+        ' RowCount - 1 leaves out the last grid row, as saveNew does.
+        Dim r As Integer = DeadLoadDataGridView.RowCount - 1
+        Dim i As Integer
+        For i = 0 To r - 1
+            If CType(DeadLoadDataGridView.Rows(i).Cells(3).Value, Double) > L Then
+                MsgBox("                            The value of Location Ri on 'Dead Load' page cannot be greater than " & L & ".  Please change the value and try again!                               ", MsgBoxStyle.Information)
+                saveOldFail = 1
+                Exit Sub
+            End If
+        Next
+
+        'update project information
+        ' OleDb binds the "?" placeholders by position, so each array follows its SQL text.
+        Dim sqlcom As OleDbCommand
+        sqlcom = New OleDbCommand("UPDATE Project_Info SET Model = ?, Title = ?, SOL01_MAXELD = ?, SOL04_IWRITE = ? Where Project_Name = ?", myConn)
+        For Each arg As String In New String() {ModelRichTextBox.Text, TitleRichTextBox.Text, (r + 6).ToString, ComboBox6.Text, pn}
+            sqlcom.Parameters.AddWithValue("?", arg)
+        Next
+        myConn.Open()
+        sqlcom.ExecuteNonQuery()
+        myConn.Close()
+
+        '  FILLING THE COORDINATE TABLE
+        Dim jointNum As Integer
+        Dim xValueNum, zValueNum As Double
+        For i = 1 To 18
+            jointAt(i, jointNum, xValueNum, zValueNum)
+            sqlcom = New OleDbCommand("UPDATE Coordinates SET X = ?, Y = ?, Z = ? Where Project_Name = ? AND Joint_ID = ?", myConn)
+            For Each arg As String In New String() {xValueNum.ToString, "0", zValueNum.ToString, pn, jointNum.ToString}
+                sqlcom.Parameters.AddWithValue("?", arg)
+            Next
+            myConn.Open()
+            sqlcom.ExecuteNonQuery()
+            myConn.Close()
+        Next
+
+        ' Write Material Section
+        Dim E1 As Double = Val(TextBox40.Text)
+        sqlcom = New OleDbCommand("UPDATE Material SET Value1 = ?, Value2 = ?, Value3 = ?, Value4 = ?, Value5 = ?, Value6 = ?, Value7 = ?, Value8 = ? Where Project_Name = ? AND Material_Type = ? AND MAT_Num = ?", myConn)
+        For Each arg As String In New String() {TextBox37.Text, TextBox38.Text, TextBox41.Text, "0", "0", (E1 + E1).ToString, E1.ToString, E1.ToString, pn, "3D-BEAM", "1"}
+            sqlcom.Parameters.AddWithValue("?", arg)
+        Next
+        myConn.Open()
+        sqlcom.ExecuteNonQuery()
+        myConn.Close()
+
+        ' Materials 2 and 3 take the bilinear values, 4 to 7 the elastic ones.
+        Dim V1Val As String = ""
+        Dim V2f As String = ""
+        If ComboBox4.Text = "No Interaction" Then
+            V1Val = "1"
+            V2f = "Bilinear Material Property"
+        End If
+        If ComboBox4.Text = "Plastic Moment-Axial Load Interaction" Then
+            V1Val = "4"
+            V2f = "Reduced Plastic Moment (based on interaction P-My curve)"
+        End If
+        Dim varValue3 As Single
+        Dim values() As String
+        For i = 2 To 7
+            If i <= 3 Then
+                values = New String() {V1Val, TextBox43.Text, TextBox44.Text, TextBox45.Text, TextBox46.Text, "-1", "-1", TextBox47.Text, TextBox50.Text, TextBox51.Text, TextBox66.Text, TextBox67.Text, V2f}
+            Else
+                If i = 4 Or i = 5 Then varValue3 = TextBox44.Text * TextBox45.Text
+                If i = 6 Then varValue3 = 2 * TextBox44.Text * TextBox45.Text
+                If i = 7 Then varValue3 = TextBox44.Text * TextBox49.Text
+                values = New String() {"0", "0", "1", varValue3.ToString, "0", "0", "0", "-1", "", "", "", "", "Elastic Material Property"}
+            End If
+            sqlcom = New OleDbCommand("UPDATE Material SET Value1 = ?, Value2 = ?, Value3 = ?, Value4 = ?, Value5 = ?, Value6 = ?, Value7 = ?, Value8 = ?, Value9 = ?, Value10 = ?, Value11 = ?, Value12 = ?, Value37 = ? Where Project_Name = ? AND Material_Type = ? AND MAT_Num = ?", myConn)
+            For Each arg As String In values
+                sqlcom.Parameters.AddWithValue("?", arg)
+            Next
+            sqlcom.Parameters.AddWithValue("?", pn)
+            sqlcom.Parameters.AddWithValue("?", "IA_BILN")
+            sqlcom.Parameters.AddWithValue("?", i.ToString)
+            myConn.Open()
+            sqlcom.ExecuteNonQuery()
+            myConn.Close()
+        Next
+
+        'For Bracing member
+        Dim V5e As String = ""
+        If ComboBox7.SelectedIndex = 0 Or ComboBox7.SelectedIndex = 1 Then V5e = "1"
+        If ComboBox7.SelectedIndex = 2 Then V5e = "2"
+        sqlcom = New OleDbCommand("UPDATE Material SET Value1 = ?, Value2 = ?, Value3 = ?, Value4 = ?, Value5 = ?, Value6 = ?, Value7 = ? Where Project_Name = ? AND Material_Type = ? AND MAT_Num = ?", myConn)
+        For Each arg As String In New String() {F1TextBox.Text, F2TextBox.Text, F3TextBox.Text, F4TextBox.Text, V5e, F5TextBox.Text, "-1", pn, "BRACE", "8"}
+            sqlcom.Parameters.AddWithValue("?", arg)
+        Next
+        myConn.Open()
+        sqlcom.ExecuteNonQuery()
+        myConn.Close()
+
+        'ELEMENT TABLE
+        ' Half of TextBox10 goes to Value12 of the piles 1 to 5.
+        Dim diru As Double = Val(TextBox10.Text) / 2
+        For i = 1 To 5
+            sqlcom = New OleDbCommand("UPDATE Element SET Value12 = ? Where Project_Name = ? AND Element_Type = ? AND ELE_Num = ?", myConn)
+            For Each arg As String In New String() {diru.ToString, pn, "IE3DBEAM", i.ToString}
+                sqlcom.Parameters.AddWithValue("?", arg)
+            Next
+            myConn.Open()
+            sqlcom.ExecuteNonQuery()
+            myConn.Close()
+        Next
+
+        '  Write SOL01_Joint Section
+        Dim loads() As TextBox = {TextBox78, TextBox69, TextBox70, TextBox71, TextBox72, C5TextBox, TextBox79}
+        For i = 11 To 17
+            sqlcom = New OleDbCommand("UPDATE SOL01_Joint SET SOL01_Joint.VALUE = ? Where Project_Name = ? AND Joint_ID = ?", myConn)
+            For Each arg As String In New String() {(-Val(loads(i - 11).Text)).ToString, pn, i.ToString}
+                sqlcom.Parameters.AddWithValue("?", arg)
+            Next
+            myConn.Open()
+            sqlcom.ExecuteNonQuery()
+            myConn.Close()
+        Next
+
+        '  Write SOL01_Element Section
+        ' Existing loads are deleted first, so the inserts replace them.
+        sqlcom = New OleDbCommand("Delete * from SOL01_Element Where Project_Name = ?", myConn)
+        sqlcom.Parameters.AddWithValue("?", pn)
+        myConn.Open()
+        sqlcom.ExecuteNonQuery()
+        myConn.Close()
+        saveElementLoads()
+
+        'Write Section
+        sqlcom = New OleDbCommand("UPDATE SOL04_Joint SET SOL04_VALUE = ? Where Project_Name = ? AND SOL04_Joint_ID = ?", myConn)
+        For Each arg As String In New String() {TextBox11.Text, pn, "21"}
+            sqlcom.Parameters.AddWithValue("?", arg)
+        Next
+        myConn.Open()
+        sqlcom.ExecuteNonQuery()
+        myConn.Close()
+
+        'RECORD: SOL04_Factor
+        sqlcom = New OleDbCommand("UPDATE SOL04_Factor SET SOL04Factor_STEP = ?, SOL04Factor_N = ? Where Project_Name = ?", myConn)
+        For Each arg As String In New String() {"DISP. FROM  0  TO  " & TextBox11.Text, ComboBox5.Text, pn}
+            sqlcom.Parameters.AddWithValue("?", arg)
+        Next
+        myConn.Open()
+        sqlcom.ExecuteNonQuery()
+        myConn.Close()
+
+    End Sub
+
+    ''' <summary>
+    ''' The joint that pass k (1 to 18) of the coordinate table writes, and its X and Z: the pile
+    ''' bases 1-5 at depth -S1 below the cap joints 12-16, the cap joints 11-17 at depth 0 from
+    ''' -s10 through the sum of s5 to s9, the brace level 22-26 at -(S1 - S2) above the bases,
+    ''' and last joint 21 at (Xs, Es).
+    ''' </summary>
+    Private Sub jointAt(ByVal k As Integer, ByRef jointNum As Integer, ByRef xValueNum As Double, ByRef zValueNum As Double)
+        Dim s5Val As Double = Val(TextBox6.Text)
+        Dim s6Val As Double = Val(TextBox7.Text)
+        Dim s7Val As Double = Val(TextBox8.Text)
+        Dim s8Val As Double = Val(TextBox9.Text)
+        If k <= 5 Then
+            jointNum = k
+            zValueNum = -Val(TextBox1.Text)
+        ElseIf k <= 12 Then
+            jointNum = k + 5
+            zValueNum = 0
+        Else
+            jointNum = k + 9
+            zValueNum = -(Val(TextBox1.Text) - Val(TextBox2.Text))
+        End If
+        Select Case jointNum
+            Case 1, 12, 22
+                xValueNum = 0
+            Case 2, 13, 23
+                xValueNum = s5Val
+            Case 3, 14, 24
+                xValueNum = s5Val + s6Val
+            Case 4, 15, 25
+                xValueNum = s5Val + s6Val + s7Val
+            Case 5, 16, 26
+                xValueNum = s5Val + s6Val + s7Val + s8Val
+            Case 11
+                xValueNum = -Val(TextBox5.Text)
+            Case 17
+                xValueNum = s5Val + s6Val + s7Val + s8Val + Val(S6TextBox.Text)
+            Case 27
+                jointNum = 21
+                xValueNum = Val(XsTextBox.Text)
+                zValueNum = Val(EsTextBox.Text)
+        End Select
+    End Sub
+
+    ''' <summary>
+    ''' Writes the element loads of the dead-load page: each grid row but the last as a
+    ''' concentrated load on the cap member that holds its location Ri, at the fraction of that
+    ''' member's length (member 6 runs from -s10 to 0, members 7 to 11 over the spans s5 to s9),
+    ''' then one uniform load on each cap member 6 to 11. Loads are stored negated.
+    ''' </summary>
+    Private Sub saveElementLoads()
+        Dim spans() As Double = {Val(TextBox5.Text), Val(TextBox6.Text), Val(TextBox7.Text), Val(TextBox8.Text), Val(TextBox9.Text), Val(S6TextBox.Text)}
+        Dim da25 As New AccessDatabase1DataSetTableAdapters.SOL01_ElementTableAdapter
+        Dim varComment As String = "Force in laocal element's Z direction"
+        Dim actionValue As String = Nothing
+        Dim faxValue As String = Nothing
+        Dim iqmainjoint, k As Integer
+        Dim dLoc, x0 As Double
+        For EL As Integer = 0 To DeadLoadDataGridView.RowCount - 2
+            dLoc = CType(DeadLoadDataGridView.Rows(EL).Cells(3).Value, Double)
+            If dLoc < 0 Then
+                iqmainjoint = 6
+                actionValue = (-DeadLoadDataGridView.Rows(EL).Cells(2).Value).ToString()
+                faxValue = String.Format("{0:0.0000}", (spans(0) + dLoc) / spans(0))
+            End If
+            ' x0 is the left end of span k; the bounds are strict, as in saveOld of the siblings.
+            x0 = 0
+            For k = 1 To 5
+                If dLoc > x0 And dLoc < x0 + spans(k) Then
+                    iqmainjoint = 6 + k
+                    actionValue = (-DeadLoadDataGridView.Rows(EL).Cells(2).Value).ToString()
+                    faxValue = String.Format("{0:0.0000}", (dLoc - x0) / spans(k))
+                End If
+                x0 = x0 + spans(k)
+            Next
+            da25.Insert(pn, 1, iqmainjoint, 0, 0, "'CONC'", "Concentrated Load", "'FZ'", varComment, actionValue, faxValue, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing)
+        Next
+
+        Dim uniform() As TextBox = {TextBox73, TextBox74, TextBox75, TextBox76, TextBox77, W6TextBox}
+        For EL As Integer = 6 To 11
+            actionValue = (-Val(uniform(EL - 6).Text)).ToString()
+            da25.Insert(pn, 1, EL, 0, 0, "'UNIF'", "Uniform Load", "'FZ'", varComment, actionValue, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing)
+        Next
+    End Sub
+
 End Class

@@ -11,6 +11,263 @@ Partial Public Class SELLEZOFix6CBForm
     Inherits Form
 
     ''' <summary>
+    ''' Writes a new project's model, keyed by the form title pn: the 15 joints of the six-column
+    ''' bent (the column bases 1-6, the cap joints 11-18 and the displacement-controlled joint 21),
+    ''' its restraints and the constraint that ties the cap joints to joint 21, 37 materials (the
+    ''' 3D-BEAM cap and six per column), 13 members, the dead loads and the pushover settings.
+    ''' Dead-load positions are checked first, so a rejected save writes nothing.
+    ''' </summary>
+    Private Sub saveNew()
+        pn = Me.Text
+
+        Dim D7 As Double = Val(TextBox5.Text)
+        Dim D1 As Double = Val(TextBox6.Text)
+        Dim D2 As Double = Val(TextBox7.Text)
+        Dim D3 As Double = Val(TextBox8.Text)
+        Dim D4 As Double = Val(TextBox9.Text)
+        Dim D5 As Double = Val(S6TextBox.Text)
+        Dim D6 As Double = Val(S7TextBox.Text)
+        Dim Xs As Double = Val(XsTextBox.Text)
+        Dim Es As Double = Val(EsTextBox.Text)
+        ' The column heights, in the order of the columns and of the inelastic grid's rows.
+        Dim heights() As TextBox = {TextBox1, TextBox2, TextBox3, TextBox4, L5TextBox, L6TextBox}
+        Dim x, i, At As Integer
+
+        ' The same rows as saveOld: the last grid row is never read.
+        Dim LastRow As Integer = DeadLoadDataGridView.RowCount - 1
+        For x = 0 To LastRow - 1
+            If CDbl(DeadLoadDataGridView.Rows(x).Cells(3).Value) > D1 + D2 + D3 + D4 + D5 + D6 Then
+                MsgBox("                            The value of Location Ri on 'Dead Load' page cannot be " & _
+                                       "greater than " & D1 + D2 + D3 + D4 + D5 + D6 & ".  Please change the value and try again!                               ", MsgBoxStyle.Information)
+                saveNewFail = 1
+                Exit Sub
+            End If
+        Next
+
+        'adding data to 'Project_Info' table
+        ' 15 joints, 3 restraint rows, 1 constraint, 37 materials and 13 members, as written below.
+        ' The element load count is one concentrated load per dead-load row plus seven uniform loads.
+        Dim ProjInfoTableAdapter As New AccessDatabase1DataSetTableAdapters.Project_InfoTableAdapter
+        ProjInfoTableAdapter.Insert(pn, ModelRichTextBox.Text, TitleRichTextBox.Text, "15", "1", "3", "0", "1", 1, "37", "13", "2", "1", "1", ".TRUE.", "Yes", "1", "APPLY DEAD LOADS AT CAPBEAM", "1", (LastRow + 7).ToString, "1", "INCREMEMTAL DISPLACEMENT CONTROL AT CAPBEAM", "0", "50000", ComboBox6.Text, ".TRUE.", "Yes", "0")
+
+        '***************************
+        ' input coordiantes
+        '****************************
+        ' Joints 1-6 are the column bases at -TextBox1 ... -L6TextBox below the cap joints 12-17;
+        ' joint 11 is the overhang end at -D7 and joint 18 the cap's right end. The 15th pass
+        ' writes joint 21 at (Xs, 0, Es).
+        Dim ModalForce_X, Modal_Force_Z As Double
+        Dim CoordinatesTableAdapter As New AccessDatabase1DataSetTableAdapters.CoordinatesTableAdapter
+        For i = 1 To 15
+            If i <= 6 Then
+                At = i
+                Modal_Force_Z = -Val(heights(i - 1).Text)
+            Else
+                At = i + 4
+                Modal_Force_Z = 0
+            End If
+            Select Case At
+                Case 1, 12
+                    ModalForce_X = 0
+                Case 2, 13
+                    ModalForce_X = D1
+                Case 3, 14
+                    ModalForce_X = D1 + D2
+                Case 4, 15
+                    ModalForce_X = D1 + D2 + D3
+                Case 5, 16
+                    ModalForce_X = D1 + D2 + D3 + D4
+                Case 6, 17
+                    ModalForce_X = D1 + D2 + D3 + D4 + D5
+                Case 11
+                    ModalForce_X = -D7
+                Case 18
+                    ModalForce_X = D1 + D2 + D3 + D4 + D5 + D6
+                Case 19
+                    At = 21
+                    ModalForce_X = Xs
+                    Modal_Force_Z = Es
+            End Select
+            CoordinatesTableAdapter.Insert(pn, CShort(At), CStr(ModalForce_X), "0", CStr(Modal_Force_Z), "1", "0", Nothing, Nothing, Nothing, Nothing)
+        Next
+
+        'adding data to 'Cosines' table
+        Dim CosinesTableAdapter As New AccessDatabase1DataSetTableAdapters.CosinesTableAdapter
+        CosinesTableAdapter.Insert(pn, "1", "0", "0", "0", "1", "0")
+
+        'Restraint table
+        ' The bases 1-6 are fixed, the cap joints 11-18 are held in the plane and joint 21 carries
+        ' the restraint of the displacement-controlled joint, to which the constraint ties the
+        ' cap joints 11-18.
+        Dim RestraintTableAdapter As New AccessDatabase1DataSetTableAdapters.RestraintsTableAdapter
+        RestraintTableAdapter.Insert(pn, CShort("1"), "1", "1", "1", "1", "1", "1", "5", "1")
+        RestraintTableAdapter.Insert(pn, CShort("11"), "0", "1", "0", "1", "0", "1", "7", "1")
+        RestraintTableAdapter.Insert(pn, CShort("21"), "1", "1", "0", "1", "0", "1", "0", "0")
+
+        Dim ConstraintTableAdapter As New AccessDatabase1DataSetTableAdapters.ConstraintsTableAdapter
+        ConstraintTableAdapter.Insert(pn, "0", "21", "11", "7", "1")
+
+        '*************************************************
+        'Element 1
+        '**************************************************
+        Dim Gmod As Double = Val(TextBox40.Text)
+        Dim Emod As Double = Val(TextBox40.Text)
+        Dim MaterialTableAdapter As New AccessDatabase1DataSetTableAdapters.MaterialTableAdapter
+        MaterialTableAdapter.Insert(pn, "3D-BEAM", "1", TextBox37.Text, TextBox38.Text, TextBox41.Text, "0", "0", CStr(Gmod + Emod), CStr(Gmod), CStr(Emod), Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing)
+
+        '*************************************************
+        'Elements 2 to 37
+        '**************************************************
+        ' Row k of InelasticDataGridView (column k + 1) gives two identical HINGE records, MAT_Num
+        ' 6k + 2 and 6k + 3, then four IA_BILN records, 6k + 4 to 6k + 7, the numbers member k + 1
+        ' refers to. DL2 is the column height less half of TextBox10, halved.
+        Dim DL2, fy, Dy, PP, Dp, MP, MARC, MP1, MResult, RY, M1Y, SY1 As Single
+        Dim DyFy, X12, VALUE4, VALUE8, Plas1 As String
+        Dim VAL1, VAL2, VALUE11, VALUE12, VALUE13, VALUE14, VALUE15, VALUE16 As String
+        VALUE8 = Nothing
+        Plas1 = Nothing
+        Dim MAT_Num, row As Integer
+        For row = 0 To 5
+            DL2 = (Val(heights(row).Text) - Val(TextBox10.Text) / 2) / 2
+            fy = InelasticDataGridView.Rows(row).Cells(5).Value
+            Dy = InelasticDataGridView.Rows(row).Cells(6).Value
+            PP = InelasticDataGridView.Rows(row).Cells(7).Value
+            Dp = InelasticDataGridView.Rows(row).Cells(8).Value
+            MP = InelasticDataGridView.Rows(row).Cells(4).Value
+            MARC = fy * (MP - MP * MP / (2 * DL2))
+            MP1 = (PP - fy) * MP
+            MResult = MARC + MP1
+            RY = Dy / MARC
+            M1Y = (Dp - Dy) / (MResult - MARC)
+            SY1 = M1Y / RY
+            DyFy = CStr(Dy / fy)
+            X12 = InelasticDataGridView.Rows(row).Cells(9).Value.ToString
+
+            ' If no option matches, VALUE8 and Plas1 keep their earlier values, as in saveOld.
+            If InelasticDataGridView.Rows(row).Cells(12).Value.ToString = "No Interaction" Then
+                VALUE8 = "0"
+                Plas1 = "Axial load - moment interaction curve is not considered"
+            End If
+            If InelasticDataGridView.Rows(row).Cells(12).Value.ToString = "Considering only Nominal Moment-Axial Load Interaction" Then
+                VALUE8 = "1"
+                Plas1 = "Axial load - moment interaction curve is considered"
+            End If
+            If InelasticDataGridView.Rows(row).Cells(12).Value.ToString = "Considering only Plastic Rotation Capacity-Axial Load Interaction" Then
+                VALUE8 = "2"
+                Plas1 = "Plastic rotation capacity interaction curve is considered"
+            End If
+            If InelasticDataGridView.Rows(row).Cells(12).Value.ToString = "Considering both Interactions" Then
+                VALUE8 = "3"
+                Plas1 = "Axial load - moment and plastic rotation capacity interaction curves are considered"
+            End If
+            VAL1 = InelasticDataGridView.Rows(row).Cells(13).Value.ToString
+            VAL2 = InelasticDataGridView.Rows(row).Cells(14).Value.ToString
+            VALUE11 = InelasticDataGridView.Rows(row).Cells(15).Value.ToString
+            VALUE12 = InelasticDataGridView.Rows(row).Cells(16).Value.ToString
+            VALUE13 = InelasticDataGridView.Rows(row).Cells(17).Value.ToString
+            VALUE14 = InelasticDataGridView.Rows(row).Cells(18).Value.ToString
+            VALUE15 = InelasticDataGridView.Rows(row).Cells(19).Value.ToString
+            VALUE16 = InelasticDataGridView.Rows(row).Cells(20).Value.ToString
+
+            For MAT_Num = 6 * row + 2 To 6 * row + 3
+                MaterialTableAdapter.Insert(pn, "HINGE", CStr(MAT_Num), CStr(MARC), CStr(Dy), CStr(SY1), "0", "0", DyFy, X12, VALUE8, VAL1, VAL2, VALUE11, VALUE12, VALUE13, VALUE14, VALUE15, VALUE16, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Plas1, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing)
+            Next
+
+            ' Value4 is DyFy for the first two IA_BILN records, cell 11 for the third and cell 10
+            ' for the fourth.
+            VALUE8 = "0"
+            Plas1 = "Elastic Material Property"
+            VALUE4 = DyFy
+            For MAT_Num = 6 * row + 4 To 6 * row + 7
+                If MAT_Num = 6 * row + 6 Then
+                    VALUE4 = InelasticDataGridView.Rows(row).Cells(11).Value
+                End If
+                If MAT_Num = 6 * row + 7 Then
+                    VALUE4 = InelasticDataGridView.Rows(row).Cells(10).Value
+                End If
+                MaterialTableAdapter.Insert(pn, "IA_BILN", CStr(MAT_Num), VALUE8, "0", "1", VALUE4, "0", "0", "0", "-1", Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Plas1, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing)
+            Next
+        Next
+
+        'Elements
+        ' Column i runs from base joint i to cap joint 11 + i with materials 6i - 4 to 6i + 1 and
+        ' takes half of TextBox10, the value saveOld updates. Members 7 to 13 chain the cap joints
+        ' 11 to 18 with material 1.
+        Dim nd1 As Double = Val(TextBox10.Text) / 2
+        Dim ElementTableAdapter As New AccessDatabase1DataSetTableAdapters.ElementTableAdapter
+        For i = 1 To 6
+            ElementTableAdapter.Insert(pn, CStr(i), "IE3DBEAM", "Member " & i, CStr(6 * i - 4), CStr(6 * i - 3), CStr(6 * i - 2), CStr(6 * i - 1), CStr(6 * i), CStr(6 * i + 1), CStr(i), CStr(11 + i), "0", "1", "0", "0", CStr(nd1), "0", "0", Nothing)
+        Next
+        For i = 7 To 13
+            ElementTableAdapter.Insert(pn, CStr(i), "3D-BEAM", "Member " & i, "1", CStr(i + 4), CStr(i + 5), "0", "1", "0", "0", "0", "0", "000000", "0", Nothing, Nothing, Nothing, Nothing, Nothing)
+        Next
+
+        '*************************************************
+        ' The joint loads on the cap joints 11 to 18 are stored negated.
+        Dim jointLoads() As TextBox = {TextBox78, TextBox69, TextBox70, TextBox71, TextBox72, C5TextBox, C6TextBox, TextBox79}
+        Dim Joint01TableAdapter As New AccessDatabase1DataSetTableAdapters.SOL01_JointTableAdapter
+        For At = 11 To 18
+            Joint01TableAdapter.Insert(pn, "1", CStr(At), "0", "0", "'FZ'", (-Val(jointLoads(At - 11).Text)).ToString, "Force in JCS Z direction")
+        Next
+
+        '****************************************************
+        'Add concentrated load values using adapter
+        '*****************************************************'
+        ' A negative location goes on element 7, measured from X = -D7; span k on element 7 + k,
+        ' as a fraction of its length. The bounds are strict, as in saveOld.
+        Dim spans() As Double = {D1, D2, D3, D4, D5, D6}
+        Dim SOL01_Load_ID As String = Nothing
+        Dim Material_Type As String = Nothing
+        Dim VALUE3 As String = Nothing
+        Dim Loc, x0 As Double
+        Dim SOL01_Local_Value As String = "Force in laocal element's Z direction"
+        Dim SOL01_ELEMENTTableAdapter As New AccessDatabase1DataSetTableAdapters.SOL01_ElementTableAdapter
+        For x = 0 To LastRow - 1
+            Loc = Val(DeadLoadDataGridView.Rows(x).Cells(3).Value.ToString)
+            If Loc < 0 Then
+                SOL01_Load_ID = "7"
+                Material_Type = (-DeadLoadDataGridView.Rows(x).Cells(2).Value).ToString
+                VALUE3 = String.Format("{0:0.0000}", (D7 + Loc) / D7)
+            End If
+            x0 = 0
+            For i = 0 To 5
+                If Loc > x0 And Loc < x0 + spans(i) Then
+                    SOL01_Load_ID = CStr(8 + i)
+                    Material_Type = (-DeadLoadDataGridView.Rows(x).Cells(2).Value).ToString
+                    VALUE3 = String.Format("{0:0.0000}", (Loc - x0) / spans(i))
+                End If
+                x0 = x0 + spans(i)
+            Next
+            SOL01_ELEMENTTableAdapter.Insert(pn, 1, CInt(SOL01_Load_ID), 0, 0, "'CONC'", "Concentrated Load", "'FZ'", SOL01_Local_Value, Material_Type, VALUE3, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing)
+        Next
+        ' One uniform load on each of elements 7 to 13: the "+ 7" in Project_Info.
+        Dim uniformLoads() As TextBox = {TextBox73, TextBox74, TextBox75, TextBox76, TextBox77, W6TextBox, W7TextBox}
+        For x = 7 To 13
+            SOL01_ELEMENTTableAdapter.Insert(pn, 1, x, 0, 0, "'UNIF'", "Uniform Load", "'FZ'", SOL01_Local_Value, (-Val(uniformLoads(x - 7).Text)).ToString, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing)
+        Next
+
+        ' Row 1 asks for the X translation of joint 21, rows 2 to 14 for members 1 to 13,
+        ' numbered 11 to 24.
+        Dim OutputTableAdapter As New AccessDatabase1DataSetTableAdapters.SOL04_OutputOptTableAdapter
+        For x = 1 To 14
+            If x = 1 Then
+                OutputTableAdapter.Insert(pn, "'JOINT FX'", "JCS X Translation of a specific Joint", "21", CStr(10 + x), "0", "0", "0", Nothing, "No")
+            Else
+                OutputTableAdapter.Insert(pn, "'ELE     '", "Element Data", CStr(x - 1), CStr(10 + x), "0", "0", "0", Nothing, "No")
+            End If
+        Next
+
+        '**********************************************************
+        'input joint displacement in the type of INCREMENTAL DISPLACEMENT CONTROL
+        '**********************************************************
+        Dim Sol04JointTableAdapter As New AccessDatabase1DataSetTableAdapters.SOL04_JointTableAdapter
+        Sol04JointTableAdapter.Insert(pn, "1", "21", "0", "0", "'FX'", "Force in JCS X direction", TextBox11.Text)
+        Dim SOl4FactorTableAdapter As New AccessDatabase1DataSetTableAdapters.SOL04_FactorTableAdapter
+        SOl4FactorTableAdapter.Insert(pn, "DISP. FROM 0 TO " & TextBox11.Text, "1", "0", "0", ComboBox5.Text)
+
+    End Sub
+
+    ''' <summary>
     ''' Writes every input of this form to the project's rows, in a fixed order: a range check on
     ''' dead-load locations, the project text, 15 joint coordinates, 37 material records, six
     ''' element offsets and eight joint loads, then the element loads and the displacement-control
