@@ -110,7 +110,7 @@ Partial Public Class SELLEZOFix4PDHForm
         cosinesAdapter.Insert(pn, "1", "0", "0", "0", "1", "0")
 
         'Create record into Restraints Database Table
-        ' The bases 1-4 are fixed, joint 21 carries the overhang end's restraint and the brace
+        ' The bases 1-4 are fixed, joint 21 takes the row SELLEZOFix4PForm gives it and the brace
         ' level 11-14 is held in the plane. The cap joints 5-10 follow joint 21 through the
         ' constraint instead of a restraint row.
         Dim restraintsAdapter As New Instruct.AccessDatabase1DataSetTableAdapters.RestraintsTableAdapter

@@ -97,7 +97,7 @@ Partial Public Class SELLEZOFix4PHForm
         Dim CosineManager As New AccessDatabase1DataSetTableAdapters.CosinesTableAdapter
         CosineManager.Insert(pn, "1", "0", "0", "0", "1", "0")
 
-        ' The bases 1-4 are fixed, joint 21 carries the overhang end's restraint and the brace
+        ' The bases 1-4 are fixed, joint 21 takes the row SELLEZOFix4PForm gives it and the brace
         ' level 11-14 is held in the plane. The cap joints 5-10 follow joint 21 through the
         ' constraint.
         Dim RestraintManager As New AccessDatabase1DataSetTableAdapters.RestraintsTableAdapter

@@ -121,7 +121,7 @@ Partial Public Class SELLEZOFix5PDHForm
         da2.Insert(pn, "1", "0", "0", "0", "1", "0")
 
         '******************************************* restraints tables ******************************************************
-        ' The bases 1-5 are fixed, joint 21 carries the overhang end's restraint and the brace
+        ' The bases 1-5 are fixed, joint 21 takes the row SELLEZOFix4PForm gives it and the brace
         ' level 22-26 is held in the plane. The cap joints 11-17 follow joint 21 through the
         ' constraint.
         Dim da3 As New AccessDatabase1DataSetTableAdapters.RestraintsTableAdapter

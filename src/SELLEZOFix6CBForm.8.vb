@@ -96,9 +96,8 @@ Partial Public Class SELLEZOFix6CBForm
         CosinesTableAdapter.Insert(pn, "1", "0", "0", "0", "1", "0")
 
         'Restraint table
-        ' The bases 1-6 are fixed, the cap joints 11-18 are held in the plane and joint 21 carries
-        ' the restraint of the displacement-controlled joint, to which the constraint ties the
-        ' cap joints 11-18.
+        ' The bases 1-6 are fixed, the cap joints 11-18 are held in the plane and joint 21 takes
+        ' the row SELLEZOFix2CBForm gives it; the constraint ties the cap joints 11-18 to it.
         Dim RestraintTableAdapter As New AccessDatabase1DataSetTableAdapters.RestraintsTableAdapter
         RestraintTableAdapter.Insert(pn, CShort("1"), "1", "1", "1", "1", "1", "1", "5", "1")
         RestraintTableAdapter.Insert(pn, CShort("11"), "0", "1", "0", "1", "0", "1", "7", "1")
