@@ -61,7 +61,8 @@ Public Class DialogTests
                        Assert.Equal({"1.000000E+02", "2.000000E+00", "-1.000000E-02", "1.000000E-04"}, Coefficients(concrete))
                        Assert.Equal("300", Column("C1", "PA3"))
 
-                       ' Dialog40 saves both ends of the column and shows them again next time.
+                       ' Dialog40 saves both ends of the column and shows them again next time
+                       ' (the same default instance: each showing gets its own answers).
                        Dim shown As String() = Nothing
                        Using New ModalAnswers(Sub(d)
                                                   Dim c = DirectCast(d, Dialog40)
@@ -69,13 +70,14 @@ Public Class DialogTests
                                                   c.PTIITextBox.Text = "0.2"
                                                   c.ComboBox2.SelectedIndex = 1
                                                   c.OK_Button.PerformClick()
-                                              End Sub,
-                                              Sub(d)
+                                              End Sub)
+                           Handler(concrete, "Button18_Click")
+                       End Using
+                       Using New ModalAnswers(Sub(d)
                                                   Dim c = DirectCast(d, Dialog40)
                                                   shown = {c.ComboBox1.Text, c.PTIITextBox.Text, c.GroupBox1.Enabled.ToString(), c.ComboBox2.Text, c.GroupBox2.Enabled.ToString()}
                                                   c.Cancel_Button.PerformClick()
                                               End Sub)
-                           Handler(concrete, "Button18_Click")
                            Handler(concrete, "Button18_Click")
                        End Using
                        Assert.Equal({"Yes", "0.2", "True", "No", "False"}, shown)
