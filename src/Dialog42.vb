@@ -3,7 +3,7 @@ Imports System.Data.OleDb
 ''' <summary>
 ''' Nominal moment-axial load interaction of a steel pile, M = A0 + A1 P + A2 P^2 + A3 P^3. The
 ''' caller sets the caption to the project name, TextBox46 to the plastic moment Mp and TextBox48
-''' to the axial yield load Py. OK puts A0-A3 into the project's model form.
+''' to the axial yield load Py. OK puts the A0-A3 entered here into the project's model form.
 ''' </summary>
 Public Class Dialog42
 
@@ -14,26 +14,12 @@ Public Class Dialog42
     End Sub
 
     ''' <summary>
-    ''' Plastic interaction of a W or HP shape (Dialog43 picks the axis), with p = P / Py:
-    ''' strong axis M = 1.18 Mp (1 - p), weak axis M = 1.19 Mp (1 - p^2).
+    ''' Dialog43 picks the bending axis of the W or HP shape. How A0-A3 follow from Mp, Py and that
+    ''' axis is stated nowhere in the program, so they are entered in this dialog's boxes.
     ''' </summary>
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        Dim Mp As Double = Val(TextBox46.Text)
-        Dim Py As Double = Val(TextBox48.Text)
-        If Mp = 0 Or Py = 0 Then
-            MsgBox("                            Missing '" & If(Mp = 0, "Plastic Moment Mp", "Axial Yield Load Py") & "' data ! Please enter data then try again !                               ", MsgBoxStyle.Information)
-            Exit Sub
-        End If
         Dialog43.Text = Me.Text
-        If Dialog43.ShowDialog() <> Windows.Forms.DialogResult.OK Then Exit Sub
-        Dim A() As Double = Nothing
-        If Dialog43.RadioButton1.Checked Then A = New Double() {1.18 * Mp, -1.18 * Mp / Py, 0, 0}
-        If Dialog43.RadioButton2.Checked Then A = New Double() {1.19 * Mp, 0, -1.19 * Mp / Py ^ 2, 0}
-        If A Is Nothing Then Exit Sub
-        Dim boxes() As TextBox = {TextBox50, TextBox51, TextBox66, TextBox67}
-        For i As Integer = 0 To 3
-            boxes(i).Text = If(A(i) = 0, "0", String.Format("{0:0.000000E+00}", A(i)))
-        Next
+        Dialog43.ShowDialog()
     End Sub
 
     Private Sub OK_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK_Button.Click

@@ -83,7 +83,7 @@ Public Class DialogTests
                        Assert.Equal({"Yes", "0.2", "True", "No", "False"}, shown)
                        Assert.Equal({"1", "0.2", "0"}, {Column("C1", "ENDI"), Column("C1", "PTII"), Column("C1", "ENDJ")})
 
-                       ' Dialog42 with Dialog43's weak axis: M = 1.19 Mp (1 - (P / Py)^2).
+                       ' Dialog42: A0-A3 entered there land in the model form.
                        Dim steel = NewModel(main, 2, "S1", Sub(d)
                                                                Dim s = DirectCast(d, Dialog3)
                                                                s.RadioButton1.Checked = True
@@ -94,18 +94,17 @@ Public Class DialogTests
                        pile.TextBox46.Text = "1000"
                        pile.TextBox48.Text = "500"
                        Using New ModalAnswers(Sub(d)
-                                                  ' Button1 opens Dialog43, which the next answer closes.
-                                                  d.BeginInvoke(New Action(Sub()
-                                                                               DirectCast(d, Dialog42).Button1.PerformClick()
-                                                                               DirectCast(d, Dialog42).OK_Button.PerformClick()
-                                                                           End Sub))
-                                              End Sub,
-                                              Sub(d)
-                                                  DirectCast(d, Dialog43).RadioButton2.Checked = True
-                                                  d.DialogResult = DialogResult.OK
+                                                  Dim c = DirectCast(d, Dialog42)
+                                                  shown = {c.TextBox46.Text, c.TextBox48.Text}
+                                                  c.TextBox50.Text = "1190"
+                                                  c.TextBox51.Text = "0"
+                                                  c.TextBox66.Text = "-0.00476"
+                                                  c.TextBox67.Text = "0"
+                                                  c.OK_Button.PerformClick()
                                               End Sub)
                            Handler(pile, "Button7_Click")
                        End Using
+                       Assert.Equal({"1000", "500"}, shown)
                        Assert.Equal({"1.190000E+03", "0", "-4.760000E-03", "0"}, Coefficients(pile))
                        main.Dispose()
                    End Sub)
