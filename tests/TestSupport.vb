@@ -59,10 +59,10 @@ Friend Module TestSupport
         End Sub
 
         Private Sub Tick(sender As Object, e As EventArgs) Handles timer.Tick
-            seen.RemoveWhere(Function(f) Not f.Visible)
             Dim top As Form = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(f) f.Visible AndAlso f.Modal AndAlso Not seen.Contains(f))
             If top Is Nothing Then Return
             seen.Add(top)
+            AddHandler top.VisibleChanged, Sub() If Not top.Visible Then seen.Remove(top)
             If top.GetType().Name.Contains("MessageBox") Then
                 Messages.Add(MessageText(top).Trim())
                 top.DialogResult = MessageAnswer
