@@ -52,7 +52,7 @@ Public Class RunTests
     End Sub
 
     ''' <summary>
-    ''' Makes project P1 as a new BCFix1CB model with every input filled, clicks its run button with
+    ''' Saves project P1 as a BCFix1CB model, opens it from the main window, fills every input, clicks its run button with
     ''' the answers on standard input and the folder given in Dialog17, and hands OutputText to the
     ''' check. Returns the message boxes' texts.
     ''' </summary>
@@ -65,8 +65,16 @@ Public Class RunTests
         Dim messages As New List(Of String)
 
         OnUiThread(Sub()
-                       Dim form As New BCFix1CBForm() With {.Text = "P1"}
-                       form.Show()
+                       ' File > Open lists the saved project and opens its form inside the main window.
+                       Dim main As Struct = Global.Instruct.My.MyProject.Forms.Struct
+                       main.Show()
+                       Using New ModalAnswers(Sub(dialog)
+                                                  CType(dialog, Dialog15).ComboBox1.SelectedItem = "P1"
+                                                  CType(dialog, Dialog15).OK_Button.PerformClick()
+                                              End Sub)
+                           main.OpenToolStripMenuItem.PerformClick()
+                       End Using
+                       Dim form As BCFix1CBForm = CType(main.ActiveMdiChild, BCFix1CBForm)
                        form.ModelRichTextBox.Text = "Pier model"
                        form.TitleRichTextBox.Text = "Pier title"
                        For Each entry In {form.TextBox1, form.TextBox5, form.TextBox6, form.TextBox10, form.TextBox11}.Zip({"10", "4", "8", "12", "3"}, Function(t, v) Tuple.Create(t, v))
@@ -79,7 +87,8 @@ Public Class RunTests
                            WithStandardInput(answers, Sub() form.ToolStripButton131.PerformClick())
                            messages.AddRange(modal.Messages)
                        End Using
-                       check(Application.OpenForms.OfType(Of OutputText)().Single(Function(o) o.TextBox1.Text = folder & "\P1Out.dat"))
+                       check(CType(main.ActiveMdiChild, OutputText))
+                       main.Dispose()
                    End Sub)
         Return messages
     End Function
