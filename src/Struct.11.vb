@@ -7,6 +7,8 @@ Partial Public Class Struct
     Private Sub OutputTextFileToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OutputTextFileToolStripMenuItem.Click
         Dim filename As String = Dialog17.DirectoryTextBox.Text & "\" & projectName & "Out.dat"
 
+        ' One view at a time, as the other views are shown.
+        If ActiveMdiChild IsNot Nothing AndAlso ActiveMdiChild IsNot OutputText Then ActiveMdiChild.Hide()
         OutputText.MdiParent = Me
         OutputText.Show()
         OutputText.Text = filename
@@ -16,6 +18,7 @@ Partial Public Class Struct
     End Sub
 
     Private Sub PushoverOutputDataToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PushoverOutputDataToolStripMenuItem.Click
+        If ActiveMdiChild IsNot Nothing AndAlso ActiveMdiChild IsNot Form2 Then ActiveMdiChild.Hide()
         Form2.MdiParent = Me
         ' The steel forms mark their run in OutputText, as its Next button reads it.
         If OutputText.TextBox3.Text = "steel" Then

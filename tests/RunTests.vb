@@ -25,6 +25,11 @@ Public Class RunTests
                 Dim shown As List(Of String) = output.ListBox1.Items.Cast(Of Object)().Select(Function(i) i.ToString()).ToList()
                 Assert.Contains("STAND-IN", shown(0))
                 Assert.Equal(File.ReadAllLines(Path.Combine(folder, "P1.dat")), shown.Skip(3).ToArray())
+                ' The Results menu brings the output back over the pushover view.
+                Dim main As Struct = CType(output.MdiParent, Struct)
+                main.PushoverOutputDataToolStripMenuItem.PerformClick()
+                main.OutputTextFileToolStripMenuItem.PerformClick()
+                Assert.Same(output, main.ActiveMdiChild)
             End Sub)
 
         Assert.Empty(messages)
