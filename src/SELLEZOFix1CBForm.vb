@@ -15,6 +15,9 @@ Partial Public Class SELLEZOFix1CBForm
 
     Public Sub New()
         InitializeComponent()
+        ' Under Mono a form placed in an MDI parent takes the parent's BindingContext, and its
+        ' bound fields then never show their rows; a context of its own keeps them bound.
+        Me.BindingContext = New BindingContext()
     End Sub
 
     <System.Diagnostics.DebuggerNonUserCode()> _
@@ -56,7 +59,9 @@ Partial Public Class SELLEZOFix1CBForm
         V1TextBox.Visible = False
     End Sub
 
-    Private Sub SELLEZOFix1CBForm_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub SELLEZOFix1CBForm_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        ' Under Mono an MDI child's window, and with it its grids' rows, is gone by FormClosed, so
+        ' the save runs while the form is closing.
         saveAll()
     End Sub
 

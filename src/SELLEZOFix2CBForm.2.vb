@@ -101,7 +101,9 @@ Partial Public Class SELLEZOFix2CBForm
     ''' <summary>
     ''' Closing always saves, with no prompt. Any error is swallowed inside saveAll.
     ''' </summary>
-    Private Sub SELLEZOFix2CBForm_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub SELLEZOFix2CBForm_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        ' Under Mono an MDI child's window, and with it its grids' rows, is gone by FormClosed, so
+        ' the save runs while the form is closing.
         saveAll()
     End Sub
 

@@ -8,14 +8,18 @@ Partial Class SELLEZOFix2CBForm
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container
         Me.TextBox1 = New System.Windows.Forms.TextBox
+        Me.TextBox2 = New System.Windows.Forms.TextBox
         Me.TemplateBindingSource = New System.Windows.Forms.BindingSource(Me.components)
         Me.AccessDatabase1DataSet = New Instruct.AccessDatabase1DataSet
         Me.TextBox5 = New System.Windows.Forms.TextBox
         Me.TextBox6 = New System.Windows.Forms.TextBox
+        Me.TextBox7 = New System.Windows.Forms.TextBox
         Me.TextBox10 = New System.Windows.Forms.TextBox
         Me.Label1 = New System.Windows.Forms.Label
         Me.Label7 = New System.Windows.Forms.Label
         Me.Label8 = New System.Windows.Forms.Label
+        Me.Label98 = New System.Windows.Forms.Label
+        Me.Label99 = New System.Windows.Forms.Label
         Me.TabControl1 = New System.Windows.Forms.TabControl
         Me.TabPage1 = New System.Windows.Forms.TabPage
         Me.Label11 = New System.Windows.Forms.Label
@@ -481,6 +485,15 @@ Partial Class SELLEZOFix2CBForm
         Me.TextBox1.Size = New System.Drawing.Size(100, 20)
         Me.TextBox1.TabIndex = 3
         '
+        'TextBox2
+        '
+        Me.TextBox2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TemplateBindingSource, "L2", True))
+        Me.TextBox2.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.TextBox2.Location = New System.Drawing.Point(660, 404)
+        Me.TextBox2.Name = "TextBox2"
+        Me.TextBox2.Size = New System.Drawing.Size(100, 20)
+        Me.TextBox2.TabIndex = 4
+        '
         'TemplateBindingSource
         '
         Me.TemplateBindingSource.DataMember = "Template"
@@ -495,7 +508,7 @@ Partial Class SELLEZOFix2CBForm
         '
         Me.TextBox5.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TemplateBindingSource, "S1", True))
         Me.TextBox5.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.TextBox5.Location = New System.Drawing.Point(660, 404)
+        Me.TextBox5.Location = New System.Drawing.Point(660, 430)
         Me.TextBox5.Name = "TextBox5"
         Me.TextBox5.Size = New System.Drawing.Size(100, 20)
         Me.TextBox5.TabIndex = 6
@@ -504,16 +517,25 @@ Partial Class SELLEZOFix2CBForm
         '
         Me.TextBox6.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TemplateBindingSource, "S2", True))
         Me.TextBox6.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.TextBox6.Location = New System.Drawing.Point(660, 430)
+        Me.TextBox6.Location = New System.Drawing.Point(660, 456)
         Me.TextBox6.Name = "TextBox6"
         Me.TextBox6.Size = New System.Drawing.Size(100, 20)
         Me.TextBox6.TabIndex = 7
+        '
+        'TextBox7
+        '
+        Me.TextBox7.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TemplateBindingSource, "S3", True))
+        Me.TextBox7.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.TextBox7.Location = New System.Drawing.Point(660, 482)
+        Me.TextBox7.Name = "TextBox7"
+        Me.TextBox7.Size = New System.Drawing.Size(100, 20)
+        Me.TextBox7.TabIndex = 8
         '
         'TextBox10
         '
         Me.TextBox10.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TemplateBindingSource, "D", True))
         Me.TextBox10.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.TextBox10.Location = New System.Drawing.Point(660, 456)
+        Me.TextBox10.Location = New System.Drawing.Point(660, 508)
         Me.TextBox10.Name = "TextBox10"
         Me.TextBox10.Size = New System.Drawing.Size(100, 20)
         Me.TextBox10.TabIndex = 10
@@ -531,7 +553,7 @@ Partial Class SELLEZOFix2CBForm
         'Label7
         '
         Me.Label7.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label7.Location = New System.Drawing.Point(605, 404)
+        Me.Label7.Location = New System.Drawing.Point(605, 430)
         Me.Label7.Name = "Label7"
         Me.Label7.Size = New System.Drawing.Size(32, 20)
         Me.Label7.TabIndex = 19
@@ -541,12 +563,32 @@ Partial Class SELLEZOFix2CBForm
         'Label8
         '
         Me.Label8.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label8.Location = New System.Drawing.Point(605, 430)
+        Me.Label8.Location = New System.Drawing.Point(605, 456)
         Me.Label8.Name = "Label8"
         Me.Label8.Size = New System.Drawing.Size(32, 20)
         Me.Label8.TabIndex = 20
         Me.Label8.Text = "S2 :"
         Me.Label8.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Label98
+        '
+        Me.Label98.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label98.Location = New System.Drawing.Point(605, 404)
+        Me.Label98.Name = "Label98"
+        Me.Label98.Size = New System.Drawing.Size(32, 20)
+        Me.Label98.TabIndex = 14
+        Me.Label98.Text = "L2 :"
+        Me.Label98.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Label99
+        '
+        Me.Label99.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label99.Location = New System.Drawing.Point(605, 482)
+        Me.Label99.Name = "Label99"
+        Me.Label99.Size = New System.Drawing.Size(32, 20)
+        Me.Label99.TabIndex = 21
+        Me.Label99.Text = "S3 :"
+        Me.Label99.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'TabControl1
         '
@@ -592,6 +634,10 @@ Partial Class SELLEZOFix2CBForm
         Me.TabPage1.Controls.Add(Me.TextBox5)
         Me.TabPage1.Controls.Add(Me.TextBox6)
         Me.TabPage1.Controls.Add(Me.TextBox10)
+        Me.TabPage1.Controls.Add(Me.TextBox2)
+        Me.TabPage1.Controls.Add(Me.TextBox7)
+        Me.TabPage1.Controls.Add(Me.Label98)
+        Me.TabPage1.Controls.Add(Me.Label99)
         Me.TabPage1.Location = New System.Drawing.Point(4, 23)
         Me.TabPage1.Name = "TabPage1"
         Me.TabPage1.Padding = New System.Windows.Forms.Padding(3)
@@ -636,7 +682,7 @@ Partial Class SELLEZOFix2CBForm
         '
         Me.EsTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TemplateBindingSource, "Es", True))
         Me.EsTextBox.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.EsTextBox.Location = New System.Drawing.Point(660, 508)
+        Me.EsTextBox.Location = New System.Drawing.Point(660, 560)
         Me.EsTextBox.Name = "EsTextBox"
         Me.EsTextBox.Size = New System.Drawing.Size(100, 20)
         Me.EsTextBox.TabIndex = 12
@@ -645,7 +691,7 @@ Partial Class SELLEZOFix2CBForm
         '
         Me.XsTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TemplateBindingSource, "Xs", True))
         Me.XsTextBox.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.XsTextBox.Location = New System.Drawing.Point(660, 482)
+        Me.XsTextBox.Location = New System.Drawing.Point(660, 534)
         Me.XsTextBox.Name = "XsTextBox"
         Me.XsTextBox.Size = New System.Drawing.Size(100, 20)
         Me.XsTextBox.TabIndex = 11
@@ -653,7 +699,7 @@ Partial Class SELLEZOFix2CBForm
         'EsLabel
         '
         Me.EsLabel.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.EsLabel.Location = New System.Drawing.Point(605, 507)
+        Me.EsLabel.Location = New System.Drawing.Point(605, 559)
         Me.EsLabel.Name = "EsLabel"
         Me.EsLabel.Size = New System.Drawing.Size(32, 20)
         Me.EsLabel.TabIndex = 1031
@@ -663,7 +709,7 @@ Partial Class SELLEZOFix2CBForm
         'XsLabel
         '
         Me.XsLabel.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.XsLabel.Location = New System.Drawing.Point(605, 481)
+        Me.XsLabel.Location = New System.Drawing.Point(605, 533)
         Me.XsLabel.Name = "XsLabel"
         Me.XsLabel.Size = New System.Drawing.Size(32, 20)
         Me.XsLabel.TabIndex = 1030
@@ -693,6 +739,7 @@ Partial Class SELLEZOFix2CBForm
         '
         'TemplateDataGridView
         '
+        Me.TemplateDataGridView.AllowUserToAddRows = False
         Me.TemplateDataGridView.AutoGenerateColumns = False
         Me.TemplateDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn124, Me.DataGridViewTextBoxColumn125, Me.DataGridViewTextBoxColumn126, Me.DataGridViewTextBoxColumn127, Me.DataGridViewTextBoxColumn128, Me.DataGridViewTextBoxColumn129, Me.DataGridViewTextBoxColumn130, Me.DataGridViewTextBoxColumn131, Me.DataGridViewTextBoxColumn132, Me.DataGridViewTextBoxColumn133, Me.DataGridViewTextBoxColumn134, Me.DataGridViewTextBoxColumn135, Me.DataGridViewTextBoxColumn136, Me.DataGridViewTextBoxColumn137, Me.DataGridViewTextBoxColumn138, Me.DataGridViewTextBoxColumn139, Me.DataGridViewTextBoxColumn140, Me.DataGridViewTextBoxColumn141, Me.DataGridViewTextBoxColumn142, Me.DataGridViewTextBoxColumn143, Me.DataGridViewTextBoxColumn144, Me.DataGridViewTextBoxColumn145, Me.DataGridViewTextBoxColumn146, Me.DataGridViewTextBoxColumn147, Me.DataGridViewTextBoxColumn148, Me.DataGridViewTextBoxColumn149, Me.DataGridViewTextBoxColumn150, Me.DataGridViewTextBoxColumn151, Me.DataGridViewTextBoxColumn152, Me.DataGridViewTextBoxColumn153, Me.DataGridViewTextBoxColumn154, Me.DataGridViewTextBoxColumn155, Me.DataGridViewTextBoxColumn156, Me.DataGridViewTextBoxColumn157, Me.DataGridViewTextBoxColumn158, Me.DataGridViewTextBoxColumn159, Me.DataGridViewTextBoxColumn160, Me.DataGridViewTextBoxColumn161, Me.DataGridViewTextBoxColumn162, Me.DataGridViewTextBoxColumn163, Me.DataGridViewTextBoxColumn164, Me.DataGridViewTextBoxColumn165, Me.DataGridViewTextBoxColumn166, Me.DataGridViewTextBoxColumn167, Me.DataGridViewTextBoxColumn168, Me.DataGridViewTextBoxColumn169, Me.DataGridViewTextBoxColumn170, Me.DataGridViewTextBoxColumn171, Me.DataGridViewTextBoxColumn172, Me.DataGridViewTextBoxColumn173, Me.DataGridViewTextBoxColumn174, Me.DataGridViewTextBoxColumn175, Me.DataGridViewTextBoxColumn176, Me.DataGridViewTextBoxColumn177})
         Me.TemplateDataGridView.DataSource = Me.TemplateBindingSource
@@ -2198,4 +2245,6 @@ Partial Class SELLEZOFix2CBForm
     Friend WithEvents BBJ As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents PRESJ As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents Value1 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Label98 As System.Windows.Forms.Label
+    Friend WithEvents Label99 As System.Windows.Forms.Label
 End Class

@@ -128,7 +128,9 @@ Partial Public Class SELLEZOFix4PDHForm
         Me.TextBox42.Visible = False
     End Sub
 
-    Private Sub SELLEZOFix4PDHForm_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub SELLEZOFix4PDHForm_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        ' Under Mono an MDI child's window, and with it its grids' rows, is gone by FormClosed, so
+        ' the save runs while the form is closing.
         ' Saving happens when the form closes, so edits are stored only at that point.
         saveAll()
     End Sub

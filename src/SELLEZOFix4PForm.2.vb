@@ -127,7 +127,9 @@ Partial Public Class SELLEZOFix4PForm
 
     End Sub
 
-    Private Sub SELLEZOFix4PForm_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub SELLEZOFix4PForm_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        ' Under Mono an MDI child's window, and with it its grids' rows, is gone by FormClosed, so
+        ' the save runs while the form is closing.
         ' Runs on every close, even when nothing was edited.
         saveAll()
 

@@ -136,11 +136,9 @@ Partial Public Class SELLEZOFix4PHForm
 
     End Sub
 
-    Private Sub SELLEZOFix4PHForm_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
-
-
-        ' Saving happens after the form has closed, so it cannot be cancelled. Any error is caught
-        ' inside saveAll.
+    Private Sub SELLEZOFix4PHForm_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        ' Under Mono an MDI child's window, and with it its grids' rows, is gone by FormClosed, so
+        ' the save runs while the form is closing. Any error is caught inside saveAll.
         saveAll()
 
     End Sub

@@ -112,7 +112,9 @@ Partial Public Class SELLEZOFix5PDHForm
 
     End Sub
 
-    Private Sub SELLEZOFix5PDHForm_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub SELLEZOFix5PDHForm_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        ' Under Mono an MDI child's window, and with it its grids' rows, is gone by FormClosed, so
+        ' the save runs while the form is closing.
         Call saveAll()
     End Sub
 

@@ -977,6 +977,7 @@ Partial Class SELLEZOFix5PDHForm
         '
         'InelasticDataGridView
         '
+        Me.InelasticDataGridView.AllowUserToAddRows = False
         Me.InelasticDataGridView.AutoGenerateColumns = False
     End Sub
 

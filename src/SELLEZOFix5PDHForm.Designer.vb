@@ -929,6 +929,7 @@ Partial Class SELLEZOFix5PDHForm
         '
         'TemplateDataGridView
         '
+        Me.TemplateDataGridView.AllowUserToAddRows = False
         Me.TemplateDataGridView.AutoGenerateColumns = False
         InitializeComponentPart2()
         InitializeComponentPart3()

@@ -124,9 +124,10 @@ Partial Public Class SELLEZOFix5PForm
 
 
     End Sub
-    Private Sub SELLEZOFix5PForm_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub SELLEZOFix5PForm_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        ' Under Mono an MDI child's window, and with it its grids' rows, is gone by FormClosed, so
+        ' the save runs while the form is closing.
 
-        ' The save runs after the form is already closed, so it can no longer be cancelled.
         saveAll()
 
     End Sub

@@ -118,7 +118,9 @@ Partial Public Class SELLEZOFix5PHForm
     ''' <summary>
     ''' Saving runs on every close, including when the form's fields were never edited.
     ''' </summary>
-    Private Sub SELLEZOFix5PHForm_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub SELLEZOFix5PHForm_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        ' Under Mono an MDI child's window, and with it its grids' rows, is gone by FormClosed, so
+        ' the save runs while the form is closing.
         saveAll()
     End Sub
 

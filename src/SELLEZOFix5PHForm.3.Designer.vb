@@ -978,6 +978,7 @@ Partial Class SELLEZOFix5PHForm
         '
         'InelasticDataGridView
         '
+        Me.InelasticDataGridView.AllowUserToAddRows = False
         Me.InelasticDataGridView.AutoGenerateColumns = False
     End Sub
 

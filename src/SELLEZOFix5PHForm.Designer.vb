@@ -927,6 +927,7 @@ Partial Class SELLEZOFix5PHForm
         '
         'TemplateDataGridView
         '
+        Me.TemplateDataGridView.AllowUserToAddRows = False
         Me.TemplateDataGridView.AutoGenerateColumns = False
         InitializeComponentPart2()
         InitializeComponentPart3()

@@ -141,7 +141,9 @@ Partial Public Class SELLEZOFix6CBForm
         V1TextBox.Visible = False
     End Sub
 
-    Private Sub SELLEZOFix4CBForm_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub SELLEZOFix4CBForm_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        ' Under Mono an MDI child's window, and with it its grids' rows, is gone by FormClosed, so
+        ' the save runs while the form is closing.
         saveAll()
     End Sub
     Private Sub saveAll()

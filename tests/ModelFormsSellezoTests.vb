@@ -59,10 +59,12 @@ Public Class ModelFormsSellezoTests
                        DirectCast(Part(model, "TextBox1"), Control).Text = "12"
                        DirectCast(Part(model, "XsTextBox"), Control).Text = "3.5"
                        DirectCast(Part(model, "TabControl1"), TabControl).SelectTab(1)
-                       Dim load = DirectCast(DirectCast(Part(model, "DeadLoadBindingSource"), BindingSource).AddNew(), DataRowView)
-                       load("Pi") = "10"
-                       load("Ri") = "1"
-                       DirectCast(Part(model, "DeadLoadBindingSource"), BindingSource).EndEdit()
+                       ' Mono's grid can't start a record in its new row on a bound list, so the row
+                       ' goes in with the new row left out.
+                       Dim grid = DirectCast(Part(model, "DeadLoadDataGridView"), DataGridView)
+                       grid.AllowUserToAddRows = False
+                       DirectCast(Part(model, "AccessDatabase1DataSet"), AccessDatabase1DataSet).DeadLoad.AddDeadLoadRow(Nothing, "10", "1")
+                       grid.AllowUserToAddRows = True
 
                        ' Closing saves; File > Open reads it all back into a new form.
                        model.Close()
