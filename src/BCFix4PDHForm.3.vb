@@ -120,7 +120,9 @@ Partial Public Class BCFix4PDHForm
     ''' <summary>
     ''' Closing the form is the only place edits are saved. There is no separate save action.
     ''' </summary>
-    Private Sub BCFix4PDHForm_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub BCFix4PDHForm_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        ' Under Mono an MDI child's window, and with it its grids' rows, is gone by FormClosed, so
+        ' the save runs while the form is closing.
         Call saveAll()
     End Sub
 

@@ -117,7 +117,9 @@ Partial Public Class BCFix4PForm
     ''' Saving runs on close, so every exit from the form writes the template, behaviour and
     ''' dead-load data.
     ''' </summary>
-    Private Sub BCFix4PForm_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub BCFix4PForm_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        ' Under Mono an MDI child's window, and with it its grids' rows, is gone by FormClosed, so
+        ' the save runs while the form is closing.
         saveAll()
     End Sub
 

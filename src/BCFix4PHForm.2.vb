@@ -133,7 +133,9 @@ Partial Public Class BCFix4PHForm
     ''' Closing the form is the only place the project is written back, and it happens without a
     ''' prompt.
     ''' </summary>
-    Private Sub BCFix4PHForm_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub BCFix4PHForm_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        ' Under Mono an MDI child's window, and with it its grids' rows, is gone by FormClosed, so
+        ' the save runs while the form is closing.
         saveAll()
     End Sub
     ''' <summary>

@@ -117,7 +117,9 @@ Partial Public Class BCFix5PDHForm
         TextBox42.Visible = False
     End Sub
 
-    Private Sub BCFix5PDHForm_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub BCFix5PDHForm_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        ' Under Mono an MDI child's window, and with it its grids' rows, is gone by FormClosed, so
+        ' the save runs while the form is closing.
         ' Edits are saved only when the form closes; nothing prompts or confirms.
         saveAll()
     End Sub

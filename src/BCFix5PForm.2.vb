@@ -283,7 +283,9 @@ Partial Public Class BCFix5PForm
         Me.TabControl1.SelectTab(Me.TabPage3)
     End Sub
 
-    Private Sub BCFix5PForm_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub BCFix5PForm_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        ' Under Mono an MDI child's window, and with it its grids' rows, is gone by FormClosed, so
+        ' the save runs while the form is closing.
 
         ' Saving runs after the form has closed, and the form's controls are still readable at
         ' that point.

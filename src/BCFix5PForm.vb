@@ -21,6 +21,9 @@ Partial Public Class BCFix5PForm
         saveOldFail = 0
         ' This call is required by the Windows Form Designer.
         InitializeComponent()
+        ' Under Mono a form placed in an MDI parent takes the parent's BindingContext, and its
+        ' bound fields then never show their rows; a context of its own keeps them bound.
+        Me.BindingContext = New BindingContext()
 
         ' Add any initialization after the InitializeComponent() call.
 

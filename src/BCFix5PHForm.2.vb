@@ -130,7 +130,9 @@ Partial Public Class BCFix5PHForm
     ''' <summary>
     ''' Every close writes to the database. There is no path that discards edits.
     ''' </summary>
-    Private Sub BCFix5PHForm_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub BCFix5PHForm_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        ' Under Mono an MDI child's window, and with it its grids' rows, is gone by FormClosed, so
+        ' the save runs while the form is closing.
 
         saveAll()
 
