@@ -53,6 +53,17 @@ Public Class ProjectCommandsTests
                        Assert.Equal({"BCFix1CB"}, Rows("Template", "P1"))
                        Assert.Equal({"BCFix1CB"}, Rows("Inelastic", "P1"))
 
+                       ' The page menus select the open model's pages.
+                       Dim pages = DirectCast(main.ActiveMdiChild.Controls.Find("TabControl1", True).Single(), TabControl)
+                       main.DeadLoadToolStripMenuItem.PerformClick()
+                       Assert.Equal(1, pages.SelectedIndex)
+                       main.ElasticPropertiesToolStripMenuItem.PerformClick()
+                       Assert.Equal(2, pages.SelectedIndex)
+                       main.InelasticPropertiesToolStripMenuItem.PerformClick()
+                       Assert.Equal(3, pages.SelectedIndex)
+                       main.StructuralDimensionsToolStripMenuItem.PerformClick()
+                       Assert.Equal(0, pages.SelectedIndex)
+
                        ' File > New > steel pile bent > BC, Fix, 4P > S1: one Inelastic row per pile.
                        NewBent(main, 2, "S1", Sub(d)
                                                Dim s = DirectCast(d, Dialog3)
