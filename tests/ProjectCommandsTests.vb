@@ -64,6 +64,17 @@ Public Class ProjectCommandsTests
                        main.StructuralDimensionsToolStripMenuItem.PerformClick()
                        Assert.Equal(0, pages.SelectedIndex)
 
+                       ' Edit > Copy and Paste carry a field's text to another field.
+                       Dim model = main.ActiveMdiChild
+                       Dim name = model.Controls.Find("ModelRichTextBox", True).Single()
+                       Dim length = model.Controls.Find("TextBox1", True).Single()
+                       name.Text = "Bent 1"
+                       model.ActiveControl = name
+                       main.CopyToolStripMenuItem.PerformClick()
+                       model.ActiveControl = length
+                       main.PasteToolStripMenuItem.PerformClick()
+                       Assert.Equal("Bent 1", length.Text)
+
                        ' File > New > steel pile bent > BC, Fix, 4P > S1: one Inelastic row per pile.
                        NewBent(main, 2, "S1", Sub(d)
                                                Dim s = DirectCast(d, Dialog3)
