@@ -481,6 +481,7 @@ Partial Class BCFlex2CBForm
         '
         'InelasticDataGridView1
         '
+        Me.InelasticDataGridView1.AllowUserToAddRows = False
         Me.InelasticDataGridView1.AutoGenerateColumns = False
         DataGridViewCellStyle2.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleCenter
         DataGridViewCellStyle2.BackColor = System.Drawing.SystemColors.Control

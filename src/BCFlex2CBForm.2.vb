@@ -116,9 +116,10 @@ Partial Public Class BCFlex2CBForm
     End Sub
 
     ''' <summary>
-    ''' Runs after the form is gone, so a failed save cannot keep it open.
+    ''' Runs while the form still holds its grids (Mono disposes an MDI child before FormClosed);
+    ''' a failed save does not keep it open.
     ''' </summary>
-    Private Sub BCFlex2CBForm_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub BCFlex2CBForm_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         saveAll()
     End Sub
 

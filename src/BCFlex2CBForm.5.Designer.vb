@@ -865,6 +865,8 @@ Partial Class BCFlex2CBForm
         Me.Controls.Add(Me.TabControl1)
         Me.MaximizeBox = False
         Me.MinimizeBox = False
+        ' Its own BindingContext, as every form has on Windows: Mono gives an MDI child its parent's.
+        Me.BindingContext = New System.Windows.Forms.BindingContext
         Me.Name = "BCFlex2CBForm"
         Me.Text = "BCFlex2CBForm"
         Me.WindowState = System.Windows.Forms.FormWindowState.Maximized

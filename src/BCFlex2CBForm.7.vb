@@ -532,12 +532,13 @@ Partial Public Class BCFlex2CBForm
             IPROP = IPROP + 1
             FORSUB = FORSUB + 1
         Next
-        ' One POINT element per column base: the spring material and the joint it holds.
+        ' One POINT element per column base, written as the 3D-BEAM members are: its spring material,
+        ' and the base joint at both its ends.
         Dim springJoints As String() = {"1", "2"}
         Dim element_TableAdapterPoint As New AccessDatabase1DataSetTableAdapters.ElementTableAdapter
         For springNo As Integer = 0 To 1
-            element_TableAdapterPoint.Insert(pn, CStr(6 + springNo), "POINT", "Member " & (6 + springNo), CStr(14 + springNo), springJoints(springNo), _
-            Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing)
+            element_TableAdapterPoint.Insert(pn, CStr(6 + springNo), "POINT", "Member " & (6 + springNo), CStr(14 + springNo), springJoints(springNo), springJoints(springNo), _
+            IREP, RMIN, PWY, PEX1, OFFSET, IDSOIL, locaz, NPL, Nothing, Nothing, Nothing, Nothing, Nothing)
         Next
         '--------------------
         'Insert data to Sol01 Joint Load:

@@ -847,6 +847,7 @@ Partial Public Class BCFlex2CBForm
         '
         'TemplateDataGridView
         '
+        Me.TemplateDataGridView.AllowUserToAddRows = False
         Me.TemplateDataGridView.AutoGenerateColumns = False
         InitializeComponentPart2()
         InitializeComponentPart3()

@@ -147,4 +147,12 @@ Partial Class BCFlex4PDHForm
     Friend WithEvents GroupBox9 As System.Windows.Forms.GroupBox
     Friend WithEvents Label77 As System.Windows.Forms.Label
     Friend WithEvents ModelRichTextBox As System.Windows.Forms.RichTextBox
+
+    ''' <summary>
+    ''' Struct's Foundation Springs menu is enabled for this model, as the other flexible-link forms do.
+    ''' </summary>
+    Private Sub BCFlex4PDHForm_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        My.Forms.Struct.FundationSpringsToolStripMenuItem.Enabled = True
+    End Sub
+
 End Class

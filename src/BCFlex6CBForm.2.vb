@@ -118,9 +118,10 @@ Partial Public Class BCFlex6CBForm
     End Sub
 
     ''' <summary>
-    ''' Saving runs after the form has closed, while its controls and bound data can still be read.
+    ''' Saving runs as the form closes, while its controls and bound data can still be read (Mono
+    ''' disposes an MDI child before FormClosed).
     ''' </summary>
-    Private Sub BCFlex6CBForm_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub BCFlex6CBForm_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         saveAll()
     End Sub
 

@@ -1004,6 +1004,7 @@ Partial Class BCFlex6CBForm
         '
         'InelasticDataGridView
         '
+        Me.InelasticDataGridView.AllowUserToAddRows = False
         Me.InelasticDataGridView.AutoGenerateColumns = False
     End Sub
 

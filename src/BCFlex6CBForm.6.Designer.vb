@@ -729,6 +729,8 @@ Partial Class BCFlex6CBForm
         Me.Controls.Add(Me.TabControl1)
         Me.MaximizeBox = False
         Me.MinimizeBox = False
+        ' Its own BindingContext, as every form has on Windows: Mono gives an MDI child its parent's.
+        Me.BindingContext = New System.Windows.Forms.BindingContext
         Me.Name = "BCFlex6CBForm"
         Me.Text = "BCFlex6CBForm"
         Me.WindowState = System.Windows.Forms.FormWindowState.Maximized

@@ -1262,6 +1262,8 @@ Partial Class SELLEZOFlex1CBForm
         Me.Controls.Add(Me.TabControl1)
         Me.MaximizeBox = False
         Me.MinimizeBox = False
+        ' Its own BindingContext, as every form has on Windows: Mono gives an MDI child its parent's.
+        Me.BindingContext = New System.Windows.Forms.BindingContext
         Me.Name = "SELLEZOFlex1CBForm"
         Me.Text = "SELLEZOFlex1CBForm"
         Me.WindowState = System.Windows.Forms.FormWindowState.Maximized

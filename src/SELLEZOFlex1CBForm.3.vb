@@ -118,9 +118,10 @@ Partial Public Class SELLEZOFlex1CBForm
     End Sub
 
     ''' <summary>
-    ''' Edits are saved on every close, not only through Button12.
+    ''' Edits are saved on every close, not only through Button12, while the form still holds its
+    ''' grids (Mono disposes an MDI child before FormClosed).
     ''' </summary>
-    Private Sub SELLEZOFlex1CBForm_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub SELLEZOFlex1CBForm_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         'Before form is closed invoke saveAll sub.
         'It is also done in MainForm.vb file.
         saveAll()

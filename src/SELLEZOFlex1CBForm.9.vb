@@ -512,12 +512,13 @@ Partial Public Class SELLEZOFlex1CBForm
             EM_Ref = CStr(CDbl(EM_Ref) + 1)
             EL_Ref = CStr(CDbl(EL_Ref) + 1)
         Next
-        ' One POINT element per column base: the spring material and the joint it holds.
+        ' One POINT element per column base, written as the 3D-BEAM members are: its spring material,
+        ' and the base joint at both its ends.
         Dim springJoints As String() = {"1"}
         Dim element_TableAdapterPoint As New AccessDatabase1DataSetTableAdapters.ElementTableAdapter
         For springNo As Integer = 0 To 0
-            element_TableAdapterPoint.Insert(pn, CStr(4 + springNo), "POINT", "Member " & (4 + springNo), CStr(8 + springNo), springJoints(springNo), _
-            Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing)
+            element_TableAdapterPoint.Insert(pn, CStr(4 + springNo), "POINT", "Member " & (4 + springNo), CStr(8 + springNo), springJoints(springNo), springJoints(springNo), _
+            Shear_flex_1, Shear_flex_2, Torsion, Special_MPC, CStr(BeamHalf), ESYS, three_D_ELasticBeam, ENDREL, Nothing, Nothing, Nothing, Nothing, Nothing)
         Next
 
         'Assign variables from 01_03(a) table

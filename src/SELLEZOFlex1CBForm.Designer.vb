@@ -854,6 +854,7 @@ Partial Class SELLEZOFlex1CBForm
         '
         'TemplateDataGridView
         '
+        Me.TemplateDataGridView.AllowUserToAddRows = False
         Me.TemplateDataGridView.AutoGenerateColumns = False
         InitializeComponentPart2()
         InitializeComponentPart3()

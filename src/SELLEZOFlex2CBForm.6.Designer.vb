@@ -313,6 +313,8 @@ Partial Class SELLEZOFlex2CBForm
         Me.Controls.Add(Me.TabControl1)
         Me.MaximizeBox = False
         Me.MinimizeBox = False
+        ' Its own BindingContext, as every form has on Windows: Mono gives an MDI child its parent's.
+        Me.BindingContext = New System.Windows.Forms.BindingContext
         Me.Name = "SELLEZOFlex2CBForm"
         Me.Text = "SELLEZOFlex2CBForm"
         Me.WindowState = System.Windows.Forms.FormWindowState.Maximized

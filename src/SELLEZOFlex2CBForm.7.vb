@@ -448,12 +448,13 @@ Partial Public Class SELLEZOFlex2CBForm
             jointI = jointI + 1
             jointJ = jointJ + 1
         Next iel
-        ' One POINT element per column base: the spring material and the joint it holds.
+        ' One POINT element per column base, written as the 3D-BEAM members are: its spring material,
+        ' and the base joint at both its ends.
         Dim springJoints As String() = {"1", "2"}
         Dim element_TableAdapterPoint As New AccessDatabase1DataSetTableAdapters.ElementTableAdapter
         For springNo As Integer = 0 To 1
-            element_TableAdapterPoint.Insert(pn, CStr(6 + springNo), "POINT", "Member " & (6 + springNo), CStr(14 + springNo), springJoints(springNo), _
-            Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing)
+            element_TableAdapterPoint.Insert(pn, CStr(6 + springNo), "POINT", "Member " & (6 + springNo), CStr(14 + springNo), springJoints(springNo), springJoints(springNo), _
+            elemOpt1, elemOpt2, elemOpt3, elemOpt4, CStr(rigidEnd), elemOpt5, B00, elemOpt6, Nothing, Nothing, Nothing, Nothing, Nothing)
         Next
 
         integer001 = "1"

@@ -866,4 +866,12 @@ Partial Class SELLEZOFlex5CBForm
     Friend WithEvents Label80 As System.Windows.Forms.Label
     Friend WithEvents Label116 As System.Windows.Forms.Label
     Friend WithEvents Label115 As System.Windows.Forms.Label
+
+    ''' <summary>
+    ''' Struct's Foundation Springs menu is enabled for this model, as the other flexible-link forms do.
+    ''' </summary>
+    Private Sub SELLEZOFlex5CBForm_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        My.Forms.Struct.FundationSpringsToolStripMenuItem.Enabled = True
+    End Sub
+
 End Class

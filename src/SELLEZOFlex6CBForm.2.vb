@@ -117,8 +117,11 @@ Partial Public Class SELLEZOFlex6CBForm
 
     End Sub
 
-    Private Sub SELLEZOFlex6CBForm_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
-        ' Saving happens on close with no prompt, and the close cannot be cancelled from here.
+    ''' <summary>
+    ''' Saves as the form closes, while it still holds its grids (Mono disposes an MDI child before FormClosed).
+    ''' </summary>
+    Private Sub SELLEZOFlex6CBForm_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        ' Saving happens on close with no prompt, and the close is not cancelled.
         saveAll()
     End Sub
     Private Sub saveAll()

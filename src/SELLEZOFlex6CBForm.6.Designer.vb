@@ -808,6 +808,8 @@ Partial Class SELLEZOFlex6CBForm
         Me.Controls.Add(Me.TabControl1)
         Me.MaximizeBox = False
         Me.MinimizeBox = False
+        ' Its own BindingContext, as every form has on Windows: Mono gives an MDI child its parent's.
+        Me.BindingContext = New System.Windows.Forms.BindingContext
         Me.Name = "SELLEZOFlex6CBForm"
         Me.Text = "SELLEZOFlex6CBForm"
         Me.WindowState = System.Windows.Forms.FormWindowState.Maximized

@@ -47,7 +47,7 @@ Partial Public Class SELLEZOFlex6CBForm
         Next k
 
         ' Cells 4 to 11 always, A0 to A3 (13 to 16) and B0 to B3 (17 to 20) as the interaction in
-        ' cell 12 asks, the shear failure data when its flag (91, 97, 104) is "1", and the springs.
+        ' cell 12 asks, the shear failure data when its flag (91, 97, 104) is "1".
         Dim inelasticNames As String() = {"'Lp'", "'Jn'", "'Mn'", "'Ju'", "'Mu'", "'Plastic Rotation Capacity'", "'Axial Stiffness EA'", "'Torsional Stiffness GJ'", _
             "'Interaction'", "'A0'", "'A1'", "'A2'", "'A3'", "'B0'", "'B1'", "'B2'", "'B3'"}
         Dim shearNames As String() = {"Shear Failure Mode 'VCI'", "Shear Failure Mode 'VCF'", "Shear Failure Mode 'VS'", "Shear Failure Mode 'C'", "Shear Failure Mode 'ALFA'", _
@@ -73,9 +73,6 @@ Partial Public Class SELLEZOFlex6CBForm
                     Next k
                 End If
             Next flag
-            For k As Integer = 88 To 90
-                If Missing(InelasticDataGridView1.Rows(h).Cells(k).Value.ToString, "Column " & (h + 1) & " Foundation Springs '" & InelasticDataGridView1.Columns(k).DataPropertyName & "'") Then Exit Sub
-            Next k
         Next h
 
         ' The result files of the last run are deleted before the new run.

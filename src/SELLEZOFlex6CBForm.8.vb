@@ -963,12 +963,13 @@ Partial Public Class SELLEZOFlex6CBForm
             Eltype7 = CStr(CDbl(Eltype7) + 1)
             ELPara2 = CStr(CDbl(ELPara2) + 1)
         Next
-        ' One POINT element per column base: the spring material and the joint it holds.
+        ' One POINT element per column base, written as the 3D-BEAM members are: its spring material,
+        ' and the base joint at both its ends.
         Dim springJoints As String() = {"1", "2", "3", "4", "5", "6"}
         Dim element_TableAdapterPoint As New AccessDatabase1DataSetTableAdapters.ElementTableAdapter
         For springNo As Integer = 0 To 5
-            element_TableAdapterPoint.Insert(pn, CStr(14 + springNo), "POINT", "Member " & (14 + springNo), CStr(38 + springNo), springJoints(springNo), _
-            Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing)
+            element_TableAdapterPoint.Insert(pn, CStr(14 + springNo), "POINT", "Member " & (14 + springNo), CStr(38 + springNo), springJoints(springNo), springJoints(springNo), _
+            ELPara1, ELPara3, ELPara4, ELPara5, CStr(S66), sol01ElMat1, sol01ElPar08, sol01ElMat2, Nothing, Nothing, Nothing, Nothing, Nothing)
         Next
 
         '*************************************************************************************************************************

@@ -1,112 +1,152 @@
 Imports Instruct
 
 ''' <summary>
-''' The flexible-link model forms, driven as Struct opens them: a new project's rows, the caption
-''' set to its name, values typed on the pages, the form closed (which saves) and opened again.
+''' The flexible-link model forms, and one of the forms the first commit does not hold, driven from
+''' Struct as a user does: File > New, values typed on the pages, the form closed (which saves),
+''' File > Open.
 ''' </summary>
 Public Class ModelFormsFlexTests
 
-    Private Shared Function Conn() As Object
-        Return NewOleDb("OleDbConnection", ConnectionString)
-    End Function
-
-    ''' <summary>
-    ''' The rows a new project starts with: its Template row and one Inelastic row per column.
-    ''' </summary>
-    Private Shared Sub NewProject(ByVal name As String, ByVal type As String, ByVal columns As Integer)
-        Dim c As Object = Conn()
-        c.Open()
-        For Each table As String In New String() {"Template", "Inelastic", "DeadLoad", "Project_Info"}
-            Dim delete As Object = NewOleDb("OleDbCommand", "Delete * from " & table & " Where Project_Name = ?", c)
-            delete.Parameters.AddWithValue("?", name)
-            delete.ExecuteNonQuery()
-        Next
-        Dim template As Object = NewOleDb("OleDbCommand", "INSERT INTO Template (Project_Name, Template_Type) VALUES (?, ?)", c)
-        template.Parameters.AddWithValue("?", name)
-        template.Parameters.AddWithValue("?", type)
-        template.ExecuteNonQuery()
-        For col As Integer = 1 To columns
-            Dim inelastic As Object = NewOleDb("OleDbCommand", "INSERT INTO Inelastic (Project_Name, Template_Type, Col_Num) VALUES (?, ?, ?)", c)
-            inelastic.Parameters.AddWithValue("?", name)
-            inelastic.Parameters.AddWithValue("?", type)
-            inelastic.Parameters.AddWithValue("?", CStr(col))
-            inelastic.ExecuteNonQuery()
-        Next
-        c.Close()
+    ''' <summary>File > New > concrete bent > Dialog30's columns, flexible link and support > Dialog16's name.</summary>
+    Private Shared Sub NewBent(main As Struct, name As String, columns As Integer, sellezo As Boolean)
+        Using New ModalAnswers(Sub(d)
+                                   DirectCast(d, Dialog41).RadioButton1.Checked = True
+                                   d.DialogResult = DialogResult.OK
+                               End Sub,
+                               Sub(d)
+                                   Dim c = DirectCast(d, Dialog30)
+                                   Dim count = {c.RadioButton1, c.RadioButton2, c.RadioButton3, c.RadioButton4, c.RadioButton5, c.RadioButton6}
+                                   count(columns - 1).Checked = True
+                                   c.RadioButton8.Checked = True
+                                   Dim support = If(sellezo, c.RadioButton10, c.RadioButton9)
+                                   support.Checked = True
+                                   d.DialogResult = DialogResult.OK
+                               End Sub,
+                               Sub(d)
+                                   DirectCast(d, Dialog16).TextBox1.Text = name
+                                   d.DialogResult = DialogResult.OK
+                               End Sub)
+            main.NewToolStripMenuItem.PerformClick()
+        End Using
     End Sub
 
-    Private Shared Function Open(ByVal formType As Type, ByVal name As String) As Form
-        Dim form = CType(Activator.CreateInstance(formType), Form)
-        form.Text = name
-        form.Show()
-        Return form
+    Private Shared Function Field(form As Form, name As String) As Control
+        Return form.Controls.Find(name, True).Single()
     End Function
 
-    Private Shared Function Find(Of T As Control)(ByVal form As Form, ByVal name As String) As T
-        Return CType(form.Controls.Find(name, True)(0), T)
+    ''' <summary>Shows the page that holds the field, as a user reaches it.</summary>
+    Private Shared Function OnItsPage(form As Form, name As String) As Control
+        Dim box = Field(form, name)
+        Dim page = box.Parent
+        While Not TypeOf page Is TabPage
+            page = page.Parent
+        End While
+        DirectCast(page.Parent, TabControl).SelectedTab = DirectCast(page, TabPage)
+        Application.DoEvents()
+        Return box
     End Function
+
+    ''' <summary>Dimensions, load, capbeam and column pages, in the order a user meets them.</summary>
+    Private Shared ReadOnly Entries As String()() = {
+        New String() {"ModelRichTextBox", "Bent 7"}, New String() {"TextBox1", "240"},
+        New String() {"TextBox78", "40"}, New String() {"TextBox37", "3600"}, New String() {"TextBox42", "18"}}
 
     <Theory>
-    <InlineData(GetType(BCFlex2CBForm), "BCFlex2CB", 2)>
-    <InlineData(GetType(BCFlex6CBForm), "BCFlex6CB", 6)>
-    <InlineData(GetType(SELLEZOFlex1CBForm), "SELLEZOFlex1CB", 1)>
-    <InlineData(GetType(SELLEZOFlex2CBForm), "SELLEZOFlex2CB", 2)>
-    <InlineData(GetType(SELLEZOFlex6CBForm), "SELLEZOFlex6CB", 6)>
-    Public Sub ValuesTypedOnThePagesAreThereAfterReopening(ByVal formType As Type, ByVal type As String, ByVal columns As Integer)
-        Dim name = "Flex test " & type
-        NewProject(name, type, columns)
+    <InlineData(GetType(BCFlex2CBForm), 2, False)>
+    <InlineData(GetType(BCFlex6CBForm), 6, False)>
+    <InlineData(GetType(SELLEZOFlex1CBForm), 1, True)>
+    <InlineData(GetType(SELLEZOFlex2CBForm), 2, True)>
+    <InlineData(GetType(SELLEZOFlex6CBForm), 6, True)>
+    Public Sub ValuesTypedOnThePagesAreThereAfterFileOpen(formType As Type, columns As Integer, sellezo As Boolean)
+        FreshDatabase()
+        OnUiThread(Sub()
+                       Dim main As Struct = Global.Instruct.My.MyProject.Forms.Struct
+                       main.Show()
+                       NewBent(main, "F1", columns, sellezo)
+                       Dim form = main.ActiveMdiChild
+                       Assert.IsType(formType, form)
+                       Assert.Equal("F1", form.Text)
 
-        Dim form = Open(formType, name)
-        Find(Of RichTextBox)(form, "ModelRichTextBox").Text = "Bent " & type
-        Find(Of TextBox)(form, "TextBox1").Text = "240"
-        Find(Of TextBox)(form, "TextBox42").Text = "18"
-        Dim springs = Find(Of DataGridView)(form, "InelasticDataGridView1")
-        springs.Rows(columns - 1).Cells(88).Value = "500"
-        form.Close()
+                       ' The last column's kx, on the Foundation Springs page, which comes second.
+                       Dim springs = DirectCast(OnItsPage(form, "InelasticDataGridView1"), DataGridView)
+                       springs.Rows(columns - 1).Cells(88).Value = "500"
+                       For Each entry In Entries
+                           OnItsPage(form, entry(0)).Text = entry(1)
+                       Next
+                       form.Close()
 
-        form = Open(formType, name)
-        Assert.Equal("Bent " & type, Find(Of RichTextBox)(form, "ModelRichTextBox").Text)
-        Assert.Equal("240", Find(Of TextBox)(form, "TextBox1").Text)
-        Assert.Equal("18", Find(Of TextBox)(form, "TextBox42").Text)
-        Assert.Equal("500", Find(Of DataGridView)(form, "InelasticDataGridView1").Rows(columns - 1).Cells(88).Value.ToString)
-        form.Close()
+                       Using New ModalAnswers(Sub(d)
+                                                  DirectCast(d, Dialog15).ComboBox1.SelectedItem = "F1"
+                                                  d.DialogResult = DialogResult.OK
+                                              End Sub)
+                           main.OpenToolStripMenuItem.PerformClick()
+                       End Using
+                       form = main.ActiveMdiChild
+                       Assert.IsType(formType, form)
+                       For Each entry In Entries
+                           Assert.Equal(entry(1), Field(form, entry(0)).Text)
+                       Next
+                       springs = DirectCast(Field(form, "InelasticDataGridView1"), DataGridView)
+                       Assert.Equal(columns, springs.RowCount)
+                       Assert.Equal("500", springs.Rows(columns - 1).Cells(88).Value.ToString())
+                       main.Dispose()
+                   End Sub)
     End Sub
 
     <Fact>
     Public Sub RunStopsAtTheFirstMissingInputBeforeAnythingIsStored()
-        Dim name = "Flex test run"
-        NewProject(name, "BCFlex2CB", 2)
-        Dim form = Open(GetType(BCFlex2CBForm), name)
-        Find(Of RichTextBox)(form, "ModelRichTextBox").Text = "Bent"
-        Find(Of RichTextBox)(form, "TitleRichTextBox").Text = "Title"
+        FreshDatabase()
+        OnUiThread(Sub()
+                       Dim main As Struct = Global.Instruct.My.MyProject.Forms.Struct
+                       main.Show()
+                       NewBent(main, "R1", 2, False)
+                       Dim form = DirectCast(main.ActiveMdiChild, BCFlex2CBForm)
+                       form.ModelRichTextBox.Text = "Bent"
+                       form.TitleRichTextBox.Text = "Title"
 
-        ' L1 is the first input left empty; the stop shows its message (a modal box, closed here
-        ' by the test) and neither asks for a folder nor stores a model.
-        Dim message As String = Nothing
-        Dim closer As New Timer With {.Interval = 200}
-        AddHandler closer.Tick, Sub()
-                                    Dim box = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f IsNot form AndAlso f.Visible AndAlso f.Modal)
-                                    If box IsNot Nothing Then
-                                        ' Mono's message box keeps its text in this field.
-                                        Dim text = box.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-                                        message = If(text Is Nothing, box.Text, CStr(text.GetValue(box)))
-                                        SendKeys.Send("{ENTER}")
-                                        closer.Stop()
-                                    End If
-                                End Sub
-        closer.Start()
-        Dim run = Find(Of BindingNavigator)(form, "BindingNavigator2").Items("ToolStripButton131")
-        run.PerformClick()
-        closer.Stop()
+                       ' L1 is the first input left empty: its message is the only window the run
+                       ' shows, and no model is stored.
+                       Dim dialog As String = Nothing
+                       Using answers As New ModalAnswers(Sub(d)
+                                                             dialog = d.Name
+                                                             d.DialogResult = DialogResult.Cancel
+                                                         End Sub)
+                           form.ToolStripButton131.PerformClick()
+                           Assert.Equal(1, answers.Messages.Count)
+                           Assert.Contains("Missing 'L1' data", answers.Messages(0))
+                       End Using
+                       Assert.Null(dialog)
+                       Dim c As Object = NewOleDb("OleDbConnection", ConnectionString)
+                       c.Open()
+                       Dim count As Object = NewOleDb("OleDbCommand", "Select Count(*) from Project_Info Where Project_Name = ?", c)
+                       count.Parameters.AddWithValue("?", "R1")
+                       Assert.Equal(0, CInt(count.ExecuteScalar()))
+                       c.Close()
+                       main.Dispose()
+                   End Sub)
+    End Sub
 
-        Assert.Contains("Missing 'L1' data", message)
-        Dim c As Object = Conn()
-        c.Open()
-        Dim count As Object = NewOleDb("OleDbCommand", "Select Count(*) from Project_Info Where Project_Name = ?", c)
-        count.Parameters.AddWithValue("?", name)
-        Assert.Equal(0, CInt(count.ExecuteScalar()))
-        c.Close()
-        form.Close()
+    ''' <summary>
+    ''' BCFlex3CB is one of the types the first commit names but does not hold: File > New opens its
+    ''' form captioned with the project, and Struct's page menus select its pages.
+    ''' </summary>
+    <Fact>
+    Public Sub NewFormOfATypeNotHeldOpensAndItsPageMenusSelectItsPages()
+        FreshDatabase()
+        OnUiThread(Sub()
+                       Dim main As Struct = Global.Instruct.My.MyProject.Forms.Struct
+                       main.Show()
+                       NewBent(main, "N1", 3, False)
+                       Dim form = DirectCast(main.ActiveMdiChild, BCFlex3CBForm)
+                       Assert.Equal("N1", form.Text)
+                       Dim menus = {main.StructuralDimensionsToolStripMenuItem, main.FundationSpringsToolStripMenuItem, main.DeadLoadToolStripMenuItem,
+                                    main.ElasticPropertiesToolStripMenuItem, main.InelasticPropertiesToolStripMenuItem}
+                       For Each page In {4, 0, 2, 1, 3}
+                           menus(page).PerformClick()
+                           Assert.Equal(page, form.TabControl1.SelectedIndex)
+                       Next
+                       main.Dispose()
+                   End Sub)
     End Sub
 
 End Class
