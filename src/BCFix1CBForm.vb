@@ -69,6 +69,9 @@ Partial Public Class BCFix1CBForm
 
     Public Sub New()
         InitializeComponent()
+        ' Under Mono a form placed in an MDI parent takes the parent's BindingContext, and its
+        ' bound fields then never show their rows; a context of its own keeps them bound.
+        Me.BindingContext = New BindingContext()
     End Sub
 
     'Form overrides dispose to clean up the component list.
@@ -85,7 +88,11 @@ Partial Public Class BCFix1CBForm
         ' The form caption is the project name, and every fill and save below filters by it.
         pn = Me.Text
 
+        ' Mono's grid puts the rows filled in after its new row and starts a record in it, so
+        ' the new row is left out while the grid fills.
+        DeadLoadDataGridView.AllowUserToAddRows = False
         Me.DeadLoadTableAdapter.FillByProjectName(Me.AccessDatabase1DataSet.DeadLoad, pn)
+        DeadLoadDataGridView.AllowUserToAddRows = True
         Me.InelasticTableAdapter.FillByProjectName(Me.AccessDatabase1DataSet.Inelastic, pn)
         Me.TemplateTableAdapter.FillByProjectName(Me.AccessDatabase1DataSet.Template, pn)
 
@@ -147,7 +154,9 @@ Partial Public Class BCFix1CBForm
     ''' <summary>
     ''' Saves on every close, with no prompt.
     ''' </summary>
-    Private Sub BCFix3CBForm_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub BCFix3CBForm_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        ' Under Mono an MDI child's window, and with it its grids' rows, is gone by FormClosed, so
+        ' the save runs while the form is closing.
         saveAll()
     End Sub
 

@@ -46,7 +46,11 @@ Partial Public Class BCFix2CBForm
         pn = Me.Text
 
 
+        ' Mono's grid puts the rows filled in after its new row and starts a record in it, so
+        ' the new row is left out while the grid fills.
+        DeadLoadDataGridView.AllowUserToAddRows = False
         Me.DeadLoadTableAdapter.FillByProjectName(Me.AccessDatabase1DataSet.DeadLoad, pn)
+        DeadLoadDataGridView.AllowUserToAddRows = True
         Me.InelasticTableAdapter.FillByProjectName(Me.AccessDatabase1DataSet.Inelastic, pn)
         TemplateTableAdapter.FillByProjectName(Me.AccessDatabase1DataSet.Template, pn)
 
@@ -103,7 +107,9 @@ Partial Public Class BCFix2CBForm
     ''' <summary>
     ''' Closing the form is the only point where data is saved.
     ''' </summary>
-    Private Sub BCFix2CBForm_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub BCFix2CBForm_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        ' Under Mono an MDI child's window, and with it its grids' rows, is gone by FormClosed, so
+        ' the save runs while the form is closing.
         saveAll()
     End Sub
     Private Sub saveAll()

@@ -22,6 +22,9 @@ Partial Public Class BCFix2CBForm
 
     Public Sub New()
         InitializeComponent()
+        ' Under Mono a form placed in an MDI parent takes the parent's BindingContext, and its
+        ' bound fields then never show their rows; a context of its own keeps them bound.
+        Me.BindingContext = New BindingContext()
     End Sub
 
     <System.Diagnostics.DebuggerNonUserCode()>

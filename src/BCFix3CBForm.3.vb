@@ -58,7 +58,11 @@ Partial Public Class BCFix3CBForm
         ' this form.
         pn = Me.Text
 
+        ' Mono's grid puts the rows filled in after its new row and starts a record in it, so
+        ' the new row is left out while the grid fills.
+        DeadLoadDataGridView.AllowUserToAddRows = False
         Me.DeadLoadTableAdapter.FillByProjectName(Me.AccessDatabase1DataSet.DeadLoad, pn)
+        DeadLoadDataGridView.AllowUserToAddRows = True
         Me.InelasticTableAdapter.FillByProjectName(Me.AccessDatabase1DataSet.Inelastic, pn)
         Me.TemplateTableAdapter.FillByProjectName(Me.AccessDatabase1DataSet.Template, pn)
         ' Row 0 of the template grid must exist, or these reads throw. The cell indexes follow the
@@ -121,9 +125,10 @@ Partial Public Class BCFix3CBForm
 
     End Sub
 
-    Private Sub BCFix3CBForm_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
-        ' Saving runs on FormClosed, so every close writes to the database and cannot be cancelled
-        ' from here.
+    Private Sub BCFix3CBForm_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        ' Under Mono an MDI child's window, and with it its grids' rows, is gone by FormClosed, so
+        ' the save runs while the form is closing.
+        ' Every close writes to the database; the close is not cancelled from here.
         saveAll()
     End Sub
 

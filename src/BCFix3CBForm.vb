@@ -17,6 +17,9 @@ Partial Public Class BCFix3CBForm
 
     Public Sub New()
         InitializeComponent()
+        ' Under Mono a form placed in an MDI parent takes the parent's BindingContext, and its
+        ' bound fields then never show their rows; a context of its own keeps them bound.
+        Me.BindingContext = New BindingContext()
     End Sub
 
     'Form overrides dispose to clean up the component list.

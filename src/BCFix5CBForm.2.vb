@@ -53,7 +53,11 @@ Partial Public Class BCFix5CBForm
     ''' </summary>
     Private Sub BCFix5CBForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         pn = Me.Text
+        ' Mono's grid puts the rows filled in after its new row and starts a record in it, so
+        ' the new row is left out while the grid fills.
+        DeadLoadDataGridView.AllowUserToAddRows = False
         Me.DeadLoadTableAdapter.FillByProjectName(Me.AccessDatabase1DataSet.DeadLoad, pn)
+        DeadLoadDataGridView.AllowUserToAddRows = True
         Me.InelasticTableAdapter.FillByProjectName(Me.AccessDatabase1DataSet.Inelastic, pn)
         Me.TemplateTableAdapter.FillByProjectName(Me.AccessDatabase1DataSet.Template, pn)
 
@@ -117,7 +121,9 @@ Partial Public Class BCFix5CBForm
     ''' <summary>
     ''' Closing the form is the only point where template values and dead load rows are saved.
     ''' </summary>
-    Private Sub BCFix5CBForm_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub BCFix5CBForm_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        ' Under Mono an MDI child's window, and with it its grids' rows, is gone by FormClosed, so
+        ' the save runs while the form is closing.
         Call saveAll()
     End Sub
     Private Sub saveAll()

@@ -64,7 +64,11 @@ Partial Public Class BCFix6CBForm
     Private Sub BCFix6CBForm_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         pn = Me.Text
+        ' Mono's grid puts the rows filled in after its new row and starts a record in it, so
+        ' the new row is left out while the grid fills.
+        DeadLoadDataGridView.AllowUserToAddRows = False
         Me.DeadLoadTableAdapter.FillByProjectName(Me.AccessDatabase1DataSet.DeadLoad, pn)
+        DeadLoadDataGridView.AllowUserToAddRows = True
         Me.InelasticTableAdapter.FillByProjectName(Me.AccessDatabase1DataSet.Inelastic, pn)
         Me.TemplateTableAdapter.FillByProjectName(Me.AccessDatabase1DataSet.Template, pn)
 
@@ -133,10 +137,12 @@ Partial Public Class BCFix6CBForm
     End Sub
 
     ''' <summary>
-    ''' All saving happens after the form has closed. Errors are swallowed inside saveAll, so the
+    ''' All saving happens while the form closes. Errors are swallowed inside saveAll, so the
     ''' user gets no notice if a write fails.
     ''' </summary>
-    Private Sub BCFix6CBForm_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub BCFix6CBForm_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        ' Under Mono an MDI child's window, and with it its grids' rows, is gone by FormClosed, so
+        ' the save runs while the form is closing.
         saveAll()
     End Sub
 

@@ -67,7 +67,12 @@ Public Class ModelFormsFixCBTests
                        Dim load = data.DeadLoad.NewDeadLoadRow()
                        load("Pi") = 40
                        load("Ri") = 60
+                       ' Mono's grid can't start a record in its new row on a bound list, so the row
+                       ' goes in with the new row left out.
+                       Dim loads = DirectCast(Box(model, "DeadLoadDataGridView"), DataGridView)
+                       loads.AllowUserToAddRows = False
                        data.DeadLoad.AddDeadLoadRow(load)
+                       loads.AllowUserToAddRows = True
 
                        ' File > Open closes the model, which saves it, and opens it again.
                        Using New ModalAnswers(Sub(d)
@@ -86,6 +91,7 @@ Public Class ModelFormsFixCBTests
                        Assert.Equal("3600", Box(reopened, "TextBox37").Text)
                        Assert.Equal("18", Box(reopened, "TextBox42").Text)
                        Dim grid = DirectCast(Box(reopened, "DeadLoadDataGridView"), DataGridView)
+                       Assert.Equal(2, grid.RowCount)
                        Assert.Equal("40", grid.Rows(0).Cells(2).Value.ToString())
                        Assert.Equal(columns, DirectCast(Box(reopened, "InelasticDataGridView"), DataGridView).Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow))
                        main.Dispose()
