@@ -30,6 +30,18 @@ Public Class RunTests
                 main.PushoverOutputDataToolStripMenuItem.PerformClick()
                 main.OutputTextFileToolStripMenuItem.PerformClick()
                 Assert.Same(output, main.ActiveMdiChild)
+                ' File > Print previews the run's data file (a printer queue must be installed).
+                main.PrintToolStripMenuItem.PerformClick()
+                Dim print As PrintForm = Global.Instruct.My.MyProject.Forms.PrintForm
+                print.ComboBox1.Text = folder & "\P1.dat"
+                Dim preview As Form = Nothing
+                Using New ModalAnswers(Sub(d)
+                                           preview = d
+                                           d.Close()
+                                       End Sub)
+                    print.Button2.PerformClick()
+                End Using
+                Assert.IsType(Of PrintPreviewDialog)(preview)
             End Sub)
 
         Assert.Empty(messages)
