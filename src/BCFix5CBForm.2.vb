@@ -372,24 +372,31 @@ Partial Public Class BCFix5CBForm
     End Sub
 
     ''' <summary>
-    ''' Saves the inelastic values shown in the edit boxes onto the Inelastic row of this project
-    ''' and of the column in TextBox68. The other fields of that row stay as stored.
+    ''' Puts the inelastic values shown in the edit boxes into the current grid row, then writes
+    ''' fields 4 to 20 of each of the 5 columns' grid rows (row i is column i + 1) to its
+    ''' Inelastic row of this project. The other fields of those rows stay as stored.
     ''' </summary>
     Private Sub InelasticUpdate2()
         pn = Me.Text
-        Dim mySqlString As String = "UPDATE Inelastic SET Lp = ?, Jn = ?, Mn = ?, Ju = ?, Mu = ?, PRC = ?, EA = ?, JG = ?" & _
-            ", Interaction = ?, A0 = ?, A1 = ?, A2 = ?, A3 = ?, B0 = ?, B1 = ?, B2 = ?, B3 = ? Where Project_Name = ? AND Col_Num = ?"
-        ' OLE DB binds ? by position: the values follow the SET list, then the two WHERE values.
-        Dim updateValues As String() = {TextBox42.Text, TextBox43.Text, TextBox44.Text, TextBox45.Text, TextBox46.Text, _
+        Dim typedValues As String() = {TextBox42.Text, TextBox43.Text, TextBox44.Text, TextBox45.Text, TextBox46.Text, _
             TextBox47.Text, TextBox48.Text, TextBox49.Text, ComboBox4.Text, TextBox50.Text, TextBox51.Text, TextBox66.Text, _
-            TextBox67.Text, TextBox52.Text, TextBox53.Text, TextBox54.Text, TextBox55.Text, pn, TextBox68.Text}
-        Dim myCommand3 As New OleDbCommand(mySqlString, myConn)
-        For Each updateValue As String In updateValues
-            myCommand3.Parameters.AddWithValue("?", updateValue)
+            TextBox67.Text, TextBox52.Text, TextBox53.Text, TextBox54.Text, TextBox55.Text}
+        For k As Integer = 0 To 16
+            InelasticDataGridView.CurrentRow.Cells(k + 4).Value = typedValues(k)
         Next
-        myConn.Open()
-        myCommand3.ExecuteNonQuery()
-        myConn.Close()
+        For i As Integer = 0 To 4
+            Dim myCommand3 As New OleDbCommand("UPDATE Inelastic SET Lp = ?, Jn = ?, Mn = ?, Ju = ?, Mu = ?, PRC = ?, EA = ?, JG = ?" & _
+                ", Interaction = ?, A0 = ?, A1 = ?, A2 = ?, A3 = ?, B0 = ?, B1 = ?, B2 = ?, B3 = ? Where Project_Name = ? AND Col_Num = ?", myConn)
+            ' OLE DB binds ? by position: cells 4 to 20 follow the SET list, then the two WHERE values.
+            For k As Integer = 4 To 20
+                myCommand3.Parameters.AddWithValue("?", InelasticDataGridView.Rows(i).Cells(k).Value.ToString())
+            Next
+            myCommand3.Parameters.AddWithValue("?", pn)
+            myCommand3.Parameters.AddWithValue("?", CStr(i + 1))
+            myConn.Open()
+            myCommand3.ExecuteNonQuery()
+            myConn.Close()
+        Next
     End Sub
 
     ''' <summary>
@@ -435,7 +442,7 @@ Partial Public Class BCFix5CBForm
 
     ''' <summary>
     ''' Copies another column's inelastic data onto the column shown, after saving the values
-    ''' typed for it, and reloads the grid on the same row.
+    ''' typed for every column, and reloads the grid on the same row.
     ''' </summary>
     Private Sub Button12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button12.Click
         pn = Me.Text

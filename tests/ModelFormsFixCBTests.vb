@@ -116,4 +116,44 @@ Public Class ModelFormsFixCBTests
                    End Sub)
     End Sub
 
+    <Fact>
+    Public Sub EachColumnKeepsTheInelasticValuesTypedForIt()
+        FreshDatabase()
+        OnUiThread(Sub()
+                       Dim main As Struct = Global.Instruct.My.MyProject.Forms.Struct
+                       main.Show()
+                       Dim model = DirectCast(NewModel(main, 2, "I2"), BCFix2CBForm)
+                       main.InelasticPropertiesToolStripMenuItem.PerformClick()
+                       ' Lp, Jn, Mn, Ju, Mu, PRC, EA, JG and the Interaction, its text typed.
+                       Dim boxes As Control() = {model.TextBox42, model.TextBox43, model.TextBox44, model.TextBox45, model.TextBox46, model.TextBox47, model.TextBox48, model.TextBox49, model.ComboBox4}
+                       Dim navigator = model.TabPage4.Controls.OfType(Of BindingNavigator)().Single()
+                       ' Column 1's values, then column 2's after the column navigator's Move next. The last box
+                       ' is left with Tab: Mono's navigator does not validate the box in focus before it moves.
+                       For column = 1 To 2
+                           Assert.Equal(CStr(column), model.TextBox68.Text)
+                           For k = 0 To 8
+                               boxes(k).Select()
+                               boxes(k).Text = If(k = 8, "No Interaction", CStr(column * 10 + k))
+                           Next
+                           model.SelectNextControl(model.ComboBox4, True, True, True, True)
+                           navigator.MoveNextItem.PerformClick()
+                       Next
+
+                       ' File > Open closes the model, which saves it, and opens it again.
+                       Using New ModalAnswers(Sub(d)
+                                                  DirectCast(d, Dialog15).ComboBox1.SelectedItem = "I2"
+                                                  d.DialogResult = DialogResult.OK
+                                              End Sub)
+                           main.OpenToolStripMenuItem.PerformClick()
+                       End Using
+                       Dim grid = DirectCast(main.ActiveMdiChild, BCFix2CBForm).InelasticDataGridView
+                       For column = 1 To 2
+                           For k = 0 To 8
+                               Assert.Equal(If(k = 8, "No Interaction", CStr(column * 10 + k)), grid.Rows(column - 1).Cells(k + 4).Value.ToString())
+                           Next
+                       Next
+                       main.Dispose()
+                   End Sub)
+    End Sub
+
 End Class
