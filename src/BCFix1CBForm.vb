@@ -84,6 +84,7 @@ Partial Public Class BCFix1CBForm
     End Sub
 
     Private Sub BCFix1CBForm_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        MonoControls.ActAsOnWindows(Me)
 
         ' The form caption is the project name, and every fill and save below filters by it.
         pn = Me.Text

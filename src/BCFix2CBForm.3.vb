@@ -41,6 +41,7 @@ Partial Public Class BCFix2CBForm
 
     '**********************************************************************************************
     Private Sub BCFix2CBForm_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        MonoControls.ActAsOnWindows(Me)
         ' The form caption is the project name, and it picks the rows both loaded and saved, so it
         ' must be set before the form loads.
         pn = Me.Text

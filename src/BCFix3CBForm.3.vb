@@ -54,6 +54,7 @@ Partial Public Class BCFix3CBForm
     Dim pn As String
 
     Private Sub BCFix3CBForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        MonoControls.ActAsOnWindows(Me)
         ' The form caption carries the project name, which keys every fill, update and delete on
         ' this form.
         pn = Me.Text

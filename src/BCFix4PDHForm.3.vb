@@ -61,6 +61,7 @@ Partial Public Class BCFix4PDHForm
     ''' loads. Every fill and every save filters on it.
     ''' </summary>
     Private Sub BCFix4PDHForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        MonoControls.ActAsOnWindows(Me)
         pn = Me.Text
         ' Mono's grid puts the rows filled in after its new row and starts a record in it, so
         ' the new row is left out while the grid fills.

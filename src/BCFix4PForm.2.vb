@@ -62,6 +62,7 @@ Partial Public Class BCFix4PForm
     ''' column order, so moving a column in the designer shifts every field below.
     ''' </summary>
     Private Sub BCFix4PForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        MonoControls.ActAsOnWindows(Me)
         pn = Me.Text
         ' Mono's grid puts the rows filled in after its new row and starts a record in it, so
         ' the new row is left out while the grid fills.

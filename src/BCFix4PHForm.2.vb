@@ -62,6 +62,7 @@ Partial Public Class BCFix4PHForm
     Dim pn As String
 
     Private Sub BCFix4PHForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        MonoControls.ActAsOnWindows(Me)
 
         ' The form's title is the project name; it keys every fill here and every save in saveAll
         ' and templateUpdate.

@@ -52,6 +52,7 @@ Partial Public Class BCFix5CBForm
     ''' and delete in this form.
     ''' </summary>
     Private Sub BCFix5CBForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        MonoControls.ActAsOnWindows(Me)
         pn = Me.Text
         ' Mono's grid puts the rows filled in after its new row and starts a record in it, so
         ' the new row is left out while the grid fills.

@@ -58,6 +58,7 @@ Partial Public Class BCFix5PDHForm
     Shared myConn As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0; Data Source=|DataDirectory|\AccessDatabase1.mdb")
 
     Private Sub BCFix5PDHForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        MonoControls.ActAsOnWindows(Me)
         ' The form caption is the project name. Every fill, update and delete below filters on it,
         ' so the caption must be set before the form loads.
         pn = Text

@@ -53,6 +53,7 @@ Partial Public Class BCFix5PForm
    ("Provider=Microsoft.Jet.OLEDB.4.0; Data Source=|DataDirectory|\AccessDatabase1.mdb")
 
     Private Sub BCFix5PForm_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        MonoControls.ActAsOnWindows(Me)
         ' The form caption carries the project name, and every fill, update and delete is keyed on
         ' it.
         pn = Me.Text

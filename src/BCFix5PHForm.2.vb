@@ -58,6 +58,7 @@ Partial Public Class BCFix5PHForm
     Shared myConn As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0; Data Source=|DataDirectory|\AccessDatabase1.mdb")
 
     Private Sub BCFix5PHForm_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        MonoControls.ActAsOnWindows(Me)
 
         ' The form caption is the project key. Every fill, update and delete below filters on it,
         ' so it must be set before the form loads.

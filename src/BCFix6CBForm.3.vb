@@ -62,6 +62,7 @@ Partial Public Class BCFix6CBForm
     ''' All three fills and every later write key on it.
     ''' </summary>
     Private Sub BCFix6CBForm_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        MonoControls.ActAsOnWindows(Me)
 
         pn = Me.Text
         ' Mono's grid puts the rows filled in after its new row and starts a record in it, so

@@ -55,6 +55,7 @@ Partial Public Class BCFlex2CBForm
     '***************Form Load and Close, Save All *************
     '********************************************************
     Private Sub BCFlex2CBForm_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        MonoControls.ActAsOnWindows(Me)
         ' pn is the Project_Name key for every fill, update and delete, so the form title must
         ' match the stored name exactly.
         pn = Me.Text ' Set project name to the name of the form.

@@ -40,6 +40,7 @@ Partial Public Class BCFlex6CBForm
 
 #Region " Form Load and Closing "
     Private Sub BCFlex6CBForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        MonoControls.ActAsOnWindows(Me)
         Dim row As System.Windows.Forms.DataGridViewBand
 
         ''''''''''Dead Load by Project''''''''''''

@@ -29,6 +29,7 @@ Partial Public Class SELLEZOFix1CBForm
     End Sub
 
     Private Sub SELLEZOFix1CBForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        MonoControls.ActAsOnWindows(Me)
         ' The caption is the project name: every fill and save filters on it.
         pn = Me.Text
         Me.DeadLoadTableAdapter.FillByProjectName(Me.AccessDatabase1DataSet.DeadLoad, pn)

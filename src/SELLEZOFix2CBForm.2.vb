@@ -30,6 +30,7 @@ Partial Public Class SELLEZOFix2CBForm
     Private Shared myConn As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0; Data Source=|DataDirectory|\AccessDatabase1.mdb")
 
     Private Sub SELLEZOFix2CBForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        MonoControls.ActAsOnWindows(Me)
         ' The form's caption is the project key. Every fill, update and delete in this form
         ' filters on this value.
         pn = Me.Text

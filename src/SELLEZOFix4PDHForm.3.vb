@@ -71,6 +71,7 @@ Partial Public Class SELLEZOFix4PDHForm
     Shared myConn As OleDbConnection = New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0; Data Source=|DataDirectory|\AccessDatabase1.mdb")
 
     Private Sub SELLEZOFix4PDHForm_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        MonoControls.ActAsOnWindows(Me)
 
         ' The project name comes from the form caption, so the caller must set Text before the
         ' form loads. All fills and saves key on this value.

@@ -51,6 +51,7 @@ Partial Public Class SELLEZOFix4PForm
     Private Shared myConn As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0; Data Source=|DataDirectory|\AccessDatabase1.mdb")
 
     Private Sub SELLEZOFix4PForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        MonoControls.ActAsOnWindows(Me)
 
         ' The project name is taken from the form caption. The caller must set Text before showing
         ' the form, or nothing loads.

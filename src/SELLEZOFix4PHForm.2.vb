@@ -67,6 +67,7 @@ Partial Public Class SELLEZOFix4PHForm
     Private Shared myConn As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0; Data Source=|DataDirectory|\AccessDatabase1.mdb")
 
     Private Sub SELLEZOFix4PHForm_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        MonoControls.ActAsOnWindows(Me)
         Dim db As DataGridViewBand
 
         ' The project name comes from the form caption, so the caller must set Text before the

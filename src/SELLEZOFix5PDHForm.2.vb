@@ -42,6 +42,7 @@ Partial Public Class SELLEZOFix5PDHForm
     Shared myConn As New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0; Data Source=|DataDirectory|\AccessDatabase1.mdb")
 
     Private Sub SELLEZOFix5PDHForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        MonoControls.ActAsOnWindows(Me)
 
         ' The project name is taken from the form caption. Every fill and save filters on it, so
         ' the caption must be set to the project name before the form loads.

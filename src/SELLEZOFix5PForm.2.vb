@@ -58,6 +58,7 @@ Partial Public Class SELLEZOFix5PForm
     Dim pn As String
 
     Private Sub SELLEZOFix5PForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        MonoControls.ActAsOnWindows(Me)
 
         Dim r As DataGridViewBand
         ' The form's caption is the project name and the key for every fill, update and delete.

@@ -44,6 +44,7 @@ Partial Public Class SELLEZOFix5PHForm
     Private Shared myConn As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0; Data Source=|DataDirectory|\AccessDatabase1.mdb")
 
     Private Sub SELLEZOFix5PHForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        MonoControls.ActAsOnWindows(Me)
 
         ' The form caption is the project name. Every fill, update and delete here is keyed by it,
         ' so the caption must be set before the form loads.

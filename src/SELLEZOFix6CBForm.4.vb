@@ -66,6 +66,7 @@ Partial Public Class SELLEZOFix6CBForm
 
 
     Private Sub SELLEZOFix6CBForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        MonoControls.ActAsOnWindows(Me)
 
         ' The form caption is the project name. It is the key for every fill and for the delete.
         pn = Me.Text

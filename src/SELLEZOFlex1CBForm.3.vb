@@ -47,6 +47,7 @@ Partial Public Class SELLEZOFlex1CBForm
     Private Shared myConn As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0; Data Source=|DataDirectory|\AccessDatabase1.mdb")
 
     Private Sub SELLEZOFlex1CBForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        MonoControls.ActAsOnWindows(Me)
         ' The caption holds the project name that keys every Fill, update and delete on this form.
         pn = Me.Text
         'Fill Template, Deadload and Inelastic tables for corresponding project name

@@ -3,6 +3,7 @@ Partial Public Class SELLEZOFlex2CBForm
     Inherits System.Windows.Forms.Form
 
     Private Sub SELLEZOFlex2CBForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        MonoControls.ActAsOnWindows(Me)
         ' The caption is the project name that keys every fill, update and delete.
         pn = Me.Text
         Me.DeadLoadTableAdapter.FillByProjectName(Me.AccessDatabase1DataSet.DeadLoad, pn)

@@ -43,6 +43,7 @@ Partial Public Class SELLEZOFlex6CBForm
 
 
     Private Sub SELLEZOFlex6CBForm_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        MonoControls.ActAsOnWindows(Me)
 
 
         ' The window title is the project key: every fill, update and delete in this form is

@@ -126,6 +126,83 @@ Public Class ModelFormsFlexTests
                    End Sub)
     End Sub
 
+    ''' <summary>Calls a control's protected mouse or key handling, as Mono's event loop does on a click or a key.</summary>
+    Private Shared Sub Raise(target As Object, name As String, ParamArray args As Object())
+        target.GetType().GetMethod(name, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic, Nothing,
+                                   args.Select(Function(a) a.GetType()).ToArray(), Nothing).Invoke(target, args)
+    End Sub
+
+    ''' <summary>A click on the combo's arrow, then on the item in its list, as Mono's list takes it.</summary>
+    Private Shared Sub PickWithTheMouse(combo As ComboBox, item As String)
+        combo.DroppedDown = True
+        Dim list = DirectCast(GetType(ComboBox).GetField("listbox_ctrl", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(combo), Control)
+        Raise(list, "OnMouseUp", New MouseEventArgs(MouseButtons.Left, 1, 5, combo.ItemHeight * combo.Items.IndexOf(item) + combo.ItemHeight \ 2, 0))
+    End Sub
+
+    ''' <summary>
+    ''' Column 1's Interaction picked with the mouse, the column navigator's Move next, column 2's
+    ''' picked the same way, Move previous: both are saved with the model.
+    ''' </summary>
+    <Fact>
+    Public Sub InteractionPickedWithTheMouseOnEachColumnIsSaved()
+        FreshDatabase()
+        OnUiThread(Sub()
+                       Dim main As Struct = Global.Instruct.My.MyProject.Forms.Struct
+                       main.Show()
+                       NewBent(main, "P1", 2, False)
+                       Dim form = DirectCast(main.ActiveMdiChild, BCFlex2CBForm)
+                       Dim combo = DirectCast(OnItsPage(form, "ComboBox4"), ComboBox)
+                       PickWithTheMouse(combo, "No Interaction")
+                       form.BindingNavigator2.MoveNextItem.PerformClick()
+                       Assert.Equal("2", form.TextBox68.Text)
+                       PickWithTheMouse(combo, "No Interaction")
+                       Assert.Equal("No Interaction", combo.Text)
+                       form.BindingNavigator2.MovePreviousItem.PerformClick()
+                       form.Close()
+
+                       Dim c As Object = NewOleDb("OleDbConnection", ConnectionString)
+                       c.Open()
+                       Dim count As Object = NewOleDb("OleDbCommand", "Select Count(*) from Inelastic Where Project_Name = ? AND Interaction = ?", c)
+                       count.Parameters.AddWithValue("?", "P1")
+                       count.Parameters.AddWithValue("?", "No Interaction")
+                       Assert.Equal(2, CInt(count.ExecuteScalar()))
+                       c.Close()
+                       main.Dispose()
+                   End Sub)
+    End Sub
+
+    ''' <summary>
+    ''' Foundation springs typed row by row through the grid's own cell editing, each row begun with a
+    ''' click on its kx cell where the page shows it: the grid keeps its columns in place, so each value
+    ''' lands in kx, kz and kry of its row.
+    ''' </summary>
+    <Fact>
+    Public Sub SpringsTypedRowByRowLandInTheirCells()
+        FreshDatabase()
+        OnUiThread(Sub()
+                       Dim main As Struct = Global.Instruct.My.MyProject.Forms.Struct
+                       main.Show()
+                       NewBent(main, "K1", 2, False)
+                       Dim form = main.ActiveMdiChild
+                       Dim springs = DirectCast(OnItsPage(form, "InelasticDataGridView1"), DataGridView)
+                       Dim kx = {springs.GetCellDisplayRectangle(88, 0, False), springs.GetCellDisplayRectangle(88, 1, False)}
+                       For row As Integer = 0 To 1
+                           Dim click As New MouseEventArgs(MouseButtons.Left, 1, kx(row).X + kx(row).Width \ 2, kx(row).Y + kx(row).Height \ 2, 0)
+                           Raise(springs, "OnMouseDown", click)
+                           Raise(springs, "OnMouseUp", click)
+                           For k As Integer = 1 To 3
+                               If springs.BeginEdit(True) Then springs.EditingControl.Text = CStr(100 * (3 * row + k))
+                               Raise(springs, "ProcessDialogKey", Keys.Tab)
+                           Next
+                       Next
+                       For row As Integer = 0 To 1
+                           Assert.Equal({CStr(300 * row + 100), CStr(300 * row + 200), CStr(300 * row + 300)},
+                                        {88, 89, 90}.Select(Function(k) springs.Rows(row).Cells(k).Value & ""))
+                       Next
+                       main.Dispose()
+                   End Sub)
+    End Sub
+
     ''' <summary>
     ''' BCFlex3CB is one of the types the first commit names but does not hold: File > New opens its
     ''' form captioned with the project, and Struct's page menus select its pages.
