@@ -62,11 +62,9 @@ Partial Public Class BCFix4PDHForm
     ''' </summary>
     Private Sub BCFix4PDHForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         pn = Me.Text
-        ' Mono's grid puts the rows filled in after its new row and starts a record in it, so
-        ' the new row is left out while the grid fills.
-        DeadLoadDataGridView.AllowUserToAddRows = False
+        ' Under Mono a grid binds only once it has a window, and its blank row can't start a record (MonoGrids).
+        MonoGrids.Prepare(Me)
         DeadLoadTableAdapter.FillByProjectName(Me.AccessDatabase1DataSet.DeadLoad, pn)
-        DeadLoadDataGridView.AllowUserToAddRows = True
         Me.InelasticTableAdapter.FillByProjectName(Me.AccessDatabase1DataSet.Inelastic, pn)
         Me.TemplateTableAdapter.FillByProjectName(Me.AccessDatabase1DataSet.Template, pn)
         ' The first Template row must exist for this project, or Rows(0) throws. The cell numbers
@@ -153,11 +151,7 @@ Partial Public Class BCFix4PDHForm
                 Me.DeadLoadBindingSource.EndEdit()
                 Me.DeadLoadTableAdapter.Update(AccessDatabase1DataSet.DeadLoad)
                 ' Reloads so that the table again holds only this project's stored rows.
-                ' Mono's grid puts the rows filled in after its new row and starts a record in it, so
-                ' the new row is left out while the grid fills.
-                DeadLoadDataGridView.AllowUserToAddRows = False
                 DeadLoadTableAdapter.FillByProjectName(Me.AccessDatabase1DataSet.DeadLoad, pn)
-                DeadLoadDataGridView.AllowUserToAddRows = True
             End If
             ' A single grid row means no dead loads are kept. Every stored DeadLoad row for this
             ' project is deleted.

@@ -63,11 +63,9 @@ Partial Public Class BCFix4PForm
     ''' </summary>
     Private Sub BCFix4PForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         pn = Me.Text
-        ' Mono's grid puts the rows filled in after its new row and starts a record in it, so
-        ' the new row is left out while the grid fills.
-        DeadLoadDataGridView.AllowUserToAddRows = False
+        ' Under Mono a grid binds only once it has a window, and its blank row can't start a record (MonoGrids).
+        MonoGrids.Prepare(Me)
         Me.DeadLoadTableAdapter.FillByProjectName(Me.AccessDatabase1DataSet.DeadLoad, pn)
-        DeadLoadDataGridView.AllowUserToAddRows = True
         Me.InelasticTableAdapter.FillByProjectName(Me.AccessDatabase1DataSet.Inelastic, pn)
         Me.TemplateTableAdapter.FillByProjectName(Me.AccessDatabase1DataSet.Template, pn)
         '--populating
@@ -148,11 +146,7 @@ Partial Public Class BCFix4PForm
                 Me.DeadLoadBindingSource.EndEdit()
                 Me.DeadLoadTableAdapter.Update(Me.AccessDatabase1DataSet.DeadLoad)
                 ' Reloads this project's rows after the write so the table matches what is stored.
-                ' Mono's grid puts the rows filled in after its new row and starts a record in it, so
-                ' the new row is left out while the grid fills.
-                DeadLoadDataGridView.AllowUserToAddRows = False
                 Me.DeadLoadTableAdapter.FillByProjectName(Me.AccessDatabase1DataSet.DeadLoad, pn)
-                DeadLoadDataGridView.AllowUserToAddRows = True
             End If
             '--
             If (dloadrowCount = 0) Then

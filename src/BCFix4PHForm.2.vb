@@ -66,11 +66,9 @@ Partial Public Class BCFix4PHForm
         ' The form's title is the project name; it keys every fill here and every save in saveAll
         ' and templateUpdate.
         pn = Me.Text
-        ' Mono's grid puts the rows filled in after its new row and starts a record in it, so
-        ' the new row is left out while the grid fills.
-        DeadLoadDataGridView.AllowUserToAddRows = False
+        ' Under Mono a grid binds only once it has a window, and its blank row can't start a record (MonoGrids).
+        MonoGrids.Prepare(Me)
         Me.DeadLoadTableAdapter.FillByProjectName(Me.AccessDatabase1DataSet.DeadLoad, pn)
-        DeadLoadDataGridView.AllowUserToAddRows = True
         Me.InelasticTableAdapter.FillByProjectName(Me.AccessDatabase1DataSet.Inelastic, pn)
         Me.TemplateTableAdapter.FillByProjectName(Me.AccessDatabase1DataSet.Template, pn)
 
@@ -174,11 +172,7 @@ Partial Public Class BCFix4PHForm
                 Me.DeadLoadTableAdapter.Update(Me.AccessDatabase1DataSet.DeadLoad)
                 ' The table is reloaded for this project after the update so the grid matches what
                 ' was stored.
-                ' Mono's grid puts the rows filled in after its new row and starts a record in it, so
-                ' the new row is left out while the grid fills.
-                DeadLoadDataGridView.AllowUserToAddRows = False
                 Me.DeadLoadTableAdapter.FillByProjectName(Me.AccessDatabase1DataSet.DeadLoad, pn)
-                DeadLoadDataGridView.AllowUserToAddRows = True
             End If
             ' With no counted rows, every DeadLoad row for the project is deleted by a direct
             ' command rather than through the adapter.

@@ -53,11 +53,9 @@ Partial Public Class BCFix5CBForm
     ''' </summary>
     Private Sub BCFix5CBForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         pn = Me.Text
-        ' Mono's grid puts the rows filled in after its new row and starts a record in it, so
-        ' the new row is left out while the grid fills.
-        DeadLoadDataGridView.AllowUserToAddRows = False
+        ' Under Mono a grid binds only once it has a window, and its blank row can't start a record (MonoGrids).
+        MonoGrids.Prepare(Me)
         Me.DeadLoadTableAdapter.FillByProjectName(Me.AccessDatabase1DataSet.DeadLoad, pn)
-        DeadLoadDataGridView.AllowUserToAddRows = True
         Me.InelasticTableAdapter.FillByProjectName(Me.AccessDatabase1DataSet.Inelastic, pn)
         Me.TemplateTableAdapter.FillByProjectName(Me.AccessDatabase1DataSet.Template, pn)
 

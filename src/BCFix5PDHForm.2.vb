@@ -61,11 +61,9 @@ Partial Public Class BCFix5PDHForm
         ' The form caption is the project name. Every fill, update and delete below filters on it,
         ' so the caption must be set before the form loads.
         pn = Text
-        ' Mono's grid puts the rows filled in after its new row and starts a record in it, so
-        ' the new row is left out while the grid fills.
-        DeadLoadDataGridView.AllowUserToAddRows = False
+        ' Under Mono a grid binds only once it has a window, and its blank row can't start a record (MonoGrids).
+        MonoGrids.Prepare(Me)
         Me.DeadLoadTableAdapter.FillByProjectName(Me.AccessDatabase1DataSet.DeadLoad, pn)
-        DeadLoadDataGridView.AllowUserToAddRows = True
         Me.InelasticTableAdapter.FillByProjectName(Me.AccessDatabase1DataSet.Inelastic, pn)
         Me.TemplateTableAdapter.FillByProjectName(Me.AccessDatabase1DataSet.Template, pn)
         'Template
@@ -153,11 +151,7 @@ Partial Public Class BCFix5PDHForm
                 Me.DeadLoadBindingSource.EndEdit()
                 Me.DeadLoadTableAdapter.Update(Me.AccessDatabase1DataSet.DeadLoad)
                 ' The refill reloads the saved rows for this project from the database.
-                ' Mono's grid puts the rows filled in after its new row and starts a record in it, so
-                ' the new row is left out while the grid fills.
-                DeadLoadDataGridView.AllowUserToAddRows = False
                 Me.DeadLoadTableAdapter.FillByProjectName(Me.AccessDatabase1DataSet.DeadLoad, pn)
-                DeadLoadDataGridView.AllowUserToAddRows = True
             End If
 
             ' With every row removed from the grid, all DeadLoad rows for the project are deleted

@@ -58,11 +58,9 @@ Partial Public Class BCFix5PForm
         pn = Me.Text
 
         'Load all tables
-        ' Mono's grid puts the rows filled in after its new row and starts a record in it, so
-        ' the new row is left out while the grid fills.
-        DeadLoadDataGridView.AllowUserToAddRows = False
+        ' Under Mono a grid binds only once it has a window, and its blank row can't start a record (MonoGrids).
+        MonoGrids.Prepare(Me)
         Me.DeadLoadTableAdapter.FillByProjectName(Me.AccessDatabase1DataSet.DeadLoad, pn)
-        DeadLoadDataGridView.AllowUserToAddRows = True
         Me.InelasticTableAdapter.FillByProjectName(Me.AccessDatabase1DataSet.Inelastic, pn)
 
         Me.TemplateTableAdapter.FillByProjectName(Me.AccessDatabase1DataSet.Template, pn)
@@ -156,11 +154,7 @@ Partial Public Class BCFix5PForm
                 Me.DeadLoadTableAdapter.Update(Me.AccessDatabase1DataSet.DeadLoad)
 
                 'Refill dataset with correct ProjectName and this will clear out the dataset from any data of the previous project name.
-                ' Mono's grid puts the rows filled in after its new row and starts a record in it, so
-                ' the new row is left out while the grid fills.
-                DeadLoadDataGridView.AllowUserToAddRows = False
                 Me.DeadLoadTableAdapter.FillByProjectName(Me.AccessDatabase1DataSet.DeadLoad, pn)
-                DeadLoadDataGridView.AllowUserToAddRows = True
             End If
             ' When only the placeholder remains, every DeadLoad record for this project is deleted
             ' directly in the database instead of going through the adapter.

@@ -65,11 +65,9 @@ Partial Public Class BCFix5PHForm
 
         ' The adapters fill the hidden grids first. The code below reads the Template and
         ' Inelastic values from those grids rather than from the tables.
-        ' Mono's grid puts the rows filled in after its new row and starts a record in it, so
-        ' the new row is left out while the grid fills.
-        DeadLoadDataGridView.AllowUserToAddRows = False
+        ' Under Mono a grid binds only once it has a window, and its blank row can't start a record (MonoGrids).
+        MonoGrids.Prepare(Me)
         Me.DeadLoadTableAdapter.FillByProjectName(Me.AccessDatabase1DataSet.DeadLoad, pn)
-        DeadLoadDataGridView.AllowUserToAddRows = True
 
         Me.InelasticTableAdapter.FillByProjectName(Me.AccessDatabase1DataSet.Inelastic, pn)
         Me.TemplateTableAdapter.FillByProjectName(Me.AccessDatabase1DataSet.Template, pn)
@@ -166,11 +164,7 @@ Partial Public Class BCFix5PHForm
                 Me.DeadLoadBindingSource.EndEdit()
                 Me.DeadLoadTableAdapter.Update(Me.AccessDatabase1DataSet.DeadLoad)
                 ' The refill reloads the saved rows for this project only.
-                ' Mono's grid puts the rows filled in after its new row and starts a record in it, so
-                ' the new row is left out while the grid fills.
-                DeadLoadDataGridView.AllowUserToAddRows = False
                 Me.DeadLoadTableAdapter.FillByProjectName(Me.AccessDatabase1DataSet.DeadLoad, pn)
-                DeadLoadDataGridView.AllowUserToAddRows = True
             End If
 
 

@@ -60,6 +60,8 @@ Partial Public Class BCFlex2CBForm
         pn = Me.Text ' Set project name to the name of the form.
 
         'Fill all tables
+        ' Under Mono a grid binds only once it has a window, and its blank row can't start a record (MonoGrids).
+        MonoGrids.Prepare(Me)
         DeadLoadTableAdapter.FillByProjectName(Me.AccessDatabase1DataSet.DeadLoad, pn)
         InelasticTableAdapter.FillByProjectName(Me.AccessDatabase1DataSet.Inelastic, pn)
         TemplateTableAdapter.FillByProjectName(Me.AccessDatabase1DataSet.Template, pn)

@@ -46,6 +46,8 @@ Partial Public Class BCFlex6CBForm
         pn = Me.Text
         ' Every fill filters on pn, taken from the form's caption. The caption must therefore be
         ' the project name before Load runs.
+        ' Under Mono a grid binds only once it has a window, and its blank row can't start a record (MonoGrids).
+        MonoGrids.Prepare(Me)
         Me.DeadLoadTableAdapter.FillByProjectName(Me.AccessDatabase1DataSet.DeadLoad, pn)
         Me.InelasticTableAdapter.FillByProjectName(Me.AccessDatabase1DataSet.Inelastic, pn)
 

@@ -75,6 +75,8 @@ Partial Public Class SELLEZOFix4PDHForm
         ' The project name comes from the form caption, so the caller must set Text before the
         ' form loads. All fills and saves key on this value.
         pn = Me.Text
+        ' Under Mono a grid binds only once it has a window, and its blank row can't start a record (MonoGrids).
+        MonoGrids.Prepare(Me)
         Me.DeadLoadTableAdapter.FillByProjectName(Me.AccessDatabase1DataSet.DeadLoad, pn)
         Me.InelasticTableAdapter.FillByProjectName(Me.AccessDatabase1DataSet.Inelastic, pn)
         Me.TemplateTableAdapter.FillByProjectName(Me.AccessDatabase1DataSet.Template, pn)

@@ -58,6 +58,8 @@ Partial Public Class SELLEZOFix4PForm
 
         ' All three tables are filtered to this project. The hidden grids below are bound to them
         ' and act as the source for the fields.
+        ' Under Mono a grid binds only once it has a window, and its blank row can't start a record (MonoGrids).
+        MonoGrids.Prepare(Me)
         Me.DeadLoadTableAdapter.FillByProjectName(Me.AccessDatabase1DataSet.DeadLoad, pn)
 
         Me.InelasticTableAdapter.FillByProjectName(Me.AccessDatabase1DataSet.Inelastic, pn)

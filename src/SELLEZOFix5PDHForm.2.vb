@@ -47,6 +47,8 @@ Partial Public Class SELLEZOFix5PDHForm
         ' the caption must be set to the project name before the form loads.
         pn = Me.Text
         'refresh databases
+        ' Under Mono a grid binds only once it has a window, and its blank row can't start a record (MonoGrids).
+        MonoGrids.Prepare(Me)
         Me.DeadLoadTableAdapter.FillByProjectName(Me.AccessDatabase1DataSet.DeadLoad, pn)
         Me.InelasticTableAdapter.FillByProjectName(Me.AccessDatabase1DataSet.Inelastic, pn)
         Me.TemplateTableAdapter.FillByProjectName(Me.AccessDatabase1DataSet.Template, pn)

@@ -49,6 +49,8 @@ Partial Public Class SELLEZOFix5PHForm
         ' so the caption must be set before the form loads.
         pn = Me.Text
 
+        ' Under Mono a grid binds only once it has a window, and its blank row can't start a record (MonoGrids).
+        MonoGrids.Prepare(Me)
         Me.DeadLoadTableAdapter.FillByProjectName(Me.AccessDatabase1DataSet.DeadLoad, pn)
 
         Me.InelasticTableAdapter.FillByProjectName(Me.AccessDatabase1DataSet.Inelastic, pn)

@@ -63,16 +63,7 @@ Public Class ModelFormsFixCBTests
                        Box(model, "TextBox78").Text = "12.5"
                        Box(model, "TextBox37").Text = "3600"
                        Box(model, "TextBox42").Text = "18"
-                       Dim data = DirectCast(Member(model, "AccessDatabase1DataSet"), AccessDatabase1DataSet)
-                       Dim load = data.DeadLoad.NewDeadLoadRow()
-                       load("Pi") = 40
-                       load("Ri") = 60
-                       ' Mono's grid can't start a record in its new row on a bound list, so the row
-                       ' goes in with the new row left out.
-                       Dim loads = DirectCast(Box(model, "DeadLoadDataGridView"), DataGridView)
-                       loads.AllowUserToAddRows = False
-                       data.DeadLoad.AddDeadLoadRow(load)
-                       loads.AllowUserToAddRows = True
+                       AddDeadLoad(model, "40", "60")
 
                        ' File > Open closes the model, which saves it, and opens it again.
                        Using New ModalAnswers(Sub(d)

@@ -63,21 +63,14 @@ Public Class ModelFormsFixPTests
                        For Each entry In Entries
                            TypeInto(f, entry(0), entry(1))
                        Next
-                       ' A dead load row as the grid commits one: Pi 15 at Ri 3. Mono's grid can't start a
-                       ' record in its new row on a bound list, so the row goes in with the new row left out.
-                       Dim grid = DirectCast(Field(f, "DeadLoadDataGridView"), DataGridView)
-                       Dim deadLoads = DirectCast(grid.DataSource, BindingSource)
-                       Dim table = DirectCast(deadLoads.DataSource, DataSet).Tables(deadLoads.DataMember)
-                       grid.AllowUserToAddRows = False
-                       table.Rows.Add(Nothing, Nothing, "15", "3")
-                       grid.AllowUserToAddRows = True
+                       AddDeadLoad(f, "15", "3")
                        f.Close()
 
                        Dim again = Open(Of T)("M1")
                        For Each entry In Entries
                            Assert.Equal(entry(1), Field(again, entry(0)).Text)
                        Next
-                       grid = DirectCast(Field(again, "DeadLoadDataGridView"), DataGridView)
+                       Dim grid = DirectCast(Field(again, "DeadLoadDataGridView"), DataGridView)
                        Assert.Equal(2, grid.RowCount)
                        Assert.Equal("15", grid.Rows(0).Cells(2).Value.ToString())
                        Assert.Equal("3", grid.Rows(0).Cells(3).Value.ToString())
@@ -166,10 +159,7 @@ Public Class ModelFormsFixPTests
                                           "TextBox10=1", "TextBox44=1500", "TextBox45=0.01", "TextBox49=0.02"}
                            TypeInto(f, entry.Split("="c)(0), entry.Split("="c)(1))
                        Next
-                       Dim table = f.AccessDatabase1DataSet.DeadLoad
-                       f.DeadLoadDataGridView.AllowUserToAddRows = False
-                       table.Rows.Add(Nothing, "B1", "15", "7")
-                       f.DeadLoadDataGridView.AllowUserToAddRows = True
+                       AddDeadLoad(f, "15", "7")
                        Dim save = Sub(name As String) GetType(BCFix5PHForm).GetMethod(name, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(f, Nothing)
 
                        save("saveNew")
@@ -185,7 +175,7 @@ Public Class ModelFormsFixPTests
                        Assert.Equal(17, joints.Count)
                        Assert.Equal({"1", "0", "-12"}, joints(0))
 
-                       table.Rows(0)("Ri") = "100"
+                       TypeInCell(f.DeadLoadDataGridView, 0, 3, "100")
                        Using answers As New ModalAnswers()
                            save("saveOld")
                            Assert.Equal({"The value of Location Ri on 'Dead Load' page cannot be greater than 22.  Please change the value and try again!"}, answers.Messages)

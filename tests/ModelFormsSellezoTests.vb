@@ -8,15 +8,15 @@ Imports Instruct
 ''' </summary>
 Public Class ModelFormsSellezoTests
 
-    ''' <summary>File > New: Dialog41 (1 concrete, 2 steel), then the frame, Fix (7) and SELLEZO (10), then the name.</summary>
-    Private Shared Function NewModel(main As Struct, kind As Integer, frame As Integer, name As String) As Form
+    ''' <summary>File > New: Dialog41 (1 concrete, 2 steel), then the frame, Fix (7) and SELLEZO (10) or BC (9), then the name.</summary>
+    Friend Shared Function NewModel(main As Struct, kind As Integer, frame As Integer, name As String, Optional family As Integer = 10) As Form
         Using New ModalAnswers(Sub(d)
                                    DirectCast(d, Dialog41).RadioButton1.Checked = (kind = 1)
                                    DirectCast(d, Dialog41).RadioButton2.Checked = (kind = 2)
                                    d.DialogResult = DialogResult.OK
                                End Sub,
                                Sub(d)
-                                   For Each n In {frame, 7, 10}
+                                   For Each n In {frame, 7, family}
                                        DirectCast(d.Controls.Find("RadioButton" & n, True)(0), RadioButton).Checked = True
                                    Next
                                    d.DialogResult = DialogResult.OK
@@ -58,13 +58,7 @@ Public Class ModelFormsSellezoTests
                        DirectCast(Part(model, "ModelRichTextBox"), Control).Text = "Bent A"
                        DirectCast(Part(model, "TextBox1"), Control).Text = "12"
                        DirectCast(Part(model, "XsTextBox"), Control).Text = "3.5"
-                       DirectCast(Part(model, "TabControl1"), TabControl).SelectTab(1)
-                       ' Mono's grid can't start a record in its new row on a bound list, so the row
-                       ' goes in with the new row left out.
-                       Dim grid = DirectCast(Part(model, "DeadLoadDataGridView"), DataGridView)
-                       grid.AllowUserToAddRows = False
-                       DirectCast(Part(model, "AccessDatabase1DataSet"), AccessDatabase1DataSet).DeadLoad.AddDeadLoadRow(Nothing, "10", "1")
-                       grid.AllowUserToAddRows = True
+                       AddDeadLoad(model, "10", "1")
 
                        ' Closing saves; File > Open reads it all back into a new form.
                        model.Close()

@@ -96,6 +96,30 @@ Friend Module TestSupport
         Return Activator.CreateInstance(GetType(Instruct.Struct).Assembly.GetType("System.Data.OleDb." & name), args)
     End Function
 
+    ''' <summary>Types into a grid's cell as a user does: the cell made current, its editor opened and typed into.</summary>
+    Friend Sub TypeInCell(grid As DataGridView, row As Integer, column As Integer, text As String)
+        grid.CurrentCell = grid.Rows(row).Cells(column)
+        grid.BeginEdit(True)
+        grid.EditingControl.Text = text
+    End Sub
+
+    ''' <summary>
+    ''' Adds a dead load to a model form as a user does: on the dead-load page, the navigator's Add new,
+    ''' then Pi and Ri typed into the row it adds above the grid's blank row. Ri is left in its editor.
+    ''' </summary>
+    Friend Sub AddDeadLoad(form As Form, pi As String, ri As String)
+        Dim grid = DirectCast(form.Controls.Find("DeadLoadDataGridView", True).Single(), DataGridView)
+        Dim page As Control = grid
+        While Not TypeOf page Is TabPage
+            page = page.Parent
+        End While
+        DirectCast(page.Parent, TabControl).SelectedTab = DirectCast(page, TabPage)
+        DirectCast(form.Controls.Find("BindingNavigator1", True).Single(), BindingNavigator).AddNewItem.PerformClick()
+        Application.DoEvents()
+        TypeInCell(grid, grid.RowCount - 2, 2, pi)
+        TypeInCell(grid, grid.RowCount - 2, 3, ri)
+    End Sub
+
     ''' <summary>Calls a Private handler of the program's own class by name.</summary>
     Friend Sub Handler(target As Object, name As String)
         target.GetType().GetMethod(name, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public).Invoke(target, New Object() {target, EventArgs.Empty})
