@@ -41,14 +41,13 @@ Partial Public Class BCFix2CBForm
 
     '**********************************************************************************************
     Private Sub BCFix2CBForm_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' Under Mono, bound boxes, combos and grids need help to act as on Windows (MonoControls).
         MonoControls.ActAsOnWindows(Me)
         ' The form caption is the project name, and it picks the rows both loaded and saved, so it
         ' must be set before the form loads.
         pn = Me.Text
 
 
-        ' Under Mono a grid binds only once it has a window, and its blank row can't start a record (MonoGrids).
-        MonoGrids.Prepare(Me)
         Me.DeadLoadTableAdapter.FillByProjectName(Me.AccessDatabase1DataSet.DeadLoad, pn)
         Me.InelasticTableAdapter.FillByProjectName(Me.AccessDatabase1DataSet.Inelastic, pn)
         TemplateTableAdapter.FillByProjectName(Me.AccessDatabase1DataSet.Template, pn)

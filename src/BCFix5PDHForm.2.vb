@@ -58,12 +58,11 @@ Partial Public Class BCFix5PDHForm
     Shared myConn As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0; Data Source=|DataDirectory|\AccessDatabase1.mdb")
 
     Private Sub BCFix5PDHForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' Under Mono, bound boxes, combos and grids need help to act as on Windows (MonoControls).
         MonoControls.ActAsOnWindows(Me)
         ' The form caption is the project name. Every fill, update and delete below filters on it,
         ' so the caption must be set before the form loads.
         pn = Text
-        ' Under Mono a grid binds only once it has a window, and its blank row can't start a record (MonoGrids).
-        MonoGrids.Prepare(Me)
         Me.DeadLoadTableAdapter.FillByProjectName(Me.AccessDatabase1DataSet.DeadLoad, pn)
         Me.InelasticTableAdapter.FillByProjectName(Me.AccessDatabase1DataSet.Inelastic, pn)
         Me.TemplateTableAdapter.FillByProjectName(Me.AccessDatabase1DataSet.Template, pn)

@@ -58,6 +58,7 @@ Partial Public Class BCFix5PHForm
     Shared myConn As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0; Data Source=|DataDirectory|\AccessDatabase1.mdb")
 
     Private Sub BCFix5PHForm_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' Under Mono, bound boxes, combos and grids need help to act as on Windows (MonoControls).
         MonoControls.ActAsOnWindows(Me)
 
         ' The form caption is the project key. Every fill, update and delete below filters on it,
@@ -66,8 +67,6 @@ Partial Public Class BCFix5PHForm
 
         ' The adapters fill the hidden grids first. The code below reads the Template and
         ' Inelastic values from those grids rather than from the tables.
-        ' Under Mono a grid binds only once it has a window, and its blank row can't start a record (MonoGrids).
-        MonoGrids.Prepare(Me)
         Me.DeadLoadTableAdapter.FillByProjectName(Me.AccessDatabase1DataSet.DeadLoad, pn)
 
         Me.InelasticTableAdapter.FillByProjectName(Me.AccessDatabase1DataSet.Inelastic, pn)

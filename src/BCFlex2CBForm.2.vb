@@ -55,14 +55,13 @@ Partial Public Class BCFlex2CBForm
     '***************Form Load and Close, Save All *************
     '********************************************************
     Private Sub BCFlex2CBForm_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' Under Mono, bound boxes, combos and grids need help to act as on Windows (MonoControls).
         MonoControls.ActAsOnWindows(Me)
         ' pn is the Project_Name key for every fill, update and delete, so the form title must
         ' match the stored name exactly.
         pn = Me.Text ' Set project name to the name of the form.
 
         'Fill all tables
-        ' Under Mono a grid binds only once it has a window, and its blank row can't start a record (MonoGrids).
-        MonoGrids.Prepare(Me)
         DeadLoadTableAdapter.FillByProjectName(Me.AccessDatabase1DataSet.DeadLoad, pn)
         InelasticTableAdapter.FillByProjectName(Me.AccessDatabase1DataSet.Inelastic, pn)
         TemplateTableAdapter.FillByProjectName(Me.AccessDatabase1DataSet.Template, pn)

@@ -40,6 +40,7 @@ Partial Public Class BCFlex6CBForm
 
 #Region " Form Load and Closing "
     Private Sub BCFlex6CBForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' Under Mono, bound boxes, combos and grids need help to act as on Windows (MonoControls).
         MonoControls.ActAsOnWindows(Me)
         Dim row As System.Windows.Forms.DataGridViewBand
 
@@ -47,8 +48,6 @@ Partial Public Class BCFlex6CBForm
         pn = Me.Text
         ' Every fill filters on pn, taken from the form's caption. The caption must therefore be
         ' the project name before Load runs.
-        ' Under Mono a grid binds only once it has a window, and its blank row can't start a record (MonoGrids).
-        MonoGrids.Prepare(Me)
         Me.DeadLoadTableAdapter.FillByProjectName(Me.AccessDatabase1DataSet.DeadLoad, pn)
         Me.InelasticTableAdapter.FillByProjectName(Me.AccessDatabase1DataSet.Inelastic, pn)
 

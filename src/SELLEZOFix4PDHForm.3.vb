@@ -71,13 +71,12 @@ Partial Public Class SELLEZOFix4PDHForm
     Shared myConn As OleDbConnection = New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0; Data Source=|DataDirectory|\AccessDatabase1.mdb")
 
     Private Sub SELLEZOFix4PDHForm_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' Under Mono, bound boxes, combos and grids need help to act as on Windows (MonoControls).
         MonoControls.ActAsOnWindows(Me)
 
         ' The project name comes from the form caption, so the caller must set Text before the
         ' form loads. All fills and saves key on this value.
         pn = Me.Text
-        ' Under Mono a grid binds only once it has a window, and its blank row can't start a record (MonoGrids).
-        MonoGrids.Prepare(Me)
         Me.DeadLoadTableAdapter.FillByProjectName(Me.AccessDatabase1DataSet.DeadLoad, pn)
         Me.InelasticTableAdapter.FillByProjectName(Me.AccessDatabase1DataSet.Inelastic, pn)
         Me.TemplateTableAdapter.FillByProjectName(Me.AccessDatabase1DataSet.Template, pn)

@@ -42,14 +42,13 @@ Partial Public Class SELLEZOFix5PDHForm
     Shared myConn As New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0; Data Source=|DataDirectory|\AccessDatabase1.mdb")
 
     Private Sub SELLEZOFix5PDHForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' Under Mono, bound boxes, combos and grids need help to act as on Windows (MonoControls).
         MonoControls.ActAsOnWindows(Me)
 
         ' The project name is taken from the form caption. Every fill and save filters on it, so
         ' the caption must be set to the project name before the form loads.
         pn = Me.Text
         'refresh databases
-        ' Under Mono a grid binds only once it has a window, and its blank row can't start a record (MonoGrids).
-        MonoGrids.Prepare(Me)
         Me.DeadLoadTableAdapter.FillByProjectName(Me.AccessDatabase1DataSet.DeadLoad, pn)
         Me.InelasticTableAdapter.FillByProjectName(Me.AccessDatabase1DataSet.Inelastic, pn)
         Me.TemplateTableAdapter.FillByProjectName(Me.AccessDatabase1DataSet.Template, pn)

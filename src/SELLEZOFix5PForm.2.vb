@@ -58,6 +58,7 @@ Partial Public Class SELLEZOFix5PForm
     Dim pn As String
 
     Private Sub SELLEZOFix5PForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' Under Mono, bound boxes, combos and grids need help to act as on Windows (MonoControls).
         MonoControls.ActAsOnWindows(Me)
 
         Dim r As DataGridViewBand
@@ -65,8 +66,6 @@ Partial Public Class SELLEZOFix5PForm
         ' The caller must set Text before the form loads.
         pn = Text
 
-        ' Under Mono a grid binds only once it has a window, and its blank row can't start a record (MonoGrids).
-        MonoGrids.Prepare(Me)
         Me.DeadLoadTableAdapter.FillByProjectName(Me.AccessDatabase1DataSet.DeadLoad, pn)
         Me.InelasticTableAdapter.FillByProjectName(Me.AccessDatabase1DataSet.Inelastic, pn)
         Me.TemplateTableAdapter.FillByProjectName(Me.AccessDatabase1DataSet.Template, pn)

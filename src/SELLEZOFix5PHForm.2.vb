@@ -44,14 +44,13 @@ Partial Public Class SELLEZOFix5PHForm
     Private Shared myConn As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0; Data Source=|DataDirectory|\AccessDatabase1.mdb")
 
     Private Sub SELLEZOFix5PHForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' Under Mono, bound boxes, combos and grids need help to act as on Windows (MonoControls).
         MonoControls.ActAsOnWindows(Me)
 
         ' The form caption is the project name. Every fill, update and delete here is keyed by it,
         ' so the caption must be set before the form loads.
         pn = Me.Text
 
-        ' Under Mono a grid binds only once it has a window, and its blank row can't start a record (MonoGrids).
-        MonoGrids.Prepare(Me)
         Me.DeadLoadTableAdapter.FillByProjectName(Me.AccessDatabase1DataSet.DeadLoad, pn)
 
         Me.InelasticTableAdapter.FillByProjectName(Me.AccessDatabase1DataSet.Inelastic, pn)
