@@ -208,31 +208,24 @@ Partial Public Class BCFix1CBForm
     End Sub
 
     ''' <summary>
-    ''' Puts the inelastic values shown in the edit boxes into the current grid row, then writes
-    ''' fields 4 to 20 of the column's grid row (row 0, column 1) to its Inelastic row of this
-    ''' project. The other fields of those rows stay as stored.
+    ''' Saves the inelastic values shown in the edit boxes onto the Inelastic row of this project
+    ''' and of the column in TextBox68. The other fields of that row stay as stored.
     ''' </summary>
     Private Sub InelasticUpdate2()
         pn = Me.Text
-        Dim typedValues As String() = {TextBox42.Text, TextBox43.Text, TextBox44.Text, TextBox45.Text, TextBox46.Text, _
+        Dim mySqlString As String = "UPDATE Inelastic SET Lp = ?, Jn = ?, Mn = ?, Ju = ?, Mu = ?, PRC = ?, EA = ?, JG = ?" & _
+            ", Interaction = ?, A0 = ?, A1 = ?, A2 = ?, A3 = ?, B0 = ?, B1 = ?, B2 = ?, B3 = ? Where Project_Name = ? AND Col_Num = ?"
+        ' OLE DB binds ? by position: the values follow the SET list, then the two WHERE values.
+        Dim updateValues As String() = {TextBox42.Text, TextBox43.Text, TextBox44.Text, TextBox45.Text, TextBox46.Text, _
             TextBox47.Text, TextBox48.Text, TextBox49.Text, ComboBox4.Text, TextBox50.Text, TextBox51.Text, TextBox66.Text, _
-            TextBox67.Text, TextBox52.Text, TextBox53.Text, TextBox54.Text, TextBox55.Text}
-        For k As Integer = 0 To 16
-            InelasticDataGridView.CurrentRow.Cells(k + 4).Value = typedValues(k)
+            TextBox67.Text, TextBox52.Text, TextBox53.Text, TextBox54.Text, TextBox55.Text, pn, TextBox68.Text}
+        Dim myCommand3 As New OleDbCommand(mySqlString, myConn)
+        For Each updateValue As String In updateValues
+            myCommand3.Parameters.AddWithValue("?", updateValue)
         Next
-        For i As Integer = 0 To 0
-            Dim myCommand3 As New OleDbCommand("UPDATE Inelastic SET Lp = ?, Jn = ?, Mn = ?, Ju = ?, Mu = ?, PRC = ?, EA = ?, JG = ?" & _
-                ", Interaction = ?, A0 = ?, A1 = ?, A2 = ?, A3 = ?, B0 = ?, B1 = ?, B2 = ?, B3 = ? Where Project_Name = ? AND Col_Num = ?", myConn)
-            ' OLE DB binds ? by position: cells 4 to 20 follow the SET list, then the two WHERE values.
-            For k As Integer = 4 To 20
-                myCommand3.Parameters.AddWithValue("?", InelasticDataGridView.Rows(i).Cells(k).Value.ToString())
-            Next
-            myCommand3.Parameters.AddWithValue("?", pn)
-            myCommand3.Parameters.AddWithValue("?", CStr(i + 1))
-            myConn.Open()
-            myCommand3.ExecuteNonQuery()
-            myConn.Close()
-        Next
+        myConn.Open()
+        myCommand3.ExecuteNonQuery()
+        myConn.Close()
     End Sub
 
 #End Region

@@ -118,15 +118,13 @@ Public Class ModelFormsFixCBTests
                        ' Lp, Jn, Mn, Ju, Mu, PRC, EA, JG and the Interaction, its text typed.
                        Dim boxes As Control() = {model.TextBox42, model.TextBox43, model.TextBox44, model.TextBox45, model.TextBox46, model.TextBox47, model.TextBox48, model.TextBox49, model.ComboBox4}
                        Dim navigator = model.TabPage4.Controls.OfType(Of BindingNavigator)().Single()
-                       ' Column 1's values, then column 2's after the column navigator's Move next. The last box
-                       ' is left with Tab: Mono's navigator does not validate the box in focus before it moves.
+                       ' Column 1's values, then column 2's after the column navigator's Move next.
                        For column = 1 To 2
                            Assert.Equal(CStr(column), model.TextBox68.Text)
                            For k = 0 To 8
                                boxes(k).Select()
                                boxes(k).Text = If(k = 8, "No Interaction", CStr(column * 10 + k))
                            Next
-                           model.SelectNextControl(model.ComboBox4, True, True, True, True)
                            navigator.MoveNextItem.PerformClick()
                        Next
 
