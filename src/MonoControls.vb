@@ -6,6 +6,9 @@ Friend Module MonoControls
 
     ' Grids whose blank row is kept away until the key or the Add new being handled is done.
     Private ReadOnly held As New HashSet(Of DataGridView)
+    ' The keys that can take a grid's current cell into its blank row; no other key holds the row away,
+    ' so it is in place when a key such as ctrl+F4 closes the form and the form's save counts the rows.
+    Private ReadOnly movingKeys() As Keys = {Keys.Tab, Keys.Enter, Keys.Down, Keys.PageDown, Keys.End}
 
     ''' <summary>
     ''' Under Mono, goes through the controls on the form: bound boxes write into their record as they
@@ -38,7 +41,7 @@ Friend Module MonoControls
                     AddHandler source.AddingNew, Sub(sender, e) HoldBlankRow(grid, True)
                     ' For the same reason a click, Tab, Enter or arrow must not take the current cell there.
                     AddHandler grid.MouseDown, AddressOf ClickOnBlankRow
-                    AddHandler grid.PreviewKeyDown, Sub(sender, e) HoldBlankRow(grid, False)
+                    AddHandler grid.PreviewKeyDown, Sub(sender, e) If movingKeys.Contains(e.KeyCode) Then HoldBlankRow(grid, False)
                     AddHandler grid.EditingControlShowing, AddressOf EditorShown
                 End If
             End If
@@ -135,7 +138,11 @@ Friend Module MonoControls
 
     Private Sub EditorKey(ByVal sender As Object, ByVal e As PreviewKeyDownEventArgs)
         Dim grid As DataGridView = TryCast(DirectCast(sender, Control).Parent, DataGridView)
-        If grid IsNot Nothing Then HoldBlankRow(grid, False)
+        If grid Is Nothing OrElse Not movingKeys.Contains(e.KeyCode) Then Return
+        ' Tab from an editor out of the grid leaves no control with the focus under Mono, and a click
+        ' gives it back to none: Tab from the last load's last cell ends the edit and stays there.
+        If e.KeyData = Keys.Tab AndAlso grid.CurrentCell.RowIndex = grid.NewRowIndex - 1 AndAlso grid.CurrentCell.ColumnIndex = grid.ColumnCount - 1 Then grid.EndEdit()
+        HoldBlankRow(grid, False)
     End Sub
 
 End Module

@@ -108,16 +108,52 @@ Friend Module TestSupport
     ''' then Pi and Ri typed into the row it adds above the grid's blank row. Ri is left in its editor.
     ''' </summary>
     Friend Sub AddDeadLoad(form As Form, pi As String, ri As String)
+        Dim grid = DeadLoadGrid(form)
+        DirectCast(form.Controls.Find("BindingNavigator1", True).Single(), BindingNavigator).AddNewItem.PerformClick()
+        Application.DoEvents()
+        TypeInCell(grid, grid.RowCount - 2, 2, pi)
+        TypeInCell(grid, grid.RowCount - 2, 3, ri)
+    End Sub
+
+    ''' <summary>The model form's dead-load grid, with its page brought to the front.</summary>
+    Friend Function DeadLoadGrid(form As Form) As DataGridView
         Dim grid = DirectCast(form.Controls.Find("DeadLoadDataGridView", True).Single(), DataGridView)
         Dim page As Control = grid
         While Not TypeOf page Is TabPage
             page = page.Parent
         End While
         DirectCast(page.Parent, TabControl).SelectedTab = DirectCast(page, TabPage)
-        DirectCast(form.Controls.Find("BindingNavigator1", True).Single(), BindingNavigator).AddNewItem.PerformClick()
-        Application.DoEvents()
-        TypeInCell(grid, grid.RowCount - 2, 2, pi)
-        TypeInCell(grid, grid.RowCount - 2, 3, ri)
+        Return grid
+    End Function
+
+    ''' <summary>
+    ''' Gives the program a user's mouse and keys through the X display, one xdotool command after another
+    ''' (for example "key ctrl+F4"), while the window thread runs a message loop as Application.Run does:
+    ''' under Mono, Application.DoEvents raises no PreviewKeyDown and leaves out the forms' command keys.
+    ''' The loop belongs to the program's main window, which Mono's loop needs to end on a later thread.
+    ''' </summary>
+    Friend Sub UserInput(main As Form, ParamArray xdotoolCommands() As String)
+        Dim commands As New Queue(Of String)(xdotoolCommands)
+        Dim xdotool As Process = Nothing
+        Dim messageLoop As New ApplicationContext(main)
+        Dim ticksAfter As Integer = 0
+        Dim timer As New Timer With {.Interval = 20}
+        ' Each command once the one before is done and its input has had a while to arrive.
+        AddHandler timer.Tick, Sub()
+                                   If xdotool IsNot Nothing AndAlso Not xdotool.HasExited Then Return
+                                   ticksAfter += 1
+                                   If ticksAfter < 10 Then Return
+                                   ticksAfter = 0
+                                   If commands.Count > 0 Then
+                                       xdotool = Process.Start(New ProcessStartInfo("xdotool", commands.Dequeue()) With {.UseShellExecute = False})
+                                   Else
+                                       timer.Stop()
+                                       messageLoop.ExitThread()
+                                   End If
+                               End Sub
+        timer.Start()
+        Application.Run(messageLoop)
+        timer.Dispose()
     End Sub
 
     ''' <summary>Calls a Private handler of the program's own class by name.</summary>
