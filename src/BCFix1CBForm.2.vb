@@ -224,8 +224,11 @@ Partial Public Class BCFix1CBForm
             myCommand3.Parameters.AddWithValue("?", updateValue)
         Next
         myConn.Open()
-        myCommand3.ExecuteNonQuery()
-        myConn.Close()
+        Try
+            myCommand3.ExecuteNonQuery()
+        Finally
+            myConn.Close()
+        End Try
     End Sub
 
 #End Region
