@@ -43,6 +43,7 @@ Partial Public Class BCFix1CBForm
         SendKeys.SendWait(windir & "{ENTER}" & data & "{ENTER}" & out & "{ENTER}")
         ' Waits with no timeout, so this form stays frozen until the program ends.
         P.WaitForExit()
+        P.Dispose()
 
         ' A short pause after the program exits and before its result file is read.
         Thread.Sleep(500)

@@ -39,6 +39,7 @@ Partial Public Class BCFix3CBForm
         ' Blocks until the user or the solver closes the solver window. The form does not repaint
         ' meanwhile.
         newProcess.WaitForExit()
+        newProcess.Dispose()
         ' Waits half a second after the solver exits before its output file is read.
         System.Threading.Thread.Sleep(500)
         Me.Hide()
