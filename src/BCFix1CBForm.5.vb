@@ -53,13 +53,19 @@ Partial Public Class BCFix1CBForm
         'checks the location Ri of each dead load; if one is greater than the member length,
         'shows a message, sets saveNewFail to 1 and stops the save.
         For i = startind To c1 - 1
-            ' Only the upper bound is checked here, because negative locations are valid and go
-            ' onto member 2 further down. The check runs before any insert, so a rejected model
-            ' leaves no rows in the database.
+            ' Negative locations down to -Xdispf are valid and go onto member 2 further down.
+            ' The check runs before any insert, so a rejected model leaves no rows in the
+            ' database.
             end1 = CDbl(DeadLoadDataGridView.Rows(i).Cells(3).Value)
             If end1 > Ldispf Then
                 end0 = Ldispf
                 MsgBox("                            The value of Location Ri on 'Dead Load' page cannot be greater than " & end0 & ".  Please change the value and try again!                               ", vbInformation)
+                saveNewFail = 1
+                Exit Sub
+            End If
+            If end1 < -Xdispf Then
+                end0 = -Xdispf
+                MsgBox("                            The value of Location Ri on 'Dead Load' page cannot be less than " & end0 & ".  Please change the value and try again!                               ", vbInformation)
                 saveNewFail = 1
                 Exit Sub
             End If
@@ -394,7 +400,7 @@ Partial Public Class BCFix1CBForm
 
             ' A positive Ri lies on member 3, which runs from joint 6 to joint 7 (at Ldispf).
             ' Example: Ri = 2 and Ldispf = 8 give 0.2500.
-            If ((Val(strt2) > 0) And (Val(strt2) < Ldispf)) Then
+            If ((Val(strt2) >= 0) And (Val(strt2) <= Ldispf)) Then
                 vtof1 = "3"
                 strt0 = (-DeadLoadDataGridView.Rows(k).Cells(2).Value).ToString
                 XX_H1 = String.Format("{0:0.0000}", Val(strt2) / Ldispf)
