@@ -88,7 +88,7 @@ Partial Public Class BCFix1CBForm
 
         Dim ValueDl2 As Double
         ' Validation runs before any write, so a rejected location leaves the database unchanged.
-        ' A location equal to ValueLeq passes.
+        ' A location from -ValueDeq to ValueLeq passes.
         For I9 = 0 To NumberofDiaphragms - 1
             ValueDl2 = CDbl(DeadLoadDataGridView.Rows(I9).Cells(3).Value)
             If ValueDl2 > ValueLeq Then
@@ -96,12 +96,20 @@ Partial Public Class BCFix1CBForm
                 MsgBox("                            The value of Location Ri on 'Dead Load' page cannot be greater than " _
                 & JointValueDl2 & ".  Please change the value and try again!                               ", _
                 MsgBoxStyle.Information)
-                ' This is set to 1 only here, and this method never sets it back to 0.
+                ' This method sets it to 1 on a rejected location and never back to 0.
+                saveNewFail = 1
+                Exit Sub
+            End If
+            If ValueDl2 < -ValueDeq Then
+                MsgBox("                            The value of Location Ri on 'Dead Load' page cannot be less than " _
+                & -ValueDeq & ".  Please change the value and try again!                               ", _
+                MsgBoxStyle.Information)
                 saveNewFail = 1
                 Exit Sub
             End If
         Next I9
 
+        Try
         ' Only plain text is stored; RichTextBox.Text carries no formatting.
         Dim ModelName = ModelRichTextBox.Text
         Dim TitleName = TitleRichTextBox.Text
@@ -519,10 +527,9 @@ Partial Public Class BCFix1CBForm
 
 
             End If
-            ' A location of exactly 0 or exactly ValueLeq matches neither branch. The row is then
-            ' inserted with the joint, load and step left from the previous row, or with Nothing
-            ' values on the first row.
-            If Val(pp1) > 0 And Val(pp1) < ValueLeq Then
+            ' A location of exactly 0 or exactly ValueLeq also goes on joint 3, with step
+            ' "0.0000" or "1.0000".
+            If Val(pp1) >= 0 And Val(pp1) <= ValueLeq Then
                 'joint of axial load begining point
                 JointIDNumberDl = "3"
                 JointValueLoad = (-DeadLoadDataGridView.Rows(I9).Cells(2).Value).ToString
@@ -588,8 +595,9 @@ Partial Public Class BCFix1CBForm
         myCommand11.Parameters.AddWithValue("?", pn)
         myConn.Open()
         myCommand11.ExecuteNonQuery()
-        myConn.Close()
-
+        Finally
+            myConn.Close()
+        End Try
 
     End Sub
 
