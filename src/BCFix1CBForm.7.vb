@@ -42,10 +42,11 @@ Partial Public Class BCFix1CBForm
         Dim myCommand As New OleDb.OleDbCommand(myQuery4, myConn)
         myCommand.Parameters.AddWithValue("?", PN)
         myConn.Open()
-        Dim myReader As OleDb.OleDbDataReader = myCommand.ExecuteReader
+        Dim myReader As OleDb.OleDbDataReader = Nothing
         ' Any read error leaves V1TextBox as it was, and Finally still closes the reader and the
         ' shared connection.
         Try
+            myReader = myCommand.ExecuteReader
             ' If several rows share the project name, the last row's V1 wins.
             While myReader.Read
                 V1TextBox.Text = myReader.Item("V1")
@@ -54,7 +55,7 @@ Partial Public Class BCFix1CBForm
         Catch ex As Exception
 
         Finally
-            myReader.Close()
+            If myReader IsNot Nothing Then myReader.Close()
             myConn.Close()
         End Try
         ' An empty V1 means no cross-section type is stored for this project yet, so the user
@@ -131,9 +132,12 @@ Partial Public Class BCFix1CBForm
         myCommand.Parameters.AddWithValue("?", V1TextBox.Text)
         myCommand.Parameters.AddWithValue("?", myDealer)
         myConn.Open()
-        myCommand.ExecuteNonQuery()
+        Try
+            myCommand.ExecuteNonQuery()
 
-        myConn.Close()
+        Finally
+            myConn.Close()
+        End Try
     End Sub
     Private Sub showDialog36()
         saveV1()
