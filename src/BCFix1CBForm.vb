@@ -201,9 +201,10 @@ Partial Public Class BCFix1CBForm
                 myConn.Close()
             End If
         Catch ex As Exception
-            ' Any error ends the save silently. Closing here keeps the shared connection reusable
-            ' after a failure between Open and Close.
+            ' Any error ends the save and is reported to the user. Closing here keeps the shared
+            ' connection reusable after a failure between Open and Close.
             myConn.Close()
+            MsgBox("The project could not be saved: " & ex.Message, MsgBoxStyle.Critical, Me.Text)
         End Try
 
     End Sub
