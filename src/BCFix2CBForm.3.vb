@@ -111,8 +111,8 @@ Partial Public Class BCFix2CBForm
         saveAll()
     End Sub
     Private Sub saveAll()
-        ' If any step throws, the rest are skipped and the error is swallowed. A failed template
-        ' update therefore also skips the dead-load save.
+        ' If any step throws, the rest are skipped and the error is shown to the user. A failed
+        ' template update therefore also skips the dead-load save.
         Try
             templateUpdate()
             InelasticUpdate2()
@@ -151,6 +151,7 @@ Partial Public Class BCFix2CBForm
             End If
         Catch ex As Exception
             myConn.Close()
+            MsgBox("The project could not be saved: " & ex.Message, MsgBoxStyle.Critical, Me.Text)
         End Try
 
     End Sub
@@ -406,8 +407,12 @@ Partial Public Class BCFix2CBForm
                 Exit Sub
             End If
             Dim rowIndex As Integer = InelasticDataGridView.CurrentRow.Index
-            InelasticUpdate2()
-            InelasticUpdate1()
+            Try
+                InelasticUpdate2()
+                InelasticUpdate1()
+            Finally
+                myConn.Close()
+            End Try
             InelasticTableAdapter.FillByProjectName(AccessDatabase1DataSet.Inelastic, pn)
             InelasticDataGridView.CurrentCell = InelasticDataGridView.Rows(rowIndex).Cells(0)
         End If
