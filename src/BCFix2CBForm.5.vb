@@ -48,6 +48,7 @@ Partial Public Class BCFix2CBForm
         ' This blocks the UI thread until the solver exits, so the output file is complete before
         ' it is read.
         p.WaitForExit()
+        p.Dispose()
         System.Threading.Thread.Sleep(500)
 
         'display answers
