@@ -42,6 +42,13 @@ Partial Public Class BCFix2CBForm
                 ' nothing for this project.
                 Exit Sub
             End If ' Ri
+
+            ' Joint 5 at -Lz is the far end of element 3, so no dead load can lie before it.
+            If F01 < -Lz Then
+                MsgBox("                            The value of Location Ri on 'Dead Load' page cannot be less than " & -Lz & ".  Please change the value and try again!" & "                               ", MsgBoxStyle.Information)
+                saveNewFail = 1
+                Exit Sub
+            End If
         Next KountRow
 
         'End checking to "Dead Load" page
@@ -590,8 +597,8 @@ Partial Public Class BCFix2CBForm
             selectedLocation = DeadLoadDataGridView.Rows(KountRow).Cells(3).Value.ToString
 
             ' Locations are measured along X from joint 6, which is at the origin. A negative
-            ' location falls on element 3 (joint 5 to 6), a location strictly between 0 and F04 on
-            ' element 4, and one strictly between F04 and F04+T04 on element 5.
+            ' location falls on element 3 (joint 5 to 6), a location from 0 to F04 on
+            ' element 4, and one above F04 up to F04+T04 on element 5.
             If Val(selectedLocation) < 0 Then
                 ITYPE = "3"
                 forcez_E_value = (-DeadLoadDataGridView.Rows(KountRow).Cells(2).Value).ToString
@@ -600,14 +607,14 @@ Partial Public Class BCFix2CBForm
                 locationRatio = String.Format("{0:0.0000}", Val((Lz + selectedLocation) / Lz))
             End If
 
-            If Val(selectedLocation) > 0 And Val(selectedLocation) < F04 Then
+            If Val(selectedLocation) >= 0 And Val(selectedLocation) <= F04 Then
                 ITYPE = "4"
                 forcez_E_value = (-DeadLoadDataGridView.Rows(KountRow).Cells(2).Value).ToString
                 ' For example, a location of 5 with F04 = 20 gives 0.2500.
                 locationRatio = String.Format("{0:0.0000}", Val(selectedLocation) / F04)
             End If
 
-            If Val(selectedLocation) > F04 And Val(selectedLocation) < F04 + T04 Then
+            If Val(selectedLocation) > F04 And Val(selectedLocation) <= F04 + T04 Then
                 ITYPE = "5"
                 forcez_E_value = (-DeadLoadDataGridView.Rows(KountRow).Cells(2).Value).ToString
                 ' For example, a location of 25 with F04 = 20 and T04 = 10 gives 0.5000.
