@@ -81,9 +81,8 @@ Partial Public Class BCFix2CBForm
         ' the database untouched.
         Do While (Ti1 <= ti - 1)
             ta5 = DeadLoadDataGridView.Rows(Ti1).Cells(3).Value
-            ' Only the upper limit is checked. Negative locations are accepted and are placed
-            ' on the left overhang further down. For example, ta2 = 20 and ta3 = 15 reject
-            ' anything above 35.
+            ' Negative locations down to -ta1 are accepted and are placed on the left overhang
+            ' further down. For example, ta2 = 20 and ta3 = 15 reject anything above 35.
             If ta5 > ta2 + ta3 Then
 
                 tdd = ta2 + ta3
@@ -91,6 +90,11 @@ Partial Public Class BCFix2CBForm
 
                 saveNewFail = 1
 
+                Exit Sub
+            End If
+            If ta5 < -ta1 Then
+                Call MsgBox("                            The value of Location Ri on 'Dead Load' page cannot be less than " & -ta1 & ".  Please change the value and try again!                               ", MsgBoxStyle.Information, Nothing)
+                saveNewFail = 1
                 Exit Sub
             End If
             Ti1 = Ti1 + 1
@@ -135,6 +139,7 @@ Partial Public Class BCFix2CBForm
         AddTextParameters(R1, tn11, tn1112, tMaxEld, tn1108, pn)
         ' Each statement opens and closes myConn on its own with no transaction. An exception
         ' partway through leaves the earlier updates in place.
+        Try
         myConn.Open()
         R1.ExecuteNonQuery()
         myConn.Close()
@@ -193,7 +198,7 @@ Partial Public Class BCFix2CBForm
 
             ' X, Y and Z go into the SQL text as CStr output. Only the project name is a
             ' parameter.
-            SCoordSql = "UPDATE Coordinates SET X = " & DoldX & ", Y = " & DoldY & " , Z = " & DoldZ & "  Where Project_Name = ? AND Joint_ID = " & SJoint & " "
+            SCoordSql = "UPDATE Coordinates SET X = " & CDbl(DoldX).ToString(System.Globalization.CultureInfo.InvariantCulture) & ", Y = " & CDbl(DoldY).ToString(System.Globalization.CultureInfo.InvariantCulture) & " , Z = " & CDbl(DoldZ).ToString(System.Globalization.CultureInfo.InvariantCulture) & "  Where Project_Name = ? AND Joint_ID = " & SJoint & " "
             SCoord = New OleDbCommand(SCoordSql, myConn)
             SCoord.CommandType = CommandType.Text
             AddTextParameters(SCoord, pn)
@@ -544,8 +549,7 @@ Partial Public Class BCFix2CBForm
             ' ratio (ta1 + loc) / ta1, so ta1 = 10 and loc = -4 give 0.6000. Between 0 and ta2
             ' goes to element 4 with loc / ta2, so 5 / 20 gives 0.2500. Between ta2 and ta2 +
             ' ta3 goes to element 5 with (loc - ta2) / ta3. A location of exactly 0 or exactly
-            ' ta2 matches no branch. In that case the element and ratio of the previous row
-            ' are reused, or Nothing for the first row.
+            ' ta2 goes to element 4, and exactly ta2 + ta3 goes to element 5.
             If Val(SDeadl1) < 0 Then
                 tc11517 = "3"
                 ' The load magnitude in column 2 is stored with its sign flipped.
@@ -553,12 +557,12 @@ Partial Public Class BCFix2CBForm
                 SStrAxialDisp = String.Format("{0:0.0000}", Val((ta1 + CDbl(SDeadl1)) / ta1))
             End If
 
-            If Val(SDeadl1) > 0 And Val(SDeadl1) < ta2 Then
+            If Val(SDeadl1) >= 0 And Val(SDeadl1) <= ta2 Then
                 tc11517 = "4"
                 SStrLocY = (-DeadLoadDataGridView.Rows(Ti1).Cells(2).Value).ToString()
                 SStrAxialDisp = String.Format("{0:0.0000}", Val(SDeadl1) / ta2)
             End If
-            If Val(SDeadl1) > ta2 And Val(SDeadl1) < ta2 + ta3 Then
+            If Val(SDeadl1) > ta2 And Val(SDeadl1) <= ta2 + ta3 Then
                 tc11517 = "5"
                 SStrLocY = (-DeadLoadDataGridView.Rows(Ti1).Cells(2).Value).ToString()
                 SStrAxialDisp = String.Format("{0:0.0000}", (Val(SDeadl1) - ta2) / ta3)
@@ -617,6 +621,9 @@ Partial Public Class BCFix2CBForm
         myConn.Open()
         UpdateDeadload20.ExecuteNonQuery()
         myConn.Close()
+        Finally
+            myConn.Close()
+        End Try
 
     End Sub
 
