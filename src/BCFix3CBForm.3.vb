@@ -176,6 +176,7 @@ Partial Public Class BCFix3CBForm
             ' The connection is shared, so it is closed here to let the next save open it again
             ' after a failure.
             myConn.Close()
+            MsgBox("The project could not be saved: " & ex.Message, MsgBoxStyle.Critical, Me.Text)
         End Try
 
     End Sub
@@ -443,8 +444,12 @@ Partial Public Class BCFix3CBForm
                 Exit Sub
             End If
             Dim rowIndex As Integer = InelasticDataGridView.CurrentRow.Index
-            InelasticUpdate2()
-            InelasticUpdate1()
+            Try
+                InelasticUpdate2()
+                InelasticUpdate1()
+            Finally
+                myConn.Close()
+            End Try
             InelasticTableAdapter.FillByProjectName(AccessDatabase1DataSet.Inelastic, pn)
             InelasticDataGridView.CurrentCell = InelasticDataGridView.Rows(rowIndex).Cells(0)
         End If
