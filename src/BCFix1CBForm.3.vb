@@ -307,11 +307,11 @@ Partial Public Class BCFix1CBForm
             ' The shared connection is opened only for this lookup and closed in the Finally
             ' block, before saveNew or saveOld runs.
             myConn.Open()
-            Dim cmpname As OleDbDataReader = command.ExecuteReader
+            Dim cmpname As OleDbDataReader = Nothing
             Try
-                ' Any exception while reading is ignored. I3 keeps whatever value it had when the
-                ' read stopped, so a failure before a match is reached leaves the model treated as
-                ' new.
+                cmpname = command.ExecuteReader
+                ' Any exception while reading is reported and stops the click before anything is
+                ' saved or solved.
                 Do While cmpname.Read()
                     pr1 = CStr(cmpname("Project_Name"))
                     If pr1 = pn Then
@@ -319,21 +319,23 @@ Partial Public Class BCFix1CBForm
                     End If
                 Loop
             Catch ex As Exception
+                Cursor.Current = Cursors.Default
+                MsgBox("Unable to read project data: " & ex.Message, MsgBoxStyle.Information)
+                Exit Sub
             Finally
-                cmpname.Close()
+                If cmpname IsNot Nothing Then cmpname.Close()
                 myConn.Close()
             End Try
 
             ' A name not found in the table is saved as a new record.
             If I3 = 1 Then
-                ' The flag is tested before saveNew is called, so it holds a failure recorded
-                ' earlier. A value of 1 stops this click once and is reset, so the next click
-                ' proceeds.
+                ' The flag is tested after saveNew, so a failed save stops this click before the
+                ' data file is written or the solver runs, and is reset for the next click.
+                saveNew()
                 If saveNewFail = 1 Then
                     saveNewFail = 0
                     Exit Sub
                 End If
-                saveNew()
             End If
             ' Only a name already in the table reaches saveOld. saveNew cannot change I3, so at
             ' most one of the two saves runs per click.

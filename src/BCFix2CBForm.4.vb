@@ -312,16 +312,15 @@ Partial Public Class BCFix2CBForm
                             ' read after a match.
                             Dim z As Int32 = 1
                             Dim sql2 As String = "Select * from Project_Info Order by Project_Name"
-                            Dim dr2 As OleDbDataReader
+                            Dim dr2 As OleDbDataReader = Nothing
                             Dim cmd2 As OleDbCommand
                             cmd2 = New OleDbCommand(sql2, myConn)
 
                             myConn.Open()
-                            dr2 = cmd2.ExecuteReader()
-                            ' Any error while reading rows is swallowed and z keeps its value so
-                            ' far. A failure before a match therefore sends the project down the
-                            ' save-new path.
+                            ' Any error while reading rows is reported and stops the click before
+                            ' anything is saved or solved.
                             Try
+                                dr2 = cmd2.ExecuteReader()
                                 While dr2.Read()
                                     Dim toCheck As String = dr2("Project_Name")
                                     If toCheck = pn Then
@@ -329,10 +328,13 @@ Partial Public Class BCFix2CBForm
                                     End If
                                 End While
                             Catch ex As Exception
+                                Cursor.Current = Cursors.Default
+                                MsgBox("Unable to read project data: " & ex.Message, MsgBoxStyle.Information)
+                                Exit Sub
                             Finally
                                 ' Always close the data reader, whether there is an 
                                 ' exception or not.
-                                dr2.Close()
+                                If dr2 IsNot Nothing Then dr2.Close()
                                 ' The connection is closed here, so myConn is closed again before
                                 ' the save step.
                                 myConn.Close()
@@ -341,11 +343,11 @@ Partial Public Class BCFix2CBForm
                             ' z is only ever 0 or 1, so exactly one of the two save branches runs.
                             If z = 1 Then
                                 'save new
+                                saveNew()
                                 If saveNewFail = 1 Then
                                     saveNewFail = 0
                                     Exit Sub
                                 End If
-                                saveNew()
                             End If
 
                             If z = 0 Then

@@ -418,15 +418,15 @@ Partial Public Class BCFix3CBForm
             Cursor.Current = Cursors.WaitCursor
             ' ln21 = 1 means no Project_Info row has this name. The scan sets it to 0 on an exact
             ' string match with pn. An error raised during the read ends the scan at once, and
-            ' ln21 keeps the value it had at that point.
+            ' the handler returns without saving, writing files or running the solver.
             ln21 = 1
             testStr = "Select * from Project_Info Order by Project_Name"
             myCmd = New OleDbCommand(testStr, myConn)
             ' The connection opened here is closed in Finally together with the reader, so it is
             ' closed again before saveNew or saveOld run.
             myConn.Open()
-            myRdr = myCmd.ExecuteReader()
             Try
+                myRdr = myCmd.ExecuteReader()
                 While (myRdr.Read())
                     ' Project_Name is read from every row, and the loop runs to the end of the
                     ' table even after a match.
@@ -434,8 +434,11 @@ Partial Public Class BCFix3CBForm
                     If Psp = pn Then ln21 = 0
                 End While
             Catch ex
+                Cursor.Current = Cursors.Default
+                MsgBox("Unable to read project data: " & ex.Message, MsgBoxStyle.Information)
+                Exit Sub
             Finally
-                myRdr.Close()
+                If myRdr IsNot Nothing Then myRdr.Close()
                 myConn.Close()
             End Try
             ' ln21 is only ever 0 or 1 here, so exactly one of the two save branches runs. A new
@@ -444,12 +447,12 @@ Partial Public Class BCFix3CBForm
                 ' When the fail flag is set, it is cleared and the handler returns before TextFile
                 ' and runFORTRAN. No input file is written and the solver is not started. Clearing
                 ' the flag lets the next click try again.
+                Call saveNew()
                 If saveNewFail = 1 Then
                     saveNewFail = 0
                     Exit Sub
 
                 End If
-                Call saveNew()
             End If
             If ln21 = 0 Then
                 If saveOldFail = 1 Then
