@@ -168,9 +168,14 @@ Partial Public Class BCFix3CBForm
 
         ' Check the dead load locations
         For I = 0 To Ldata - 1
-            ' Only the upper bound is checked. Negative locations are accepted and go to the
-            ' overhang member in the load loop.
+            ' Locations from -Overhang up to the total span are accepted. Negative locations go
+            ' to the overhang member in the load loop.
             LocationRi = CDbl(DeadLoadDataGridView.Rows(I).Cells(3).Value)
+            If LocationRi < -Overhang Then
+                MsgBox("                            The value of Location Ri on 'Dead Load' page cannot be less than " & (-Overhang) & ".  Please change the value and try again!                               ", MsgBoxStyle.Information)
+                saveNewFail = 1
+                Exit Sub
+            End If
             If LocationRi > Span1 + Span2 + Span3 Then
                 MaxLocation = Span1 + Span2 + Span3
                 MsgBox("                            The value of Location Ri on 'Dead Load' page cannot be greater than " & MaxLocation & ".  Please change the value and try again!                               ", MsgBoxStyle.Information)
@@ -701,25 +706,26 @@ Partial Public Class BCFix3CBForm
         Dim dbE1 As New AccessDatabase1DataSetTableAdapters.SOL01_ElementTableAdapter
         For I = 0 To Ldata - 1
             Location = DeadLoadDataGridView.Rows(I).Cells(3).Value.ToString()
-            ' The ranges are open, so each branch covers a location strictly between two cap
-            ' joints. The ratio is the position along that member: Location -1 with Overhang 3
-            ' gives 0.6667 on member 4, and Location 4 with Span1 10 gives 0.4000 on member 5.
+            ' Each range includes its start joint, and the last also its end joint, so a location
+            ' on a cap joint goes to a member. The ratio is the position along that member:
+            ' Location -1 with Overhang 3 gives 0.6667 on member 4, and Location 4 with Span1 10
+            ' gives 0.4000 on member 5.
             If Val(Location) < 0 Then
                 ElemNum = "4"
                 Force_Elem = (-DeadLoadDataGridView.Rows(I).Cells(2).Value).ToString()
                 Ratio_Elem = String.Format("{0:0.0000}", Val((Overhang + CDbl(Location)) / Overhang))
             End If
-            If Val(Location) > 0 And Val(Location) < Span1 Then
+            If Val(Location) >= 0 And Val(Location) < Span1 Then
                 ElemNum = "5"
                 Force_Elem = (-DeadLoadDataGridView.Rows(I).Cells(2).Value).ToString()
                 Ratio_Elem = String.Format("{0:0.0000}", Val(Location) / Span1)
             End If
-            If Val(Location) > Span1 And Val(Location) < Span1 + Span2 Then
+            If Val(Location) >= Span1 And Val(Location) < Span1 + Span2 Then
                 ElemNum = "6"
                 Force_Elem = (-DeadLoadDataGridView.Rows(I).Cells(2).Value).ToString()
                 Ratio_Elem = String.Format("{0:0.0000}", (Val(Location) - Span1) / Span2)
             End If
-            If Val(Location) > Span1 + Span2 And Val(Location) < Span1 + Span2 + Span3 Then
+            If Val(Location) >= Span1 + Span2 And Val(Location) <= Span1 + Span2 + Span3 Then
                 ElemNum = "7"
                 Force_Elem = (-DeadLoadDataGridView.Rows(I).Cells(2).Value).ToString()
                 Ratio_Elem = String.Format("{0:0.0000}", (Val(Location) - Span1 - Span2) / Span3)
