@@ -30,8 +30,8 @@ Partial Public Class BCFix3CBForm
         Dim deadlocation As Double
         Dim maxlocation As Double
         ' Every location is checked before any database write, so a rejected row leaves the
-        ' project data unchanged. Only the upper bound is enforced; negative locations are allowed
-        ' and are later placed on the cap beam. With spans 30, 40 and 30, the limit is 100.
+        ' project data unchanged. Negative locations down to -capbeamlength are allowed and are
+        ' later placed on the cap beam. With spans 30, 40 and 30, the upper limit is 100.
         For LOC = 0 To lastrow - 1
             deadlocation = CDbl(DeadLoadDataGridView.Rows(LOC).Cells(3).Value)
             If deadlocation > span1 + span2 + span3 Then
@@ -42,8 +42,14 @@ Partial Public Class BCFix3CBForm
                 saveNewFail = 1
                 GoTo SaveOldFail
             End If
+            If deadlocation < -capbeamlength Then
+                MsgBox("                            The value of Location Ri on 'Dead Load' page cannot be less than " + CStr(-capbeamlength) + ".  Please change the value and try again!                               ", MsgBoxStyle.Information)
+                saveNewFail = 1
+                GoTo SaveOldFail
+            End If
         Next
 
+        Try
         Dim modal As String = ModelRichTextBox.Text
         Dim title As String = TitleRichTextBox.Text
 
@@ -172,7 +178,7 @@ Partial Public Class BCFix3CBForm
             End If
             ' The coordinates and the joint ID are written into the SQL text itself. Only the
             ' project name is bound, so this command carries exactly one parameter.
-            Dim scrisysjoint As String = "UPDATE Coordinates SET X = " + X + ", Y = " + Y + " , Z = " + Z _
+            Dim scrisysjoint As String = "UPDATE Coordinates SET X = " + CDbl(X).ToString(System.Globalization.CultureInfo.InvariantCulture) + ", Y = " + CDbl(Y).ToString(System.Globalization.CultureInfo.InvariantCulture) + " , Z = " + CDbl(Z).ToString(System.Globalization.CultureInfo.InvariantCulture) _
                 + "  Where Project_Name = ? AND Joint_ID = " + jointid.ToString + " "
 
             Dim scriptsysjoint As New OleDb.OleDbCommand(scrisysjoint, myConn)
@@ -735,19 +741,19 @@ Partial Public Class BCFix3CBForm
                 loadvalue1 = (String.Format("{0:0.0000}", Val((capbeamlength + CDbl(loadlocation)) / capbeamlength)))
             End If
 
-            If (Val(loadlocation) > 0) And Val(loadlocation) < span1 Then
+            If (Val(loadlocation) >= 0) And Val(loadlocation) < span1 Then
                 loadcode = "5"
                 loadvalue = (-DeadLoadDataGridView.Rows(LOC).Cells(2).Value).ToString
                 loadvalue1 = (String.Format("{0:0.0000}", (Val(loadlocation) / span1)))
             End If
 
-            If (Val(loadlocation) > span1) And Val(loadlocation) < (span1 + span2) Then
+            If (Val(loadlocation) >= span1) And Val(loadlocation) < (span1 + span2) Then
                 loadcode = "6"
                 loadvalue = (-DeadLoadDataGridView.Rows(LOC).Cells(2).Value).ToString
                 loadvalue1 = (String.Format("{0:0.0000}", ((Val(loadlocation) - span1) / span2)))
             End If
 
-            If (Val(loadlocation) > (span1 + span2)) And (Val(loadlocation) < (span1 + span2 + span3)) Then
+            If (Val(loadlocation) >= (span1 + span2)) And (Val(loadlocation) <= (span1 + span2 + span3)) Then
                 loadcode = "7"
                 loadvalue = (-DeadLoadDataGridView.Rows(LOC).Cells(2).Value).ToString
                 loadvalue1 = (String.Format("{0:0.0000}", ((Val(loadlocation) - span1 - span2) / span3)))
@@ -816,6 +822,9 @@ Partial Public Class BCFix3CBForm
         myConn.Open()
         scriptsysprocesscon9.ExecuteNonQuery()
         myConn.Close()
+        Finally
+            myConn.Close()
+        End Try
 
 ' This is the jump target for a rejected dead-load location. All writes above are skipped.
 SaveOldFail:   ''''''''''''''''''''''''''''
