@@ -167,6 +167,7 @@ Partial Public Class BCFix4PDHForm
 
         Catch ex As Exception
             myConn.Close()
+            MsgBox("The project could not be saved: " & ex.Message, MsgBoxStyle.Critical, Me.Text)
         End Try
 
     End Sub
