@@ -307,40 +307,6 @@ Partial Public Class BCFix4PDHForm
 
         Dim querystring26 As String
 
-        'reset Combobox4PRINT1
-        Dim T1count As Integer
-        Dim T1I As Integer
-        Dim strT13 As String
-        ' Each item in the first print list is treated as a file path, and only paths that exist
-        ' are deleted. The list items themselves stay in place. This runs before the confirmation
-        ' dialog, so the files are gone even if the user then cancels.
-        T1count = Form2.ComboBox1.Items.Count
-        If T1count > 0 Then
-            For T1I = 0 To T1count - 1
-                strT13 = Form2.ComboBox1.Items.Item(T1I).ToString
-                If System.IO.File.Exists(strT13) = True Then
-                    My.Computer.FileSystem.DeleteFile(strT13)
-                End If
-                strT13 = ""
-            Next
-        End If
-
-        'reset Combobox4PRINT2
-        Dim T2count As Integer
-        Dim T2I As Integer
-        Dim strT24 As String
-        ' The second print list is cleared the same way, with the same timing.
-        T2count = Form2.ComboBox2.Items.Count
-        If T2count > 0 Then
-            For T2I = 0 To T2count - 1
-                strT24 = Form2.ComboBox2.Items.Item(T2I).ToString
-                If System.IO.File.Exists(strT24) = True Then
-                    My.Computer.FileSystem.DeleteFile(strT24)
-                End If
-                strT24 = ""
-            Next
-        End If
-
         ' The form caption is the project name. It is used both for the input and output file
         ' names shown in the dialog and as the key matched against Project_Name in the database.
         pn = Me.Text
@@ -353,6 +319,40 @@ Partial Public Class BCFix4PDHForm
         If Dialog17.DialogResult = Windows.Forms.DialogResult.OK Then
 
             Windows.Forms.Cursor.Current = Cursors.WaitCursor
+
+            'reset Combobox4PRINT1
+            Dim T1count As Integer
+            Dim T1I As Integer
+            Dim strT13 As String
+            ' Each item in the first print list is treated as a file path, and only paths that exist
+            ' are deleted. The list items themselves stay in place. This runs only once the dialog
+            ' is confirmed.
+            T1count = Form2.ComboBox1.Items.Count
+            If T1count > 0 Then
+                For T1I = 0 To T1count - 1
+                    strT13 = Form2.ComboBox1.Items.Item(T1I).ToString
+                    If System.IO.File.Exists(strT13) = True Then
+                        My.Computer.FileSystem.DeleteFile(strT13)
+                    End If
+                    strT13 = ""
+                Next
+            End If
+
+            'reset Combobox4PRINT2
+            Dim T2count As Integer
+            Dim T2I As Integer
+            Dim strT24 As String
+            ' The second print list is cleared the same way, with the same timing.
+            T2count = Form2.ComboBox2.Items.Count
+            If T2count > 0 Then
+                For T2I = 0 To T2count - 1
+                    strT24 = Form2.ComboBox2.Items.Item(T2I).ToString
+                    If System.IO.File.Exists(strT24) = True Then
+                        My.Computer.FileSystem.DeleteFile(strT24)
+                    End If
+                    strT24 = ""
+                Next
+            End If
 
             Dim readerStr As String
             Dim cmd As OleDb.OleDbCommand
@@ -369,8 +369,8 @@ Partial Public Class BCFix4PDHForm
             myConn.Open()
             reader = cmd.ExecuteReader()
 
-            ' Any error while reading is dropped. The flag keeps whatever value it had when the
-            ' error occurred, so a failure before a match treats the project as new.
+            ' Any error while reading is reported and stops the click before anything is saved or
+            ' solved.
             Try
                 While reader.Read
                     foundString = reader.Item("Project_Name")
@@ -381,6 +381,8 @@ Partial Public Class BCFix4PDHForm
                 End While
 
             Catch ex As Exception
+                MsgBox(ex.Message, MsgBoxStyle.Critical)
+                Exit Sub
             Finally
                 ' The reader is closed before the connection, and both always close here, so the
                 ' save routines below start with the connection closed.
@@ -389,28 +391,28 @@ Partial Public Class BCFix4PDHForm
             End Try
 
             If alreadyExists = 1 Then
-                ' This flag is read before saveNew runs in this click, so it holds the result of
-                ' an earlier attempt. When it is set, it is cleared and this click stops without
-                ' saving or running the solver, and the next click proceeds normally.
+                saveNew()
+
+                ' This flag is read after saveNew runs in this click, so it holds the result of
+                ' this attempt. When it is set, it is cleared and this click stops without
+                ' running the solver, and the next click proceeds normally.
                 If saveNewFail = 1 Then
                     saveNewFail = 0
                     Exit Sub
                 End If
-
-                saveNew()
 
             End If
 
             ' This is a separate If rather than an Else, but the flag is only ever 0 or 1, so
             ' exactly one save branch runs.
             If alreadyExists = 0 Then
+                saveOld()
+
                 ' This flag works like saveNewFail, applied to updating an existing record.
                 If saveOldFail = 1 Then
                     saveOldFail = 0
                     Exit Sub
                 End If
-
-                saveOld()
 
             End If
 
