@@ -48,11 +48,14 @@ Partial Public Class BCFix4PDHForm
         System.Threading.Thread.Sleep(350)
 
         ' The three entries are sent in this order: folder, input name, output name, each closed
-        ' by Enter.
-        SendKeys.SendWait(txtPath & "{ENTER}" & txtfName & "{ENTER}" & outfName & "{ENTER}")
+        ' by Enter. The characters + ^ % ~ ( ) { } [ ] are enclosed in braces so they are typed
+        ' as written.
+        Dim typed = Function(t As String) System.Text.RegularExpressions.Regex.Replace(t, "[+^%~(){}[\]]", "{$0}")
+        SendKeys.SendWait(typed(txtPath) & "{ENTER}" & typed(txtfName) & "{ENTER}" & typed(outfName) & "{ENTER}")
         ' Waiting here keeps the output file from being read while the program may still be
         ' writing it.
         prc.WaitForExit()
+        prc.Dispose()
 
         System.Threading.Thread.Sleep(350)
 
