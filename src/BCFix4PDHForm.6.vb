@@ -145,11 +145,11 @@ Partial Public Class BCFix4PDHForm
         For i = 0 To nelm - 1
             deadld = DeadLoadDataGridView.Rows(i).Cells(3).Value
 
-            ' Only the upper bound is checked. The first position past the total span stops the
-            ' save before anything is written, and it sets saveNewFail.
-            If deadld > Lb1 + Lb2 + Lb3 + Lb4 Then
+            ' The first position past the total span or before the overhang's end stops the save
+            ' before anything is written, and it sets saveNewFail.
+            If deadld > Lb1 + Lb2 + Lb3 + Lb4 Or deadld < -dconc Then
                 dloc2 = Lb1 + Lb2 + Lb3 + Lb4
-                MsgBox("                            The value of Location Ri on 'Dead Load' page cannot be greater than " & dloc2 & ".  Please change the value and try again!                               ", MsgBoxStyle.Information)
+                MsgBox("                            The value of Location Ri on 'Dead Load' page must lie between " & -dconc & " and " & dloc2 & ".  Please change the value and try again!                               ", MsgBoxStyle.Information)
                 saveNewFail = 1
                 GoTo endofsave
             End If
@@ -417,17 +417,16 @@ Partial Public Class BCFix4PDHForm
         materialAdapter = New Instruct.AccessDatabase1DataSetTableAdapters.MaterialTableAdapter
         For i = 4 To 7
             If i = 4 Or i = 5 Then
-                ' Unlike Val used elsewhere, these products convert the text directly. Text that
-                ' is not a number, including an empty box, throws instead of giving 0. Rows
-                ' inserted before this point stay written. With "2" and "3", rows 4 and 5 get 6,
+                ' As with Val used elsewhere, text that is not a number, including an empty
+                ' box, gives 0. With "2" and "3", rows 4 and 5 get 6,
                 ' row 6 gets 12, and row 7 uses TextBox49 in place of TextBox45.
-                dat9 = TextBox44.Text * TextBox45.Text
+                dat9 = Val(TextBox44.Text) * Val(TextBox45.Text)
             End If
             If i = 6 Then
-                dat9 = 2 * TextBox44.Text * TextBox45.Text
+                dat9 = 2 * Val(TextBox44.Text) * Val(TextBox45.Text)
             End If
             If i = 7 Then
-                dat9 = TextBox44.Text * TextBox49.Text
+                dat9 = Val(TextBox44.Text) * Val(TextBox49.Text)
             End If
             dat6 = dat9.ToString
 
@@ -714,8 +713,7 @@ Partial Public Class BCFix4PDHForm
             load1 = DeadLoadDataGridView.Rows(i).Cells(3).Value
             ' A position below zero is taken as lying on the overhang, member 5, which runs from
             ' joint 5 at x = -dconc to joint 6 at x = 0. The stored value is the fraction along
-            ' that member. With dconc = 3 and a position of -1, it is (3 + -1) / 3 = "0.6667". No
-            ' lower bound is checked, so a position beyond -dconc gives a negative fraction.
+            ' that member. With dconc = 3 and a position of -1, it is (3 + -1) / 3 = "0.6667".
             If load1 < 0 Then
                 n15 = 5
                 LOC3 = (-DeadLoadDataGridView.Rows(i).Cells(2).Value).ToString
@@ -724,26 +722,25 @@ Partial Public Class BCFix4PDHForm
 
             ' Positions inside a span map to members 6 to 9 with a fraction along the span. With
             ' Lb1 = 4, Lb2 = 5 and a position of 6, the load goes on member 7 at (6 - 4) / 5 =
-            ' "0.4000". All tests are strict. A position of exactly 0, exactly on a span boundary
-            ' or at the full length matches no branch. The row then reuses n15, LOC3 and LOC4 from
-            ' the previous row, or 0 and Nothing for the first row.
-            If load1 > 0 And load1 < Lb1 Then
+            ' "0.4000". A position of exactly 0 or exactly on a span boundary goes to the member
+            ' that starts there at "0.0000", and the full length goes to member 9 at "1.0000".
+            If load1 >= 0 And load1 < Lb1 Then
                 n15 = 6
                 LOC3 = (-DeadLoadDataGridView.Rows(i).Cells(2).Value).ToString
                 LOC4 = String.Format("{0:0.0000}", load1 / Lb1)
             End If
 
-            If load1 > Lb1 And load1 < Lb1 + Lb2 Then
+            If load1 >= Lb1 And load1 < Lb1 + Lb2 Then
                 n15 = 7
                 LOC3 = (-DeadLoadDataGridView.Rows(i).Cells(2).Value).ToString
                 LOC4 = String.Format("{0:0.0000}", (load1 - Lb1) / Lb2)
             End If
-            If load1 > Lb1 + Lb2 And load1 < Lb1 + Lb2 + Lb3 Then
+            If load1 >= Lb1 + Lb2 And load1 < Lb1 + Lb2 + Lb3 Then
                 n15 = 8
                 LOC3 = (-DeadLoadDataGridView.Rows(i).Cells(2).Value).ToString
                 LOC4 = String.Format("{0:0.0000}", (load1 - Lb1 - Lb2) / Lb3)
             End If
-            If load1 > Lb1 + Lb2 + Lb3 And load1 < Lb1 + Lb2 + Lb3 + Lb4 Then
+            If load1 >= Lb1 + Lb2 + Lb3 And load1 <= Lb1 + Lb2 + Lb3 + Lb4 Then
                 n15 = 9
                 LOC3 = (-DeadLoadDataGridView.Rows(i).Cells(2).Value).ToString
                 LOC4 = String.Format("{0:0.0000}", (load1 - Lb1 - Lb2 - Lb3) / Lb4)
