@@ -1,4 +1,5 @@
 Imports System.Data.OleDb
+Imports System.Globalization
 
 Partial Public Class BCFix4PDHForm
     Inherits System.Windows.Forms.Form
@@ -46,9 +47,9 @@ Partial Public Class BCFix4PDHForm
         For i As Integer = 0 To DLJointNum - 1 Step 1
             ' Column 3 holds the location. A cell whose Value is Nothing converts to 0.
             RI1 = DeadLoadDataGridView.Rows(i).Cells(3).Value
-            If RI1 > (DistStart2Cap + DistCap2Disp + DistDisp2LL + DistLL2End) Then
+            If RI1 > (DistStart2Cap + DistCap2Disp + DistDisp2LL + DistLL2End) Or RI1 < -DeadLoad Then
                 RI2 = DistStart2Cap + DistCap2Disp + DistDisp2LL + DistLL2End
-                MsgBox("                            The value of Location Ri on 'Dead Load' page cannot be greater than " & RI2 & ".  Please change the value and try again!                               ", MsgBoxStyle.Information)
+                MsgBox("                            The value of Location Ri on 'Dead Load' page must lie between " & -DeadLoad & " and " & RI2 & ".  Please change the value and try again!                               ", MsgBoxStyle.Information)
                 saveOldFail = 1
                 ' The method returns before any database write, so a rejected grid leaves the
                 ' project unchanged. The flag is only ever set to 1 here and is never cleared.
@@ -127,8 +128,11 @@ Partial Public Class BCFix4PDHForm
         Command2.Parameters.AddWithValue("@SOL04_IWRITE", SOLO4Factor_IWRITE)
         Command2.Parameters.AddWithValue("@Project_Name", pn)
         myConn.Open()
-        Command2.ExecuteNonQuery()
-        myConn.Close()
+        Try
+            Command2.ExecuteNonQuery()
+        Finally
+            myConn.Close()
+        End Try
 
 
         'Step3COORDINATES
@@ -296,13 +300,16 @@ Partial Public Class BCFix4PDHForm
             ' period as the decimal separator, and Double.ToString follows the current culture.
             ' Joint_ID is the loop counter, so rows for joints 1 to 18 must already exist for the
             ' project. An UPDATE on a missing row changes nothing.
-            Dim Sql3 As String = "UPDATE Coordinates SET X = " & sCoordi1 & ", Y = " & sCoordi2 & " , Z = " & sCoordi3 & "  Where Project_Name = ? AND Joint_ID = " & i & " "
+            Dim Sql3 As String = "UPDATE Coordinates SET X = " & Double.Parse(sCoordi1).ToString(CultureInfo.InvariantCulture) & ", Y = " & Double.Parse(sCoordi2).ToString(CultureInfo.InvariantCulture) & " , Z = " & Double.Parse(sCoordi3).ToString(CultureInfo.InvariantCulture) & "  Where Project_Name = ? AND Joint_ID = " & i & " "
             Dim Command3 As New OleDbCommand(Sql3, myConn)
             Command3.CommandType = CommandType.Text
             Command3.Parameters.AddWithValue("@Project_Name", pn)
             myConn.Open()
-            Command3.ExecuteNonQuery()
-            myConn.Close()
+            Try
+                Command3.ExecuteNonQuery()
+            Finally
+                myConn.Close()
+            End Try
         Next
 
 
@@ -346,8 +353,11 @@ Partial Public Class BCFix4PDHForm
         Command4.Parameters.AddWithValue("@Material_Type", sMAT_TYPE1)
         Command4.Parameters.AddWithValue("@MAT_Num", sMAT_NUM1.ToString)
         myConn.Open()
-        Command4.ExecuteNonQuery()
-        myConn.Close()
+        Try
+            Command4.ExecuteNonQuery()
+        Finally
+            myConn.Close()
+        End Try
 
 
         'Step4.1 IA_BILN
@@ -427,8 +437,11 @@ Partial Public Class BCFix4PDHForm
             Command5.Parameters.AddWithValue("@Material_Type", sMAT_TYPE1)
             Command5.Parameters.AddWithValue("@MAT_Num", sMAT_NUM1.ToString)
             myConn.Open()
-            Command5.ExecuteNonQuery()
-            myConn.Close()
+            Try
+                Command5.ExecuteNonQuery()
+            Finally
+                myConn.Close()
+            End Try
         Next
 
         'Step4.2 IA_BILN
@@ -453,17 +466,16 @@ Partial Public Class BCFix4PDHForm
         Dim Value4Elastic As Single
         For sMAT_NUM1 = 4 To 7 Step 1
             If sMAT_NUM1 = 4 Or sMAT_NUM1 = 5 Then
-                ' These products multiply the raw text through implicit conversion, not through
-                ' Val. Empty or non-numeric text throws instead of becoming 0. The result is a
+                ' As with Val used elsewhere, empty or non-numeric text becomes 0. The result is a
                 ' Single, so only about seven significant digits are kept. For example, 29000 *
                 ' 0.5 = 14500.
-                Value4Elastic = TextBox44.Text * TextBox45.Text
+                Value4Elastic = Val(TextBox44.Text) * Val(TextBox45.Text)
             End If
             If sMAT_NUM1 = 6 Then
-                Value4Elastic = 2 * TextBox44.Text * TextBox45.Text
+                Value4Elastic = 2 * Val(TextBox44.Text) * Val(TextBox45.Text)
             End If
             If sMAT_NUM1 = 7 Then
-                Value4Elastic = TextBox44.Text * TextBox49.Text
+                Value4Elastic = Val(TextBox44.Text) * Val(TextBox49.Text)
             End If
             sValue4Bilinear = Value4Elastic.ToString
 
@@ -487,8 +499,11 @@ Partial Public Class BCFix4PDHForm
             Command6.Parameters.AddWithValue("@Material_Type", sMAT_TYPE1)
             Command6.Parameters.AddWithValue("@MAT_Num", sMAT_NUM1.ToString)
             myConn.Open()
-            Command6.ExecuteNonQuery()
-            myConn.Close()
+            Try
+                Command6.ExecuteNonQuery()
+            Finally
+                myConn.Close()
+            End Try
         Next
 
         'Step4.3 BRACE
@@ -559,8 +574,11 @@ Partial Public Class BCFix4PDHForm
             Command7.Parameters.AddWithValue("@Material_Type", sMAT_TYPE1)
             Command7.Parameters.AddWithValue("@MAT_Num", sMAT_NUM1.ToString)
             myConn.Open()
-            Command7.ExecuteNonQuery()
-            myConn.Close()
+            Try
+                Command7.ExecuteNonQuery()
+            Finally
+                myConn.Close()
+            End Try
         Next
 
         'Step5. Elements
@@ -582,8 +600,11 @@ Partial Public Class BCFix4PDHForm
             Command8.Parameters.AddWithValue("@Element_Type", sElement_Type)
             Command8.Parameters.AddWithValue("@ELE_Num", sEle_Num.ToString)
             myConn.Open()
-            Command8.ExecuteNonQuery()
-            myConn.Close()
+            Try
+                Command8.ExecuteNonQuery()
+            Finally
+                myConn.Close()
+            End Try
         Next
         'Step6  LOADS
 
@@ -638,8 +659,11 @@ Partial Public Class BCFix4PDHForm
             Command9.Parameters.AddWithValue("@Project_Name", pn)
             Command9.Parameters.AddWithValue("@Joint_ID", SOL01_JOINT_ID)
             myConn.Open()
-            Command9.ExecuteNonQuery()
-            myConn.Close()
+            Try
+                Command9.ExecuteNonQuery()
+            Finally
+                myConn.Close()
+            End Try
         Next
 
         'Step7 LOADING Vector
@@ -648,8 +672,11 @@ Partial Public Class BCFix4PDHForm
         Dim Command10 As New OleDbCommand(SQl10, myConn)
         Command10.Parameters.AddWithValue("@Project_Name", pn)
         myConn.Open()
-        Command10.ExecuteNonQuery()
-        myConn.Close()
+        Try
+            Command10.ExecuteNonQuery()
+        Finally
+            myConn.Close()
+        End Try
 
         Dim TempMatG As String
         ' The single quotes are part of the stored text, as they are for 'FZ' and 'UNIF'.
@@ -674,25 +701,25 @@ Partial Public Class BCFix4PDHForm
                 TempCon0 = String.Format("{0:0.0000}", (DeadLoad + tempDis) / DeadLoad)
             End If
 
-            If tempDis > 0 And tempDis < DistStart2Cap Then
+            If tempDis >= 0 And tempDis <= DistStart2Cap Then
                 LineNum = 6
                 TempConG = (-DeadLoadDataGridView.Rows(i).Cells(2).Value).ToString
                 TempCon0 = String.Format("{0:0.0000}", tempDis / DistStart2Cap)
             End If
 
-            If tempDis > DistStart2Cap And tempDis < (DistStart2Cap + DistCap2Disp) Then
+            If tempDis > DistStart2Cap And tempDis <= (DistStart2Cap + DistCap2Disp) Then
                 LineNum = 7
                 TempConG = (-DeadLoadDataGridView.Rows(i).Cells(2).Value).ToString
                 TempCon0 = String.Format("{0:0.0000}", (tempDis - DistStart2Cap) / DistCap2Disp)
             End If
 
-            If tempDis > (DistStart2Cap + DistCap2Disp) And tempDis < (DistStart2Cap + DistCap2Disp + DistDisp2LL) Then
+            If tempDis > (DistStart2Cap + DistCap2Disp) And tempDis <= (DistStart2Cap + DistCap2Disp + DistDisp2LL) Then
                 LineNum = 8
                 TempConG = (-DeadLoadDataGridView.Rows(i).Cells(2).Value).ToString
                 TempCon0 = String.Format("{0:0.0000}", (tempDis - DistStart2Cap - DistCap2Disp) / DistDisp2LL)
             End If
 
-            If tempDis > (DistStart2Cap + DistCap2Disp + DistDisp2LL) And tempDis < (DistStart2Cap + DistCap2Disp + DistDisp2LL + DistLL2End) Then
+            If tempDis > (DistStart2Cap + DistCap2Disp + DistDisp2LL) And tempDis <= (DistStart2Cap + DistCap2Disp + DistDisp2LL + DistLL2End) Then
                 LineNum = 9
                 TempConG = (-DeadLoadDataGridView.Rows(i).Cells(2).Value).ToString
                 TempCon0 = String.Format("{0:0.0000}", (tempDis - DistStart2Cap - DistCap2Disp - DistDisp2LL) / DistLL2End)
@@ -740,8 +767,11 @@ Partial Public Class BCFix4PDHForm
         Command11.Parameters.AddWithValue("@Project_Name", pn)
         Command11.Parameters.AddWithValue("@SOL04_Joint_ID", SOL04_Joint_ID2)
         myConn.Open()
-        Command11.ExecuteNonQuery()
-        myConn.Close()
+        Try
+            Command11.ExecuteNonQuery()
+        Finally
+            myConn.Close()
+        End Try
 
 
         'Step9. SOL04Factor _Step IN Project_Info
@@ -763,8 +793,11 @@ Partial Public Class BCFix4PDHForm
         Command13.Parameters.AddWithValue("@SOL04Factor_N", SOL04Factor_N)
         Command13.Parameters.AddWithValue("@Project_Name", pn)
         myConn.Open()
-        Command13.ExecuteNonQuery()
-        myConn.Close()
+        Try
+            Command13.ExecuteNonQuery()
+        Finally
+            myConn.Close()
+        End Try
 
 
     End Sub
