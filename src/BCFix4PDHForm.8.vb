@@ -126,8 +126,11 @@ Partial Public Class BCFix4PDHForm
         command.Parameters.AddWithValue("@Col_Num", Counter.ToString)
         ' The connection stays open only for this single statement.
         myConn.Open()
-        command.ExecuteNonQuery()
-        myConn.Close()
+        Try
+            command.ExecuteNonQuery()
+        Finally
+            myConn.Close()
+        End Try
     End Sub
     ''' <summary>
     ''' Wired to SelectionChangeCommitted, so this runs only when the user picks an item. Setting
