@@ -122,8 +122,8 @@ Partial Public Class BCFix4PForm
     End Sub
 
     Private Sub saveAll()
-        ' Any failure is caught and only the shared connection is closed, so the form still closes
-        ' without a message.
+        ' Any failure is caught, the shared connection is closed and the error is shown before the
+        ' form closes.
         Try
             '-updating template
             templateUpdate()
@@ -161,6 +161,7 @@ Partial Public Class BCFix4PForm
             End If
         Catch ex As Exception
             myConn.Close()
+            MsgBox("The project could not be saved: " & ex.Message, MsgBoxStyle.Critical, Me.Text)
         End Try
     End Sub
 
@@ -209,8 +210,8 @@ Partial Public Class BCFix4PForm
             Dim ii As Integer
             For ii = 0 To dloadrowCount - 1
                 ident = DeadLoadDataGridView.Rows(ii).Cells(0).Value
-                dliVal = DeadLoadDataGridView.Rows(ii).Cells(2).Value
-                drVal = DeadLoadDataGridView.Rows(ii).Cells(3).Value
+                dliVal = Convert.ToString(DeadLoadDataGridView.Rows(ii).Cells(2).Value)
+                drVal = Convert.ToString(DeadLoadDataGridView.Rows(ii).Cells(3).Value)
                 Dim dloadUpQuery As String = "UPDATE DeadLoad SET Pi = ?, Ri = ? Where Project_Name = ? AND ID = ?"
                 Dim updCmd As New OleDb.OleDbCommand(dloadUpQuery, myConn)
                 updCmd.CommandType = CommandType.Text
@@ -220,8 +221,11 @@ Partial Public Class BCFix4PForm
                 updCmd.Parameters.AddWithValue("?", pn)
                 updCmd.Parameters.AddWithValue("?", CStr(ident))
                 myConn.Open()
-                updCmd.ExecuteNonQuery()
-                myConn.Close()
+                Try
+                    updCmd.ExecuteNonQuery()
+                Finally
+                    myConn.Close()
+                End Try
             Next
         End If
     End Sub
