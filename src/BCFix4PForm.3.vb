@@ -211,26 +211,6 @@ Partial Public Class BCFix4PForm
             End If
         End If
 
-        ' Every file listed in Form2.ComboBox1 and ComboBox2 is deleted here, before the dialog
-        ' opens. This happens even when the dialog is then cancelled. Only tempFileCopy, after a
-        ' solver run, puts them back.
-        J = Form2.ComboBox1.Items.Count
-        If J > 0 Then
-            For I = 0 To J - 1
-                Pfile = Form2.ComboBox1.Items.Item(I).ToString
-                If File.Exists(Pfile) Then My.Computer.FileSystem.DeleteFile(Pfile)
-                Pfile = ""
-            Next
-        End If
-        k = Form2.ComboBox2.Items.Count
-        If k > 0 Then
-            For K1 = 0 To k - 1
-                Rfile = Form2.ComboBox2.Items.Item(K1).ToString
-                If File.Exists(Rfile) Then My.Computer.FileSystem.DeleteFile(Rfile)
-                Rfile = ""
-            Next
-        End If
-
         pn = Me.Text
         Dialog17.Text = pn
 
@@ -241,6 +221,27 @@ Partial Public Class BCFix4PForm
         Dialog17.Label5.Text = pn & "Out.dat"    'for output data
 
         Call Dialog17.ShowDialog()
+
+        ' Every file listed in Form2.ComboBox1 and ComboBox2 is deleted here, after the dialog
+        ' closes with OK. Only tempFileCopy, after a solver run, puts them back.
+        If Dialog17.DialogResult = Windows.Forms.DialogResult.OK Then
+            J = Form2.ComboBox1.Items.Count
+            If J > 0 Then
+                For I = 0 To J - 1
+                    Pfile = Form2.ComboBox1.Items.Item(I).ToString
+                    If File.Exists(Pfile) Then My.Computer.FileSystem.DeleteFile(Pfile)
+                    Pfile = ""
+                Next
+            End If
+            k = Form2.ComboBox2.Items.Count
+            If k > 0 Then
+                For K1 = 0 To k - 1
+                    Rfile = Form2.ComboBox2.Items.Item(K1).ToString
+                    If File.Exists(Rfile) Then My.Computer.FileSystem.DeleteFile(Rfile)
+                    Rfile = ""
+                Next
+            End If
+        End If
 
 
 
@@ -260,8 +261,8 @@ Partial Public Class BCFix4PForm
             Dim Reader As OleDbDataReader = cmd.ExecuteReader
 
             Try
-                ' An exception while reading is discarded. flg keeps whatever the rows read before
-                ' it showed, so the project is treated as new unless a match was already found.
+                ' An exception while reading is reported and ends this click without saving,
+                ' writing or running.
                 While Reader.Read()
                     Project_Name = Reader("Project_Name")
                     ' Exact string match against the form title. One matching row is enough to
@@ -271,6 +272,9 @@ Partial Public Class BCFix4PForm
                     End If
                 End While
             Catch ex As Exception
+                Cursor.Current = Cursors.Default
+                MsgBox(ex.Message, MsgBoxStyle.Information)
+                Exit Sub
             Finally
                 Reader.Close()
                 myConn.Close()
@@ -278,21 +282,21 @@ Partial Public Class BCFix4PForm
 
 
             If flg = 1 Then 'New Project_Name
-                ' A set failure flag ends this click without saving, writing or running, and
+                saveNew()
+                ' A failure flag set by this save ends this click without writing or running, and
                 ' resets the flag so the next click goes ahead.
                 If saveNewFail = 1 Then
                     saveNewFail = 0
                     Exit Sub
                 End If
-                saveNew()
             End If
 
             If flg = 0 Then 'Old Project_Name
+                saveOld()
                 If saveOldFail = 1 Then
                     saveOldFail = 0
                     Exit Sub
                 End If
-                saveOld()
             End If
 
             'write to pn.dat
@@ -336,11 +340,14 @@ Partial Public Class BCFix4PForm
         Threading.Thread.Sleep(350)   'Delay procesing to allow time for the screen to load
 
         ' Answers the solver's three prompts in order: the directory, then the input file name and
-        ' the output file name. The names are sent without the directory.
-        SendKeys.SendWait(Dir + "{ENTER}" + pnaT + "{ENTER}" + pnOut + "{ENTER}")
+        ' the output file name. The names are sent without the directory. The characters
+        ' + ^ % ~ ( ) { } [ ] are enclosed in braces so they are typed as written.
+        Dim typed = Function(t As String) System.Text.RegularExpressions.Regex.Replace(t, "[+^%~(){}[\]]", "{$0}")
+        SendKeys.SendWait(typed(Dir) + "{ENTER}" + typed(pnaT) + "{ENTER}" + typed(pnOut) + "{ENTER}")
         ' Blocks the UI thread until the solver exits, so this form does not respond while it
         ' runs.
         app_handle.WaitForExit()
+        app_handle.Dispose()
 
         Threading.Thread.Sleep(350)   'Delay procesing to allow time for the screen to load
 
