@@ -150,11 +150,11 @@ Partial Public Class BCFix4PForm
             ' Unlike Val, CDbl follows the current culture and raises on text that is not a
             ' number.
             Ri = CDbl(DeadLoadDataGridView.Rows(i).Cells(3).Value)
-            ' Only the upper bound is checked here. Negative positions pass and are later put on
-            ' member 5.
-            If Ri > HA + HB + HC + HD Then
+            ' Positions above the full height or below -RiBC are rejected. Other negative
+            ' positions are later put on member 5.
+            If Ri > HA + HB + HC + HD Or (Ri < 0 And Ri < -RiBC) Then
                 MsgBox("                            " & "The value of Location Ri on 'Dead Load' page " & _
-                "cannot be greater than " & HA + HB + HC + HD & ".  Please change the value and try again!" & _
+                "must lie between " & -RiBC & " and " & HA + HB + HC + HD & ".  Please change the value and try again!" & _
                         "                               ", MsgBoxStyle.Information)
                 ' The caller reads saveNewFail to learn that nothing was saved.
                 saveNewFail = 1
@@ -384,18 +384,18 @@ Partial Public Class BCFix4PForm
         Finb = "Elastic Material Property"
         Dim Material_Table9 As New AccessDatabase1DataSetTableAdapters.MaterialTableAdapter
         Dim PrestbValue As Single
-        ' The two text boxes are multiplied by implicit conversion, so non-numeric text raises an
-        ' error here. For example, entries of 2 and 3, with TextBox49 = 5, give Prestb values of
-        ' 6, 6, 12 and 10 for materials 4 to 7.
+        ' The two text boxes are multiplied through Val, so non-numeric text gives 0. For example,
+        ' entries of 2 and 3, with TextBox49 = 5, give Prestb values of 6, 6, 12 and 10 for
+        ' materials 4 to 7.
         For k = 4 To 7
             If k = 4 Or k = 5 Then
-                PrestbValue = TextBox44.Text * TextBox45.Text
+                PrestbValue = Val(TextBox44.Text) * Val(TextBox45.Text)
             End If
             If k = 6 Then
-                PrestbValue = 2 * TextBox44.Text * TextBox45.Text
+                PrestbValue = 2 * Val(TextBox44.Text) * Val(TextBox45.Text)
             End If
             If k = 7 Then
-                PrestbValue = TextBox44.Text * TextBox49.Text
+                PrestbValue = Val(TextBox44.Text) * Val(TextBox49.Text)
             End If
             Prestb = PrestbValue.ToString
             Material_Table9.Insert(pn, "IA_BILN", k.ToString, Moditb, fcDead, fc14, Prestb, Pos1tb, _
@@ -540,30 +540,30 @@ Partial Public Class BCFix4PForm
         ' member 5 with "0.6000".
         For i = 0 To NLoadCase - 1
             Ri = CDbl(DeadLoadDataGridView.Rows(i).Cells(3).Value)
-            ' A Ri of exactly 0, or exactly on a span boundary such as HA, matches no branch. In
-            ' that case NCHI, DLCE and RFACTOR keep the previous row's values, or their initial
-            ' values on the first row. A RiBC of 0 makes the member 5 factor non-finite.
+            ' A Ri exactly on a span boundary such as 0 or HA goes to the member starting there,
+            ' and the full height goes to member 9. A RiBC of 0 leaves no room on member 5, so
+            ' negative positions are rejected above.
             If Ri < 0 Then
                 NCHI = 5
                 DLCE = (-DeadLoadDataGridView.Rows(i).Cells(2).Value).ToString
                 RFACTOR = String.Format("{0:0.0000}", (RiBC + Ri) / RiBC)
             End If
-            If Ri > 0 And Ri < HA Then
+            If Ri >= 0 And Ri < HA Then
                 NCHI = 6
                 DLCE = (-DeadLoadDataGridView.Rows(i).Cells(2).Value).ToString
                 RFACTOR = String.Format("{0:0.0000}", Ri / HA)
             End If
-            If Ri > HA And Ri < HA + HB Then
+            If Ri >= HA And Ri < HA + HB Then
                 NCHI = 7
                 DLCE = (-DeadLoadDataGridView.Rows(i).Cells(2).Value).ToString
                 RFACTOR = String.Format("{0:0.0000}", (Ri - HA) / HB)
             End If
-            If Ri > HA + HB And Ri < HA + HB + HC Then
+            If Ri >= HA + HB And Ri < HA + HB + HC Then
                 NCHI = 8
                 DLCE = (-DeadLoadDataGridView.Rows(i).Cells(2).Value).ToString
                 RFACTOR = String.Format("{0:0.0000}", (Ri - HA - HB) / HC)
             End If
-            If Ri > HA + HB + HC And Ri < HA + HB + HC + HD Then
+            If Ri >= HA + HB + HC And Ri <= HA + HB + HC + HD Then
                 NCHI = 9
                 DLCE = (-DeadLoadDataGridView.Rows(i).Cells(2).Value).ToString
                 RFACTOR = String.Format("{0:0.0000}", (Ri - HA - HB - HC) / HD)
