@@ -61,11 +61,17 @@ Partial Public Class BCFix4PForm
         For j As Integer = saveInt To dcount - 1
 
             DeadLoadDataGridView_Side_Cell_Love = DeadLoadDataGridView.Rows(j).Cells(3).Value
-            ' The limit is H1+H2+H3+H4, the X of joint 10. Negative locations pass this check and
-            ' are later placed on element 5 over the HO span.
+            ' The limit is H1+H2+H3+H4, the X of joint 10. Negative locations down to -HO pass this
+            ' check and are later placed on element 5 over the HO span.
             If DeadLoadDataGridView_Side_Cell_Love > BeamParameters_H1_Main + BeamParameters_H2_Main + BeamParameters_H3_Main + BeamParameters_H4_Main Then
                 Compare_depthe = BeamParameters_H1_Main + BeamParameters_H2_Main + BeamParameters_H3_Main + BeamParameters_H4_Main
                 MsgBox("                            The value of Location Ri on 'Dead Load' page cannot be greater than " & Compare_depthe & ".  Please change the value and try again!                               ", MsgBoxStyle.Information)
+                saveOldFail = 1
+                GoTo SecondBreak
+            End If
+            If DeadLoadDataGridView_Side_Cell_Love < -BeamParameters_HO_Main Then
+                Compare_depthe = -BeamParameters_HO_Main
+                MsgBox("                            The value of Location Ri on 'Dead Load' page cannot be less than " & Compare_depthe & ".  Please change the value and try again!                               ", MsgBoxStyle.Information)
                 saveOldFail = 1
                 GoTo SecondBreak
             End If
@@ -95,8 +101,11 @@ Partial Public Class BCFix4PForm
         cmdSavecodeUPDATE.Parameters.AddWithValue("?", SOL04_IWRITE)
         cmdSavecodeUPDATE.Parameters.AddWithValue("?", pn)
         myConn.Open()
-        cmdSavecodeUPDATE.ExecuteNonQuery()
-        myConn.Close()
+        Try
+            cmdSavecodeUPDATE.ExecuteNonQuery()
+        Finally
+            myConn.Close()
+        End Try
         '-------------------------------------------------------------------------------------------------------
 
         Dim JOINT_ID As Integer
@@ -191,13 +200,16 @@ Partial Public Class BCFix4PForm
             End If
 
 
-            Dim SavecodeUPDATE15 As String = "UPDATE Coordinates SET X = " & DXX & ", Y = " & DYY & " , Z = " & DZZ & "  Where Project_Name = ? AND Joint_ID = " & JOINT_ID & " "
+            Dim SavecodeUPDATE15 As String = "UPDATE Coordinates SET X = " & CDbl(DXX).ToString(System.Globalization.CultureInfo.InvariantCulture) & ", Y = " & CDbl(DYY).ToString(System.Globalization.CultureInfo.InvariantCulture) & " , Z = " & CDbl(DZZ).ToString(System.Globalization.CultureInfo.InvariantCulture) & "  Where Project_Name = ? AND Joint_ID = " & JOINT_ID & " "
             Dim cmdSavecodeUPDATE15 As OleDbCommand = New OleDbCommand(SavecodeUPDATE15, myConn)
             cmdSavecodeUPDATE15.CommandType = CommandType.Text
             cmdSavecodeUPDATE15.Parameters.AddWithValue("?", pn)
             myConn.Open()
-            cmdSavecodeUPDATE15.ExecuteNonQuery()
-            myConn.Close()
+            Try
+                cmdSavecodeUPDATE15.ExecuteNonQuery()
+            Finally
+                myConn.Close()
+            End Try
 
         Next
 
@@ -238,8 +250,11 @@ Partial Public Class BCFix4PForm
         cmdSavecodeMaterial.Parameters.AddWithValue("?", Material_Type)
         cmdSavecodeMaterial.Parameters.AddWithValue("?", MAT_Num.ToString)
         myConn.Open()
-        cmdSavecodeMaterial.ExecuteNonQuery()
-        myConn.Close()
+        Try
+            cmdSavecodeMaterial.ExecuteNonQuery()
+        Finally
+            myConn.Close()
+        End Try
         '-----------------------------------------------------------------------------------------------------------
 
         Material_Type = "IA_BILN"
@@ -301,8 +316,11 @@ Partial Public Class BCFix4PForm
             cmdSavecodeUpdatex.Parameters.AddWithValue("?", Material_Type)
             cmdSavecodeUpdatex.Parameters.AddWithValue("?", MAT_Num.ToString)
             myConn.Open()
-            cmdSavecodeUpdatex.ExecuteNonQuery()
-            myConn.Close()
+            Try
+                cmdSavecodeUpdatex.ExecuteNonQuery()
+            Finally
+                myConn.Close()
+            End Try
         Next
 
 
@@ -327,17 +345,16 @@ Partial Public Class BCFix4PForm
         ' materials 4 and 5 get 6, material 6 gets 12 and material 7 gets 8.
         For MAT_Num = 4 To 7
             If MAT_Num = 4 Or MAT_Num = 5 Then
-                ' These products convert the text directly rather than through Val, so blank or
-                ' non-numeric entries throw here. By then the earlier tables are already written.
-                a = TextBox44.Text * TextBox45.Text
+                ' As with Val used elsewhere, blank or non-numeric entries give 0.
+                a = Val(TextBox44.Text) * Val(TextBox45.Text)
             End If
 
             If MAT_Num = 6 Then
-                a = 2 * TextBox44.Text * TextBox45.Text
+                a = 2 * Val(TextBox44.Text) * Val(TextBox45.Text)
             End If
 
             If MAT_Num = 7 Then
-                a = TextBox44.Text * TextBox49.Text
+                a = Val(TextBox44.Text) * Val(TextBox49.Text)
             End If
             Value4x = a.ToString()
 
@@ -361,8 +378,11 @@ Partial Public Class BCFix4PForm
             cmdSavecodeUpdatex.Parameters.AddWithValue("?", Material_Type)
             cmdSavecodeUpdatex.Parameters.AddWithValue("?", MAT_Num.ToString)
             myConn.Open()
-            cmdSavecodeUpdatex.ExecuteNonQuery()
-            myConn.Close()
+            Try
+                cmdSavecodeUpdatex.ExecuteNonQuery()
+            Finally
+                myConn.Close()
+            End Try
 
         Next
 
@@ -383,8 +403,11 @@ Partial Public Class BCFix4PForm
             cmdSavecodeUpdatex.Parameters.AddWithValue("?", Element_Type)
             cmdSavecodeUpdatex.Parameters.AddWithValue("?", ELE_Num.ToString)
             myConn.Open()
-            cmdSavecodeUpdatex.ExecuteNonQuery()
-            myConn.Close()
+            Try
+                cmdSavecodeUpdatex.ExecuteNonQuery()
+            Finally
+                myConn.Close()
+            End Try
 
         Next
 
@@ -442,8 +465,11 @@ Partial Public Class BCFix4PForm
             cmdUPDSOL01.Parameters.AddWithValue("?", pn)
             cmdUPDSOL01.Parameters.AddWithValue("?", If(SOL01_Joint_ID, ""))
             myConn.Open()
-            cmdUPDSOL01.ExecuteNonQuery()
-            myConn.Close()
+            Try
+                cmdUPDSOL01.ExecuteNonQuery()
+            Finally
+                myConn.Close()
+            End Try
         Next
 
         ' Loads are inserted rather than updated, so the project's old rows are removed first.
@@ -452,8 +478,11 @@ Partial Public Class BCFix4PForm
         Dim cmduELE As OleDbCommand = New OleDbCommand(n, myConn)
         cmduELE.Parameters.AddWithValue("?", pn)
         myConn.Open()
-        cmduELE.ExecuteNonQuery()
-        myConn.Close()
+        Try
+            cmduELE.ExecuteNonQuery()
+        Finally
+            myConn.Close()
+        End Try
         ' The single quotes are part of the stored text, as in 'FZ' below.
         Dim Attb As String = "'CONC'"
         Dim ATT1 As String = Nothing
@@ -476,30 +505,30 @@ Partial Public Class BCFix4PForm
                 ATT3 = (String.Format("{0:0.0000}", (BeamParameters_HO_Main + DeadLoadDataGridView_Load_Cell_Love) / BeamParameters_HO_Main))
 
             End If
-            ' All bounds are strict on both sides, so a location equal to 0 or to a joint X
-            ' matches none of these branches.
-            If DeadLoadDataGridView_Load_Cell_Love > 0 And DeadLoadDataGridView_Load_Cell_Love < BeamParameters_H1_Main Then
+            ' Each element takes locations up to and including its end joint, and element 6 also
+            ' takes 0, so every location from 0 to the X of joint 10 matches one branch.
+            If DeadLoadDataGridView_Load_Cell_Love >= 0 And DeadLoadDataGridView_Load_Cell_Love <= BeamParameters_H1_Main Then
                 Load_ELE_ID = 6
                 ATT1 = (-DeadLoadDataGridView.Rows(j).Cells(2).Value).ToString
                 ATT3 = String.Format("{0:0.0000}", (DeadLoadDataGridView_Load_Cell_Love) / BeamParameters_H1_Main)
 
 
             End If
-            If DeadLoadDataGridView_Load_Cell_Love > BeamParameters_H1_Main And DeadLoadDataGridView_Load_Cell_Love < BeamParameters_H1_Main + BeamParameters_H2_Main Then
+            If DeadLoadDataGridView_Load_Cell_Love > BeamParameters_H1_Main And DeadLoadDataGridView_Load_Cell_Love <= BeamParameters_H1_Main + BeamParameters_H2_Main Then
                 Load_ELE_ID = 7
                 ATT1 = (-DeadLoadDataGridView.Rows(j).Cells(2).Value).ToString
                 ATT3 = String.Format("{0:0.0000}", ((DeadLoadDataGridView_Load_Cell_Love - BeamParameters_H1_Main) / BeamParameters_H2_Main))
 
             End If
 
-            If DeadLoadDataGridView_Load_Cell_Love > BeamParameters_H1_Main + BeamParameters_H2_Main And DeadLoadDataGridView_Load_Cell_Love < BeamParameters_H1_Main + BeamParameters_H2_Main + BeamParameters_H3_Main Then
+            If DeadLoadDataGridView_Load_Cell_Love > BeamParameters_H1_Main + BeamParameters_H2_Main And DeadLoadDataGridView_Load_Cell_Love <= BeamParameters_H1_Main + BeamParameters_H2_Main + BeamParameters_H3_Main Then
                 Load_ELE_ID = 8
                 ATT1 = (-DeadLoadDataGridView.Rows(j).Cells(2).Value).ToString
                 ATT3 = String.Format("{0:0.0000}", ((DeadLoadDataGridView_Load_Cell_Love - BeamParameters_H1_Main - BeamParameters_H2_Main) / BeamParameters_H3_Main))
 
 
             End If
-            If DeadLoadDataGridView_Load_Cell_Love > BeamParameters_H1_Main + BeamParameters_H2_Main + BeamParameters_H3_Main And DeadLoadDataGridView_Load_Cell_Love < BeamParameters_H1_Main + BeamParameters_H2_Main + BeamParameters_H3_Main + BeamParameters_H4_Main Then
+            If DeadLoadDataGridView_Load_Cell_Love > BeamParameters_H1_Main + BeamParameters_H2_Main + BeamParameters_H3_Main And DeadLoadDataGridView_Load_Cell_Love <= BeamParameters_H1_Main + BeamParameters_H2_Main + BeamParameters_H3_Main + BeamParameters_H4_Main Then
                 Load_ELE_ID = 9
                 ATT1 = (-DeadLoadDataGridView.Rows(j).Cells(2).Value).ToString
                 ATT3 = String.Format("{0:0.0000}", ((DeadLoadDataGridView_Load_Cell_Love - BeamParameters_H1_Main - BeamParameters_H2_Main - BeamParameters_H3_Main) / BeamParameters_H4_Main))
@@ -559,8 +588,11 @@ Partial Public Class BCFix4PForm
         cmdSavecodeJoint.Parameters.AddWithValue("?", pn)
         cmdSavecodeJoint.Parameters.AddWithValue("?", SOL04_Joint_ID)
         myConn.Open()
-        cmdSavecodeJoint.ExecuteNonQuery()
-        myConn.Close()
+        Try
+            cmdSavecodeJoint.ExecuteNonQuery()
+        Finally
+            myConn.Close()
+        End Try
         'SOL04_Factor------
         Dim saveSOL04Factor_STEP As String = "DISP. FROM  0  TO  " & SOL04_JointInsertValue
         Dim saveSOL04Factor_N As String = ComboBox5.Text()
@@ -571,8 +603,11 @@ Partial Public Class BCFix4PForm
         cmdSavecodeODBC15X.Parameters.AddWithValue("?", saveSOL04Factor_N)
         cmdSavecodeODBC15X.Parameters.AddWithValue("?", pn)
         myConn.Open()
-        cmdSavecodeODBC15X.ExecuteNonQuery()
-        myConn.Close()
+        Try
+            cmdSavecodeODBC15X.ExecuteNonQuery()
+        Finally
+            myConn.Close()
+        End Try
 ' Reached directly only from a failed dead-load check.
 SecondBreak:
         Exit Sub
