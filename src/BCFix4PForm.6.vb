@@ -171,8 +171,8 @@ Partial Public Class BCFix4PForm
         myConn.Open()
 
         Dim reader As OleDbDataReader = cmd.ExecuteReader()
-        ' An error while reading also leaves the remaining fields Nothing, and they are saved as
-        ' empty strings.
+        ' An error while reading is passed on once the reader and connection are closed, so
+        ' nothing below is saved.
         Try
             With reader
                 Do While .Read()
@@ -267,6 +267,7 @@ Partial Public Class BCFix4PForm
                 Loop
             End With
         Catch ex As Exception
+            Throw
         Finally
             ' Both are closed here so the updates below can open myConn again, because opening an
             ' already open connection throws.
@@ -326,9 +327,9 @@ Partial Public Class BCFix4PForm
     ''' </summary>
     Private Sub InelasticUpdate2()
         pn = Me.Text
-        ' wd30 is fixed at 1, so this always writes column 1 of project pn, whatever TextBox68
-        ' holds.
-        Dim wd30 As Integer = 1
+        ' wd30 is the current column held in TextBox68, so this writes that column of project
+        ' pn.
+        Dim wd30 As Integer = CInt(Val(TextBox68.Text))
 
         Dim JV37 As String = Nothing
         Dim JW37 As String = Nothing
