@@ -188,6 +188,7 @@ Partial Public Class BCFix4PHForm
             ' Closing here leaves the shared connection closed even when a step fails, so the next
             ' Open does not find it already open.
             myConn.Close()
+            MsgBox("The project could not be saved: " & ex.Message, MsgBoxStyle.Critical, Me.Text)
         End Try
 
     End Sub
