@@ -255,37 +255,6 @@ Partial Public Class BCFix4PHForm
 
         ' ****** End Checking Missing Data ******
 
-        ' ****** Delete Module (txt) files because DirectoryTextBox is going to change for the current analysis  
-        '        Module file are generated into this directory, which cannot be viewed 
-        '        but could cause errors during editing module files (e.g. adding element) because old module file exist there.
-        Dim deleteFile As String
-        Dim deleteControl As Integer
-        Dim maxDeleteNum As Integer
-        Dim checkName As String
-        ' Each item of Form2's two combo boxes is taken as a file path. Files that do not exist
-        ' are skipped, so an item with no file behind it does no harm.
-        maxDeleteNum = Form2.ComboBox1.Items.Count
-        If maxDeleteNum > 0 Then
-            For deleteControl = 0 To maxDeleteNum - 1
-                deleteFile = Form2.ComboBox1.Items(deleteControl).ToString
-                If System.IO.File.Exists(deleteFile) Then
-                    My.Computer.FileSystem.DeleteFile(deleteFile)
-                End If
-                deleteFile = ""
-            Next
-        End If
-        maxDeleteNum = Form2.ComboBox2.Items.Count
-        If maxDeleteNum > 0 Then
-            For deleteControl = 0 To maxDeleteNum - 1
-                checkName = Form2.ComboBox2.Items(deleteControl).ToString
-                If System.IO.File.Exists(checkName) Then
-                    My.Computer.FileSystem.DeleteFile(checkName)
-                End If
-                checkName = ""
-            Next
-        End If
-        ' ****** End Delete txt file ******
-
         pn = Me.Text 'get name of active form to be passed to to check if structure is new 
         ' as in save database if new project to database instead of updating
         Dialog17.Text = pn 'new project name
@@ -296,11 +265,42 @@ Partial Public Class BCFix4PHForm
 
         Dialog17.ShowDialog() 'Show save as dialog box to save directory and default text file names
 
-        ' Everything below runs only when the dialog is accepted. Cancelling still leaves the
-        ' module files deleted above.
+        ' Everything below runs only when the dialog is accepted. Cancelling leaves the module
+        ' files in place.
         If Dialog17.DialogResult = Windows.Forms.DialogResult.OK Then
 
             Cursor.Current = Cursors.WaitCursor
+
+            ' ****** Delete Module (txt) files because DirectoryTextBox is going to change for the current analysis  
+            '        Module file are generated into this directory, which cannot be viewed 
+            '        but could cause errors during editing module files (e.g. adding element) because old module file exist there.
+            Dim deleteFile As String
+            Dim deleteControl As Integer
+            Dim maxDeleteNum As Integer
+            Dim checkName As String
+            ' Each item of Form2's two combo boxes is taken as a file path. Files that do not exist
+            ' are skipped, so an item with no file behind it does no harm.
+            maxDeleteNum = Form2.ComboBox1.Items.Count
+            If maxDeleteNum > 0 Then
+                For deleteControl = 0 To maxDeleteNum - 1
+                    deleteFile = Form2.ComboBox1.Items(deleteControl).ToString
+                    If System.IO.File.Exists(deleteFile) Then
+                        My.Computer.FileSystem.DeleteFile(deleteFile)
+                    End If
+                    deleteFile = ""
+                Next
+            End If
+            maxDeleteNum = Form2.ComboBox2.Items.Count
+            If maxDeleteNum > 0 Then
+                For deleteControl = 0 To maxDeleteNum - 1
+                    checkName = Form2.ComboBox2.Items(deleteControl).ToString
+                    If System.IO.File.Exists(checkName) Then
+                        My.Computer.FileSystem.DeleteFile(checkName)
+                    End If
+                    checkName = ""
+                Next
+            End If
+            ' ****** End Delete txt file ******
 
             ' 1 means no stored project has this name. Any match sets it to 0 and it is never set
             ' back. Since x is only ever 0 or 1, exactly one of the two save branches below runs.
@@ -322,27 +322,30 @@ Partial Public Class BCFix4PHForm
                     End If
                 End While
             Catch ex As Exception
+                Cursor.Current = Cursors.Default
+                MsgBox(ex.Message, MsgBoxStyle.Critical)
+                Exit Sub
             Finally
                 myReader.Close()
                 myConn.Close()
             End Try
 
             If x = 1 Then 'project not in database, save to project database, add new project
-                ' A 1 left in saveNewFail ends this run before anything is saved or analysed. The
-                ' flag is reset to 0, so only the next click goes on.
+                saveNew()
+                ' A 1 set in saveNewFail by this save ends this run before anything is analysed.
+                ' The flag is reset to 0, so the next click goes on.
                 If saveNewFail = 1 Then
                     saveNewFail = 0
                     Exit Sub
                 End If
-                saveNew()
             End If
             If x = 0 Then 'same project name exist in datbase so update it
+                saveOld()
                 ' Same rule as saveNewFail, for the update path.
                 If saveOldFail = 1 Then
                     saveOldFail = 0
                     Exit Sub
                 End If
-                saveOld()
             End If
 
             ' runFORTRAN takes its directory from Dialog17, so it has to follow the accepted
@@ -393,11 +396,13 @@ Partial Public Class BCFix4PHForm
         ' The keys answer the program's prompts in this order: directory, input file name, output
         ' file name, each ended by Enter. With directory Dir and form title Frame1, it types Dir,
         ' Enter, Frame1.dat, Enter, Frame1Out.dat, Enter. SendKeys goes to whichever window has
-        ' focus. The characters + ^ % ~ ( ) { } in a path or title are read as key codes rather
-        ' than typed.
-        SendKeys.SendWait(dirPath + "{ENTER}" + filename + ".dat" + "{ENTER}" + filenamePassOut + "{ENTER}")
+        ' focus. The characters + ^ % ~ ( ) { } [ ] in a path or title are enclosed in braces so
+        ' they are typed as written.
+        Dim typed = Function(t As String) System.Text.RegularExpressions.Regex.Replace(t, "[+^%~(){}[\]]", "{$0}")
+        SendKeys.SendWait(typed(dirPath) + "{ENTER}" + typed(filename) + ".dat" + "{ENTER}" + typed(filenamePassOut) + "{ENTER}")
         ' Blocks the UI thread until the program exits, so this form does not respond meanwhile.
         p1.WaitForExit()
+        p1.Dispose()
         Threading.Thread.Sleep(350)
 
         Me.Hide() 'Hide this current window
