@@ -26,8 +26,8 @@ Partial Public Class BCFix4PHForm
 
     ''' <summary>
     ''' Copies every inelastic field of the source column to the target column. The source is the
-    ''' number chosen in Dialog33 and the target is TextBox68. The first 17 fields (Lp to B3) come
-    ''' from the grid and the rest come from the database row.
+    ''' number chosen in Dialog33 and the target is TextBox68. All fields come from the database
+    ''' row, and the first 17 fields (Lp to B3) keep their grid values when no row is read.
     ''' </summary>
     Private Sub InelasticUpdate1()
         pn = Me.Text
@@ -181,8 +181,26 @@ Partial Public Class BCFix4PHForm
         Try
             ' If several rows match, the values from the last row are kept.
             While myReader.Read
-                ' If no row matches or a read throws, every field not yet read stays Nothing. The
-                ' Catch discards the error, and those fields are written below as empty strings.
+                ' If no row matches, every field keeps its grid value or stays Nothing, and fields
+                ' left Nothing are written below as empty strings. A read error is passed on once
+                ' the reader and connection are closed, so nothing below is saved.
+                LpPi = myReader.Item("Lp").ToString
+                JnPi = myReader.Item("Jn").ToString
+                MnPi = myReader.Item("Mn").ToString
+                JuPi = myReader.Item("Ju").ToString
+                MuPi = myReader.Item("Mu").ToString
+                PRCPi = myReader.Item("PRC").ToString
+                EAPi = myReader.Item("EA").ToString
+                JGPi = myReader.Item("JG").ToString
+                InteractioniPi = myReader.Item("Interaction").ToString
+                A0Pi = myReader.Item("A0").ToString
+                A1Pi = myReader.Item("A1").ToString
+                A2Pi = myReader.Item("A2").ToString
+                A3Pi = myReader.Item("A3").ToString
+                B0Pi = myReader.Item("B0").ToString
+                B1Pi = myReader.Item("B1").ToString
+                B2Pi = myReader.Item("B2").ToString
+                B3Pi = myReader.Item("B3").ToString
                 PA1vPi = myReader.Item("PA1").ToString
                 PA2vPi = myReader.Item("PA2").ToString
                 PA3vPi = myReader.Item("PA3").ToString
@@ -274,7 +292,7 @@ Partial Public Class BCFix4PHForm
 
             End While
         Catch ex As Exception
-
+            Throw
         Finally
 
             ' The connection is closed before the update because the same connection is opened
@@ -333,8 +351,11 @@ Partial Public Class BCFix4PHForm
         ' Val normalizes the column number, for example "02" becomes "2".
         oleDbC.Parameters.AddWithValue("?", CStr(Val(npc)))
         myConn.Open()
-        oleDbC.ExecuteNonQuery()
-        myConn.Close()
+        Try
+            oleDbC.ExecuteNonQuery()
+        Finally
+            myConn.Close()
+        End Try
 
         '---------------------------------------------------------------------------------------------
         oleDbC = New OleDbCommand(go_sql, myConn)
@@ -347,8 +368,11 @@ Partial Public Class BCFix4PHForm
         ' command because the parameters belong to the previous one.
         oleDbC.Parameters.AddWithValue("?", TextBox68.Text)
         myConn.Open()
-        oleDbC.ExecuteNonQuery()
-        myConn.Close()
+        Try
+            oleDbC.ExecuteNonQuery()
+        Finally
+            myConn.Close()
+        End Try
 
     End Sub
 
@@ -456,8 +480,11 @@ Partial Public Class BCFix4PHForm
         oleDbC.Parameters.AddWithValue("?", pn)
         oleDbC.Parameters.AddWithValue("?", lpos.ToString)
         myConn.Open()
-        oleDbC.ExecuteNonQuery()
-        myConn.Close()
+        Try
+            oleDbC.ExecuteNonQuery()
+        Finally
+            myConn.Close()
+        End Try
 
     End Sub
 

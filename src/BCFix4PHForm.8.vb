@@ -76,9 +76,9 @@ Partial Public Class BCFix4PHForm
                     type = "BRACE"
                     v = {F1TextBox.Text, F2TextBox.Text, F3TextBox.Text, F4TextBox.Text, shape, F5TextBox.Text, "-1", Nothing, Nothing, Nothing, Nothing, Nothing, Nothing}
                 Case Else
-                    Dim stiffness As Single = TextBox44.Text * TextBox45.Text
-                    If m = 6 Then stiffness = 2 * TextBox44.Text * TextBox45.Text
-                    If m = 7 Then stiffness = TextBox44.Text * TextBox49.Text
+                    Dim stiffness As Single = Val(TextBox44.Text) * Val(TextBox45.Text)
+                    If m = 6 Then stiffness = 2 * Val(TextBox44.Text) * Val(TextBox45.Text)
+                    If m = 7 Then stiffness = Val(TextBox44.Text) * Val(TextBox49.Text)
                     v = {"0", "0", "1", stiffness.ToString, "0", "0", "0", "-1", Nothing, Nothing, Nothing, Nothing, "Elastic Material Property"}
             End Select
             material.Insert(pn, type, m.ToString, v(0), v(1), v(2), v(3), v(4), v(5), v(6), v(7), v(8), v(9), v(10), v(11), Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, v(12), Nothing, Nothing, Nothing, Nothing, Nothing, Nothing)
@@ -158,21 +158,25 @@ Partial Public Class BCFix4PHForm
             Dim cmd As New OleDbCommand("Delete * from " & table & " Where Project_Name = ?", myConn)
             cmd.Parameters.AddWithValue("?", pn)
             myConn.Open()
-            cmd.ExecuteNonQuery()
-            myConn.Close()
+            Try
+                cmd.ExecuteNonQuery()
+            Finally
+                myConn.Close()
+            End Try
         Next
         saveNew()
     End Sub
 
     ''' <summary>
-    ''' True, after a message, when a dead load's location Ri lies past the cap's right end.
+    ''' True, after a message, when a dead load's location Ri lies past the cap's right end or
+    ''' before the overhang's end.
     ''' </summary>
     Private Function deadLoadOffCap() As Boolean
         Dim capLength As Double = Val(TextBox6.Text) + Val(TextBox7.Text) + Val(TextBox8.Text) + Val(TextBox9.Text)
         For i As Integer = 0 To DeadLoadDataGridView.RowCount - 2
             Dim ri As Double = DeadLoadDataGridView.Rows(i).Cells(3).Value
-            If ri > capLength Then
-                MsgBox("                            The value of Location Ri on 'Dead Load' page cannot be greater than " & capLength & ".  Please change the value and try again!                               ", MsgBoxStyle.Information)
+            If ri > capLength Or ri < -Val(TextBox5.Text) Then
+                MsgBox("                            The value of Location Ri on 'Dead Load' page must lie between " & -Val(TextBox5.Text) & " and " & capLength & ".  Please change the value and try again!                               ", MsgBoxStyle.Information)
                 Return True
             End If
         Next
