@@ -125,7 +125,7 @@ Partial Public Class BCFix5CBForm
         Call saveAll()
     End Sub
     Private Sub saveAll()
-        ' Any exception ends the whole save without a message. Because templateUpdate runs first,
+        ' Any exception ends the whole save and its message is shown. Because templateUpdate runs first,
         ' a failure there also skips the Inelastic and DeadLoad saves.
         Try
 
@@ -172,6 +172,7 @@ Partial Public Class BCFix5CBForm
             ' This closes a connection that a failed command left open. Without it, the shared
             ' connection's next Open would throw.
             myConn.Close()
+            MsgBox("The project could not be saved: " & ex.Message, MsgBoxStyle.Critical, Me.Text)
         End Try
     End Sub
     ''' <summary>

@@ -135,8 +135,7 @@ Partial Public Class BCFix6CBForm
     End Sub
 
     ''' <summary>
-    ''' All saving happens while the form closes. Errors are swallowed inside saveAll, so the
-    ''' user gets no notice if a write fails.
+    ''' All saving happens while the form closes. A failed write is reported inside saveAll.
     ''' </summary>
     Private Sub BCFix6CBForm_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         ' Under Mono an MDI child's window, and with it its grids' rows, is gone by FormClosed, so
@@ -198,6 +197,7 @@ Partial Public Class BCFix6CBForm
 
         Catch ex As Exception
             myConn.Close()
+            MsgBox("The project could not be saved: " & ex.Message, MsgBoxStyle.Critical, Me.Text)
         End Try
     End Sub
 
