@@ -360,12 +360,11 @@ Partial Public Class BCFix5CBForm
                     Dim sql1 As String = "Select * from Project_Info Order by Project_Name"
                     Dim mycmd As New OleDb.OleDbCommand(sql1, myConn)
                     myConn.Open()
-                    Dim reader As OleDb.OleDbDataReader = mycmd.ExecuteReader
-                    ' Any exception while reading is swallowed, and len keeps the value it had
-                    ' reached. A failure before a matching name is found therefore makes the
-                    ' project count as new, so it goes through saveNew. The reader and connection
-                    ' are closed on both paths.
+                    Dim reader As OleDb.OleDbDataReader = Nothing
+                    ' Any exception while opening or reading the list is reported and the handler
+                    ' returns without saving. The reader and connection are closed on both paths.
                     Try
+                        reader = mycmd.ExecuteReader
                         While reader.Read
                             Dim str As String = reader("Project_Name")
                             If (str = pn) Then
@@ -373,30 +372,30 @@ Partial Public Class BCFix5CBForm
                             End If
                         End While
                     Catch ex As Exception
+                        Cursor.Current = Cursors.Default
+                        MsgBox(ex.Message, vbInformation)
+                        Exit Sub
                     Finally
-                        reader.Close()
+                        If reader IsNot Nothing Then reader.Close()
                         myConn.Close()
                     End Try
                     If (len = 1) Then
-                        ' saveNewFail is read before saveNew runs on this click, so it holds a
-                        ' value set earlier. When it is 1 it is reset to 0, and the handler
-                        ' returns without saving, writing the input file or running the analysis.
-                        ' The next click then goes ahead.
+                        ' saveNewFail is read after saveNew runs on this click. When it is 1 it
+                        ' is reset to 0, and the handler returns without writing the input file
+                        ' or running the analysis. The next click then goes ahead.
+                        saveNew()
                         If (saveNewFail = 1) Then
                             saveNewFail = 0
                             Exit Sub
-                        Else
-                            saveNew()
                         End If
                     End If
                     If (len = 0) Then
                         ' saveOldFail follows the same rule on the update path. saveNew does not
                         ' change len, so at most one of the two save paths runs.
+                        saveOld()
                         If (saveOldFail = 1) Then
                             saveOldFail = 0
                             Exit Sub
-                        Else
-                            saveOld()
                         End If
                     End If
                     ' The project is saved before the input file is written and the analysis is

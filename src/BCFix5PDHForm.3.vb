@@ -321,42 +321,40 @@ Partial Public Class BCFix5PDHForm
             Dim objCommand As New OleDbCommand(GetString, myConn)
             Dim result As String
             myConn.Open()
-            Dim accRead As OleDbDataReader = objCommand.ExecuteReader()
-            ' An error while reading is caught and ignored. CurVis keeps whatever value it had
-            ' at that point, so a read that fails before reaching the match is treated as a
-            ' new project.
+            Dim accRead As OleDbDataReader = Nothing
+            ' Any exception while opening or reading the list is reported and the handler
+            ' returns without saving.
             Try
+                accRead = objCommand.ExecuteReader()
                 Do While accRead.Read()
                     result = accRead("Project_Name")
                     If result = pn Then CurVis = 0
                 Loop
             Catch ex As Exception
+                Cursor.Current = Cursors.Default
+                MsgBox(ex.Message, MsgBoxStyle.Information)
+                Exit Sub
             Finally
                 ' Closing the reader before the connection keeps myConn free for the saves
                 ' that follow, which may use it again.
-                accRead.Close()
+                If accRead IsNot Nothing Then accRead.Close()
                 myConn.Close()
             End Try
-            ' saveNewFail is read before saveNew runs in this handler, so only a value already
-            ' set when the click began stops this run. It is cleared first, so the next click
-            ' goes on to save.
             If CurVis = 1 Then
-                If saveNewFail = 1 Then
-                    saveNewFail = 0
-                    Exit Sub
-                End If
                 Call saveNew()
             End If
             ' This is a separate If rather than an Else. CurVis can only be 0 or 1 here, so
             ' exactly one of the two save paths runs.
             If CurVis = 0 Then
-                ' saveOldFail works the same way for existing projects. A value set before the
-                ' click ends this run and is reset so the following attempt proceeds.
-                If saveOldFail = 1 Then
-                    saveOldFail = 0
-                    Exit Sub
-                End If
                 Call saveOld()
+            End If
+            ' A save refused on this click (saveOld writes through saveNew) ends it here, without
+            ' writing the data file or running the solver. The flags are cleared, so the next
+            ' click saves again.
+            If saveNewFail = 1 Or saveOldFail = 1 Then
+                saveNewFail = 0
+                saveOldFail = 0
+                Exit Sub
             End If
             ' The input file must be written before the solver starts, so these two calls
             ' cannot be swapped.

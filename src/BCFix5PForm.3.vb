@@ -261,8 +261,11 @@ Partial Public Class BCFix5PForm
             ' myConn is Shared, so every instance of this form uses the same connection. It is
             ' opened here and closed in the Finally block.
             myConn.Open()
-            Dim dtrproject As OleDbDataReader = cmdproject.ExecuteReader()
+            Dim dtrproject As OleDbDataReader = Nothing
+            ' Any exception while opening or reading the list is reported and the handler returns
+            ' without saving.
             Try
+                dtrproject = cmdproject.ExecuteReader()
                 While dtrproject.Read
                     existproject = CStr(dtrproject("Project_Name"))
                     If existproject = pn Then
@@ -270,30 +273,26 @@ Partial Public Class BCFix5PForm
                     End If
                 End While
             Catch ex As Exception
+                Windows.Forms.Cursor.Current = Cursors.Default
+                MsgBox(ex.Message, MsgBoxStyle.Information)
+                Exit Sub
             Finally
-                dtrproject.Close()
+                If dtrproject IsNot Nothing Then dtrproject.Close()
                 myConn.Close()
             End Try
 
             If result = 1 Then
-                ' When the flag is 1, it is reset to 0 and the run ends before TextFile and the
-                ' solver. The next click then goes on to saveNew.
-                If saveNewFail = 1 Then
-                    saveNewFail = 0
-                    Exit Sub
-                Else
-                    saveNew()
-                End If
+                saveNew()
             End If
             If result = 0 Then
-                ' This flag works the same way as saveNewFail, but for the path that updates an
-                ' existing project.
-                If saveOldFail = 1 Then
-                    saveOldFail = 0
-                    Exit Sub
-                Else
-                    saveOld()
-                End If
+                saveOld()
+            End If
+            ' A save refused on this click (saveOld writes through saveNew) ends it here, before
+            ' TextFile and the solver. The flags are cleared, so the next click saves again.
+            If saveNewFail = 1 Or saveOldFail = 1 Then
+                saveNewFail = 0
+                saveOldFail = 0
+                Exit Sub
             End If
             ' TextFile must run before runFORTRAN, because the solver reads the .dat file this
             ' step writes.

@@ -341,39 +341,39 @@ Partial Public Class BCFix5PHForm
             Dim cmd As New OleDbCommand(sql, myConn)
             ' The shared connection must be closed at this point, or Open throws.
             myConn.Open()
-            Dim reader As OleDbDataReader = cmd.ExecuteReader()
+            Dim reader As OleDbDataReader = Nothing
+            ' Any exception while opening or reading the list is reported and the handler returns
+            ' without saving.
             Try
+                reader = cmd.ExecuteReader()
                 While reader.Read()
                     Dim projectName As String = CStr(reader("Project_Name"))
                     If projectName = pn Then isNew = 0
                 End While
             Catch ex As Exception
+                Cursor.Current = Cursors.Default
+                MsgBox(ex.Message, MsgBoxStyle.Information)
+                Exit Sub
             Finally
-                ' The shared connection is closed here on every path after the reader opened, so
-                ' the next click can call Open again.
-                reader.Close()
+                ' The shared connection is closed here on every path after Open, so the next
+                ' click can call Open again.
+                If reader IsNot Nothing Then reader.Close()
                 myConn.Close()
             End Try
-            ' The fail flag is read before saveNew runs in this pass, so only a failure recorded
-            ' on an earlier click stops this run. It is cleared here, so the following click goes
-            ' ahead. An early exit also skips writing the data file and running the solver.
             If isNew = 1 Then
-                If saveNewFail = 1 Then
-                    saveNewFail = 0
-                    Exit Sub
-                End If
                 saveNew()
             End If
             ' isNew is only ever 1 or 0, so exactly one of the two save branches runs.
             If isNew = 0 Then
-                ' Same rule as the new-project branch: a saveOldFail of 1 left from an earlier
-                ' click ends this run without saving, writing or solving, and resets the flag to
-                ' 0.
-                If saveOldFail = 1 Then
-                    saveOldFail = 0
-                    Exit Sub
-                End If
                 saveOld()
+            End If
+            ' A save refused on this click (saveOld writes through saveNew) ends it here, without
+            ' writing the data file or running the solver. The flags are cleared, so the next
+            ' click saves again.
+            If saveNewFail = 1 Or saveOldFail = 1 Then
+                saveNewFail = 0
+                saveOldFail = 0
+                Exit Sub
             End If
             ' The input data file must be written before the solver is started. Swapping these two
             ' calls would let the solver read an old or absent file.

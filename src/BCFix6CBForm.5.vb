@@ -372,16 +372,15 @@ Partial Public Class BCFix6CBForm
             Dim age As String
             'Check if project name already exist or not
             Dim cmd As System.Data.OleDb.OleDbCommand
-            Dim reader As OleDbDataReader
+            Dim reader As OleDbDataReader = Nothing
             Dim strcheck As String
             strcheck = "Select * from Project_Info Order by Project_Name"
             cmd = New OleDbCommand(strcheck, myConn)
             myConn.Open()
-            reader = cmd.ExecuteReader
-            ' Any exception while reading rows is caught and ignored. If reading fails before the
-            ' matching row is reached, newLetter stays 1 and the project goes down the saveNew
-            ' path.
+            ' Any exception while opening or reading the list is reported and the handler returns
+            ' without saving.
             Try
+                reader = cmd.ExecuteReader
                 Do While reader.Read
                     age = reader.Item("Project_Name")
                     If age = pn Then
@@ -389,32 +388,29 @@ Partial Public Class BCFix6CBForm
                     End If
                 Loop
             Catch ex As Exception
+                Cursor.Current = Cursors.Default
+                MsgBox(ex.Message, MsgBoxStyle.Information)
+                Exit Sub
             Finally
                 ' The Finally block closes the reader and myConn whatever happens, so saveNew or
                 ' saveOld below starts with the connection closed again.
-                reader.Close()
+                If reader IsNot Nothing Then reader.Close()
                 myConn.Close()
             End Try
             If newLetter = 1 Then
-                ' If saveNewFail is 1, this click only clears the flag and stops: nothing is
-                ' saved, no file is written and no solver is run. The next click saves normally.
-                If saveNewFail = 1 Then
-                    saveNewFail = 0
-                    Exit Sub
-                Else
-                    Call saveNew() 'to save in access database
-                End If
+                Call saveNew() 'to save in access database
             End If
             ' newLetter is a local that saveNew cannot change, so exactly one of the two save
             ' branches runs on each click.
             If newLetter = 0 Then
-                ' Same rule for saveOldFail. A flag of 1 uses up this click and resets to 0.
-                If saveOldFail = 1 Then
-                    saveOldFail = 0
-                    Exit Sub
-                Else
-                    Call saveOld() 'to save in access database
-                End If
+                Call saveOld() 'to save in access database
+            End If
+            ' A save refused on this click ends it here: nothing is written to the data file and no
+            ' solver is run. The flags are cleared, so the next click saves again.
+            If saveNewFail = 1 Or saveOldFail = 1 Then
+                saveNewFail = 0
+                saveOldFail = 0
+                Exit Sub
             End If
             ' The text input file is written before runFORTRAN is called. The menus below are
             ' enabled only after runFORTRAN returns.
