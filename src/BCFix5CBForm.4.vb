@@ -43,12 +43,13 @@ Partial Public Class BCFix5CBForm
             ' The three keystroke answers go to whichever window has focus, so the solver console
             ' must be in front. The order is fixed: project folder, data file name, output file
             ' name, each ended by Enter.
-            System.Windows.Forms.SendKeys.SendWait(dialog17PN + "{ENTER}" + resPathName + "{ENTER}" + resName + "{ENTER}") 'send data
+            System.Windows.Forms.SendKeys.SendWait(EscapeSendKeys(dialog17PN) + "{ENTER}" + EscapeSendKeys(resPathName) + "{ENTER}" + EscapeSendKeys(resName) + "{ENTER}") 'send data
             System.Threading.Thread.Sleep(500)
         Else
             ' When the solver is not responding, it is killed and the method returns before the
             ' copy and delete steps, so no temp files are touched.
             fortProcess.Kill()
+            fortProcess.Close()
             Dim ret As MsgBoxResult = MsgBox("                      Please click 'Execute' button and try again!                  ", _
             MsgBoxStyle.Information) : Return
         End If
@@ -69,9 +70,8 @@ Partial Public Class BCFix5CBForm
         OutputText.TextBox1.Text = resFilePN
         '================================================================
         Try
-            ' If the output file is missing or cannot be read, the exception is swallowed and the
-            ' copy and delete steps below still run. When the open fails, the list is not cleared
-            ' and keeps whatever it showed before.
+            ' If the output file is missing or cannot be read, the list is cleared, a message is
+            ' shown and the method returns before the copy and delete steps below.
             Using outputData As System.IO.StreamReader = My.Computer.FileSystem.OpenTextFileReader(resFilePN)
 
                 ' Each line of the result file becomes one list entry, in file order.
@@ -82,7 +82,8 @@ Partial Public Class BCFix5CBForm
                 End While
             End Using
         Catch ex As Exception
-
+            OutputText.ListBox1.Items.Clear()
+            MsgBox("The result file could not be read: " + ex.Message, MsgBoxStyle.Exclamation) : Return
         End Try
 
         'Copy and delete temp files
@@ -92,6 +93,13 @@ Partial Public Class BCFix5CBForm
         ' is copied before it is removed.
         tempFileDelete()
     End Sub
+
+    ''' <summary>
+    ''' Puts braces around each character that SendKeys treats as special, so it is typed literally.
+    ''' </summary>
+    Private Function EscapeSendKeys(ByVal value As String) As String
+        Return System.Text.RegularExpressions.Regex.Replace(value, "[+^%~(){}\[\]]", "{$0}")
+    End Function
 
     ''' <summary>
     ''' Copies item n of this form's ComboBox1 onto item n of Form2.ComboBox1, so both lists must
