@@ -25,15 +25,20 @@ Partial Public Class BCFix5CBForm
 
         Dim Ri, RMax As Double
         ' This check runs before any insert, so a rejected location leaves the database untouched.
-        ' X1 is left out of the limit because location 0 is joint 12, which makes the limit the X
-        ' of joint 17. Only this upper limit is checked, and negative locations land on the left
-        ' overhang (member 6).
+        ' X1 is left out of the upper limit because location 0 is joint 12, which makes the limit
+        ' the X of joint 17. Negative locations down to -X1 (joint 11) land on the left overhang
+        ' (member 6).
         For RA = 0 To TJ - 1
             Ri = DeadLoadDataGridView.Rows(RA).Cells(3).Value
             If Ri > X2 + X3 + X4 + X5 + X6 Then
                 RMax = X2 + X3 + X4 + X5 + X6
                 MsgBox("                            The value of Location Ri on 'Dead Load' page cannot be greater than " & RMax & ".  Please change the value and try again!                               ", MsgBoxStyle.Information)
                 ' This flag tells the caller the save failed; returning here writes nothing.
+                saveNewFail = 1
+                Exit Sub
+            End If
+            If Ri < -X1 Then
+                MsgBox("                            The value of Location Ri on 'Dead Load' page cannot be less than " & -X1 & ".  Please change the value and try again!                               ", MsgBoxStyle.Information)
                 saveNewFail = 1
                 Exit Sub
             End If
@@ -250,14 +255,14 @@ Partial Public Class BCFix5CBForm
             OP9 = "3"
             EL2 = "Axial load - moment and plastic rotation capacity interaction curves are considered"
         End If
-        OP10 = InelasticDataGridView.Rows(0).Cells(13).Value.ToString
-        OP11 = InelasticDataGridView.Rows(0).Cells(14).Value.ToString
-        OP12 = InelasticDataGridView.Rows(0).Cells(15).Value.ToString
-        G1 = InelasticDataGridView.Rows(0).Cells(16).Value.ToString
-        OP15 = InelasticDataGridView.Rows(0).Cells(17).Value.ToString
-        OP16 = InelasticDataGridView.Rows(0).Cells(18).Value.ToString
-        OP17 = InelasticDataGridView.Rows(0).Cells(19).Value.ToString
-        G4 = InelasticDataGridView.Rows(0).Cells(20).Value.ToString
+        OP10 = InelasticDataGridView.Rows(0).Cells(13).Value
+        OP11 = InelasticDataGridView.Rows(0).Cells(14).Value
+        OP12 = InelasticDataGridView.Rows(0).Cells(15).Value
+        G1 = InelasticDataGridView.Rows(0).Cells(16).Value
+        OP15 = InelasticDataGridView.Rows(0).Cells(17).Value
+        OP16 = InelasticDataGridView.Rows(0).Cells(18).Value
+        OP17 = InelasticDataGridView.Rows(0).Cells(19).Value
+        G4 = InelasticDataGridView.Rows(0).Cells(20).Value
         Dim I_Data06 As New AccessDatabase1DataSetTableAdapters.MaterialTableAdapter
         ' Materials 6k − 4 and 6k − 3 are the hinge materials of column k (here 2 and 3). Members
         ' 1 to 5 point at these numbers through B1 to B7, so the two numberings must stay in step.
@@ -324,8 +329,8 @@ Partial Public Class BCFix5CBForm
             OP9 = "3"
             EL2 = "Axial load - moment and plastic rotation capacity interaction curves are considered"
         End If
-        ' For rows 1 to 4 the cell value is assigned without ToString, so an empty cell stores
-        ' Nothing here. Row 0 calls ToString on these cells and throws instead.
+        ' For rows 0 to 4 the cell value is assigned without ToString, so an empty cell stores
+        ' Nothing here.
         OP10 = InelasticDataGridView.Rows(1).Cells(13).Value
         OP11 = InelasticDataGridView.Rows(1).Cells(14).Value
         OP12 = InelasticDataGridView.Rows(1).Cells(15).Value
@@ -664,9 +669,8 @@ Partial Public Class BCFix5CBForm
         For RA = 0 To TJ - 1
             TT = DeadLoadDataGridView.Rows(RA).Cells(3).Value.ToString
 
-            ' A location exactly on a joint (0, X2, X2 + X3 and so on, or the full length) falls
-            ' in none of these strict ranges. IC, LV and G1 then keep the previous row's values,
-            ' or Nothing on the first row, and a row is still inserted.
+            ' A location exactly on a joint (0, X2, X2 + X3 and so on) is placed at the start of
+            ' the member to its right, and the full length at the end of member 11.
             If Val(TT) < 0 Then
                 IC = "6"
                 LV = (-DeadLoadDataGridView.Rows(RA).Cells(2).Value).ToString
@@ -675,13 +679,13 @@ Partial Public Class BCFix5CBForm
                 G1 = String.Format("{0:0.0000}", Val((X1 + TT) / X1))
             End If
 
-            If Val(TT) > 0 And Val(TT) < X2 Then
+            If Val(TT) >= 0 And Val(TT) < X2 Then
                 IC = "7"
                 LV = (-DeadLoadDataGridView.Rows(RA).Cells(2).Value).ToString
                 G1 = String.Format("{0:0.0000}", Val(TT) / X2)
             End If
 
-            If Val(TT) > X2 And Val(TT) < X2 + X3 Then
+            If Val(TT) >= X2 And Val(TT) < X2 + X3 Then
                 IC = "8"
                 LV = (-DeadLoadDataGridView.Rows(RA).Cells(2).Value).ToString
                 ' Example: X2 = 10, X3 = 12 and location 16 give member 8 at (16 − 10) / 12 =
@@ -689,19 +693,19 @@ Partial Public Class BCFix5CBForm
                 G1 = String.Format("{0:0.0000}", (Val(TT) - X2) / X3)
             End If
 
-            If Val(TT) > X2 + X3 And Val(TT) < X2 + X3 + X4 Then
+            If Val(TT) >= X2 + X3 And Val(TT) < X2 + X3 + X4 Then
                 IC = "9"
                 LV = (-DeadLoadDataGridView.Rows(RA).Cells(2).Value).ToString
                 G1 = String.Format("{0:0.0000}", (Val(TT) - X2 - X3) / X4)
             End If
 
-            If Val(TT) > X2 + X3 + X4 And Val(TT) < X2 + X3 + X4 + X5 Then
+            If Val(TT) >= X2 + X3 + X4 And Val(TT) < X2 + X3 + X4 + X5 Then
                 IC = "10"
                 LV = (-DeadLoadDataGridView.Rows(RA).Cells(2).Value).ToString
                 G1 = String.Format("{0:0.0000}", (Val(TT) - X2 - X3 - X4) / X5)
             End If
 
-            If Val(TT) > X2 + X3 + X4 + X5 And Val(TT) < X2 + X3 + X4 + X5 + X6 Then
+            If Val(TT) >= X2 + X3 + X4 + X5 And Val(TT) <= X2 + X3 + X4 + X5 + X6 Then
                 IC = "11"
                 LV = (-DeadLoadDataGridView.Rows(RA).Cells(2).Value).ToString
                 G1 = String.Format("{0:0.0000}", (Val(TT) - X2 - X3 - X4 - X5) / X6)
