@@ -52,18 +52,22 @@ Partial Public Class BCFix5CBForm
         q = DeadLoadDataGridView.RowCount - 1
         For j = 0 To q - 1
             tempy = DeadLoadDataGridView.Rows(j).Cells(3).Value
-            ' Only the upper bound is checked, and a value equal to S2 + S3 + S4 + S5 + S6 passes.
-            ' Negative locations also pass and are later placed on element 6. With spans of 10,
-            ' 12, 8, 10 and 5 the limit is 45.
+            ' A value equal to S2 + S3 + S4 + S5 + S6 passes; with spans of 10, 12, 8, 10 and 5 the
+            ' limit is 45. Negative locations down to -S1 (joint 11) are placed on element 6.
             If tempy > S2 + S3 + S4 + S5 + S6 Then
                 Dim group As Double
                 group = S2 + S3 + S4 + S5 + S6
                 MsgBox("                            The value of Location Ri on 'Dead Load' page cannot be greater than " & group & ".  Please change the value and try again!                               ", MsgBoxStyle.Information)
                 ' This check runs before any database write, so on failure nothing is saved. This
-                ' method only sets saveNewFail to 1 and never clears it.
-                saveNewFail = 1
+                ' method only sets saveOldFail to 1 and never clears it.
+                saveOldFail = 1
                 GoTo tempy100
 
+            End If
+            If tempy < -S1 Then
+                MsgBox("                            The value of Location Ri on 'Dead Load' page cannot be less than " & -S1 & ".  Please change the value and try again!                               ", MsgBoxStyle.Information)
+                saveOldFail = 1
+                GoTo tempy100
             End If
         Next
 
@@ -253,7 +257,7 @@ Partial Public Class BCFix5CBForm
 
             ' The coordinates and joint ID are written into the statement text as strings; only
             ' the project name is a parameter.
-            cmdText = "UPDATE Coordinates SET X = " & xcoord & ", Y = " & ycoord & " , Z = " & zcoord & "  Where Project_Name = ? AND Joint_ID = " & jid & " "
+            cmdText = "UPDATE Coordinates SET X = " & CDbl(xcoord).ToString(System.Globalization.CultureInfo.InvariantCulture) & ", Y = " & CDbl(ycoord).ToString(System.Globalization.CultureInfo.InvariantCulture) & " , Z = " & CDbl(zcoord).ToString(System.Globalization.CultureInfo.InvariantCulture) & "  Where Project_Name = ? AND Joint_ID = " & jid & " "
 
             mycmd1 = New System.Data.OleDb.OleDbCommand(cmdText, myConn)
             mycmd1.CommandType = CommandType.Text
@@ -1195,20 +1199,20 @@ Partial Public Class BCFix5CBForm
                 CRATE = String.Format("{0:0.0000}", Val((S1 + tempy2) / S1))
             End If
 
-            If Val(tempy2) > 0 And Val(tempy2) < S2 Then
+            If Val(tempy2) >= 0 And Val(tempy2) < S2 Then
                 OF1 = "7"
                 CVAL = (-DeadLoadDataGridView.Rows(j).Cells(2).Value).ToString
 
                 CRATE = String.Format("{0:0.0000}", Val(tempy2) / S2)
             End If
 
-            If Val(tempy2) > S2 And Val(tempy2) < S2 + S3 Then
+            If Val(tempy2) >= S2 And Val(tempy2) < S2 + S3 Then
                 OF1 = "8"
                 CVAL = (-DeadLoadDataGridView.Rows(j).Cells(2).Value).ToString
                 CRATE = String.Format("{0:0.0000}", (Val(tempy2) - S2) / S3)
             End If
 
-            If Val(tempy2) > S2 + S3 And Val(tempy2) < S2 + S3 + S4 Then
+            If Val(tempy2) >= S2 + S3 And Val(tempy2) < S2 + S3 + S4 Then
                 OF1 = "9"
                 CVAL = (-DeadLoadDataGridView.Rows(j).Cells(2).Value).ToString
                 ' With S2 = 10, S3 = 12, S4 = 8 and location 25, the load lies on element 9 at (25
@@ -1216,13 +1220,13 @@ Partial Public Class BCFix5CBForm
                 CRATE = String.Format("{0:0.0000}", (Val(tempy2) - S2 - S3) / S4)
             End If
 
-            If Val(tempy2) > S2 + S3 + S4 And Val(tempy2) < S2 + S3 + S4 + S5 Then
+            If Val(tempy2) >= S2 + S3 + S4 And Val(tempy2) < S2 + S3 + S4 + S5 Then
                 OF1 = "10"
                 CVAL = (-DeadLoadDataGridView.Rows(j).Cells(2).Value).ToString
                 CRATE = String.Format("{0:0.0000}", (Val(tempy2) - S2 - S3 - S4) / S5)
             End If
 
-            If Val(tempy2) > S2 + S3 + S4 + S5 And Val(tempy2) < S2 + S3 + S4 + S5 + S6 Then
+            If Val(tempy2) >= S2 + S3 + S4 + S5 And Val(tempy2) <= S2 + S3 + S4 + S5 + S6 Then
                 OF1 = "11"
                 CVAL = (-DeadLoadDataGridView.Rows(j).Cells(2).Value).ToString
                 CRATE = String.Format("{0:0.0000}", (Val(tempy2) - S2 - S3 - S4 - S5) / S6)
