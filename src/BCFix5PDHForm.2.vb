@@ -172,6 +172,7 @@ Partial Public Class BCFix5PDHForm
             ' This closes the shared connection if a command failed while it was open. Closing an
             ' already closed connection does nothing.
             myConn.Close()
+            MsgBox("The project could not be saved: " & ex.Message, MsgBoxStyle.Critical, Me.Text)
         End Try
 
     End Sub
