@@ -38,6 +38,7 @@ Partial Public Class BCFix5PDHForm
         ' This blocks the UI thread until the solver exits, so the forms do not repaint while it
         ' runs.
         fRCONRESB3D.WaitForExit()
+        fRCONRESB3D.Dispose()
         Thread.Sleep(500)
         Me.Hide()
 
