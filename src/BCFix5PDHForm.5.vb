@@ -52,7 +52,19 @@ Partial Public Class BCFix5PDHForm
 
             End If
 
+            If lx < -L3p Then
+                MsgBox("                            The value of Location Ri on 'Dead Load' page cannot be less than " & -L3p & ".  Please change the value and try again!                               ", MsgBoxStyle.Information)
+                saveNewFail = 1
+                Exit Sub
+            End If
+
         Next
+
+        If Not IsNumeric(TextBox44.Text) Or Not IsNumeric(TextBox45.Text) Or Not IsNumeric(TextBox49.Text) Then
+            MsgBox("                            The values of 'Elastic Modulus E', 'Elastic Moment of Inertia I' and 'Cross-sectional Area A' must be numbers.  Please change them and try again!                               ", MsgBoxStyle.Information)
+            saveNewFail = 1
+            Exit Sub
+        End If
         '************************************************************************************ PDHELPER object Table *****************************************************************************
 
         Dim l, r, t As String
@@ -749,7 +761,7 @@ Partial Public Class BCFix5PDHForm
 
             End If
 
-            If Un > 0 And Un < L4p Then
+            If Un >= 0 And Un < L4p Then
 
                 L3a6 = 7
                 L3a7 = (-DeadLoadDataGridView.Rows(n).Cells(2).Value).ToString
@@ -758,7 +770,7 @@ Partial Public Class BCFix5PDHForm
 
             End If
 
-            If Un > L4p And Un < L4p + L5p Then
+            If Un >= L4p And Un < L4p + L5p Then
 
                 L3a6 = 8
                 L3a7 = (-DeadLoadDataGridView.Rows(n).Cells(2).Value).ToString
@@ -767,7 +779,7 @@ Partial Public Class BCFix5PDHForm
             End If
 
 
-            If Un > L4p + L5p And Un < L4p + L5p + L6p Then
+            If Un >= L4p + L5p And Un < L4p + L5p + L6p Then
 
                 L3a6 = 9
                 L3a7 = (-DeadLoadDataGridView.Rows(n).Cells(2).Value).ToString
@@ -775,7 +787,7 @@ Partial Public Class BCFix5PDHForm
 
             End If
 
-            If Un > L4p + L5p + L6p And Un < L4p + L5p + L6p + L7p Then
+            If Un >= L4p + L5p + L6p And Un < L4p + L5p + L6p + L7p Then
 
                 L3a6 = 10
                 L3a7 = (-DeadLoadDataGridView.Rows(n).Cells(2).Value).ToString
@@ -783,7 +795,7 @@ Partial Public Class BCFix5PDHForm
 
             End If
 
-            If Un > L4p + L5p + L6p + L7p And Un < L4p + L5p + L6p + L7p + L8p Then
+            If Un >= L4p + L5p + L6p + L7p And Un <= L4p + L5p + L6p + L7p + L8p Then
 
                 L3a6 = 11
                 L3a7 = (-DeadLoadDataGridView.Rows(n).Cells(2).Value).ToString
