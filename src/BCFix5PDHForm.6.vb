@@ -135,9 +135,11 @@ Partial Public Class BCFix5PDHForm
         ' The connection is shared by every instance of this form. It must be closed when this
         ' runs, because opening an already open connection throws.
         myConn.Open()
-        myCmd.ExecuteNonQuery()
-
-        myConn.Close()
+        Try
+            myCmd.ExecuteNonQuery()
+        Finally
+            myConn.Close()
+        End Try
 
     End Sub
     ''' <summary>
