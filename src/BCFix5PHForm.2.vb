@@ -138,7 +138,7 @@ Partial Public Class BCFix5PHForm
     ''' <summary>
     ''' The steps run in order: template, then interaction settings, then dead loads. An exception
     ''' in any step skips the remaining steps. The catch closes the shared connection so the next
-    ''' save can open it, and the error itself is dropped.
+    ''' save can open it, and the error is shown to the user.
     ''' </summary>
     Private Sub saveAll()
         Try
@@ -183,6 +183,7 @@ Partial Public Class BCFix5PHForm
 
         Catch ex As Exception
             myConn.Close()
+            MsgBox("The project could not be saved: " & ex.Message, MsgBoxStyle.Critical, Me.Text)
         End Try
 
 
