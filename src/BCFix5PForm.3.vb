@@ -383,10 +383,11 @@ Partial Public Class BCFix5PForm
         ' The pause gives the solver window time to appear and take focus. SendKeys types into
         ' whichever window is active, so typing too early sends the input elsewhere.
         Threading.Thread.Sleep(500)
-        SendKeys.SendWait(dirLocation & "{ENTER}" & dataName & "{ENTER}" & filenameO & "{ENTER}")
+        SendKeys.SendWait(EscapeSendKeys(dirLocation) & "{ENTER}" & EscapeSendKeys(dataName) & "{ENTER}" & EscapeSendKeys(filenameO) & "{ENTER}")
         ' This call blocks the UI thread until the solver exits. If the solver keeps waiting for
         ' input, this form stops responding.
         pi.WaitForExit()
+        pi.Dispose()
         Threading.Thread.Sleep(500)
         Me.Hide()
 
@@ -415,6 +416,13 @@ Partial Public Class BCFix5PForm
         tempFileCopy()
         tempFileDelete()
     End Sub
+
+    ''' <summary>
+    ''' Puts braces around each character that SendKeys treats as special, so it is typed literally.
+    ''' </summary>
+    Private Function EscapeSendKeys(ByVal value As String) As String
+        Return System.Text.RegularExpressions.Regex.Replace(value, "[+^%~(){}\[\]]", "{$0}")
+    End Function
 
 #End Region
 End Class

@@ -40,10 +40,11 @@ Partial Public Class BCFix5PHForm
         ' so they are resolved in the working directory. EX. directory C:\Proj and caption Frame1
         ' types C:\Proj, Frame1.dat and Frame1Out.dat, and the results are read from
         ' C:\Proj\Frame1Out.dat.
-        SendKeys.SendWait(WorkDirectory & "{ENTER}" & _
-                            FortranFile & "{ENTER}" & FortranOutFile & "{ENTER}")
+        SendKeys.SendWait(EscapeSendKeys(WorkDirectory) & "{ENTER}" & _
+                            EscapeSendKeys(FortranFile) & "{ENTER}" & EscapeSendKeys(FortranOutFile) & "{ENTER}")
         ' Blocks the UI thread until the analysis program closes.
         FortranProcess.WaitForExit()
+        FortranProcess.Dispose()
         ' Short pause after exit before the output file is opened.
         Threading.Thread.Sleep(500)
         Me.Hide()
@@ -71,6 +72,11 @@ Partial Public Class BCFix5PHForm
         tempFileCopy()
         tempFileDelete()
     End Sub
+
+    ' Wraps each SendKeys special character in braces so it is typed literally.
+    Private Shared Function EscapeSendKeys(ByVal text As String) As String
+        Return System.Text.RegularExpressions.Regex.Replace(text, "[+^%~(){}\[\]]", "{$0}")
+    End Function
 
     ''' <summary>
     ''' Pairs lists by index: item i of this form's ComboBox1 is copied to item i of
