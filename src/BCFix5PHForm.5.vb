@@ -146,8 +146,11 @@ Partial Public Class BCFix5PHForm
         ' The connection stays open only for this single command. It must be closed on entry,
         ' because opening an already open connection throws.
         myConn.Open()
-        ExcelComm.ExecuteNonQuery()
-        myConn.Close()
+        Try
+            ExcelComm.ExecuteNonQuery()
+        Finally
+            myConn.Close()
+        End Try
     End Sub
 
     
