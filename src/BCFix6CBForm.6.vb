@@ -52,7 +52,7 @@ Partial Public Class BCFix6CBForm
 
             ' SendWait types into whatever window has focus. The three answers must stay in this
             ' order: folder, input name, output name, each followed by Enter.
-            SendKeys.SendWait(Directory & "{ENTER}" & nameFortranInput & "{ENTER}" & nameFortranOutput & "{ENTER}")
+            SendKeys.SendWait(EscapeSendKeys(Directory) & "{ENTER}" & EscapeSendKeys(nameFortranInput) & "{ENTER}" & EscapeSendKeys(nameFortranOutput) & "{ENTER}")
             Thread.Sleep(500)
 
         End If
@@ -99,6 +99,9 @@ Partial Public Class BCFix6CBForm
         tempFileDelete()
 
     End Sub
+    Private Shared Function EscapeSendKeys(ByVal text As String) As String
+        Return System.Text.RegularExpressions.Regex.Replace(text, "[+^%~(){}\[\]]", "{$0}")
+    End Function
     ''' <summary>
     ''' Pairs the lists by index. Item i of this form's ComboBox1 is copied to the path in item i of
     ''' Form2.ComboBox1, and the same goes for ComboBox2. Each item's ToString must be a full file
