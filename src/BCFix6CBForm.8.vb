@@ -99,9 +99,14 @@ Partial Public Class BCFix6CBForm
         For m1 = m1el To N - 1
             Check4 = DeadLoadDataGridView.Rows(m1).Cells(3).Value
             ' Locations are measured from joint 12 at X = 0, so the right end at joint 18 lies at
-            ' the sum of all spans plus beta1. Only this upper limit is checked. A negative
-            ' location passes and is later placed on element 7. On rejection, saveNewFail is set
-            ' to 1 and the method returns before any database write.
+            ' the sum of all spans plus beta1. The left end at joint 11 lies at -Alp1, and a
+            ' negative location down to it is later placed on element 7. On rejection, saveNewFail
+            ' is set to 1 and the method returns before any database write.
+            If Check4 < -Alp1 Then
+                MsgBox("                            The value of Location Ri on 'Dead Load' page cannot be less than " & -Alp1 & ".  Please change the value and try again!                               ", vbInformation)
+                saveNewFail = 1
+                Exit Sub
+            End If
             If Check4 > (Alp2 + Alp5 + Match39 + Match40 + Match41 + beta1) Then
                 ra = Alp2 + Alp5 + Match39 + Match40 + Match41 + beta1
                 MsgBox("                            The value of Location Ri on 'Dead Load' page cannot be greater than " & ra & ".  Please change the value and try again!                               ", vbInformation)
@@ -1245,40 +1250,39 @@ Partial Public Class BCFix6CBForm
                 F1Load = String.Format("{0:0.0000}", Val((Alp1 + CDbl(Check10)) / Alp1))
             End If
 
-            ' The range tests use strict < and >, so a load placed exactly on a joint position (0,
-            ' Alp2, Alp2 + Alp5 and so on) matches no branch. holdp5, LoadConstrnt and F1Load then
-            ' keep the previous row's values, and the insert still runs with them.
-            If ((Val(Check10) > 0) And (Val(Check10) < Alp2)) Then
+            ' A load placed exactly on a joint position (0, Alp2, Alp2 + Alp5 and so on) goes to
+            ' the element starting at that joint, and a load at the right end goes to element 13.
+            If ((Val(Check10) >= 0) And (Val(Check10) < Alp2)) Then
                 holdp5 = "8"
                 LoadConstrnt = (-DeadLoadDataGridView.Rows(m11).Cells(2).Value).ToString
                 F1Load = String.Format("{0:0.0000}", Val(Check10) / Alp2)
             End If
 
-            If ((Val(Check10) > Alp2) And (Val(Check10) < Alp2 + Alp5)) Then
+            If ((Val(Check10) >= Alp2) And (Val(Check10) < Alp2 + Alp5)) Then
                 holdp5 = "9"
                 LoadConstrnt = (-DeadLoadDataGridView.Rows(m11).Cells(2).Value).ToString
                 F1Load = String.Format("{0:0.0000}", (Val(Check10) - Alp2) / Alp5)
             End If
 
-            If ((Val(Check10) > Alp2 + Alp5) And (Val(Check10) < Alp2 + Alp5 + Match39)) Then
+            If ((Val(Check10) >= Alp2 + Alp5) And (Val(Check10) < Alp2 + Alp5 + Match39)) Then
                 holdp5 = "10"
                 LoadConstrnt = (-DeadLoadDataGridView.Rows(m11).Cells(2).Value).ToString
                 F1Load = String.Format("{0:0.0000}", (Val(Check10) - Alp2 - Alp5) / Match39)
             End If
 
-            If ((Val(Check10) > Alp2 + Alp5 + Match39) And (Val(Check10) < Alp2 + Alp5 + Match39 + Match40)) Then
+            If ((Val(Check10) >= Alp2 + Alp5 + Match39) And (Val(Check10) < Alp2 + Alp5 + Match39 + Match40)) Then
                 holdp5 = "11"
                 LoadConstrnt = (-DeadLoadDataGridView.Rows(m11).Cells(2).Value).ToString
                 F1Load = String.Format("{0:0.0000}", (Val(Check10) - Alp2 - Alp5 - Match39) / Match40)
             End If
 
-            If ((Val(Check10) > Alp2 + Alp5 + Match39 + Match40) And (Val(Check10) < Alp2 + Alp5 + Match39 + Match40 + Match41)) Then
+            If ((Val(Check10) >= Alp2 + Alp5 + Match39 + Match40) And (Val(Check10) < Alp2 + Alp5 + Match39 + Match40 + Match41)) Then
                 holdp5 = "12"
                 LoadConstrnt = (-DeadLoadDataGridView.Rows(m11).Cells(2).Value).ToString
                 F1Load = String.Format("{0:0.0000}", (Val(Check10) - Alp2 - Alp5 - Match39 - Match40) / Match41)
             End If
 
-            If (Val(Check10) > Alp2 + Alp5 + Match39 + Match40 + Match41) And (Val(Check10) < Alp2 + Alp5 + Match39 + Match40 + Match41 + beta1) Then
+            If (Val(Check10) >= Alp2 + Alp5 + Match39 + Match40 + Match41) And (Val(Check10) <= Alp2 + Alp5 + Match39 + Match40 + Match41 + beta1) Then
                 holdp5 = "13"
                 LoadConstrnt = (-DeadLoadDataGridView.Rows(m11).Cells(2).Value).ToString
                 F1Load = String.Format("{0:0.0000}", (Val(Check10) - Alp2 - Alp5 - Match39 - Match40 - Match41) / beta1)
