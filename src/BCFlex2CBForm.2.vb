@@ -173,6 +173,7 @@ Partial Public Class BCFlex2CBForm
 
         Catch ex As Exception
             myConn.Close()
+            MsgBox("The project could not be saved: " & ex.Message, MsgBoxStyle.Critical, Me.Text)
         End Try
 
     End Sub
