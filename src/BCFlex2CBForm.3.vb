@@ -43,10 +43,11 @@ Partial Public Class BCFlex2CBForm
         System.Threading.Thread.Sleep(500)
         ' The solver expects its answers in this order: folder, input file name, output file name,
         ' each ended by Enter. Changing the order feeds the wrong answer to each prompt.
-        SendKeys.SendWait(Directory & "{ENTER}" & Input & "{ENTER}" & OutFile & "{ENTER}")
+        SendKeys.SendWait(EscapeSendKeys(Directory) & "{ENTER}" & EscapeSendKeys(Input) & "{ENTER}" & EscapeSendKeys(OutFile) & "{ENTER}")
         ' Block until the solver closes so the output file is complete before it is read. The form
         ' does not respond to the user while it waits.
         SHELL2.WaitForExit()
+        SHELL2.Dispose()
         ' Pause another half second after the solver exits, before the output file is opened.
         System.Threading.Thread.Sleep(500)
 
@@ -89,6 +90,10 @@ Partial Public Class BCFlex2CBForm
         Call tempFileDelete()
     End Sub
 
+    Private Function EscapeSendKeys(ByVal value As String) As String
+        Return System.Text.RegularExpressions.Regex.Replace(value, "[+^%~(){}\[\]]", "{$0}")
+    End Function
+
     ''' <summary>
     ''' Copy each file in this form's combo boxes to the entry at the same index in Form2's matching
     ''' combo box. Form2's lists must hold at least as many items as these, or the indexing throws.
@@ -109,9 +114,9 @@ Partial Public Class BCFlex2CBForm
                 ' target is deleted first.
                 If System.IO.File.Exists(To1) = True Then
                     My.Computer.FileSystem.DeleteFile(To1)
-                    My.Computer.FileSystem.CopyFile(From1, To1)
+                    If System.IO.File.Exists(From1) Then My.Computer.FileSystem.CopyFile(From1, To1)
                 Else
-                    My.Computer.FileSystem.CopyFile(From1, To1)
+                    If System.IO.File.Exists(From1) Then My.Computer.FileSystem.CopyFile(From1, To1)
                 End If
                 From1 = ""
                 To1 = ""
@@ -129,9 +134,9 @@ Partial Public Class BCFlex2CBForm
                 To2 = Form2.ComboBox2.Items.Item(i2).ToString
                 If System.IO.File.Exists(To2) = True Then
                     My.Computer.FileSystem.DeleteFile(To2)
-                    My.Computer.FileSystem.CopyFile(From2, To2)
+                    If System.IO.File.Exists(From2) Then My.Computer.FileSystem.CopyFile(From2, To2)
                 Else
-                    My.Computer.FileSystem.CopyFile(From2, To2)
+                    If System.IO.File.Exists(From2) Then My.Computer.FileSystem.CopyFile(From2, To2)
                 End If
                 From2 = ""
                 To2 = ""
