@@ -73,8 +73,14 @@ Partial Public Class BCFlex2CBForm
         'check the locations of the dead loads
         For i = 0 To DeadLoadDataGridViewInt - 1
 
-            ' Only the upper bound is checked. Any negative location passes, however large.
+            ' Both bounds are checked: a location must lie between the left and right cap beam ends.
             Q1 = DeadLoadDataGridView.Rows(i).Cells(3).Value
+
+            If Q1 < -LeftCantilever Then
+                MsgBox("                            The value of Location Ri on 'Dead Load' page cannot be less than " & -LeftCantilever & ".  Please change the value and try again!                               ", MsgBoxStyle.Information)
+                saveNewFail = 1
+                Exit Sub
+            End If
 
             If Q1 > BeamSpan + RightCantilever Then
                 Q2 = BeamSpan + RightCantilever
@@ -238,7 +244,7 @@ Partial Public Class BCFlex2CBForm
 
             ' Only the project name is a parameter; the coordinates and joint ID are written into
             ' the SQL text.
-            UpCoordinate = "UPDATE Coordinates SET X = " & x & ", Y = " & y & " , Z = " & z & "  Where Project_Name = ? AND Joint_ID = " & JointNum & " "
+            UpCoordinate = "UPDATE Coordinates SET X = " & CDbl(x).ToString(System.Globalization.CultureInfo.InvariantCulture) & ", Y = " & CDbl(y).ToString(System.Globalization.CultureInfo.InvariantCulture) & " , Z = " & CDbl(z).ToString(System.Globalization.CultureInfo.InvariantCulture) & "  Where Project_Name = ? AND Joint_ID = " & JointNum & " "
             UpCCmd = New OleDbCommand(UpCoordinate, MyConn)
             UpCCmd.CommandType = CommandType.Text
             UpCCmd.Parameters.AddWithValue("?", PN)
@@ -899,7 +905,7 @@ Partial Public Class BCFlex2CBForm
 
             'second element
 
-            If Val(QQQ) > 0 And Val(QQQ) < BeamSpan Then
+            If Val(QQQ) >= 0 And Val(QQQ) <= BeamSpan Then
                 Element1 = "4"
                 DeadLoadX = (-DeadLoadDataGridView.Rows(i).Cells(2).Value).ToString
                 ' For example, location 8 on a span of 20 gives "0.4000".
@@ -910,7 +916,7 @@ Partial Public Class BCFlex2CBForm
 
             'third element
 
-            If Val(QQQ) > BeamSpan And Val(QQQ) < BeamSpan + RightCantilever Then
+            If Val(QQQ) > BeamSpan And Val(QQQ) <= BeamSpan + RightCantilever Then
                 Element1 = "5"
                 DeadLoadX = (-DeadLoadDataGridView.Rows(i).Cells(2).Value).ToString
                 ' For example, location 22 with BeamSpan 20 and RightCantilever 5 gives 2 / 5 =
@@ -920,9 +926,9 @@ Partial Public Class BCFlex2CBForm
             End If
 
 
-            ' A location of exactly 0, BeamSpan or BeamSpan + RightCantilever passes the check but
-            ' matches no branch. That row is then inserted with the previous row's element and
-            ' values, or with Nothing if it is the first row.
+            ' A location that passes the check matches one branch, including exactly 0, BeamSpan
+            ' or BeamSpan + RightCantilever, so each row is inserted with its own element and
+            ' values.
             ConAXTA.Insert(PN, "1", Element1, "0", "0", LoadS, "Concentrated Load", "'FZ'", Axial1, DeadLoadX, DeadLoadXA, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing)
 
 

@@ -32,6 +32,11 @@ Partial Public Class BCFlex2CBForm
         ' In case the value of location Ri is greater than F04+T04
         For KountRow = 0 To totalNumberOfRows - 1
             F01 = DeadLoadDataGridView.Rows(KountRow).Cells(3).Value
+            If F01 < -Lz Then
+                MsgBox("                            The value of Location Ri on 'Dead Load' page cannot be less than " & -Lz & ".  Please change the value and try again!                               ", MsgBoxStyle.Information)
+                saveNewFail = 1
+                Exit Sub
+            End If
 
             ' F04+T04 is the X of joint 8, the far end of element 5, so no dead load can lie past
             ' it.
@@ -607,8 +612,8 @@ Partial Public Class BCFlex2CBForm
             selectedLocation = DeadLoadDataGridView.Rows(KountRow).Cells(3).Value.ToString
 
             ' Locations are measured along X from joint 6, which is at the origin. A negative
-            ' location falls on element 3 (joint 5 to 6), a location strictly between 0 and F04 on
-            ' element 4, and one strictly between F04 and F04+T04 on element 5.
+            ' location falls on element 3 (joint 5 to 6), a location from 0 to F04 on element 4, and
+            ' one above F04 up to F04+T04 on element 5.
             If Val(selectedLocation) < 0 Then
                 ITYPE = "3"
                 forcez_E_value = (-DeadLoadDataGridView.Rows(KountRow).Cells(2).Value).ToString
@@ -617,14 +622,14 @@ Partial Public Class BCFlex2CBForm
                 locationRatio = String.Format("{0:0.0000}", Val((Lz + selectedLocation) / Lz))
             End If
 
-            If Val(selectedLocation) > 0 And Val(selectedLocation) < F04 Then
+            If Val(selectedLocation) >= 0 And Val(selectedLocation) <= F04 Then
                 ITYPE = "4"
                 forcez_E_value = (-DeadLoadDataGridView.Rows(KountRow).Cells(2).Value).ToString
                 ' For example, a location of 5 with F04 = 20 gives 0.2500.
                 locationRatio = String.Format("{0:0.0000}", Val(selectedLocation) / F04)
             End If
 
-            If Val(selectedLocation) > F04 And Val(selectedLocation) < F04 + T04 Then
+            If Val(selectedLocation) > F04 And Val(selectedLocation) <= F04 + T04 Then
                 ITYPE = "5"
                 forcez_E_value = (-DeadLoadDataGridView.Rows(KountRow).Cells(2).Value).ToString
                 ' For example, a location of 25 with F04 = 20 and T04 = 10 gives 0.5000.

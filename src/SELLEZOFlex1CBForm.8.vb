@@ -52,11 +52,16 @@ Partial Public Class SELLEZOFlex1CBForm
         Pdl = Val(EsTextBox.Text)
 
         ' Every location is checked before the first write, so a rejected save leaves all
-        ' tables unchanged. Only the upper bound is enforced: a location equal to Pu_X passes,
-        ' and negative locations pass and are stored as load case 2 further down.
+        ' tables unchanged. A location from -Pi_X to Pu_X passes; negative locations are
+        ' stored as load case 2 further down.
         For kSOL01 = 0 To nJoint - 1
 
             Loc_Ri = DeadLoadDataGridView.Rows(kSOL01).Cells(3).Value
+            If Loc_Ri < -Pi_X Then
+                MsgBox("                            The value of Location Ri on 'Dead Load' page cannot be less than " & -Pi_X & ".  Please change the value and try again!                               ", MsgBoxStyle.Information)
+                saveNewFail = 1
+                Exit Sub
+            End If
 
             If Loc_Ri > Pu_X Then
                 Loc_Ri2 = Pu_X
@@ -215,9 +220,9 @@ Partial Public Class SELLEZOFlex1CBForm
                 Z_String = Pdl
             End If
 
-            ' The coordinates are concatenated into the SQL text and take the current
-            ' culture's number format. Only the project name is passed as a parameter.
-            myCommandString1 = "UPDATE Coordinates SET X = " & X_String & ", Y = " & Y_String & " , Z = " & Z_String & "  " & _
+            ' The coordinates are concatenated into the SQL text in the invariant number format.
+            ' Only the project name is passed as a parameter.
+            myCommandString1 = "UPDATE Coordinates SET X = " & CDbl(X_String).ToString(System.Globalization.CultureInfo.InvariantCulture) & ", Y = " & CDbl(Y_String).ToString(System.Globalization.CultureInfo.InvariantCulture) & " , Z = " & CDbl(Z_String).ToString(System.Globalization.CultureInfo.InvariantCulture) & "  " & _
                        "Where Project_Name = ? AND Joint_ID = " & Joint_ID & " "
 
             myParComjoint = New OleDbCommand(myCommandString1, myConn)
@@ -558,7 +563,7 @@ Partial Public Class SELLEZOFlex1CBForm
                 SOL01_Q_Value = String.Format("{0:0.0000}", Val((Pi_X + Dap_string) / (Pi_X)))
 
             End If
-            If Val(Dap_string) > 0 And Val(Dap_string) < Pu_X Then
+            If Val(Dap_string) >= 0 And Val(Dap_string) <= Pu_X Then
 
                 SOL01_LD = "3"
                 SOL01_M_Value = (-DeadLoadDataGridView.Rows(kdead).Cells(2).Value).ToString

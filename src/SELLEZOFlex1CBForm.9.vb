@@ -184,6 +184,11 @@ Partial Public Class SELLEZOFlex1CBForm
         ' equal to DL_ML passes.
         For idx = 0 To NRows - 1
             Ri = CDbl(DeadLoadDataGridView.Rows(idx).Cells(3).Value)
+            If Ri < -DL_LL Then
+                MsgBox("                            The value of Location Ri on 'Dead Load' page cannot be less than " & -DL_LL & ".  Please change the value and try again!                               ", MsgBoxStyle.Information)
+                saveNewFail = 1
+                Exit Sub
+            End If
             If Ri > DL_ML Then
                 MaxRi = DL_ML
                 MsgBox("                            The value of Location Ri on 'Dead Load' page cannot be greater than " & MaxRi & ".  Please change the value and try again!                               ", MsgBoxStyle.Information)
@@ -579,13 +584,10 @@ Partial Public Class SELLEZOFlex1CBForm
                 PRESI = String.Format("{0:0.0000}", Val((DL_LL + CDbl(RiText)) / DL_LL))
 
             End If
-            ' Ri exactly 0 or exactly DL_ML matches neither branch. FNAMEINS, FAXI and PRESI
-            ' then keep the previous row's values, or Nothing on the first row, and are
-            ' written again.
-            If Val(RiText) > 0 And Val(RiText) < DL_ML Then
+            If Val(RiText) >= 0 And Val(RiText) <= DL_ML Then
                 FNAMEINS = "3"
                 FAXI = (-DeadLoadDataGridView.Rows(idx).Cells(2).Value).ToString
-                ' Ri = 6 with DL_ML = 20 gives "0.3000". The strict bounds keep this fraction
+                ' Ri = 6 with DL_ML = 20 gives "0.3000". The bounds keep this fraction
                 ' between 0 and 1 when DL_ML is positive.
                 PRESI = String.Format("{0:0.0000}", Val(RiText) / DL_ML)
 

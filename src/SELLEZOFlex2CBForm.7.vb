@@ -71,6 +71,11 @@ Partial Public Class SELLEZOFlex2CBForm
         ndl = DeadLoadDataGridView.RowCount - 1
         For jj As Integer = 0 To ndl - 1
             Ri = DeadLoadDataGridView.Rows(jj).Cells(3).Value
+            If Ri < -SOL04_Rt Then
+                MsgBox("                            The value of Location Ri on 'Dead Load' page cannot be less than " & -SOL04_Rt & ".  Please change the value and try again!                               ", MsgBoxStyle.Information)
+                saveNewFail = 1
+                Exit Sub
+            End If
             ' Locations run along the cap beam with joint 6 at 0. The upper limit is Rh + Lc,
             ' the X of joint 8; for example, Rh = 6 and Lc = 4 allow up to 10.
             If Ri > SOL04_Rh + SOL04_Lc Then
@@ -507,15 +512,15 @@ Partial Public Class SELLEZOFlex2CBForm
                 double1 = (-DeadLoadDataGridView.Rows(i).Cells(2).Value).ToString
                 double2 = String.Format("{0:0.0000}", Val((SOL04_Rt + sign0) / SOL04_Rt))
             End If
-            ' Locations between 0 and Rh fall on member 4, as a fraction of Rh.
-            If Val(sign0) > 0 And Val(sign0) < SOL04_Rh Then
+            ' Locations from 0 to Rh fall on member 4, as a fraction of Rh.
+            If Val(sign0) >= 0 And Val(sign0) <= SOL04_Rh Then
                 char4 = "4"
                 double1 = (-DeadLoadDataGridView.Rows(i).Cells(2).Value).ToString
                 double2 = String.Format("{0:0.0000}", Val(sign0) / SOL04_Rh)
             End If
-            ' Locations between Rh and Rh + Lc fall on member 5, measured from joint 7 as a
+            ' Locations above Rh up to Rh + Lc fall on member 5, measured from joint 7 as a
             ' fraction of Lc.
-            If Val(sign0) > SOL04_Rh And Val(sign0) < SOL04_Rh + SOL04_Lc Then
+            If Val(sign0) > SOL04_Rh And Val(sign0) <= SOL04_Rh + SOL04_Lc Then
                 char4 = "5"
                 double1 = (-DeadLoadDataGridView.Rows(i).Cells(2).Value).ToString
                 double2 = String.Format("{0:0.0000}", (Val(sign0) - SOL04_Rh) / SOL04_Lc)
