@@ -182,6 +182,7 @@ Partial Public Class BCFlex6CBForm
             ' Leaves the shared connection closed after a failed step, so the next Open does not
             ' throw. Close on an already closed connection does nothing.
             myConn.Close()
+            MsgBox("The project could not be saved: " & ex.Message, MsgBoxStyle.Critical, Me.Text)
         End Try
     End Sub
 
