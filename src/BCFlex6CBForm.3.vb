@@ -52,7 +52,7 @@ Partial Public Class BCFlex6CBForm
             ' The three answers are typed in the order the program asks for them: working folder,
             ' input file name, output file name. SendKeys goes to whichever window has focus, so
             ' the console must be in front when this runs.
-            SendKeys.SendWait(runDirectory & "{ENTER}" & FORTRAN20datOnly & "{ENTER}" & FORTRANdatOutOnly & "{ENTER}")
+            SendKeys.SendWait(EscapeSendKeys(runDirectory) & "{ENTER}" & EscapeSendKeys(FORTRAN20datOnly) & "{ENTER}" & EscapeSendKeys(FORTRANdatOutOnly) & "{ENTER}")
             Threading.Thread.Sleep(500)
         End If
 
@@ -70,9 +70,10 @@ Partial Public Class BCFlex6CBForm
         OutputText.Text = FORTRANdatOut
         OutputText.TextBox1.Text = FORTRANdatOut
 
-        ' If the output file is missing or unreadable, the error is dropped and the copy and
-        ' delete steps still run. A missing file fails before Clear, so the list keeps what it
-        ' showed before.
+        ' If the output file is missing or unreadable, the user is told and the copy and
+        ' delete steps still run. The list is cleared first, so it never keeps an earlier
+        ' run's lines.
+        OutputText.ListBox1.Items.Clear()
         Try
             ' Open the file to read from.
             Using sr As System.IO.StreamReader = My.Computer.FileSystem.OpenTextFileReader(FORTRANdatOut)
@@ -82,6 +83,7 @@ Partial Public Class BCFlex6CBForm
                 Loop
             End Using
         Catch ex As Exception
+            MsgBox("                      File not found!                  ")
         End Try
 
         ' Copying must come before deleting, because the sources listed in ComboBox1 and ComboBox2
@@ -90,6 +92,10 @@ Partial Public Class BCFlex6CBForm
         tempFileDelete()
 
     End Sub
+
+    Private Function EscapeSendKeys(ByVal value As String) As String
+        Return System.Text.RegularExpressions.Regex.Replace(value, "[+^%~(){}\[\]]", "{$0}")
+    End Function
 
     ''' <summary>
     ''' Copies each file named in ComboBox1 and ComboBox2 to the path at the same index in Form2's
@@ -123,9 +129,9 @@ Partial Public Class BCFlex6CBForm
                 ' is deleted first.
                 If IO.File.Exists(b2) Then
                     My.Computer.FileSystem.DeleteFile(b2)
-                    My.Computer.FileSystem.CopyFile(b1, b2)
+                    If IO.File.Exists(b1) Then My.Computer.FileSystem.CopyFile(b1, b2)
                 Else
-                    My.Computer.FileSystem.CopyFile(b1, b2)
+                    If IO.File.Exists(b1) Then My.Computer.FileSystem.CopyFile(b1, b2)
                 End If
                 b1 = ""
                 b2 = ""
@@ -142,9 +148,9 @@ Partial Public Class BCFlex6CBForm
                 a2 = Form2.ComboBox2.Items.Item(i).ToString
                 If IO.File.Exists(a2) Then
                     My.Computer.FileSystem.DeleteFile(a2)
-                    My.Computer.FileSystem.CopyFile(a1, a2)
+                    If IO.File.Exists(a1) Then My.Computer.FileSystem.CopyFile(a1, a2)
                 Else
-                    My.Computer.FileSystem.CopyFile(a1, a2)
+                    If IO.File.Exists(a1) Then My.Computer.FileSystem.CopyFile(a1, a2)
                 End If
                 a1 = ""
                 a2 = ""
