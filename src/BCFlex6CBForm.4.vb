@@ -39,8 +39,12 @@ Partial Public Class BCFlex6CBForm
             Select Case CDbl(DeadLoadDataGridView.Rows(i).Cells(3).Value)
                 ' The limit is the sum of the six segment lengths, which is also the x
                 ' coordinate given to joint 18 below. With segments 10, 12, 15, 15, 8 and 6
-                ' the limit is 66, and a location of exactly 66 passes. Only the upper bound
-                ' is checked here.
+                ' the limit is 66, and a location of exactly 66 passes. A location left of
+                ' -S1 is refused too.
+                Case Is < -HPRVathLeft
+                    MsgBox("                            The value of Location Ri on 'Dead Load' page cannot be less than " & -HPRVathLeft & ".  Please change the value and try again!                               ", vbInformation)
+                    saveNewFail = 1
+                    Exit Sub
                 Case Is > Dpanelright + Dpanelleft + Dpanel1 + Dpanel2 + Hcapbeam + Hrampstub
                     Dim maxRi = Dpanelright + Dpanelleft + Dpanel1 + Dpanel2 + Hcapbeam + Hrampstub
                     MsgBox("                            The value of Location Ri on 'Dead Load' page cannot be greater than " & maxRi & ".  Please change the value and try again!                               ", vbInformation)
@@ -943,7 +947,7 @@ Partial Public Class BCFlex6CBForm
         ' four decimals. With segments 10 and 12, a location of 16 lies on element 9 with FYY
         ' = (16 - 10) / 12 = 0.5000.
         For i = num1 To deadloadnum - 1
-            Dim value1 As String = DeadLoadDataGridView.Rows(i).Cells(3).Value.ToString()
+            Dim value1 As String = Convert.ToString(DeadLoadDataGridView.Rows(i).Cells(3).Value)
             If Val(value1) < 0 Then
                 FTheta = "7"
                 ' Cell 2 is stored with its sign flipped, as are the uniform loads and joint
@@ -954,32 +958,32 @@ Partial Public Class BCFlex6CBForm
                 ' / 20 = 0.7500.
                 FYY = String.Format("{0:0.0000}", Val((HPRVathLeft + CDbl(value1)) / HPRVathLeft))
             End If
-            If Val(value1) > 0 And Val(value1) < Dpanelright Then
+            If Val(value1) >= 0 And Val(value1) < Dpanelright Then
                 FTheta = "8"
                 FXX = (-DeadLoadDataGridView.Rows(i).Cells(2).Value).ToString()
                 FYY = String.Format("{0:0.0000}", Val(value1) / Dpanelright)
             End If
-            If Val(value1) > Dpanelright And Val(value1) < (Dpanelright + Dpanelleft) Then
+            If Val(value1) >= Dpanelright And Val(value1) < (Dpanelright + Dpanelleft) Then
                 FTheta = "9"
                 FXX = (-DeadLoadDataGridView.Rows(i).Cells(2).Value).ToString()
                 FYY = String.Format("{0:0.0000}", (Val(value1) - Dpanelright) / Dpanelleft)
             End If
-            If Val(value1) > (Dpanelright + Dpanelleft) And Val(value1) < (Dpanelright + Dpanelleft + Dpanel1) Then
+            If Val(value1) >= (Dpanelright + Dpanelleft) And Val(value1) < (Dpanelright + Dpanelleft + Dpanel1) Then
                 FTheta = "10"
                 FXX = (-DeadLoadDataGridView.Rows(i).Cells(2).Value).ToString()
                 FYY = String.Format("{0:0.0000}", (Val(value1) - Dpanelright - Dpanelleft) / Dpanel1)
             End If
-            If Val(value1) > (Dpanelright + Dpanelleft + Dpanel1) And Val(value1) < (Dpanelright + Dpanelleft + Dpanel1 + Dpanel2) Then
+            If Val(value1) >= (Dpanelright + Dpanelleft + Dpanel1) And Val(value1) < (Dpanelright + Dpanelleft + Dpanel1 + Dpanel2) Then
                 FTheta = "11"
                 FXX = (-DeadLoadDataGridView.Rows(i).Cells(2).Value).ToString()
                 FYY = String.Format("{0:0.0000}", (Val(value1) - Dpanelright - Dpanelleft - Dpanel1) / Dpanel2)
             End If
-            If Val(value1) > (Dpanelright + Dpanelleft + Dpanel1 + Dpanel2) And Val(value1) < (Dpanelright + Dpanelleft + Dpanel1 + Dpanel2 + Hcapbeam) Then
+            If Val(value1) >= (Dpanelright + Dpanelleft + Dpanel1 + Dpanel2) And Val(value1) < (Dpanelright + Dpanelleft + Dpanel1 + Dpanel2 + Hcapbeam) Then
                 FTheta = "12"
                 FXX = (-DeadLoadDataGridView.Rows(i).Cells(2).Value).ToString()
                 FYY = String.Format("{0:0.0000}", (Val(value1) - Dpanelright - Dpanelleft - Dpanel1 - Dpanel2) / Hcapbeam)
             End If
-            If Val(value1) > (Dpanelright + Dpanelleft + Dpanel1 + Dpanel2 + Hcapbeam) And Val(value1) < (Dpanelright + Dpanelleft + Dpanel1 + Dpanel2 + Hcapbeam + Hrampstub) Then
+            If Val(value1) >= (Dpanelright + Dpanelleft + Dpanel1 + Dpanel2 + Hcapbeam) And Val(value1) <= (Dpanelright + Dpanelleft + Dpanel1 + Dpanel2 + Hcapbeam + Hrampstub) Then
                 FTheta = "13"
                 FXX = (-DeadLoadDataGridView.Rows(i).Cells(2).Value).ToString()
                 FYY = String.Format("{0:0.0000}", (Val(value1) - Dpanelright - Dpanelleft - Dpanel1 - Dpanel2 - Hcapbeam) / Hrampstub)

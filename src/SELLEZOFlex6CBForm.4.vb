@@ -70,8 +70,13 @@ Partial Public Class SELLEZOFlex6CBForm
         numTopFlEl = DeadLoadDataGridView.RowCount - 1
         For iiz = 0 To numTopFlEl - 1
             DeadLoad = DeadLoadDataGridView.Rows(iiz).Cells(3).Value
-            ' Only the upper end is checked, so a location equal to the full cap length, zero,
-            ' or negative passes here. All rows are checked before any write.
+            ' A location from -cbeam_Depth up to the full cap length passes here. All rows are
+            ' checked before any write.
+            If DeadLoad < -cbeam_Depth Then
+                MsgBox("                            The value of Location Ri on 'Dead Load' page cannot be less than " & -cbeam_Depth & ".  Please change the value and try again!                               ", MsgBoxStyle.Information)
+                saveNewFail = 1
+                Exit Sub
+            End If
             If (DeadLoad > (cbeam_slope1 + cbeam_slope2 + cbeam_span3 + cbeam_span4 + cbeam_span5 + cbeam_span6)) Then
                 ss = (cbeam_slope1 + cbeam_slope2 + cbeam_span3 + cbeam_span4 + cbeam_span5 + cbeam_span6)
                 MsgBox("                            The value of Location Ri on 'Dead Load' page cannot be greater than " & ss & ".  Please change the value and try again!                               ", MsgBoxStyle.Information)
@@ -1201,7 +1206,7 @@ Partial Public Class SELLEZOFlex6CBForm
 
 
         For idil = 0 To numTopFlEl - 1
-            ' The location is matched against open intervals along the cap. A negative
+            ' The location is matched against intervals along the cap. A negative
             ' location goes to element 7, 0 to slope1 goes to element 8, and so on up to
             ' element 13. Confi is the fraction of the way along that segment, to four
             ' decimals. With slope1 = 60 and slope2 = 40, location 75 gives element 9 and
@@ -1216,44 +1221,43 @@ Partial Public Class SELLEZOFlex6CBForm
 
             End If
 
-            If Val(Confchoice) > 0 And Val(Confchoice) < cbeam_slope1 Then
+            If Val(Confchoice) >= 0 And Val(Confchoice) < cbeam_slope1 Then
                 SOL01_Eleno = "8"
                 force = (-DeadLoadDataGridView.Rows(idil).Cells(2).Value).ToString
                 Confi = String.Format("{0:0.0000}", Val(Confchoice) / cbeam_slope1)
             End If
 
-            If Val(Confchoice) > cbeam_slope1 And Val(Confchoice) < cbeam_slope1 + cbeam_slope2 Then
+            If Val(Confchoice) >= cbeam_slope1 And Val(Confchoice) < cbeam_slope1 + cbeam_slope2 Then
                 SOL01_Eleno = "9"
                 force = (-DeadLoadDataGridView.Rows(idil).Cells(2).Value).ToString
                 Confi = String.Format("{0:0.0000}", (Val(Confchoice) - cbeam_slope1) / cbeam_slope2)
             End If
 
-            If Val(Confchoice) > cbeam_slope1 + cbeam_slope2 And Val(Confchoice) < cbeam_slope1 + cbeam_slope2 + cbeam_span3 Then
+            If Val(Confchoice) >= cbeam_slope1 + cbeam_slope2 And Val(Confchoice) < cbeam_slope1 + cbeam_slope2 + cbeam_span3 Then
                 SOL01_Eleno = "10"
                 force = (-DeadLoadDataGridView.Rows(idil).Cells(2).Value).ToString
                 Confi = String.Format("{0:0.0000}", (Val(Confchoice) - cbeam_slope1 - cbeam_slope2) / cbeam_span3)
             End If
 
-            If Val(Confchoice) > cbeam_slope1 + cbeam_slope2 + cbeam_span3 And Val(Confchoice) < cbeam_slope1 + cbeam_slope2 + cbeam_span3 + cbeam_span4 Then
+            If Val(Confchoice) >= cbeam_slope1 + cbeam_slope2 + cbeam_span3 And Val(Confchoice) < cbeam_slope1 + cbeam_slope2 + cbeam_span3 + cbeam_span4 Then
                 SOL01_Eleno = "11"
                 force = (-DeadLoadDataGridView.Rows(idil).Cells(2).Value).ToString
                 Confi = String.Format("{0:0.0000}", (Val(Confchoice) - cbeam_slope1 - cbeam_slope2 - cbeam_span3) / cbeam_span4)
             End If
 
-            If Val(Confchoice) > cbeam_slope1 + cbeam_slope2 + cbeam_span3 + cbeam_span4 And Val(Confchoice) < cbeam_slope1 + cbeam_slope2 + cbeam_span3 + cbeam_span4 + cbeam_span5 Then
+            If Val(Confchoice) >= cbeam_slope1 + cbeam_slope2 + cbeam_span3 + cbeam_span4 And Val(Confchoice) < cbeam_slope1 + cbeam_slope2 + cbeam_span3 + cbeam_span4 + cbeam_span5 Then
                 SOL01_Eleno = "12"
                 force = (-DeadLoadDataGridView.Rows(idil).Cells(2).Value).ToString
                 Confi = String.Format("{0:0.0000}", (Val(Confchoice) - cbeam_slope1 - cbeam_slope2 - cbeam_span3 - cbeam_span4) / cbeam_span5)
             End If
-            If Val(Confchoice) > cbeam_slope1 + cbeam_slope2 + cbeam_span3 + cbeam_span4 + cbeam_span5 And Val(Confchoice) < cbeam_slope1 + cbeam_slope2 + cbeam_span3 + cbeam_span4 + cbeam_span5 + cbeam_span6 Then
+            If Val(Confchoice) >= cbeam_slope1 + cbeam_slope2 + cbeam_span3 + cbeam_span4 + cbeam_span5 And Val(Confchoice) <= cbeam_slope1 + cbeam_slope2 + cbeam_span3 + cbeam_span4 + cbeam_span5 + cbeam_span6 Then
                 SOL01_Eleno = "13"
                 force = (-DeadLoadDataGridView.Rows(idil).Cells(2).Value).ToString
                 Confi = String.Format("{0:0.0000}", (Val(Confchoice) - cbeam_slope1 - cbeam_slope2 - cbeam_span3 - cbeam_span4 - cbeam_span5) / cbeam_span6)
             End If
 
-            ' Location 0 or a location exactly on a segment end matches no branch above. In
-            ' that case SOL01_Eleno, force and Confi keep the previous row's values, or stay
-            ' Nothing for the first row, and are inserted as they are.
+            ' Each range takes its left end, and the last one also the full cap length, so
+            ' every location that passes the check matches one branch.
             cmd5.Insert(pn, "1", SOL01_Eleno, "0", "0", distslotoption, "Concentrated Load", "'FZ'", peract, force, Confi, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing)
         Next
 

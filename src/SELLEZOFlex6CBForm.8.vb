@@ -62,6 +62,11 @@ Partial Public Class SELLEZOFlex6CBForm
         ' cell is empty or not a number.
         For j = 0 To n - 1 'check valid data
             Load_L = CDbl(DeadLoadDataGridView.Rows(j).Cells(3).Value)
+            If Load_L < -S1 Then
+                MsgBox("                            The value of Location Ri on 'Dead Load' page cannot be less than " & -S1 & ".  Please change the value and try again!                               ", MsgBoxStyle.Information)
+                saveNewFail = 1
+                Exit Sub
+            End If
             If Load_L > S2 + S3 + S4 + S5 + S6 + S7 Then
                 Load_L_lim = S2 + S3 + S4 + S5 + S6 + S7
                 MsgBox("                            The value of Location Ri on 'Dead Load' page cannot be greater than " & Load_L_lim & ".  Please change the value and try again!                               ", MsgBoxStyle.Information)
@@ -1073,7 +1078,7 @@ Partial Public Class SELLEZOFlex6CBForm
 
             'check loads >0 and <S2
 
-            If Val(Element01FzC7str) > 0 And Val(Element01FzC7str) < S2 Then
+            If Val(Element01FzC7str) >= 0 And Val(Element01FzC7str) < S2 Then
                 Elace_no = "8"
                 Element01FzC6 = (-DeadLoadDataGridView.Rows(j).Cells(2).Value).ToString
 
@@ -1081,7 +1086,7 @@ Partial Public Class SELLEZOFlex6CBForm
             End If
 
             'check loads > S2 and < S2 + S3
-            If Val(Element01FzC7str) > S2 And Val(Element01FzC7str) < S2 + S3 Then
+            If Val(Element01FzC7str) >= S2 And Val(Element01FzC7str) < S2 + S3 Then
                 Elace_no = "9"
                 Element01FzC6 = (-DeadLoadDataGridView.Rows(j).Cells(2).Value).ToString
                 Element01FzC7 = String.Format("{0:0.0000}", (Val(Element01FzC7str) - S2) / S3)
@@ -1090,7 +1095,7 @@ Partial Public Class SELLEZOFlex6CBForm
 
             'check loads > S2+S3 and < S2+S3+S4
 
-            If Val(Element01FzC7str) > S2 + S3 And Val(Element01FzC7str) < S2 + S3 + S4 Then
+            If Val(Element01FzC7str) >= S2 + S3 And Val(Element01FzC7str) < S2 + S3 + S4 Then
                 Elace_no = "10"
                 Element01FzC6 = (-DeadLoadDataGridView.Rows(j).Cells(2).Value).ToString
                 Element01FzC7 = String.Format("{0:0.0000}", (Val(Element01FzC7str) - S2 - S3) / S4)
@@ -1098,30 +1103,28 @@ Partial Public Class SELLEZOFlex6CBForm
             End If
 
             'check loads > S2+S3+S4 and < S2+S3+S4+S5
-            If Val(Element01FzC7str) > S2 + S3 + S4 And Val(Element01FzC7str) < S2 + S3 + S4 + S5 Then
+            If Val(Element01FzC7str) >= S2 + S3 + S4 And Val(Element01FzC7str) < S2 + S3 + S4 + S5 Then
                 Elace_no = "11"
                 Element01FzC6 = (-DeadLoadDataGridView.Rows(j).Cells(2).Value).ToString
                 Element01FzC7 = String.Format("{0:0.0000}", (Val(Element01FzC7str) - S2 - S3 - S4) / S5)
             End If
 
             'check loads > S2+S3+S4+S5 and < S2+S3+S4+S5+S6
-            If Val(Element01FzC7str) > S2 + S3 + S4 + S5 And Val(Element01FzC7str) < S2 + S3 + S4 + S5 + S6 Then
+            If Val(Element01FzC7str) >= S2 + S3 + S4 + S5 And Val(Element01FzC7str) < S2 + S3 + S4 + S5 + S6 Then
                 Elace_no = "12"
                 Element01FzC6 = (-DeadLoadDataGridView.Rows(j).Cells(2).Value).ToString
                 Element01FzC7 = String.Format("{0:0.0000}", (Val(Element01FzC7str) - S2 - S3 - S4 - S5) / S6)
             End If
 
             'check loads > S2+S3+S4+S5+S6 and < S2+S3+S4+S5+S6+S7
-            If Val(Element01FzC7str) > S2 + S3 + S4 + S5 + S6 And Val(Element01FzC7str) < S2 + S3 + S4 + S5 + S6 + S7 Then
+            If Val(Element01FzC7str) >= S2 + S3 + S4 + S5 + S6 And Val(Element01FzC7str) <= S2 + S3 + S4 + S5 + S6 + S7 Then
                 Elace_no = "13"
                 Element01FzC6 = (-DeadLoadDataGridView.Rows(j).Cells(2).Value).ToString
                 Element01FzC7 = String.Format("{0:0.0000}", (Val(Element01FzC7str) - S2 - S3 - S4 - S5 - S6) / S7)
             End If
 
-            ' The ranges use strict < and >, so a location of exactly 0, exactly on a joint
-            ' between two members, or exactly S2 + ... + S7 matches no branch. The row is then
-            ' written with the member, load and position left from the previous row; on the first
-            ' row Elace_no and both values are still Nothing.
+            ' Each range takes its left end, and the last one also S2 + ... + S7, so every
+            ' location that passes the check matches one branch.
             Element01TableAdapter.Insert(pN, CInt(Element01Active), CInt(Elace_no), CInt(Element01FzC4), CInt(Element01FzC5), Element01FzC2, "Concentrated Load", Element01FzC1, Element01FzC3, Element01FzC6, Element01FzC7, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing)
         Next
 
