@@ -124,7 +124,6 @@ Public Class CirMCForm
             rect4 = New RectangleF(lfosx, lfosy, barDiameter, barDiameter)
             gfx.FillEllipse(Brushes.Red, rect4)
         Next x
-        e.Dispose()
     End Sub
 
     ''' <summary>
@@ -132,13 +131,14 @@ Public Class CirMCForm
     ''' </summary>
     Private Sub draw()
         If TextBox1.Text <> "" Then
-            ' The curvature limit receives 0.005 whenever the splice-length box is empty.
-            If SPLICELTTextBox.Text = "" Then
+            ' The curvature limit receives 0.005 whenever it is empty.
+            If Value1TextBox.Text = "" Then
                 Value1TextBox.Text = "0.005"
             End If
 
             Panel1.Controls.Clear()
             pictureBox1.Dock = DockStyle.Fill
+            RemoveHandler pictureBox1.Paint, AddressOf pictureBox1_Paint
             AddHandler pictureBox1.Paint, AddressOf pictureBox1_Paint
             Me.Controls.Add(pictureBox1)
             ' A control has a single parent, so adding the picture box to Panel1 moves it off the
@@ -185,11 +185,14 @@ Public Class CirMCForm
         OleDbCmd.Parameters.AddWithValue("@Project_Name", projName)
         OleDbCmd.Parameters.AddWithValue("@Col_Num", columnNumber)
 
-        myConn.Open()
+        Try
+            myConn.Open()
 
-        OleDbCmd.ExecuteNonQuery()
-
-        myConn.Close()
+            OleDbCmd.ExecuteNonQuery()
+        Finally
+            myConn.Close()
+            OleDbCmd.Dispose()
+        End Try
     End Sub
 
     ''' <summary>
@@ -314,6 +317,7 @@ Public Class CirMCForm
 
         Dim sr As IO.StreamReader = New StreamReader(r)
         Dim sw As IO.StreamWriter = New StreamWriter(w)
+        Try
 
         Dim lineread As String
         Dim indexf1 As Integer = 0
@@ -648,6 +652,10 @@ Public Class CirMCForm
             sr.Close()
 
         End With
+        Finally
+            sw.Close()
+            sr.Close()
+        End Try
 
     End Sub
 
@@ -673,7 +681,7 @@ Public Class CirMCForm
         ' elsewhere.
         System.Threading.Thread.Sleep(500)
 
-        SendKeys.SendWait(path + "{ENTER}" + infile1 + "{ENTER}" + outfile1 + "{ENTER}")
+        SendKeys.SendWait(System.Text.RegularExpressions.Regex.Replace(path, "[+^%~(){}\[\]]", "{$0}") + "{ENTER}" + infile1 + "{ENTER}" + outfile1 + "{ENTER}")
         ' Blocks the UI thread until the tool exits.
         objProcess.WaitForExit()
         objProcess.Close()
@@ -1015,13 +1023,15 @@ Public Class CirMCForm
             Dim s As String = ""
             Dim i As Integer = 0
             Dim tmp As String
+            Try
             Do While sr.EndOfStream() = False
 
                 s = sr.ReadLine.Trim()  ' Trim leading & trailing white spaces and non printing chars
                 ' Each trimmed row is split at single spaces: increment, a skipped field, state
-                ' code, yDisp, then two values. A row needs at least seven fields; otherwise i
-                ' becomes 0, Strings.Left gets -1 and throws.
+                ' code, yDisp, then two values. A row with no space is skipped; any other row
+                ' needs at least seven fields, or Strings.Left gets -1 and throws.
                 i = InStr(s, " ", CompareMethod.Text)  'Find 1st space
+                If i = 0 Then Continue Do
                 strCurIncr = Strings.Left(s, i).Trim()
                 tmp = Strings.Right(s, Len(s) - i).Trim()
                 i = InStr(tmp, " ", CompareMethod.Text)
@@ -1065,8 +1075,10 @@ Public Class CirMCForm
                 End If
             Loop
 
+            Finally
             ' Clean up the StreamReader object.
             sr.Close()
+            End Try
 
             ' Label58 and Label9 are only set for states 3.00 and 3.50. Otherwise they keep their
             ' previous text.
@@ -1133,7 +1145,7 @@ Public Class CirMCForm
             reRun = 0
             ' Fifth field at state 3, divided by the fifth field at state 1, times the sixth field
             ' at state 1. Example: 2000 / 4000 × 0.0005 = 2.5E-04.
-            Dialog45.TextBox43.Text = String.Format("{0:0.000000E+00}", Val(curvature3) / Val(curvature1) * Val(moment1))  'yield curvature
+            Dialog45.TextBox43.Text = String.Format("{0:0.000000E+00}", If(Val(curvature1) = 0, 0, Val(curvature3) / Val(curvature1) * Val(moment1)))  'yield curvature
             ' Divided by 1000, mirroring the ×1000 applied to stress and load inputs when the
             ' input file was built.
             Dialog45.TextBox44.Text = String.Format("{0:0.000000E+00}", Val(curvature3) / 1000)  'yield moment
