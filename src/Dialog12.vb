@@ -23,10 +23,10 @@ Public Class Dialog12
             n1 = N - 1
             For i = 0 To n1
                 For j = 0 To 1
-                    Material_AxialDataGridView.Rows(i).Cells(j).Selected = True
+                    Material_AxialDataGridView.Rows(0).Cells(j).Selected = True
                 Next j
-                If Material_AxialDataGridView.SelectedRows.Count > 0 AndAlso Not Material_AxialDataGridView.SelectedRows(i).Index = Material_AxialDataGridView.Rows.Count - 1 Then
-                    Material_AxialDataGridView.Rows.RemoveAt(Material_AxialDataGridView.SelectedRows(i).Index)
+                If Material_AxialDataGridView.SelectedRows.Count > 0 AndAlso Not Material_AxialDataGridView.SelectedRows(0).Index = Material_AxialDataGridView.Rows.Count - 1 Then
+                    Material_AxialDataGridView.Rows.RemoveAt(Material_AxialDataGridView.SelectedRows(0).Index)
                 End If
             Next i
             Material_AxialDataGridView.ClearSelection()
