@@ -21,7 +21,12 @@ Partial Public Class Dialog31
         myCommand = New OleDbCommand(SQL, myConn)
         myCommand.Parameters.AddWithValue("@Project_Name", Project_Name)
         myConn.Open()
-        myReader = myCommand.ExecuteReader()
+        Try
+            myReader = myCommand.ExecuteReader()
+        Catch
+            myConn.Close()
+            Throw
+        End Try
         Try
             ' If several template rows match, the last one read sets fType. With no match, fType
             ' and f keep their previous values.
@@ -31,7 +36,7 @@ Partial Public Class Dialog31
                 f = fType & "Form"
             End While
         Catch ex As Exception
-
+            Throw
         Finally
             myReader.Close()
             myConn.Close()
@@ -97,7 +102,6 @@ Partial Public Class Dialog31
             Dim r3 As New System.Drawing.RectangleF(delta_angle - Yield_diameter / 2, bar_y - Yield_diameter / 2, Yield_diameter, Yield_diameter)
             g.FillEllipse(System.Drawing.Brushes.Red, r3)
         Next i
-        e.Dispose()
     End Sub
     Private Sub draw()
         Dim proceed As Boolean
@@ -116,8 +120,8 @@ Partial Public Class Dialog31
                     ComboBox1.Text = "From analysis result"
                 End If
             End If
-            ' Value1 gets the default 0.005 only when SPLICELT is empty.
-            proceed = (SPLICELTTextBox.Text = "")
+            ' Value1 gets the default 0.005 only when it is empty.
+            proceed = (Value1TextBox.Text = "")
 
             If proceed = True Then
                 Value1TextBox.Text = "0.005"
@@ -126,6 +130,7 @@ Partial Public Class Dialog31
             Panel1.Controls.Clear()
             pictureBox1.Dock = DockStyle.Fill
 
+            RemoveHandler pictureBox1.Paint, AddressOf pictureBox1_Paint
             AddHandler pictureBox1.Paint, AddressOf pictureBox1_Paint
 
             Me.Controls.Add(pictureBox1)
@@ -186,9 +191,11 @@ Partial Public Class Dialog31
         myCommand.Parameters.AddWithValue("@Col_Num", TextBox14.Text)
 
         myConn.Open()
-        myCommand.ExecuteNonQuery()
-
-        myConn.Close()
+        Try
+            myCommand.ExecuteNonQuery()
+        Finally
+            myConn.Close()
+        End Try
     End Sub
 
 
