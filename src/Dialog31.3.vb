@@ -9,10 +9,12 @@ Imports System.Runtime.CompilerServices
 Partial Public Class Dialog31
     Inherits System.Windows.Forms.Form
 
+    Private inputMissing As Boolean
     ''' <summary>
     ''' Only the first empty box, in this order, is reported. A box holding only spaces passes.
     ''' </summary>
     Private Sub checkInput()
+        inputMissing = True
         If TextBox1.Text = "" Then
             MsgBox("                            Missing 'Diameter of Column' data ! Please enter data then try again !                               ", MsgBoxStyle.Information)
             Exit Sub
@@ -69,6 +71,7 @@ Partial Public Class Dialog31
             MsgBox("                            Missing 'Lap Splice Length in the Plastic Hinge Region' data ! Please enter data then try again !                               ", MsgBoxStyle.Information)
             Exit Sub
         End If
+        inputMissing = False
     End Sub
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
@@ -78,6 +81,7 @@ Partial Public Class Dialog31
         savedata()
 
         checkInput()
+        If inputMissing Then Exit Sub
 
 
         ' TextBox13 selects the mode. "1" and "S" share the same input file and solver run but
@@ -230,6 +234,7 @@ Partial Public Class Dialog31
         Dim fsTemp As New System.IO.FileStream(filiTemp, System.IO.FileMode.OpenOrCreate, System.IO.FileAccess.ReadWrite, System.IO.FileShare.ReadWrite)
         Dim oRead1 As System.IO.StreamReader = New System.IO.StreamReader(fs)
         Dim oWrite1 As System.IO.StreamWriter = New System.IO.StreamWriter(fsTemp)
+        Try
         Dim nindex As Integer, nnindex As Integer, iitem As String
         Dim i As Integer
 
@@ -601,6 +606,7 @@ Partial Public Class Dialog31
 
         Loop
 
+        Finally
         ' The writer is flushed and closed before the streams, so buffered text reaches
         ' PMCurve1.dat.
         oWrite1.Flush()
@@ -608,6 +614,7 @@ Partial Public Class Dialog31
         fs.Close()
         fsTemp.Close()
         oRead1.Close()
+        End Try
 
     End Sub
 
