@@ -28,10 +28,11 @@ Partial Public Class Dialog31
         Threading.Thread.Sleep(500)
         ' Each answer ends with {ENTER}. With Enter after the folder, then after the input name,
         ' then after the output name, the solver gets exactly three lines.
-        SendKeys.SendWait(testChapterF1 & "{ENTER}" & testChapterF2 & "{ENTER}" & testChapterF3 & "{ENTER}")
+        SendKeys.SendWait(System.Text.RegularExpressions.Regex.Replace(testChapterF1, "[+^%~(){}\[\]]", "{$0}") & "{ENTER}" & testChapterF2 & "{ENTER}" & testChapterF3 & "{ENTER}")
         ' This blocks the UI thread until the solver closes. If a prompt was never answered, the
         ' dialog hangs here.
         Proc.WaitForExit()
+        Proc.Close()
         Threading.Thread.Sleep(500)
     End Sub
 
@@ -50,8 +51,9 @@ Partial Public Class Dialog31
         Dim Proc As Process
         Proc = Process.Start(My.Application.Info.DirectoryPath & "\PMCurve\PMCurve.exe")
         Threading.Thread.Sleep(500)
-        SendKeys.SendWait(testChapterF1 & "{ENTER}" & testChapterF2 & "{ENTER}" & testChapterF3 & "{ENTER}")
+        SendKeys.SendWait(System.Text.RegularExpressions.Regex.Replace(testChapterF1, "[+^%~(){}\[\]]", "{$0}") & "{ENTER}" & testChapterF2 & "{ENTER}" & testChapterF3 & "{ENTER}")
         Proc.WaitForExit()
+        Proc.Close()
         Threading.Thread.Sleep(500)
     End Sub
 
@@ -752,12 +754,11 @@ Partial Public Class Dialog31
             ii = 0
             Do Until textFile1.EndOfStream
                 inputString = textFile1.ReadLine()
-                ' IndexOf returns -1 when the marker is absent and 0 when it starts the line. The
-                ' > 0 test skips both cases, so only a marker preceded by other text counts.
+                ' IndexOf returns -1 when the marker is absent and 0 when it starts the line.
                 strIndex = inputString.IndexOf("MAT. NO.")
                 ' strIndex is a String, so the Integer from IndexOf is turned into text here and
                 ' CDbl turns it back into a number.
-                If CDbl(strIndex) > 0 Then
+                If CDbl(strIndex) >= 0 Then
                     ' Each marker must be followed by at least eight more lines. At end of file
                     ' ReadLine returns Nothing, and .Trim on it throws. If several markers appear,
                     ' the values from the last block win.
