@@ -1,5 +1,6 @@
 Imports System.Data.OleDb
 Imports System.IO
+Imports System.Globalization
 Imports System.Runtime.InteropServices
 Partial Public Class Dialog31
     Inherits System.Windows.Forms.Form
@@ -44,12 +45,14 @@ Partial Public Class Dialog31
             ' Lines are read top to bottom and a later match overwrites an earlier one. When
             ' several lines carry the same kind of label, the last one in the file is the one
             ' used.
+            Try
             Do While Not objReader.EndOfStream
                 strLine = objReader.ReadLine.Trim
                 ' Each remainder is trimmed before the next space search, so runs of several
                 ' spaces between fields still work. The first field goes into tempstr, the fourth
                 ' into value, the fifth into Ls and the sixth into value2.
                 jstart = InStr(strLine, " ", CompareMethod.Text)
+                If jstart = 0 Then Continue Do
                 tempstr = Microsoft.VisualBasic.Left(strLine, jstart).Trim
 
                 JLabel1 = Microsoft.VisualBasic.Right(strLine, Len(strLine) - jstart).Trim
@@ -75,7 +78,7 @@ Partial Public Class Dialog31
                 ' The sixth field is found only when a space follows it, so every line needs at
                 ' least seven space-separated fields. With fewer, jstart is 0 here, Left is asked
                 ' for -1 characters, and it throws an ArgumentException out of this method. A
-                ' blank line throws the same way at the label step. The seventh and later fields
+                ' blank line, or one with no space, is skipped above. The seventh and later fields
                 ' are never read.
                 value2 = Microsoft.VisualBasic.Left(JLabel1, jstart - 1).Trim
 
@@ -105,8 +108,9 @@ Partial Public Class Dialog31
                     FSS = JLabel
                 End If
             Loop
-
+            Finally
             objReader.Close()
+            End Try
 
 
             ' Axial stiffness of the circular section. The concrete part is 57000·√(TextBox3·1000)
@@ -171,10 +175,10 @@ Partial Public Class Dialog31
             reRun = 0
             ' Yield value: the sixth field of the 1.00 line, scaled by the ratio of the fifth
             ' fields at the yield line and at the 1.00 line. Example: dataline = 2000, M = 1600,
-            ' MM = 0.0005 gives 2000 / 1600 × 0.0005 = 0.000625, shown as 6.250000E-04. The same
-            ' expression is written out again for every target form below, so any change here must
-            ' be repeated in each case.
-            Dialog38.TextBox43.Text = String.Format("{0:0.000000E+00}", Val(dataline) / Val(M) * Val(MM))
+            ' MM = 0.0005 gives 2000 / 1600 × 0.0005 = 0.000625, shown as 6.250000E-04. Without a
+            ' 1.00 line it is 0, and every target form below gets the same value.
+            Dim yieldValue As Double = If(Val(M) = 0, 0, Val(dataline) / Val(M) * Val(MM))
+            Dialog38.TextBox43.Text = String.Format("{0:0.000000E+00}", yieldValue)
             ' The fifth field of the yield line is divided by 1000 for display; TextBox46 does the
             ' same for the ultimate line.
             Dialog38.TextBox44.Text = String.Format("{0:0.000000E+00}", Val(dataline) / 1000)
@@ -215,7 +219,7 @@ Partial Public Class Dialog31
                 Select Case f
                     Case "SELLEZOFix6CBForm"
                         ' Recomputed from the parsed fields, not read back from Dialog38's boxes.
-                        SELLEZOFix6CBForm.TextBox43.Text = String.Format("{0:0.000000E+00}", Val(dataline) / Val(M) * Val(MM))
+                        SELLEZOFix6CBForm.TextBox43.Text = String.Format("{0:0.000000E+00}", yieldValue)
                         SELLEZOFix6CBForm.TextBox44.Text = String.Format("{0:0.000000E+00}", Val(dataline) / 1000)
                         SELLEZOFix6CBForm.TextBox45.Text = String.Format("{0:0.000000E+00}", Val(FMM))
                         SELLEZOFix6CBForm.TextBox46.Text = String.Format("{0:0.000000E+00}", Val(dataline1) / 1000)
@@ -251,12 +255,11 @@ Partial Public Class Dialog31
                             t = 0.08 * ((L0 - Bb / 2) / 2) + 0.15 * Db * Hc
                             t2 = 0.3 * Db * Hc
                             If t < t2 Then
-                                ' The Double is turned into text implicitly, in the current
-                                ' culture and at full precision, not in the fixed formats used by
-                                ' the other boxes.
-                                SELLEZOFix6CBForm.TextBox42.Text = t2
+                                ' The Double is turned into text in the invariant culture, not
+                                ' in the fixed formats used by the other boxes.
+                                SELLEZOFix6CBForm.TextBox42.Text = t2.ToString(CultureInfo.InvariantCulture)
                             Else
-                                SELLEZOFix6CBForm.TextBox42.Text = t
+                                SELLEZOFix6CBForm.TextBox42.Text = t.ToString(CultureInfo.InvariantCulture)
                             End If
                             If ComboBox1.SelectedIndex = 0 Then
                                 ' Plastic rotation = (ultimate value − yield value) × hinge
@@ -264,7 +267,7 @@ Partial Public Class Dialog31
                                 ' Val. Val takes only '.' as the decimal separator and stops at
                                 ' the first character it cannot read. Example: (0.004 − 0.000625)
                                 ' × 25.908 = 0.0874395, shown as "0.08744".
-                                SELLEZOFix6CBForm.TextBox47.Text = String.Format("{0:0.00000}", ((Val(FMM) - Val(dataline) / Val(M) * Val(MM)) * Val(SELLEZOFix6CBForm.TextBox42.Text)))
+                                SELLEZOFix6CBForm.TextBox47.Text = String.Format("{0:0.00000}", ((Val(FMM) - yieldValue) * Val(SELLEZOFix6CBForm.TextBox42.Text)))
                             Else
                                 ' With ComboBox1 not at index 0 the rotation box is emptied rather
                                 ' than left with an earlier result.
@@ -272,10 +275,10 @@ Partial Public Class Dialog31
                             End If
                         End If
                         If ComboBox2.SelectedIndex = 1 Then
-                            SELLEZOFix6CBForm.TextBox42.Text = ""
+                            SELLEZOFix6CBForm.TextBox47.Text = ""
                             If ComboBox1.SelectedIndex = 0 Then
                                 If SELLEZOFix6CBForm.TextBox42.Text <> "" Then
-                                    SELLEZOFix6CBForm.TextBox47.Text = String.Format("{0:0.00000}", ((Val(FMM) - Val(dataline) / Val(M) * Val(MM)) * Val(SELLEZOFix6CBForm.TextBox42.Text)))
+                                    SELLEZOFix6CBForm.TextBox47.Text = String.Format("{0:0.00000}", ((Val(FMM) - yieldValue) * Val(SELLEZOFix6CBForm.TextBox42.Text)))
                                 Else
                                     MsgBox("                            Please either change Plastic Rotation Capacity Option to 'From analysis result' or give 'Lp' value then you can get the Plastic Rotation Capacity value!                               ", MsgBoxStyle.Information)
                                 End If
@@ -289,7 +292,7 @@ Partial Public Class Dialog31
                     ' Same steps as the SELLEZOFix6CBForm case, writing to SELLEZOFlex6CBForm; TextBox14
                     ' may pick span 1 to 6.
                     Case "SELLEZOFlex6CBForm"
-                        SELLEZOFlex6CBForm.TextBox43.Text = String.Format("{0:0.000000E+00}", Val(dataline) / Val(M) * Val(MM))
+                        SELLEZOFlex6CBForm.TextBox43.Text = String.Format("{0:0.000000E+00}", yieldValue)
                         SELLEZOFlex6CBForm.TextBox44.Text = String.Format("{0:0.000000E+00}", Val(dataline) / 1000)
                         SELLEZOFlex6CBForm.TextBox45.Text = String.Format("{0:0.000000E+00}", Val(FMM))
                         SELLEZOFlex6CBForm.TextBox46.Text = String.Format("{0:0.000000E+00}", Val(dataline1) / 1000)
@@ -310,22 +313,22 @@ Partial Public Class Dialog31
                             t = 0.08 * ((L0 - Bb / 2) / 2) + 0.15 * Db * Hc
                             t2 = 0.3 * Db * Hc
                             If t < t2 Then
-                                SELLEZOFlex6CBForm.TextBox42.Text = t2
+                                SELLEZOFlex6CBForm.TextBox42.Text = t2.ToString(CultureInfo.InvariantCulture)
                             Else
-                                SELLEZOFlex6CBForm.TextBox42.Text = t
+                                SELLEZOFlex6CBForm.TextBox42.Text = t.ToString(CultureInfo.InvariantCulture)
                             End If
                             If ComboBox1.SelectedIndex = 0 Then
-                                SELLEZOFlex6CBForm.TextBox47.Text = String.Format("{0:0.00000}", ((Val(FMM) - Val(dataline) / Val(M) * Val(MM)) * Val(SELLEZOFlex6CBForm.TextBox42.Text)))
+                                SELLEZOFlex6CBForm.TextBox47.Text = String.Format("{0:0.00000}", ((Val(FMM) - yieldValue) * Val(SELLEZOFlex6CBForm.TextBox42.Text)))
                             Else
                                 SELLEZOFlex6CBForm.TextBox47.Text = ""
                             End If
 
                         End If
                         If ComboBox2.SelectedIndex = 1 Then
-                            SELLEZOFlex6CBForm.TextBox42.Text = ""
+                            SELLEZOFlex6CBForm.TextBox47.Text = ""
                             If ComboBox1.SelectedIndex = 0 Then
                                 If SELLEZOFlex6CBForm.TextBox42.Text <> "" Then
-                                    SELLEZOFlex6CBForm.TextBox47.Text = String.Format("{0:0.00000}", ((Val(FMM) - Val(dataline) / Val(M) * Val(MM)) * Val(SELLEZOFlex6CBForm.TextBox42.Text)))
+                                    SELLEZOFlex6CBForm.TextBox47.Text = String.Format("{0:0.00000}", ((Val(FMM) - yieldValue) * Val(SELLEZOFlex6CBForm.TextBox42.Text)))
                                 Else
                                     MsgBox("                            Please either change Plastic Rotation Capacity Option to 'From analysis result' or give 'Lp' value then you can get the Plastic Rotation Capacity value!                               ", MsgBoxStyle.Information)
                                 End If
@@ -337,7 +340,7 @@ Partial Public Class Dialog31
                     ' Same steps as the SELLEZOFix6CBForm case, writing to BCFix6CBForm; TextBox14 may
                     ' pick span 1 to 6.
                     Case "BCFix6CBForm"
-                        BCFix6CBForm.TextBox43.Text = String.Format("{0:0.000000E+00}", Val(dataline) / Val(M) * Val(MM))
+                        BCFix6CBForm.TextBox43.Text = String.Format("{0:0.000000E+00}", yieldValue)
                         BCFix6CBForm.TextBox44.Text = String.Format("{0:0.000000E+00}", Val(dataline) / 1000)
                         BCFix6CBForm.TextBox45.Text = String.Format("{0:0.000000E+00}", Val(FMM))
                         BCFix6CBForm.TextBox46.Text = String.Format("{0:0.000000E+00}", Val(dataline1) / 1000)
@@ -357,21 +360,21 @@ Partial Public Class Dialog31
                             t = 0.08 * ((L0 - Bb / 2) / 2) + 0.15 * Db * Hc
                             t2 = 0.3 * Db * Hc
                             If t < t2 Then
-                                BCFix6CBForm.TextBox42.Text = t2
+                                BCFix6CBForm.TextBox42.Text = t2.ToString(CultureInfo.InvariantCulture)
                             Else
-                                BCFix6CBForm.TextBox42.Text = t
+                                BCFix6CBForm.TextBox42.Text = t.ToString(CultureInfo.InvariantCulture)
                             End If
                             If ComboBox1.SelectedIndex = 0 Then
-                                BCFix6CBForm.TextBox47.Text = String.Format("{0:0.00000}", ((Val(FMM) - Val(dataline) / Val(M) * Val(MM)) * Val(BCFix6CBForm.TextBox42.Text)))
+                                BCFix6CBForm.TextBox47.Text = String.Format("{0:0.00000}", ((Val(FMM) - yieldValue) * Val(BCFix6CBForm.TextBox42.Text)))
                             Else
                                 BCFix6CBForm.TextBox47.Text = ""
                             End If
                         End If
                         If ComboBox2.SelectedIndex = 1 Then
-                            BCFix6CBForm.TextBox42.Text = ""
+                            BCFix6CBForm.TextBox47.Text = ""
                             If ComboBox1.SelectedIndex = 0 Then
                                 If BCFix6CBForm.TextBox42.Text <> "" Then
-                                    BCFix6CBForm.TextBox47.Text = String.Format("{0:0.00000}", ((Val(FMM) - Val(dataline) / Val(M) * Val(MM)) * Val(BCFix6CBForm.TextBox42.Text)))
+                                    BCFix6CBForm.TextBox47.Text = String.Format("{0:0.00000}", ((Val(FMM) - yieldValue) * Val(BCFix6CBForm.TextBox42.Text)))
                                 Else
                                     MsgBox("                            Please either change Plastic Rotation Capacity Option to 'From analysis result' or give 'Lp' value then you can get the Plastic Rotation Capacity value!                               ", MsgBoxStyle.Information)
                                 End If
@@ -383,7 +386,7 @@ Partial Public Class Dialog31
                     ' Same steps as the SELLEZOFix6CBForm case, writing to BCFlex6CBForm; TextBox14
                     ' may pick span 1 to 6.
                     Case "BCFlex6CBForm"
-                        BCFlex6CBForm.TextBox43.Text = String.Format("{0:0.000000E+00}", Val(dataline) / Val(M) * Val(MM))
+                        BCFlex6CBForm.TextBox43.Text = String.Format("{0:0.000000E+00}", yieldValue)
                         BCFlex6CBForm.TextBox44.Text = String.Format("{0:0.000000E+00}", Val(dataline) / 1000)
                         BCFlex6CBForm.TextBox45.Text = String.Format("{0:0.000000E+00}", Val(FMM))
                         BCFlex6CBForm.TextBox46.Text = String.Format("{0:0.000000E+00}", Val(dataline1) / 1000)
@@ -403,21 +406,21 @@ Partial Public Class Dialog31
                             t = 0.08 * ((L0 - Bb / 2) / 2) + 0.15 * Db * Hc
                             t2 = 0.3 * Db * Hc
                             If t < t2 Then
-                                BCFlex6CBForm.TextBox42.Text = t2
+                                BCFlex6CBForm.TextBox42.Text = t2.ToString(CultureInfo.InvariantCulture)
                             Else
-                                BCFlex6CBForm.TextBox42.Text = t
+                                BCFlex6CBForm.TextBox42.Text = t.ToString(CultureInfo.InvariantCulture)
                             End If
                             If ComboBox1.SelectedIndex = 0 Then
-                                BCFlex6CBForm.TextBox47.Text = String.Format("{0:0.00000}", ((Val(FMM) - Val(dataline) / Val(M) * Val(MM)) * Val(BCFlex6CBForm.TextBox42.Text)))
+                                BCFlex6CBForm.TextBox47.Text = String.Format("{0:0.00000}", ((Val(FMM) - yieldValue) * Val(BCFlex6CBForm.TextBox42.Text)))
                             Else
                                 BCFlex6CBForm.TextBox47.Text = ""
                             End If
                         End If
                         If ComboBox2.SelectedIndex = 1 Then
-                            BCFlex6CBForm.TextBox42.Text = ""
+                            BCFlex6CBForm.TextBox47.Text = ""
                             If ComboBox1.SelectedIndex = 0 Then
                                 If BCFlex6CBForm.TextBox42.Text <> "" Then
-                                    BCFlex6CBForm.TextBox47.Text = String.Format("{0:0.00000}", ((Val(FMM) - Val(dataline) / Val(M) * Val(MM)) * Val(BCFlex6CBForm.TextBox42.Text)))
+                                    BCFlex6CBForm.TextBox47.Text = String.Format("{0:0.00000}", ((Val(FMM) - yieldValue) * Val(BCFlex6CBForm.TextBox42.Text)))
                                 Else
                                     MsgBox("                            Please either change Plastic Rotation Capacity Option to 'From analysis result' or give 'Lp' value then you can get the Plastic Rotation Capacity value!                               ", MsgBoxStyle.Information)
                                 End If
@@ -429,7 +432,7 @@ Partial Public Class Dialog31
                     ' Five-span form: TextBox14 may pick 1 to 5, and "6" or any other text leaves
                     ' L0 at 0. Otherwise the steps match the six-span cases.
                     Case "SELLEZOFix5CBForm"
-                        SELLEZOFix5CBForm.TextBox43.Text = String.Format("{0:0.000000E+00}", Val(dataline) / Val(M) * Val(MM))
+                        SELLEZOFix5CBForm.TextBox43.Text = String.Format("{0:0.000000E+00}", yieldValue)
                         SELLEZOFix5CBForm.TextBox44.Text = String.Format("{0:0.000000E+00}", Val(dataline) / 1000)
                         SELLEZOFix5CBForm.TextBox45.Text = String.Format("{0:0.000000E+00}", Val(FMM))
                         SELLEZOFix5CBForm.TextBox46.Text = String.Format("{0:0.000000E+00}", Val(dataline1) / 1000)
@@ -448,21 +451,21 @@ Partial Public Class Dialog31
                             t = 0.08 * ((L0 - Bb / 2) / 2) + 0.15 * Db * Hc
                             t2 = 0.3 * Db * Hc
                             If t < t2 Then
-                                SELLEZOFix5CBForm.TextBox42.Text = t2
+                                SELLEZOFix5CBForm.TextBox42.Text = t2.ToString(CultureInfo.InvariantCulture)
                             Else
-                                SELLEZOFix5CBForm.TextBox42.Text = t
+                                SELLEZOFix5CBForm.TextBox42.Text = t.ToString(CultureInfo.InvariantCulture)
                             End If
                             If ComboBox1.SelectedIndex = 0 Then
-                                SELLEZOFix5CBForm.TextBox47.Text = String.Format("{0:0.00000}", ((Val(FMM) - Val(dataline) / Val(M) * Val(MM)) * Val(SELLEZOFix5CBForm.TextBox42.Text)))
+                                SELLEZOFix5CBForm.TextBox47.Text = String.Format("{0:0.00000}", ((Val(FMM) - yieldValue) * Val(SELLEZOFix5CBForm.TextBox42.Text)))
                             Else
                                 SELLEZOFix5CBForm.TextBox47.Text = ""
                             End If
                         End If
                         If ComboBox2.SelectedIndex = 1 Then
-                            SELLEZOFix5CBForm.TextBox42.Text = ""
+                            SELLEZOFix5CBForm.TextBox47.Text = ""
                             If ComboBox1.SelectedIndex = 0 Then
                                 If SELLEZOFix5CBForm.TextBox42.Text <> "" Then
-                                    SELLEZOFix5CBForm.TextBox47.Text = String.Format("{0:0.00000}", ((Val(FMM) - Val(dataline) / Val(M) * Val(MM)) * Val(SELLEZOFix5CBForm.TextBox42.Text)))
+                                    SELLEZOFix5CBForm.TextBox47.Text = String.Format("{0:0.00000}", ((Val(FMM) - yieldValue) * Val(SELLEZOFix5CBForm.TextBox42.Text)))
                                 Else
                                     MsgBox("                            Please either change Plastic Rotation Capacity Option to 'From analysis result' or give 'Lp' value then you can get the Plastic Rotation Capacity value!                               ", MsgBoxStyle.Information)
                                 End If
@@ -472,7 +475,7 @@ Partial Public Class Dialog31
                         SELLEZOFix5CBForm.TextBox49.Text = String.Format("{0:0.000000E+00}", Val(V1) / 1000)
                     ' Same as the SELLEZOFix5CBForm case, writing to SELLEZOFlex5CBForm.
                     Case "SELLEZOFlex5CBForm"
-                        SELLEZOFlex5CBForm.TextBox43.Text = String.Format("{0:0.000000E+00}", Val(dataline) / Val(M) * Val(MM))
+                        SELLEZOFlex5CBForm.TextBox43.Text = String.Format("{0:0.000000E+00}", yieldValue)
                         SELLEZOFlex5CBForm.TextBox44.Text = String.Format("{0:0.000000E+00}", Val(dataline) / 1000)
                         SELLEZOFlex5CBForm.TextBox45.Text = String.Format("{0:0.000000E+00}", Val(FMM))
                         SELLEZOFlex5CBForm.TextBox46.Text = String.Format("{0:0.000000E+00}", Val(dataline1) / 1000)
@@ -491,21 +494,21 @@ Partial Public Class Dialog31
                             t = 0.08 * ((L0 - Bb / 2) / 2) + 0.15 * Db * Hc
                             t2 = 0.3 * Db * Hc
                             If t < t2 Then
-                                SELLEZOFlex5CBForm.TextBox42.Text = t2
+                                SELLEZOFlex5CBForm.TextBox42.Text = t2.ToString(CultureInfo.InvariantCulture)
                             Else
-                                SELLEZOFlex5CBForm.TextBox42.Text = t
+                                SELLEZOFlex5CBForm.TextBox42.Text = t.ToString(CultureInfo.InvariantCulture)
                             End If
                             If ComboBox1.SelectedIndex = 0 Then
-                                SELLEZOFlex5CBForm.TextBox47.Text = String.Format("{0:0.00000}", ((Val(FMM) - Val(dataline) / Val(M) * Val(MM)) * Val(SELLEZOFlex5CBForm.TextBox42.Text)))
+                                SELLEZOFlex5CBForm.TextBox47.Text = String.Format("{0:0.00000}", ((Val(FMM) - yieldValue) * Val(SELLEZOFlex5CBForm.TextBox42.Text)))
                             Else
                                 SELLEZOFlex5CBForm.TextBox47.Text = ""
                             End If
                         End If
                         If ComboBox2.SelectedIndex = 1 Then
-                            SELLEZOFlex5CBForm.TextBox42.Text = ""
+                            SELLEZOFlex5CBForm.TextBox47.Text = ""
                             If ComboBox1.SelectedIndex = 0 Then
                                 If SELLEZOFlex5CBForm.TextBox42.Text <> "" Then
-                                    SELLEZOFlex5CBForm.TextBox47.Text = String.Format("{0:0.00000}", ((Val(FMM) - Val(dataline) / Val(M) * Val(MM)) * Val(SELLEZOFlex5CBForm.TextBox42.Text)))
+                                    SELLEZOFlex5CBForm.TextBox47.Text = String.Format("{0:0.00000}", ((Val(FMM) - yieldValue) * Val(SELLEZOFlex5CBForm.TextBox42.Text)))
                                 Else
                                     MsgBox("                            Please either change Plastic Rotation Capacity Option to 'From analysis result' or give 'Lp' value then you can get the Plastic Rotation Capacity value!                               ", MsgBoxStyle.Information)
                                 End If
@@ -515,7 +518,7 @@ Partial Public Class Dialog31
                         SELLEZOFlex5CBForm.TextBox49.Text = String.Format("{0:0.000000E+00}", Val(V1) / 1000)
                     ' Same as the SELLEZOFix5CBForm case, writing to BCFix5CBForm.
                     Case "BCFix5CBForm"
-                        BCFix5CBForm.TextBox43.Text = String.Format("{0:0.000000E+00}", Val(dataline) / Val(M) * Val(MM))
+                        BCFix5CBForm.TextBox43.Text = String.Format("{0:0.000000E+00}", yieldValue)
                         BCFix5CBForm.TextBox44.Text = String.Format("{0:0.000000E+00}", Val(dataline) / 1000)
                         BCFix5CBForm.TextBox45.Text = String.Format("{0:0.000000E+00}", Val(FMM))
                         BCFix5CBForm.TextBox46.Text = String.Format("{0:0.000000E+00}", Val(dataline1) / 1000)
@@ -534,21 +537,21 @@ Partial Public Class Dialog31
                             t = 0.08 * ((L0 - Bb / 2) / 2) + 0.15 * Db * Hc
                             t2 = 0.3 * Db * Hc
                             If t < t2 Then
-                                BCFix5CBForm.TextBox42.Text = t2
+                                BCFix5CBForm.TextBox42.Text = t2.ToString(CultureInfo.InvariantCulture)
                             Else
-                                BCFix5CBForm.TextBox42.Text = t
+                                BCFix5CBForm.TextBox42.Text = t.ToString(CultureInfo.InvariantCulture)
                             End If
                             If ComboBox1.SelectedIndex = 0 Then
-                                BCFix5CBForm.TextBox47.Text = String.Format("{0:0.00000}", ((Val(FMM) - Val(dataline) / Val(M) * Val(MM)) * Val(BCFix5CBForm.TextBox42.Text)))
+                                BCFix5CBForm.TextBox47.Text = String.Format("{0:0.00000}", ((Val(FMM) - yieldValue) * Val(BCFix5CBForm.TextBox42.Text)))
                             Else
                                 BCFix5CBForm.TextBox47.Text = ""
                             End If
                         End If
                         If ComboBox2.SelectedIndex = 1 Then
-                            BCFix5CBForm.TextBox42.Text = ""
+                            BCFix5CBForm.TextBox47.Text = ""
                             If ComboBox1.SelectedIndex = 0 Then
                                 If BCFix5CBForm.TextBox42.Text <> "" Then
-                                    BCFix5CBForm.TextBox47.Text = String.Format("{0:0.00000}", ((Val(FMM) - Val(dataline) / Val(M) * Val(MM)) * Val(BCFix5CBForm.TextBox42.Text)))
+                                    BCFix5CBForm.TextBox47.Text = String.Format("{0:0.00000}", ((Val(FMM) - yieldValue) * Val(BCFix5CBForm.TextBox42.Text)))
                                 Else
                                     MsgBox("                            Please either change Plastic Rotation Capacity Option to 'From analysis result' or give 'Lp' value then you can get the Plastic Rotation Capacity value!                               ", MsgBoxStyle.Information)
                                 End If
@@ -558,7 +561,7 @@ Partial Public Class Dialog31
                         BCFix5CBForm.TextBox49.Text = String.Format("{0:0.000000E+00}", Val(V1) / 1000)
                     ' Same as the SELLEZOFix5CBForm case, writing to BCFlex5CBForm.
                     Case "BCFlex5CBForm"
-                        BCFlex5CBForm.TextBox43.Text = String.Format("{0:0.000000E+00}", Val(dataline) / Val(M) * Val(MM))
+                        BCFlex5CBForm.TextBox43.Text = String.Format("{0:0.000000E+00}", yieldValue)
                         BCFlex5CBForm.TextBox44.Text = String.Format("{0:0.000000E+00}", Val(dataline) / 1000)
                         BCFlex5CBForm.TextBox45.Text = String.Format("{0:0.000000E+00}", Val(FMM))
                         BCFlex5CBForm.TextBox46.Text = String.Format("{0:0.000000E+00}", Val(dataline1) / 1000)
@@ -577,21 +580,21 @@ Partial Public Class Dialog31
                             t = 0.08 * ((L0 - Bb / 2) / 2) + 0.15 * Db * Hc
                             t2 = 0.3 * Db * Hc
                             If t < t2 Then
-                                BCFlex5CBForm.TextBox42.Text = t2
+                                BCFlex5CBForm.TextBox42.Text = t2.ToString(CultureInfo.InvariantCulture)
                             Else
-                                BCFlex5CBForm.TextBox42.Text = t
+                                BCFlex5CBForm.TextBox42.Text = t.ToString(CultureInfo.InvariantCulture)
                             End If
                             If ComboBox1.SelectedIndex = 0 Then
-                                BCFlex5CBForm.TextBox47.Text = String.Format("{0:0.00000}", ((Val(FMM) - Val(dataline) / Val(M) * Val(MM)) * Val(BCFlex5CBForm.TextBox42.Text)))
+                                BCFlex5CBForm.TextBox47.Text = String.Format("{0:0.00000}", ((Val(FMM) - yieldValue) * Val(BCFlex5CBForm.TextBox42.Text)))
                             Else
                                 BCFlex5CBForm.TextBox47.Text = ""
                             End If
                         End If
                         If ComboBox2.SelectedIndex = 1 Then
-                            BCFlex5CBForm.TextBox42.Text = ""
+                            BCFlex5CBForm.TextBox47.Text = ""
                             If ComboBox1.SelectedIndex = 0 Then
                                 If BCFlex5CBForm.TextBox42.Text <> "" Then
-                                    BCFlex5CBForm.TextBox47.Text = String.Format("{0:0.00000}", ((FMM - Val(dataline) / Val(M) * Val(MM)) * Val(BCFlex5CBForm.TextBox42.Text)))
+                                    BCFlex5CBForm.TextBox47.Text = String.Format("{0:0.00000}", ((FMM - yieldValue) * Val(BCFlex5CBForm.TextBox42.Text)))
                                 Else
                                     MsgBox("                            Please either change Plastic Rotation Capacity Option to 'From analysis result' or give 'Lp' value then you can get the Plastic Rotation Capacity value!                               ", MsgBoxStyle.Information)
                                 End If
@@ -601,7 +604,7 @@ Partial Public Class Dialog31
                         BCFlex5CBForm.TextBox49.Text = String.Format("{0:0.000000E+00}", Val(V1) / 1000)
                     ' Four-span form: only "1" to "4" set L0; any other text leaves it at 0.
                     Case "SELLEZOFix4CBForm"
-                        SELLEZOFix4CBForm.TextBox43.Text = String.Format("{0:0.000000E+00}", Val(dataline) / Val(M) * Val(MM))
+                        SELLEZOFix4CBForm.TextBox43.Text = String.Format("{0:0.000000E+00}", yieldValue)
                         SELLEZOFix4CBForm.TextBox44.Text = String.Format("{0:0.000000E+00}", Val(dataline) / 1000)
                         SELLEZOFix4CBForm.TextBox45.Text = String.Format("{0:0.000000E+00}", Val(FMM))
                         SELLEZOFix4CBForm.TextBox46.Text = String.Format("{0:0.000000E+00}", Val(dataline1) / 1000)
@@ -619,21 +622,21 @@ Partial Public Class Dialog31
                             t = 0.08 * ((L0 - Bb / 2) / 2) + 0.15 * Db * Hc
                             t2 = 0.3 * Db * Hc
                             If t < t2 Then
-                                SELLEZOFix4CBForm.TextBox42.Text = t2
+                                SELLEZOFix4CBForm.TextBox42.Text = t2.ToString(CultureInfo.InvariantCulture)
                             Else
-                                SELLEZOFix4CBForm.TextBox42.Text = t
+                                SELLEZOFix4CBForm.TextBox42.Text = t.ToString(CultureInfo.InvariantCulture)
                             End If
                             If ComboBox1.SelectedIndex = 0 Then
-                                SELLEZOFix4CBForm.TextBox47.Text = String.Format("{0:0.00000}", ((Val(FMM) - Val(dataline) / Val(M) * Val(MM)) * Val(SELLEZOFix4CBForm.TextBox42.Text)))
+                                SELLEZOFix4CBForm.TextBox47.Text = String.Format("{0:0.00000}", ((Val(FMM) - yieldValue) * Val(SELLEZOFix4CBForm.TextBox42.Text)))
                             Else
                                 SELLEZOFix4CBForm.TextBox47.Text = ""
                             End If
                         End If
                         If ComboBox2.SelectedIndex = 1 Then
-                            SELLEZOFix4CBForm.TextBox42.Text = ""
+                            SELLEZOFix4CBForm.TextBox47.Text = ""
                             If ComboBox1.SelectedIndex = 0 Then
                                 If SELLEZOFix4CBForm.TextBox42.Text <> "" Then
-                                    SELLEZOFix4CBForm.TextBox47.Text = String.Format("{0:0.00000}", ((Val(FMM) - Val(dataline) / Val(M) * Val(MM)) * Val(SELLEZOFix4CBForm.TextBox42.Text)))
+                                    SELLEZOFix4CBForm.TextBox47.Text = String.Format("{0:0.00000}", ((Val(FMM) - yieldValue) * Val(SELLEZOFix4CBForm.TextBox42.Text)))
                                 Else
                                     MsgBox("                            Please either change Plastic Rotation Capacity Option to 'From analysis result' or give 'Lp' value then you can get the Plastic Rotation Capacity value!                               ", MsgBoxStyle.Information)
                                 End If
@@ -643,7 +646,7 @@ Partial Public Class Dialog31
                         SELLEZOFix4CBForm.TextBox49.Text = String.Format("{0:0.000000E+00}", Val(V1) / 1000)
                     ' Same as the SELLEZOFix4CBForm case, writing to SELLEZOFlex4CBForm.
                     Case "SELLEZOFlex4CBForm"
-                        SELLEZOFlex4CBForm.TextBox43.Text = String.Format("{0:0.000000E+00}", Val(dataline) / Val(M) * Val(MM))
+                        SELLEZOFlex4CBForm.TextBox43.Text = String.Format("{0:0.000000E+00}", yieldValue)
                         SELLEZOFlex4CBForm.TextBox44.Text = String.Format("{0:0.000000E+00}", Val(dataline) / 1000)
                         SELLEZOFlex4CBForm.TextBox45.Text = String.Format("{0:0.000000E+00}", Val(FMM))
                         SELLEZOFlex4CBForm.TextBox46.Text = String.Format("{0:0.000000E+00}", Val(dataline1) / 1000)
@@ -662,21 +665,21 @@ Partial Public Class Dialog31
                             t = 0.08 * ((L0 - Bb / 2) / 2) + 0.15 * Db * Hc
                             t2 = 0.3 * Db * Hc
                             If t < t2 Then
-                                SELLEZOFlex4CBForm.TextBox42.Text = t2
+                                SELLEZOFlex4CBForm.TextBox42.Text = t2.ToString(CultureInfo.InvariantCulture)
                             Else
-                                SELLEZOFlex4CBForm.TextBox42.Text = t
+                                SELLEZOFlex4CBForm.TextBox42.Text = t.ToString(CultureInfo.InvariantCulture)
                             End If
                             If ComboBox1.SelectedIndex = 0 Then
-                                SELLEZOFlex4CBForm.TextBox47.Text = String.Format("{0:0.00000}", ((Val(FMM) - Val(dataline) / Val(M) * Val(MM)) * Val(SELLEZOFlex4CBForm.TextBox42.Text)))
+                                SELLEZOFlex4CBForm.TextBox47.Text = String.Format("{0:0.00000}", ((Val(FMM) - yieldValue) * Val(SELLEZOFlex4CBForm.TextBox42.Text)))
                             Else
                                 SELLEZOFlex4CBForm.TextBox47.Text = ""
                             End If
                         End If
                         If ComboBox2.SelectedIndex = 1 Then
-                            SELLEZOFlex4CBForm.TextBox42.Text = ""
+                            SELLEZOFlex4CBForm.TextBox47.Text = ""
                             If ComboBox1.SelectedIndex = 0 Then
                                 If SELLEZOFlex4CBForm.TextBox42.Text <> "" Then
-                                    SELLEZOFlex4CBForm.TextBox47.Text = String.Format("{0:0.00000}", ((Val(FMM) - Val(dataline) / Val(M) * Val(MM)) * Val(SELLEZOFlex4CBForm.TextBox42.Text)))
+                                    SELLEZOFlex4CBForm.TextBox47.Text = String.Format("{0:0.00000}", ((Val(FMM) - yieldValue) * Val(SELLEZOFlex4CBForm.TextBox42.Text)))
                                 Else
                                     MsgBox("                            Please either change Plastic Rotation Capacity Option to 'From analysis result' or give 'Lp' value then you can get the Plastic Rotation Capacity value!                               ", MsgBoxStyle.Information)
                                 End If
@@ -686,7 +689,7 @@ Partial Public Class Dialog31
                         SELLEZOFlex4CBForm.TextBox49.Text = String.Format("{0:0.000000E+00}", Val(V1) / 1000)
                     ' Same as the SELLEZOFix4CBForm case, writing to BCFix4CBForm.
                     Case "BCFix4CBForm"
-                        BCFix4CBForm.TextBox43.Text = String.Format("{0:0.000000E+00}", Val(dataline) / Val(M) * Val(MM))
+                        BCFix4CBForm.TextBox43.Text = String.Format("{0:0.000000E+00}", yieldValue)
                         BCFix4CBForm.TextBox44.Text = String.Format("{0:0.000000E+00}", Val(dataline) / 1000)
                         BCFix4CBForm.TextBox45.Text = String.Format("{0:0.000000E+00}", Val(FMM))
                         BCFix4CBForm.TextBox46.Text = String.Format("{0:0.000000E+00}", Val(dataline1) / 1000)
@@ -704,21 +707,21 @@ Partial Public Class Dialog31
                             t = 0.08 * ((L0 - Bb / 2) / 2) + 0.15 * Db * Hc
                             t2 = 0.3 * Db * Hc
                             If t < t2 Then
-                                BCFix4CBForm.TextBox42.Text = t2
+                                BCFix4CBForm.TextBox42.Text = t2.ToString(CultureInfo.InvariantCulture)
                             Else
-                                BCFix4CBForm.TextBox42.Text = t
+                                BCFix4CBForm.TextBox42.Text = t.ToString(CultureInfo.InvariantCulture)
                             End If
                             If ComboBox1.SelectedIndex = 0 Then
-                                BCFix4CBForm.TextBox47.Text = String.Format("{0:0.00000}", ((Val(FMM) - Val(dataline) / Val(M) * Val(MM)) * Val(BCFix4CBForm.TextBox42.Text)))
+                                BCFix4CBForm.TextBox47.Text = String.Format("{0:0.00000}", ((Val(FMM) - yieldValue) * Val(BCFix4CBForm.TextBox42.Text)))
                             Else
                                 BCFix4CBForm.TextBox47.Text = ""
                             End If
                         End If
                         If ComboBox2.SelectedIndex = 1 Then
-                            BCFix4CBForm.TextBox42.Text = ""
+                            BCFix4CBForm.TextBox47.Text = ""
                             If ComboBox1.SelectedIndex = 0 Then
                                 If BCFix4CBForm.TextBox42.Text <> "" Then
-                                    BCFix4CBForm.TextBox47.Text = String.Format("{0:0.00000}", ((Val(FMM) - Val(dataline) / Val(M) * Val(MM)) * Val(BCFix4CBForm.TextBox42.Text)))
+                                    BCFix4CBForm.TextBox47.Text = String.Format("{0:0.00000}", ((Val(FMM) - yieldValue) * Val(BCFix4CBForm.TextBox42.Text)))
                                 Else
                                     MsgBox("                            Please either change Plastic Rotation Capacity Option to 'From analysis result' or give 'Lp' value then you can get the Plastic Rotation Capacity value!                               ", MsgBoxStyle.Information)
                                 End If
@@ -729,7 +732,7 @@ Partial Public Class Dialog31
                         BCFix4CBForm.TextBox49.Text = String.Format("{0:0.000000E+00}", Val(V1) / 1000)
                     ' Same as the SELLEZOFix4CBForm case, writing to BCFlex4CBForm.
                     Case "BCFlex4CBForm"
-                        BCFlex4CBForm.TextBox43.Text = String.Format("{0:0.000000E+00}", Val(dataline) / Val(M) * Val(MM))
+                        BCFlex4CBForm.TextBox43.Text = String.Format("{0:0.000000E+00}", yieldValue)
                         BCFlex4CBForm.TextBox44.Text = String.Format("{0:0.000000E+00}", Val(dataline) / 1000)
                         BCFlex4CBForm.TextBox45.Text = String.Format("{0:0.000000E+00}", Val(FMM))
                         BCFlex4CBForm.TextBox46.Text = String.Format("{0:0.000000E+00}", Val(dataline1) / 1000)
@@ -747,21 +750,21 @@ Partial Public Class Dialog31
                             t = 0.08 * ((L0 - Bb / 2) / 2) + 0.15 * Db * Hc
                             t2 = 0.3 * Db * Hc
                             If t < t2 Then
-                                BCFlex4CBForm.TextBox42.Text = t2
+                                BCFlex4CBForm.TextBox42.Text = t2.ToString(CultureInfo.InvariantCulture)
                             Else
-                                BCFlex4CBForm.TextBox42.Text = t
+                                BCFlex4CBForm.TextBox42.Text = t.ToString(CultureInfo.InvariantCulture)
                             End If
                             If ComboBox1.SelectedIndex = 0 Then
-                                BCFlex4CBForm.TextBox47.Text = String.Format("{0:0.00000}", ((Val(FMM) - Val(dataline) / Val(M) * Val(MM)) * Val(BCFlex4CBForm.TextBox42.Text)))
+                                BCFlex4CBForm.TextBox47.Text = String.Format("{0:0.00000}", ((Val(FMM) - yieldValue) * Val(BCFlex4CBForm.TextBox42.Text)))
                             Else
                                 BCFlex4CBForm.TextBox47.Text = ""
                             End If
                         End If
                         If ComboBox2.SelectedIndex = 1 Then
-                            BCFlex4CBForm.TextBox42.Text = ""
+                            BCFlex4CBForm.TextBox47.Text = ""
                             If ComboBox1.SelectedIndex = 0 Then
                                 If BCFlex4CBForm.TextBox42.Text <> "" Then
-                                    BCFlex4CBForm.TextBox47.Text = String.Format("{0:0.00000}", ((Val(FMM) - Val(dataline) / Val(M) * Val(MM)) * Val(BCFlex4CBForm.TextBox42.Text)))
+                                    BCFlex4CBForm.TextBox47.Text = String.Format("{0:0.00000}", ((Val(FMM) - yieldValue) * Val(BCFlex4CBForm.TextBox42.Text)))
                                 Else
                                     MsgBox("                            Please either change Plastic Rotation Capacity Option to 'From analysis result' or give 'Lp' value then you can get the Plastic Rotation Capacity value!                               ", MsgBoxStyle.Information)
                                 End If
@@ -771,7 +774,7 @@ Partial Public Class Dialog31
                         BCFlex4CBForm.TextBox49.Text = String.Format("{0:0.000000E+00}", Val(V1) / 1000)
                     ' Three-span form: only "1" to "3" set L0; any other text leaves it at 0.
                     Case "SELLEZOFix3CBForm"
-                        SELLEZOFix3CBForm.TextBox43.Text = String.Format("{0:0.000000E+00}", Val(dataline) / Val(M) * Val(MM))
+                        SELLEZOFix3CBForm.TextBox43.Text = String.Format("{0:0.000000E+00}", yieldValue)
                         SELLEZOFix3CBForm.TextBox44.Text = String.Format("{0:0.000000E+00}", Val(dataline) / 1000)
                         SELLEZOFix3CBForm.TextBox45.Text = String.Format("{0:0.000000E+00}", Val(FMM))
                         SELLEZOFix3CBForm.TextBox46.Text = String.Format("{0:0.000000E+00}", Val(dataline1) / 1000)
@@ -788,21 +791,21 @@ Partial Public Class Dialog31
                             t = 0.08 * ((L0 - Bb / 2) / 2) + 0.15 * Db * Hc
                             t2 = 0.3 * Db * Hc
                             If t < t2 Then
-                                SELLEZOFix3CBForm.TextBox42.Text = t2
+                                SELLEZOFix3CBForm.TextBox42.Text = t2.ToString(CultureInfo.InvariantCulture)
                             Else
-                                SELLEZOFix3CBForm.TextBox42.Text = t
+                                SELLEZOFix3CBForm.TextBox42.Text = t.ToString(CultureInfo.InvariantCulture)
                             End If
                             If ComboBox1.SelectedIndex = 0 Then
-                                SELLEZOFix3CBForm.TextBox47.Text = String.Format("{0:0.00000}", ((Val(FMM) - Val(dataline) / Val(M) * Val(MM)) * Val(SELLEZOFix3CBForm.TextBox42.Text)))
+                                SELLEZOFix3CBForm.TextBox47.Text = String.Format("{0:0.00000}", ((Val(FMM) - yieldValue) * Val(SELLEZOFix3CBForm.TextBox42.Text)))
                             Else
                                 SELLEZOFix3CBForm.TextBox47.Text = ""
                             End If
                         End If
                         If ComboBox2.SelectedIndex = 1 Then
-                            SELLEZOFix3CBForm.TextBox42.Text = ""
+                            SELLEZOFix3CBForm.TextBox47.Text = ""
                             If ComboBox1.SelectedIndex = 0 Then
                                 If SELLEZOFix3CBForm.TextBox42.Text <> "" Then
-                                    SELLEZOFix3CBForm.TextBox47.Text = String.Format("{0:0.00000}", ((Val(FMM) - Val(dataline) / Val(M) * Val(MM)) * Val(SELLEZOFix3CBForm.TextBox42.Text)))
+                                    SELLEZOFix3CBForm.TextBox47.Text = String.Format("{0:0.00000}", ((Val(FMM) - yieldValue) * Val(SELLEZOFix3CBForm.TextBox42.Text)))
                                 Else
                                     MsgBox("                            Please either change Plastic Rotation Capacity Option to 'From analysis result' or give 'Lp' value then you can get the Plastic Rotation Capacity value!                               ", MsgBoxStyle.Information)
                                 End If
@@ -812,7 +815,7 @@ Partial Public Class Dialog31
                         SELLEZOFix3CBForm.TextBox49.Text = String.Format("{0:0.000000E+00}", Val(V1) / 1000)
                     ' Same as the SELLEZOFix3CBForm case, writing to SELLEZOFlex3CBForm.
                     Case "SELLEZOFlex3CBForm"
-                        SELLEZOFlex3CBForm.TextBox43.Text = String.Format("{0:0.000000E+00}", Val(dataline) / Val(M) * Val(MM))
+                        SELLEZOFlex3CBForm.TextBox43.Text = String.Format("{0:0.000000E+00}", yieldValue)
                         SELLEZOFlex3CBForm.TextBox44.Text = String.Format("{0:0.000000E+00}", Val(dataline) / 1000)
                         SELLEZOFlex3CBForm.TextBox45.Text = String.Format("{0:0.000000E+00}", Val(FMM))
                         SELLEZOFlex3CBForm.TextBox46.Text = String.Format("{0:0.000000E+00}", Val(dataline1) / 1000)
@@ -829,21 +832,21 @@ Partial Public Class Dialog31
                             t = 0.08 * ((L0 - Bb / 2) / 2) + 0.15 * Db * Hc
                             t2 = 0.3 * Db * Hc
                             If t < t2 Then
-                                SELLEZOFlex3CBForm.TextBox42.Text = t2
+                                SELLEZOFlex3CBForm.TextBox42.Text = t2.ToString(CultureInfo.InvariantCulture)
                             Else
-                                SELLEZOFlex3CBForm.TextBox42.Text = t
+                                SELLEZOFlex3CBForm.TextBox42.Text = t.ToString(CultureInfo.InvariantCulture)
                             End If
                             If ComboBox1.SelectedIndex = 0 Then
-                                SELLEZOFlex3CBForm.TextBox47.Text = String.Format("{0:0.00000}", ((Val(FMM) - Val(dataline) / Val(M) * Val(MM)) * Val(SELLEZOFlex3CBForm.TextBox42.Text)))
+                                SELLEZOFlex3CBForm.TextBox47.Text = String.Format("{0:0.00000}", ((Val(FMM) - yieldValue) * Val(SELLEZOFlex3CBForm.TextBox42.Text)))
                             Else
                                 SELLEZOFlex3CBForm.TextBox47.Text = ""
                             End If
                         End If
                         If ComboBox2.SelectedIndex = 1 Then
-                            SELLEZOFlex3CBForm.TextBox42.Text = ""
+                            SELLEZOFlex3CBForm.TextBox47.Text = ""
                             If ComboBox1.SelectedIndex = 0 Then
                                 If SELLEZOFlex3CBForm.TextBox42.Text <> "" Then
-                                    SELLEZOFlex3CBForm.TextBox47.Text = String.Format("{0:0.00000}", ((Val(FMM) - Val(dataline) / Val(M) * Val(MM)) * Val(SELLEZOFlex3CBForm.TextBox42.Text)))
+                                    SELLEZOFlex3CBForm.TextBox47.Text = String.Format("{0:0.00000}", ((Val(FMM) - yieldValue) * Val(SELLEZOFlex3CBForm.TextBox42.Text)))
                                 Else
                                     MsgBox("                            Please either change Plastic Rotation Capacity Option to 'From analysis result' or give 'Lp' value then you can get the Plastic Rotation Capacity value!                               ", MsgBoxStyle.Information)
                                 End If
@@ -853,7 +856,7 @@ Partial Public Class Dialog31
                         SELLEZOFlex3CBForm.TextBox49.Text = String.Format("{0:0.000000E+00}", Val(V1) / 1000)
                     ' Same as the SELLEZOFix3CBForm case, writing to BCFix3CBForm.
                     Case "BCFix3CBForm"
-                        BCFix3CBForm.TextBox43.Text = String.Format("{0:0.000000E+00}", Val(dataline) / Val(M) * Val(MM))
+                        BCFix3CBForm.TextBox43.Text = String.Format("{0:0.000000E+00}", yieldValue)
                         BCFix3CBForm.TextBox44.Text = String.Format("{0:0.000000E+00}", Val(dataline) / 1000)
                         BCFix3CBForm.TextBox45.Text = String.Format("{0:0.000000E+00}", Val(FMM))
                         BCFix3CBForm.TextBox46.Text = String.Format("{0:0.000000E+00}", Val(dataline1) / 1000)
@@ -870,21 +873,21 @@ Partial Public Class Dialog31
                             t = 0.08 * ((L0 - Bb / 2) / 2) + 0.15 * Db * Hc
                             t2 = 0.3 * Db * Hc
                             If t < t2 Then
-                                BCFix3CBForm.TextBox42.Text = t2
+                                BCFix3CBForm.TextBox42.Text = t2.ToString(CultureInfo.InvariantCulture)
                             Else
-                                BCFix3CBForm.TextBox42.Text = t
+                                BCFix3CBForm.TextBox42.Text = t.ToString(CultureInfo.InvariantCulture)
                             End If
                             If ComboBox1.SelectedIndex = 0 Then
-                                BCFix3CBForm.TextBox47.Text = String.Format("{0:0.00000}", ((Val(FMM) - Val(dataline) / Val(M) * Val(MM)) * Val(BCFix3CBForm.TextBox42.Text)))
+                                BCFix3CBForm.TextBox47.Text = String.Format("{0:0.00000}", ((Val(FMM) - yieldValue) * Val(BCFix3CBForm.TextBox42.Text)))
                             Else
                                 BCFix3CBForm.TextBox47.Text = ""
                             End If
                         End If
                         If ComboBox2.SelectedIndex = 1 Then
-                            BCFix3CBForm.TextBox42.Text = ""
+                            BCFix3CBForm.TextBox47.Text = ""
                             If ComboBox1.SelectedIndex = 0 Then
                                 If BCFix3CBForm.TextBox42.Text <> "" Then
-                                    BCFix3CBForm.TextBox47.Text = String.Format("{0:0.00000}", ((Val(FMM) - Val(dataline) / Val(M) * Val(MM)) * Val(BCFix3CBForm.TextBox42.Text)))
+                                    BCFix3CBForm.TextBox47.Text = String.Format("{0:0.00000}", ((Val(FMM) - yieldValue) * Val(BCFix3CBForm.TextBox42.Text)))
                                 Else
                                     MsgBox("                            Please either change Plastic Rotation Capacity Option to 'From analysis result' or give 'Lp' value then you can get the Plastic Rotation Capacity value!                               ", MsgBoxStyle.Information)
                                 End If
@@ -894,7 +897,7 @@ Partial Public Class Dialog31
                         BCFix3CBForm.TextBox49.Text = String.Format("{0:0.000000E+00}", Val(V1) / 1000)
                     ' Same as the SELLEZOFix3CBForm case, writing to BCFlex3CBForm.
                     Case "BCFlex3CBForm"
-                        BCFlex3CBForm.TextBox43.Text = String.Format("{0:0.000000E+00}", Val(dataline) / Val(M) * Val(MM))
+                        BCFlex3CBForm.TextBox43.Text = String.Format("{0:0.000000E+00}", yieldValue)
                         BCFlex3CBForm.TextBox44.Text = String.Format("{0:0.000000E+00}", Val(dataline) / 1000)
                         BCFlex3CBForm.TextBox45.Text = String.Format("{0:0.000000E+00}", Val(FMM))
                         BCFlex3CBForm.TextBox46.Text = String.Format("{0:0.000000E+00}", Val(dataline1) / 1000)
@@ -911,21 +914,21 @@ Partial Public Class Dialog31
                             t = 0.08 * ((L0 - Bb / 2) / 2) + 0.15 * Db * Hc
                             t2 = 0.3 * Db * Hc
                             If t < t2 Then
-                                BCFlex3CBForm.TextBox42.Text = t2
+                                BCFlex3CBForm.TextBox42.Text = t2.ToString(CultureInfo.InvariantCulture)
                             Else
-                                BCFlex3CBForm.TextBox42.Text = t
+                                BCFlex3CBForm.TextBox42.Text = t.ToString(CultureInfo.InvariantCulture)
                             End If
                             If ComboBox1.SelectedIndex = 0 Then
-                                BCFlex3CBForm.TextBox47.Text = String.Format("{0:0.00000}", ((Val(FMM) - Val(dataline) / Val(M) * Val(MM)) * Val(BCFlex3CBForm.TextBox42.Text)))
+                                BCFlex3CBForm.TextBox47.Text = String.Format("{0:0.00000}", ((Val(FMM) - yieldValue) * Val(BCFlex3CBForm.TextBox42.Text)))
                             Else
                                 BCFlex3CBForm.TextBox47.Text = ""
                             End If
                         End If
                         If ComboBox2.SelectedIndex = 1 Then
-                            BCFlex3CBForm.TextBox42.Text = ""
+                            BCFlex3CBForm.TextBox47.Text = ""
                             If ComboBox1.SelectedIndex = 0 Then
                                 If BCFlex3CBForm.TextBox42.Text <> "" Then
-                                    BCFlex3CBForm.TextBox47.Text = String.Format("{0:0.00000}", ((Val(FMM) - Val(dataline) / Val(M) * Val(MM)) * Val(BCFlex3CBForm.TextBox42.Text)))
+                                    BCFlex3CBForm.TextBox47.Text = String.Format("{0:0.00000}", ((Val(FMM) - yieldValue) * Val(BCFlex3CBForm.TextBox42.Text)))
                                 Else
                                     MsgBox("                            Please either change Plastic Rotation Capacity Option to 'From analysis result' or give 'Lp' value then you can get the Plastic Rotation Capacity value!                               ", MsgBoxStyle.Information)
                                 End If
@@ -935,7 +938,7 @@ Partial Public Class Dialog31
                         BCFlex3CBForm.TextBox49.Text = String.Format("{0:0.000000E+00}", Val(V1) / 1000)
                     ' Two-span form: only "1" or "2" set L0; any other text leaves it at 0.
                     Case "SELLEZOFix2CBForm"
-                        SELLEZOFix2CBForm.TextBox43.Text = String.Format("{0:0.000000E+00}", Val(dataline) / Val(M) * Val(MM))
+                        SELLEZOFix2CBForm.TextBox43.Text = String.Format("{0:0.000000E+00}", yieldValue)
                         SELLEZOFix2CBForm.TextBox44.Text = String.Format("{0:0.000000E+00}", Val(dataline) / 1000)
                         SELLEZOFix2CBForm.TextBox45.Text = String.Format("{0:0.000000E+00}", Val(FMM))
                         SELLEZOFix2CBForm.TextBox46.Text = String.Format("{0:0.000000E+00}", Val(dataline1) / 1000)
@@ -951,21 +954,21 @@ Partial Public Class Dialog31
                             t = 0.08 * ((L0 - Bb / 2) / 2) + 0.15 * Db * Hc
                             t2 = 0.3 * Db * Hc
                             If t < t2 Then
-                                SELLEZOFix2CBForm.TextBox42.Text = t2
+                                SELLEZOFix2CBForm.TextBox42.Text = t2.ToString(CultureInfo.InvariantCulture)
                             Else
-                                SELLEZOFix2CBForm.TextBox42.Text = t
+                                SELLEZOFix2CBForm.TextBox42.Text = t.ToString(CultureInfo.InvariantCulture)
                             End If
                             If ComboBox1.SelectedIndex = 0 Then
-                                SELLEZOFix2CBForm.TextBox47.Text = String.Format("{0:0.00000}", ((Val(FMM) - Val(dataline) / Val(M) * Val(MM)) * Val(SELLEZOFix2CBForm.TextBox42.Text)))
+                                SELLEZOFix2CBForm.TextBox47.Text = String.Format("{0:0.00000}", ((Val(FMM) - yieldValue) * Val(SELLEZOFix2CBForm.TextBox42.Text)))
                             Else
                                 SELLEZOFix2CBForm.TextBox47.Text = ""
                             End If
                         End If
                         If ComboBox2.SelectedIndex = 1 Then
-                            SELLEZOFix2CBForm.TextBox42.Text = ""
+                            SELLEZOFix2CBForm.TextBox47.Text = ""
                             If ComboBox1.SelectedIndex = 0 Then
                                 If SELLEZOFix2CBForm.TextBox42.Text <> "" Then
-                                    SELLEZOFix2CBForm.TextBox47.Text = String.Format("{0:0.00000}", ((Val(FMM) - Val(dataline) / Val(M) * Val(MM)) * Val(SELLEZOFix2CBForm.TextBox42.Text)))
+                                    SELLEZOFix2CBForm.TextBox47.Text = String.Format("{0:0.00000}", ((Val(FMM) - yieldValue) * Val(SELLEZOFix2CBForm.TextBox42.Text)))
                                 Else
                                     MsgBox("                            Please either change Plastic Rotation Capacity Option to 'From analysis result' or give 'Lp' value then you can get the Plastic Rotation Capacity value!                               ", MsgBoxStyle.Information)
                                 End If
@@ -975,7 +978,7 @@ Partial Public Class Dialog31
                         SELLEZOFix2CBForm.TextBox49.Text = String.Format("{0:0.000000E+00}", Val(V1) / 1000)
                     ' Same as the SELLEZOFix2CBForm case, writing to SELLEZOFlex2CBForm.
                     Case "SELLEZOFlex2CBForm"
-                        SELLEZOFlex2CBForm.TextBox43.Text = String.Format("{0:0.000000E+00}", Val(dataline) / Val(M) * Val(MM))
+                        SELLEZOFlex2CBForm.TextBox43.Text = String.Format("{0:0.000000E+00}", yieldValue)
                         SELLEZOFlex2CBForm.TextBox44.Text = String.Format("{0:0.000000E+00}", Val(dataline) / 1000)
                         SELLEZOFlex2CBForm.TextBox45.Text = String.Format("{0:0.000000E+00}", Val(FMM))
                         SELLEZOFlex2CBForm.TextBox46.Text = String.Format("{0:0.000000E+00}", Val(dataline1) / 1000)
@@ -992,21 +995,21 @@ Partial Public Class Dialog31
                             t2 = 0.3 * Db * Hc
 
                             If t < t2 Then
-                                SELLEZOFlex2CBForm.TextBox42.Text = t2
+                                SELLEZOFlex2CBForm.TextBox42.Text = t2.ToString(CultureInfo.InvariantCulture)
                             Else
-                                SELLEZOFlex2CBForm.TextBox42.Text = t
+                                SELLEZOFlex2CBForm.TextBox42.Text = t.ToString(CultureInfo.InvariantCulture)
                             End If
                             If ComboBox1.SelectedIndex = 0 Then
-                                SELLEZOFlex2CBForm.TextBox47.Text = String.Format("{0:0.00000}", ((Val(FMM) - Val(dataline) / Val(M) * Val(MM)) * Val(SELLEZOFlex2CBForm.TextBox42.Text)))
+                                SELLEZOFlex2CBForm.TextBox47.Text = String.Format("{0:0.00000}", ((Val(FMM) - yieldValue) * Val(SELLEZOFlex2CBForm.TextBox42.Text)))
                             Else
                                 SELLEZOFlex2CBForm.TextBox47.Text = ""
                             End If
                         End If
                         If ComboBox2.SelectedIndex = 1 Then
-                            SELLEZOFlex2CBForm.TextBox42.Text = ""
+                            SELLEZOFlex2CBForm.TextBox47.Text = ""
                             If ComboBox1.SelectedIndex = 0 Then
                                 If SELLEZOFlex2CBForm.TextBox42.Text <> "" Then
-                                    SELLEZOFlex2CBForm.TextBox47.Text = String.Format("{0:0.00000}", ((Val(FMM) - Val(dataline) / Val(M) * Val(MM)) * Val(SELLEZOFlex2CBForm.TextBox42.Text)))
+                                    SELLEZOFlex2CBForm.TextBox47.Text = String.Format("{0:0.00000}", ((Val(FMM) - yieldValue) * Val(SELLEZOFlex2CBForm.TextBox42.Text)))
                                 Else
                                     MsgBox("                            Please either change Plastic Rotation Capacity Option to 'From analysis result' or give 'Lp' value then you can get the Plastic Rotation Capacity value!                               ", MsgBoxStyle.Information)
                                 End If
@@ -1017,7 +1020,7 @@ Partial Public Class Dialog31
                         SELLEZOFlex2CBForm.TextBox49.Text = String.Format("{0:0.000000E+00}", Val(V1) / 1000)
                     ' Same as the SELLEZOFix2CBForm case, writing to BCFix2CBForm.
                     Case "BCFix2CBForm"
-                        BCFix2CBForm.TextBox43.Text = String.Format("{0:0.000000E+00}", Val(dataline) / Val(M) * Val(MM))
+                        BCFix2CBForm.TextBox43.Text = String.Format("{0:0.000000E+00}", yieldValue)
                         BCFix2CBForm.TextBox44.Text = String.Format("{0:0.000000E+00}", Val(dataline) / 1000)
                         BCFix2CBForm.TextBox45.Text = String.Format("{0:0.000000E+00}", Val(FMM))
                         BCFix2CBForm.TextBox46.Text = String.Format("{0:0.000000E+00}", Val(dataline1) / 1000)
@@ -1033,21 +1036,21 @@ Partial Public Class Dialog31
                             t = 0.08 * ((L0 - Bb / 2) / 2) + 0.15 * Db * Hc
                             t2 = 0.3 * Db * Hc
                             If t < t2 Then
-                                BCFix2CBForm.TextBox42.Text = t2
+                                BCFix2CBForm.TextBox42.Text = t2.ToString(CultureInfo.InvariantCulture)
                             Else
-                                BCFix2CBForm.TextBox42.Text = t
+                                BCFix2CBForm.TextBox42.Text = t.ToString(CultureInfo.InvariantCulture)
                             End If
                             If ComboBox1.SelectedIndex = 0 Then
-                                BCFix2CBForm.TextBox47.Text = String.Format("{0:0.00000}", ((Val(FMM) - Val(dataline) / Val(M) * Val(MM)) * Val(BCFix2CBForm.TextBox42.Text)))
+                                BCFix2CBForm.TextBox47.Text = String.Format("{0:0.00000}", ((Val(FMM) - yieldValue) * Val(BCFix2CBForm.TextBox42.Text)))
                             Else
                                 BCFix2CBForm.TextBox47.Text = ""
                             End If
                         End If
                         If ComboBox2.SelectedIndex = 1 Then
-                            BCFix2CBForm.TextBox42.Text = ""
+                            BCFix2CBForm.TextBox47.Text = ""
                             If ComboBox1.SelectedIndex = 0 Then
                                 If BCFix2CBForm.TextBox42.Text <> "" Then
-                                    BCFix2CBForm.TextBox47.Text = String.Format("{0:0.00000}", ((Val(FMM) - Val(dataline) / Val(M) * Val(MM)) * Val(BCFix2CBForm.TextBox42.Text)))
+                                    BCFix2CBForm.TextBox47.Text = String.Format("{0:0.00000}", ((Val(FMM) - yieldValue) * Val(BCFix2CBForm.TextBox42.Text)))
                                 Else
                                     MsgBox("                            Please either change Plastic Rotation Capacity Option to 'From analysis result' or give 'Lp' value then you can get the Plastic Rotation Capacity value!                               ", MsgBoxStyle.Information)
                                 End If
@@ -1057,7 +1060,7 @@ Partial Public Class Dialog31
                         BCFix2CBForm.TextBox49.Text = String.Format("{0:0.000000E+00}", Val(V1) / 1000)
                     ' Same as the SELLEZOFix2CBForm case, writing to BCFlex2CBForm.
                     Case "BCFlex2CBForm"
-                        BCFlex2CBForm.TextBox43.Text = String.Format("{0:0.000000E+00}", Val(dataline) / Val(M) * Val(MM))
+                        BCFlex2CBForm.TextBox43.Text = String.Format("{0:0.000000E+00}", yieldValue)
                         BCFlex2CBForm.TextBox44.Text = String.Format("{0:0.000000E+00}", Val(dataline) / 1000)
                         BCFlex2CBForm.TextBox45.Text = String.Format("{0:0.000000E+00}", Val(FMM))
                         BCFlex2CBForm.TextBox46.Text = String.Format("{0:0.000000E+00}", Val(dataline1) / 1000)
@@ -1074,21 +1077,21 @@ Partial Public Class Dialog31
                             t2 = 0.3 * Db * Hc
 
                             If t < t2 Then
-                                BCFlex2CBForm.TextBox42.Text = t2
+                                BCFlex2CBForm.TextBox42.Text = t2.ToString(CultureInfo.InvariantCulture)
                             Else
-                                BCFlex2CBForm.TextBox42.Text = t
+                                BCFlex2CBForm.TextBox42.Text = t.ToString(CultureInfo.InvariantCulture)
                             End If
                             If ComboBox1.SelectedIndex = 0 Then
-                                BCFlex2CBForm.TextBox47.Text = String.Format("{0:0.00000}", ((Val(FMM) - Val(dataline) / Val(M) * Val(MM)) * Val(BCFlex2CBForm.TextBox42.Text)))
+                                BCFlex2CBForm.TextBox47.Text = String.Format("{0:0.00000}", ((Val(FMM) - yieldValue) * Val(BCFlex2CBForm.TextBox42.Text)))
                             Else
                                 BCFlex2CBForm.TextBox47.Text = ""
                             End If
                         End If
                         If ComboBox2.SelectedIndex = 1 Then
-                            BCFlex2CBForm.TextBox42.Text = ""
+                            BCFlex2CBForm.TextBox47.Text = ""
                             If ComboBox1.SelectedIndex = 0 Then
                                 If BCFlex2CBForm.TextBox42.Text <> "" Then
-                                    BCFlex2CBForm.TextBox47.Text = String.Format("{0:0.00000}", ((Val(FMM) - Val(dataline) / Val(M) * Val(MM)) * Val(BCFlex2CBForm.TextBox42.Text)))
+                                    BCFlex2CBForm.TextBox47.Text = String.Format("{0:0.00000}", ((Val(FMM) - yieldValue) * Val(BCFlex2CBForm.TextBox42.Text)))
                                 Else
                                     MsgBox("                            Please either change Plastic Rotation Capacity Option to 'From analysis result' or give 'Lp' value then you can get the Plastic Rotation Capacity value!                               ", MsgBoxStyle.Information)
                                 End If
@@ -1099,7 +1102,7 @@ Partial Public Class Dialog31
                     ' Single-column form: only "1" sets L0, and the hinge length term differs from
                     ' the multi-span cases.
                     Case "SELLEZOFix1CBForm"
-                        SELLEZOFix1CBForm.TextBox43.Text = String.Format("{0:0.000000E+00}", Val(dataline) / Val(M) * Val(MM))
+                        SELLEZOFix1CBForm.TextBox43.Text = String.Format("{0:0.000000E+00}", yieldValue)
                         SELLEZOFix1CBForm.TextBox44.Text = String.Format("{0:0.000000E+00}", Val(dataline) / 1000)
                         SELLEZOFix1CBForm.TextBox45.Text = String.Format("{0:0.000000E+00}", Val(FMM))
                         SELLEZOFix1CBForm.TextBox46.Text = String.Format("{0:0.000000E+00}", Val(dataline1) / 1000)
@@ -1120,21 +1123,21 @@ Partial Public Class Dialog31
                             t = 0.08 * (L0 + Val(SELLEZOFix1CBForm.EsTextBox.Text)) + 0.15 * Db * Hc
                             t2 = 0.3 * Db * Hc
                             If t < t2 Then
-                                SELLEZOFix1CBForm.TextBox42.Text = t2
+                                SELLEZOFix1CBForm.TextBox42.Text = t2.ToString(CultureInfo.InvariantCulture)
                             Else
-                                SELLEZOFix1CBForm.TextBox42.Text = t
+                                SELLEZOFix1CBForm.TextBox42.Text = t.ToString(CultureInfo.InvariantCulture)
                             End If
                             If ComboBox1.SelectedIndex = 0 Then
-                                SELLEZOFix1CBForm.TextBox47.Text = String.Format("{0:0.00000}", ((Val(FMM) - Val(dataline) / Val(M) * Val(MM)) * Val(SELLEZOFix1CBForm.TextBox42.Text)))
+                                SELLEZOFix1CBForm.TextBox47.Text = String.Format("{0:0.00000}", ((Val(FMM) - yieldValue) * Val(SELLEZOFix1CBForm.TextBox42.Text)))
                             Else
                                 SELLEZOFix1CBForm.TextBox47.Text = ""
                             End If
                         End If
                         If ComboBox2.SelectedIndex = 1 Then
-                            SELLEZOFix1CBForm.TextBox42.Text = ""
+                            SELLEZOFix1CBForm.TextBox47.Text = ""
                             If ComboBox1.SelectedIndex = 0 Then
                                 If SELLEZOFix1CBForm.TextBox42.Text <> "" Then
-                                    SELLEZOFix1CBForm.TextBox47.Text = String.Format("{0:0.00000}", ((Val(FMM) - Val(dataline) / Val(M) * Val(MM)) * Val(SELLEZOFix1CBForm.TextBox42.Text)))
+                                    SELLEZOFix1CBForm.TextBox47.Text = String.Format("{0:0.00000}", ((Val(FMM) - yieldValue) * Val(SELLEZOFix1CBForm.TextBox42.Text)))
                                 Else
                                     MsgBox("                            Please either change Plastic Rotation Capacity Option to 'From analysis result' or give 'Lp' value then you can get the Plastic Rotation Capacity value!                               ", MsgBoxStyle.Information)
                                 End If
@@ -1145,7 +1148,7 @@ Partial Public Class Dialog31
                     ' Same as the SELLEZOFix1CBForm case, writing to SELLEZOFlex1CBForm, with the length
                     ' term also L0 plus EsTextBox.
                     Case "SELLEZOFlex1CBForm"
-                        SELLEZOFlex1CBForm.TextBox43.Text = String.Format("{0:0.000000E+00}", Val(dataline) / Val(M) * Val(MM))
+                        SELLEZOFlex1CBForm.TextBox43.Text = String.Format("{0:0.000000E+00}", yieldValue)
                         SELLEZOFlex1CBForm.TextBox44.Text = String.Format("{0:0.000000E+00}", Val(dataline) / 1000)
                         SELLEZOFlex1CBForm.TextBox45.Text = String.Format("{0:0.000000E+00}", Val(FMM))
                         SELLEZOFlex1CBForm.TextBox46.Text = String.Format("{0:0.000000E+00}", Val(dataline1) / 1000)
@@ -1163,21 +1166,21 @@ Partial Public Class Dialog31
                             t2 = 0.3 * Db * Hc
 
                             If t < t2 Then
-                                SELLEZOFlex1CBForm.TextBox42.Text = t2
+                                SELLEZOFlex1CBForm.TextBox42.Text = t2.ToString(CultureInfo.InvariantCulture)
                             Else
-                                SELLEZOFlex1CBForm.TextBox42.Text = t
+                                SELLEZOFlex1CBForm.TextBox42.Text = t.ToString(CultureInfo.InvariantCulture)
                             End If
                             If ComboBox1.SelectedIndex = 0 Then
-                                SELLEZOFlex1CBForm.TextBox47.Text = String.Format("{0:0.00000}", ((Val(FMM) - Val(dataline) / Val(M) * Val(MM)) * Val(SELLEZOFlex1CBForm.TextBox42.Text)))
+                                SELLEZOFlex1CBForm.TextBox47.Text = String.Format("{0:0.00000}", ((Val(FMM) - yieldValue) * Val(SELLEZOFlex1CBForm.TextBox42.Text)))
                             Else
                                 SELLEZOFlex1CBForm.TextBox47.Text = ""
                             End If
                         End If
                         If ComboBox2.SelectedIndex = 1 Then
-                            SELLEZOFlex1CBForm.TextBox42.Text = ""
+                            SELLEZOFlex1CBForm.TextBox47.Text = ""
                             If ComboBox1.SelectedIndex = 0 Then
                                 If SELLEZOFlex1CBForm.TextBox42.Text <> "" Then
-                                    SELLEZOFlex1CBForm.TextBox47.Text = String.Format("{0:0.00000}", ((Val(FMM) - Val(dataline) / Val(M) * Val(MM)) * Val(SELLEZOFlex1CBForm.TextBox42.Text)))
+                                    SELLEZOFlex1CBForm.TextBox47.Text = String.Format("{0:0.00000}", ((Val(FMM) - yieldValue) * Val(SELLEZOFlex1CBForm.TextBox42.Text)))
                                 Else
                                     MsgBox("                            Please either change Plastic Rotation Capacity Option to 'From analysis result' or give 'Lp' value then you can get the Plastic Rotation Capacity value!                               ", MsgBoxStyle.Information)
                                 End If
@@ -1187,7 +1190,7 @@ Partial Public Class Dialog31
                         SELLEZOFlex1CBForm.TextBox49.Text = String.Format("{0:0.000000E+00}", Val(V1) / 1000)
                     ' Single-column form: only "1" sets L0.
                     Case "BCFix1CBForm"
-                        BCFix1CBForm.TextBox43.Text = String.Format("{0:0.000000E+00}", Val(dataline) / Val(M) * Val(MM))
+                        BCFix1CBForm.TextBox43.Text = String.Format("{0:0.000000E+00}", yieldValue)
                         BCFix1CBForm.TextBox44.Text = String.Format("{0:0.000000E+00}", Val(dataline) / 1000)
                         BCFix1CBForm.TextBox45.Text = String.Format("{0:0.000000E+00}", Val(FMM))
                         BCFix1CBForm.TextBox46.Text = String.Format("{0:0.000000E+00}", Val(dataline1) / 1000)
@@ -1205,21 +1208,21 @@ Partial Public Class Dialog31
                             t = 0.08 * (L0) + 0.15 * Db * Hc
                             t2 = 0.3 * Db * Hc
                             If t < t2 Then
-                                BCFix1CBForm.TextBox42.Text = t2
+                                BCFix1CBForm.TextBox42.Text = t2.ToString(CultureInfo.InvariantCulture)
                             Else
-                                BCFix1CBForm.TextBox42.Text = t
+                                BCFix1CBForm.TextBox42.Text = t.ToString(CultureInfo.InvariantCulture)
                             End If
                             If ComboBox1.SelectedIndex = 0 Then
-                                BCFix1CBForm.TextBox47.Text = String.Format("{0:0.00000}", ((Val(FMM) - Val(dataline) / Val(M) * Val(MM)) * Val(BCFix1CBForm.TextBox42.Text)))
+                                BCFix1CBForm.TextBox47.Text = String.Format("{0:0.00000}", ((Val(FMM) - yieldValue) * Val(BCFix1CBForm.TextBox42.Text)))
                             Else
                                 BCFix1CBForm.TextBox47.Text = ""
                             End If
                         End If
                         If ComboBox2.SelectedIndex = 1 Then
-                            BCFix1CBForm.TextBox42.Text = ""
+                            BCFix1CBForm.TextBox47.Text = ""
                             If ComboBox1.SelectedIndex = 0 Then
                                 If BCFix1CBForm.TextBox42.Text <> "" Then
-                                    BCFix1CBForm.TextBox47.Text = String.Format("{0:0.00000}", ((Val(FMM) - Val(dataline) / Val(M) * Val(MM)) * Val(BCFix1CBForm.TextBox42.Text)))
+                                    BCFix1CBForm.TextBox47.Text = String.Format("{0:0.00000}", ((Val(FMM) - yieldValue) * Val(BCFix1CBForm.TextBox42.Text)))
                                 Else
                                     MsgBox("                            Please either change Plastic Rotation Capacity Option to 'From analysis result' or give 'Lp' value then you can get the Plastic Rotation Capacity value!                               ", MsgBoxStyle.Information)
                                 End If
@@ -1230,7 +1233,7 @@ Partial Public Class Dialog31
                     ' Same as the BCFix1CBForm case, writing to BCFlex1CBForm, with the length
                     ' term also L0 alone.
                     Case "BCFlex1CBForm"
-                        BCFlex1CBForm.TextBox43.Text = String.Format("{0:0.000000E+00}", Val(dataline) / Val(M) * Val(MM))
+                        BCFlex1CBForm.TextBox43.Text = String.Format("{0:0.000000E+00}", yieldValue)
                         BCFlex1CBForm.TextBox44.Text = String.Format("{0:0.000000E+00}", Val(dataline) / 1000)
                         BCFlex1CBForm.TextBox45.Text = String.Format("{0:0.000000E+00}", Val(FMM))
                         BCFlex1CBForm.TextBox46.Text = String.Format("{0:0.000000E+00}", Val(dataline1) / 1000)
@@ -1247,21 +1250,21 @@ Partial Public Class Dialog31
                             t2 = 0.3 * Db * Hc
 
                             If t < t2 Then
-                                BCFlex1CBForm.TextBox42.Text = t2
+                                BCFlex1CBForm.TextBox42.Text = t2.ToString(CultureInfo.InvariantCulture)
                             Else
-                                BCFlex1CBForm.TextBox42.Text = t
+                                BCFlex1CBForm.TextBox42.Text = t.ToString(CultureInfo.InvariantCulture)
                             End If
                             If ComboBox1.SelectedIndex = 0 Then
-                                BCFlex1CBForm.TextBox47.Text = String.Format("{0:0.00000}", ((Val(FMM) - Val(dataline) / Val(M) * Val(MM)) * Val(BCFlex1CBForm.TextBox42.Text)))
+                                BCFlex1CBForm.TextBox47.Text = String.Format("{0:0.00000}", ((Val(FMM) - yieldValue) * Val(BCFlex1CBForm.TextBox42.Text)))
                             Else
                                 BCFlex1CBForm.TextBox47.Text = ""
                             End If
                         End If
                         If ComboBox2.SelectedIndex = 1 Then
-                            BCFlex1CBForm.TextBox42.Text = ""
+                            BCFlex1CBForm.TextBox47.Text = ""
                             If ComboBox1.SelectedIndex = 0 Then
                                 If BCFlex1CBForm.TextBox42.Text <> "" Then
-                                    BCFlex1CBForm.TextBox47.Text = String.Format("{0:0.00000}", ((Val(FMM) - Val(dataline) / Val(M) * Val(MM)) * Val(BCFlex1CBForm.TextBox42.Text)))
+                                    BCFlex1CBForm.TextBox47.Text = String.Format("{0:0.00000}", ((Val(FMM) - yieldValue) * Val(BCFlex1CBForm.TextBox42.Text)))
                                 Else
                                     MsgBox("                            Please either change Plastic Rotation Capacity Option to 'From analysis result' or give 'Lp' value then you can get the Plastic Rotation Capacity value!                               ", MsgBoxStyle.Information)
                                 End If
