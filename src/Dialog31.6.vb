@@ -122,6 +122,7 @@ Partial Public Class Dialog31
         If exists Then
 
             objReader = New StreamReader(fullPath)
+            Try
 
             colPos = ""
             colValue = ""
@@ -138,8 +139,9 @@ Partial Public Class Dialog31
 
                 ' InStr is 1-based, so inputLen is the position of the first space. Left up to
                 ' and including that space, then Trim, gives the first field. A line with no
-                ' space makes inputLen 0 and colPos empty.
+                ' space makes inputLen 0 and is skipped.
                 inputLen = InStr(readTextLine, " ", CompareMethod.Text)
+                If inputLen = 0 Then Continue Do
 
                 'This is the col position no.
                 colPos = Microsoft.VisualBasic.Left(readTextLine, inputLen).Trim
@@ -521,9 +523,11 @@ Partial Public Class Dialog31
 
             Loop
 
+            Finally
             ' The reader is closed before rerunFORTRAN7 is called, so this reader no longer
             ' holds the file when the rerun starts.
             objReader.Close()
+            End Try
 
             'Transfer data from variables to textboxes in dialog32
             If TextBox15.Text = "A" Then
