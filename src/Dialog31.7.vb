@@ -44,8 +44,11 @@ Partial Public Class Dialog31
         ' The shared connection must be closed on entry, because Open on an already open
         ' connection throws.
         myConn.Open()
-        cmd.ExecuteNonQuery()
-        myConn.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            myConn.Close()
+        End Try
 
     End Sub
 
