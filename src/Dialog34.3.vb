@@ -14,9 +14,10 @@ Partial Public Class Dialog34
 
         myConn.Open()
 
-        Dim myReader As OleDbDataReader = myCommand.ExecuteReader()
+        Dim myReader As OleDbDataReader = Nothing
 
         Try
+            myReader = myCommand.ExecuteReader()
 
             ' If several rows match, the last one read wins. If none match, fType and f keep their
             ' earlier values. For example, a Template_Type of "Beam" gives f = "BeamForm".
@@ -26,12 +27,12 @@ Partial Public Class Dialog34
             End While
 
         Catch oExcept As Exception
-
+            Throw
         Finally
 
             ' The reader is closed before its connection, and the shared connection must end up
             ' closed because the next Open on an open connection throws.
-            myReader.Close()
+            If myReader IsNot Nothing Then myReader.Close()
             myConn.Close()
         End Try
 
@@ -93,8 +94,11 @@ Partial Public Class Dialog34
         ' UPDATE changes nothing and raises no error.
         myCommand.Parameters.AddWithValue("?", Me.TextBox15.Text)
         myConn.Open()
-        myCommand.ExecuteNonQuery()
-        myConn.Close()
+        Try
+            myCommand.ExecuteNonQuery()
+        Finally
+            myConn.Close()
+        End Try
 
     End Sub
 End Class
