@@ -33,13 +33,13 @@ Partial Public Class Dialog34
         Me.InelasticTableAdapter.FillByColNum(Me.AccessDatabase1DataSet.Inelastic, A, A1)
 
         ' TextBox1 is written back as a plain conversion of the number, for example "12" or "0.5".
-        ' The other thirteen use "0.000000E+00". String.Format uses the current culture's decimal
-        ' separator while Val reads only ".", so the two agree only where the culture uses ".".
-        TextBox1.Text = B21 : TextBox2.Text = String.Format("{0:0.000000E+00}", B22) : TextBox3.Text = String.Format("{0:0.000000E+00}", B23) : TextBox4.Text = String.Format("{0:0.000000E+00}", B24) : TextBox5.Text = String.Format("{0:0.000000E+00}", B25) : TextBox6.Text = String.Format("{0:0.000000E+00}", B26) : TextBox7.Text = String.Format("{0:0.000000E+00}", B27)
+        ' The other thirteen use "0.000000E+00". All fourteen are written with the invariant
+        ' culture, so the decimal separator is always "." and Val reads them back whole.
+        TextBox1.Text = B21.ToString(System.Globalization.CultureInfo.InvariantCulture) : TextBox2.Text = String.Format(System.Globalization.CultureInfo.InvariantCulture, "{0:0.000000E+00}", B22) : TextBox3.Text = String.Format(System.Globalization.CultureInfo.InvariantCulture, "{0:0.000000E+00}", B23) : TextBox4.Text = String.Format(System.Globalization.CultureInfo.InvariantCulture, "{0:0.000000E+00}", B24) : TextBox5.Text = String.Format(System.Globalization.CultureInfo.InvariantCulture, "{0:0.000000E+00}", B25) : TextBox6.Text = String.Format(System.Globalization.CultureInfo.InvariantCulture, "{0:0.000000E+00}", B26) : TextBox7.Text = String.Format(System.Globalization.CultureInfo.InvariantCulture, "{0:0.000000E+00}", B27)
         ' Re-running this method reads back the rounded text, so precision is cut to seven
         ' significant digits. For example, 0.000123456789 becomes "1.234568E-04" and then
         ' 0.0001234568.
-        TextBox8.Text = String.Format("{0:0.000000E+00}", B28) : TextBox9.Text = String.Format("{0:0.000000E+00}", B29) : TextBox10.Text = String.Format("{0:0.000000E+00}", B30) : TextBox11.Text = String.Format("{0:0.000000E+00}", B31) : TextBox12.Text = String.Format("{0:0.000000E+00}", B32) : TextBox13.Text = String.Format("{0:0.000000E+00}", B33) : TextBox14.Text = String.Format("{0:0.000000E+00}", B34)
+        TextBox8.Text = String.Format(System.Globalization.CultureInfo.InvariantCulture, "{0:0.000000E+00}", B28) : TextBox9.Text = String.Format(System.Globalization.CultureInfo.InvariantCulture, "{0:0.000000E+00}", B29) : TextBox10.Text = String.Format(System.Globalization.CultureInfo.InvariantCulture, "{0:0.000000E+00}", B30) : TextBox11.Text = String.Format(System.Globalization.CultureInfo.InvariantCulture, "{0:0.000000E+00}", B31) : TextBox12.Text = String.Format(System.Globalization.CultureInfo.InvariantCulture, "{0:0.000000E+00}", B32) : TextBox13.Text = String.Format(System.Globalization.CultureInfo.InvariantCulture, "{0:0.000000E+00}", B33) : TextBox14.Text = String.Format(System.Globalization.CultureInfo.InvariantCulture, "{0:0.000000E+00}", B34)
 
         ' This restores the f8 to f14 text exactly as captured before the fill.
         f8TextBox.Text = A3 : f9TextBox.Text = A4 : f10TextBox.Text = A5 : f11TextBox.Text = A6 : f12TextBox.Text = A7 : f13TextBox.Text = A8 : f14TextBox.Text = A9
