@@ -237,7 +237,13 @@ Partial Public Class Dialog34
         ' Open and ExecuteReader run outside the Try, so their exceptions reach the caller.
         myConn.Open()
 
-        Dim myReader As OleDbDataReader = cmd2.ExecuteReader()
+        Dim myReader As OleDbDataReader = Nothing
+        Try
+            myReader = cmd2.ExecuteReader()
+        Catch
+            myConn.Close()
+            Throw
+        End Try
 
         Try
             ' If several rows match, the last one read fills the boxes.
