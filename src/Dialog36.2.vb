@@ -28,6 +28,7 @@ Partial Public Class Dialog36
                 f = fType & "Form"
             End While
         Catch ex As Exception
+            Throw
         Finally
             reader.Close()
             myConn.Close()
@@ -88,7 +89,7 @@ Partial Public Class Dialog36
         Dim space1, barPos1 As Single
         ' The outer top bars sit on the cover lines, so the clear depth is split into x - 1 gaps.
         ' For example, h = 348, cover 20, bar 10 and x = 4 give (348 - 40 - 40) / 3 = 89.33.
-        space1 = (h - cover1 * 2 - lbR1 * x) / (x - 1)
+        If x > 1 Then space1 = (h - cover1 * 2 - lbR1 * x) / (x - 1) Else space1 = 0
         Dim i As Integer
 
 
@@ -107,7 +108,7 @@ Partial Public Class Dialog36
         Dim space2, barPos2 As Single
         ' This is the same layout as the top row, but along the bottom edge, with its own count
         ' and diameter.
-        space2 = (h - cover1 * 2 - lb1 * z) / (z - 1)
+        If z > 1 Then space2 = (h - cover1 * 2 - lb1 * z) / (z - 1) Else space2 = 0
         Dim i2 As Integer
 
 
@@ -144,8 +145,6 @@ Partial Public Class Dialog36
 
         Next
 
-        e.Dispose()
-
     End Sub
     Private Sub draw()
 
@@ -164,15 +163,15 @@ Partial Public Class Dialog36
                 End If
             End If
 
-            ' Value1 defaults to 0.005 only while the splice length is blank.
-            If SPLICELTTextBox.Text = "" Then
+            ' Value1 defaults to 0.005 only while it is blank.
+            If Value1TextBox.Text = "" Then
                 Value1TextBox.Text = "0.005"
             End If
 
 
             Panel1.Controls.Clear()
             pictureBox1.Dock = DockStyle.Fill
-            ' Each call adds another Paint handler to the same picture box.
+            RemoveHandler pictureBox1.Paint, AddressOf pictureBox1_Paint
             AddHandler pictureBox1.Paint, AddressOf pictureBox1_Paint
             Me.Controls.Add(pictureBox1)
             ' A control has one parent, so adding it to Panel1 takes it out of the form's
@@ -237,12 +236,17 @@ Partial Public Class Dialog36
         ' is saved and no error is raised.
         command3.Parameters.AddWithValue("@Col_Num", TextBox14.Text)
         myConn.Open()
-        command3.ExecuteNonQuery()
-        myConn.Close()
+        Try
+            command3.ExecuteNonQuery()
+        Finally
+            myConn.Close()
+        End Try
 
     End Sub
+    Private inputMissing As Boolean
     Private Sub checkInput()
 
+        inputMissing = True
         ' Only the first empty field, in form order, is reported.
         If TextBox1.Text = "" Then
             MsgBox("                            Missing 'Width of Column including Cover' data ! Please enter data then try again !                               ", MsgBoxStyle.Information)
@@ -339,6 +343,7 @@ Partial Public Class Dialog36
             Exit Sub
         End If
 
+        inputMissing = False
     End Sub
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
 
@@ -346,6 +351,7 @@ Partial Public Class Dialog36
         tempV1 = Value1TextBox.Text
         savedata()
         checkInput()
+        If inputMissing Then Exit Sub
 
         ' TextBox13 selects the analysis path. "1" and "S" share the material and run steps and
         ' differ only in which results are read. "7" has its own set of steps. Any other value
