@@ -87,6 +87,7 @@ Partial Public Class Dialog36
         Dim k As Object = Nothing
 
 
+        Try
         Do While Not sr.EndOfStream
 
             tempData = sr.ReadLine()
@@ -366,12 +367,13 @@ Partial Public Class Dialog36
 
         Loop
 
-
+        Finally
         sw.Flush()
         sw.Close()
         sourceStream.Close()
         destinationStream.Close()
         sr.Close()
+        End Try
     End Sub
 
     ''' <summary>
