@@ -10,8 +10,8 @@ Partial Public Class Dialog36
 	''' </summary>
 	Private Sub runFORTRAN1()
 		
-		' This is typed as text, so a folder path with characters that SendKeys treats as special,
-		' such as + ^ % ~ or braces, would not arrive as written.
+		' This is typed as text, so characters in the folder path that SendKeys treats as special,
+		' such as + ^ % ~ parentheses or braces, are put in braces before sending.
 		Dim fPath As String = My.Application.Info.DirectoryPath & "\PMCurve"
 		Dim f1 As String = "PMCurve1.dat"
 		Dim f2 As String = "PMCurve1Out.dat"
@@ -28,12 +28,13 @@ Partial Public Class Dialog36
 		' send_keys appear to go through all at once so as to create illusion
 		' of non-compliant input devices.   It can't tell when the other guy
 		' catches up.  So the default must be 500 milliseconds or so.
-		SendKeys.SendWait(fPath & "{ENTER}" & f1 & "{ENTER}" & f2 & "{ENTER}")
+		SendKeys.SendWait(System.Text.RegularExpressions.Regex.Replace(fPath, "[+^%~(){}\[\]]", "{$0}") & "{ENTER}" & f1 & "{ENTER}" & f2 & "{ENTER}")
 		' If you combine two SendKeys.Sendwait instructions Windows
 		' may not necessarily send these two sets of keystrokes in the right order.
 		
 		'Stall until FORTRAN is done
 		proc.WaitForExit()
+		proc.Dispose()
 		' WaitForExit blocks this form's thread until PMCurve.exe ends, and then this pause adds
 		' half a second more.
 		System.Threading.Thread.Sleep(500)
@@ -56,12 +57,13 @@ Partial Public Class Dialog36
 		' send_keys appear to go through all at once so as to create illusion
 		' of non-compliant input devices.   It can't tell when the other guy
 		' catches up.  So the default must be 500 milliseconds or so.
-		SendKeys.SendWait(fPath & "{ENTER}" & f1 & "{ENTER}" & f2 & "{ENTER}")
+		SendKeys.SendWait(System.Text.RegularExpressions.Regex.Replace(fPath, "[+^%~(){}\[\]]", "{$0}") & "{ENTER}" & f1 & "{ENTER}" & f2 & "{ENTER}")
 		' If you combine two SendKeys.Sendwait instructions Windows
 		' may not necessarily send these two sets of keystrokes in the right order.
 		
 		'Stall until FORTRAN is done
 		proc.WaitForExit()
+		proc.Dispose()
 		System.Threading.Thread.Sleep(500)
 		
 	End Sub
@@ -557,7 +559,7 @@ Partial Public Class Dialog36
 				' IndexOf gives -1 when the marker is absent. aa is a string, and under Option
 				' Strict Off it is compared as a number below.
 				aa = CStr(temp.IndexOf("MAT. NO."))
-				If aa > 0 Then
+				If aa >= 0 Then
 					For kk = 1 To 8
 						s = infile.ReadLine.Trim()
 						' InStr is 1-based and gives 0 when there is no "=", so a line without one
