@@ -1,3 +1,4 @@
+Imports System.Globalization
 Partial Public Class Dialog36
     Inherits System.Windows.Forms.Form
 
@@ -71,6 +72,7 @@ Partial Public Class Dialog36
             ff = 0
             ' Lines are read one at a time until EndOfStream, so a file with no lines at all skips
             ' the loop and leaves every field empty.
+            Try
             Do While Not fs1.EndOfStream
                 ' always read one line
                 dd = 0
@@ -78,6 +80,7 @@ Partial Public Class Dialog36
                 ' first field.
                 strdummy = fs1.ReadLine.Trim
                 ff = InStr(strdummy, " ", CompareMethod.Text)
+                If ff = 0 Then Continue Do
                 pm1 = Strings.Left(strdummy, ff).Trim
                 ' The second field is dropped here and at the next two lines; the third field
                 ' becomes phiu, then the fourth, fifth and sixth fields fill strTol, strPhi and
@@ -89,9 +92,10 @@ Partial Public Class Dialog36
                 ' and return an empty field.
                 str1 = Strings.Right(str1, Len(str1) - ff).Trim
                 ff = InStr(str1, " ", CompareMethod.Text)
-                ' Every line must hold at least seven space-separated fields. With fewer,
-                ' including a blank line, InStr returns 0, Strings.Left is called with a length of
-                ' -1 and raises an ArgumentException, and the read stops there.
+                ' A blank line, or one with no space, is skipped above. Any other line must hold at
+                ' least seven space-separated fields. With fewer, InStr returns 0, Strings.Left is
+                ' called with a length of -1 and raises an ArgumentException, and the read stops
+                ' there.
                 phiu = Strings.Left(str1, ff - 1).Trim
                 str1 = Strings.Right(str1, Len(str1) - ff).Trim
                 ff = InStr(str1, " ", CompareMethod.Text)
@@ -126,9 +130,11 @@ Partial Public Class Dialog36
                     strPmaxDisp = phiu    'maximum rotation 
                 End If
             Loop
+            Finally
             ' The reader is closed before the results are computed and before the second pass is
             ' started, so the file is not held open while rerunFORTRAN1 runs.
             fs1.Close()
+            End Try
 
             ' This is the concrete modulus 57000 * sqrt(f'c) with f'c in psi; TextBox4 is
             ' multiplied by 1000 first. For example, TextBox4 = 4 gives 57000 * sqrt(4000), about
@@ -201,12 +207,13 @@ Partial Public Class Dialog36
             reRun = 0
 
             'give values to ShearDialog
-            Dialog38.TextBox43.Text = String.Format("{0:0.000000E+00}", Val(strec2) / Val(strvar) * Val(strds1))
+            Dim yieldValue As Double = If(Val(strvar) = 0, 0, Val(strec2) / Val(strvar) * Val(strds1))
+            Dialog38.TextBox43.Text = String.Format("{0:0.000000E+00}", yieldValue)
             ' The moment at the "3.00"/"3.50" line is divided by 1000, the same scale used for the
             ' maximum moment below.
             Dialog38.TextBox44.Text = String.Format("{0:0.000000E+00}", Val(strec2) / 1000)
             ' The zero test compares the formatted text, so only an exact "0.000000E+00" triggers
-            ' it; a NaN from a missing "1.00" line does not. This runs after the failure texts
+            ' it, as a missing "1.00" line does. This runs after the failure texts
             ' above, so it replaces whatever Label58 and Label9 were given.
             If Dialog38.TextBox43.Text = "0.000000E+00" Or Dialog38.TextBox44.Text = "0.000000E+00" Then
                 Dialog38.Label58.Text = "Possibly program stopped prior to the occurrence of yield or ultimate"
@@ -239,7 +246,7 @@ Partial Public Class Dialog36
                 ' nothing, even after OK.
                 Select Case f
                     Case "SELLEZOFix6CBForm"
-                        SELLEZOFix6CBForm.TextBox43.Text = String.Format("{0:0.000000E+00}", Val(strec2) / Val(strvar) * Val(strds1))
+                        SELLEZOFix6CBForm.TextBox43.Text = String.Format("{0:0.000000E+00}", yieldValue)
                         SELLEZOFix6CBForm.TextBox44.Text = String.Format("{0:0.000000E+00}", Val(strec2) / 1000)
                         SELLEZOFix6CBForm.TextBox45.Text = String.Format("{0:0.000000E+00}", Val(strou2))
                         SELLEZOFix6CBForm.TextBox46.Text = String.Format("{0:0.000000E+00}", Val(strfypPlus4) / 1000)
@@ -284,11 +291,11 @@ Partial Public Class Dialog36
                             ' 0.15*Fy*Bw, Vc wins only when 0.08 * ((Dc - Ds/2)/2) exceeds 0.15 *
                             ' Fy * Bw. In the example above, 18 is written.
                             If Vc < VsMax Then
-                                ' The Double is assigned to Text without a format string, so it is
-                                ' converted with the current culture's default, for example "18".
-                                SELLEZOFix6CBForm.TextBox42.Text = VsMax
+                                ' The Double is turned into text in the invariant culture, without a
+                                ' format string, for example "18".
+                                SELLEZOFix6CBForm.TextBox42.Text = VsMax.ToString(CultureInfo.InvariantCulture)
                             Else
-                                SELLEZOFix6CBForm.TextBox42.Text = Vc
+                                SELLEZOFix6CBForm.TextBox42.Text = Vc.ToString(CultureInfo.InvariantCulture)
                             End If
 
                             If ComboBox1.SelectedIndex = 0 Then
@@ -296,7 +303,7 @@ Partial Public Class Dialog36
                                 ' times TextBox42. TextBox42 is read back through Val, which
                                 ' accepts only a period as the decimal separator. For example,
                                 ' (2.0E-03 - 1.6E-04) * 18 = 0.03312 gives "0.03312".
-                                SELLEZOFix6CBForm.TextBox47.Text = String.Format("{0:0.00000}", (Val(strou2) - Val(strec2) / Val(strvar) * Val(strds1)) * Val(SELLEZOFix6CBForm.TextBox42.Text))
+                                SELLEZOFix6CBForm.TextBox47.Text = String.Format("{0:0.00000}", (Val(strou2) - yieldValue) * Val(SELLEZOFix6CBForm.TextBox42.Text))
                             Else
                                 ' For index 1 on ComboBox1, the rotation box is emptied so no
                                 ' figure from an earlier run stays visible.
@@ -304,13 +311,13 @@ Partial Public Class Dialog36
                             End If
 
                         End If
-                        ' Index 1 does not compute a shear capacity and empties TextBox42 on the
-                        ' calling form.
+                        ' Index 1 does not compute a shear capacity; it keeps the TextBox42 typed on
+                        ' the calling form and empties TextBox47 first.
                         If ComboBox2.SelectedIndex = 1 Then
-                            SELLEZOFix6CBForm.TextBox42.Text = ""
+                            SELLEZOFix6CBForm.TextBox47.Text = ""
                             If ComboBox1.SelectedIndex = 0 Then
                                 If SELLEZOFix6CBForm.TextBox42.Text <> "" Then
-                                    SELLEZOFix6CBForm.TextBox47.Text = String.Format("{0:0.00000}", (Val(strou2) - Val(strec2) / Val(strvar) * Val(strds1)) * Val(SELLEZOFix6CBForm.TextBox42.Text))
+                                    SELLEZOFix6CBForm.TextBox47.Text = String.Format("{0:0.00000}", (Val(strou2) - yieldValue) * Val(SELLEZOFix6CBForm.TextBox42.Text))
                                 Else
                                     MsgBox("                            Please either change Plastic Rotation Capacity Option to 'From analysis result' or give 'Lp' value then you can get the Plastic Rotation Capacity value!                               ", MsgBoxStyle.Information)
                                 End If
@@ -326,7 +333,7 @@ Partial Public Class Dialog36
                     ' The same steps as the "SELLEZOFix6CBForm" case are applied to the flexible
                     ' six-bar form; TextBox14 accepts "1" to "6".
                     Case "SELLEZOFlex6CBForm"
-                        SELLEZOFlex6CBForm.TextBox43.Text = String.Format("{0:0.000000E+00}", Val(strec2) / Val(strvar) * Val(strds1))
+                        SELLEZOFlex6CBForm.TextBox43.Text = String.Format("{0:0.000000E+00}", yieldValue)
                         SELLEZOFlex6CBForm.TextBox44.Text = String.Format("{0:0.000000E+00}", Val(strec2) / 1000)
                         SELLEZOFlex6CBForm.TextBox45.Text = String.Format("{0:0.000000E+00}", Val(strou2))
                         SELLEZOFlex6CBForm.TextBox46.Text = String.Format("{0:0.000000E+00}", Val(strfypPlus4) / 1000)
@@ -362,25 +369,25 @@ Partial Public Class Dialog36
                             Vc = 0.08 * ((Dcf - Dsf / 2) / 2) + 0.15 * Fyf * Bw
                             VsMax = 0.3 * Fyf * Bw
                             If Vc < VsMax Then
-                                SELLEZOFlex6CBForm.TextBox42.Text = VsMax
+                                SELLEZOFlex6CBForm.TextBox42.Text = VsMax.ToString(CultureInfo.InvariantCulture)
                             Else
-                                SELLEZOFlex6CBForm.TextBox42.Text = Vc
+                                SELLEZOFlex6CBForm.TextBox42.Text = Vc.ToString(CultureInfo.InvariantCulture)
                             End If
 
                             ' This uses the same curvature difference as the other cases, times
                             ' this form's TextBox42.
                             If ComboBox1.SelectedIndex = 0 Then
-                                SELLEZOFlex6CBForm.TextBox47.Text = String.Format("{0:0.00000}", (Val(strou2) - Val(strec2) / Val(strvar) * Val(strds1)) * Val(SELLEZOFlex6CBForm.TextBox42.Text))
+                                SELLEZOFlex6CBForm.TextBox47.Text = String.Format("{0:0.00000}", (Val(strou2) - yieldValue) * Val(SELLEZOFlex6CBForm.TextBox42.Text))
                             Else
                                 SELLEZOFlex6CBForm.TextBox47.Text = ""
                             End If
 
                         End If
                         If ComboBox2.SelectedIndex = 1 Then
-                            SELLEZOFlex6CBForm.TextBox42.Text = ""
+                            SELLEZOFlex6CBForm.TextBox47.Text = ""
                             If ComboBox1.SelectedIndex = 0 Then
                                 If SELLEZOFlex6CBForm.TextBox42.Text <> "" Then
-                                    SELLEZOFlex6CBForm.TextBox47.Text = String.Format("{0:0.00000}", (Val(strou2) - Val(strec2) / Val(strvar) * Val(strds1)) * Val(SELLEZOFlex6CBForm.TextBox42.Text))
+                                    SELLEZOFlex6CBForm.TextBox47.Text = String.Format("{0:0.00000}", (Val(strou2) - yieldValue) * Val(SELLEZOFlex6CBForm.TextBox42.Text))
                                 Else
                                     MsgBox("                            Please either change Plastic Rotation Capacity Option to 'From analysis result' or give 'Lp' value then you can get the Plastic Rotation Capacity value!                               ", MsgBoxStyle.Information)
                                 End If
@@ -394,7 +401,7 @@ Partial Public Class Dialog36
                     ' For the BC fixed six-bar form, TextBox14 accepts "1" to "6". Any other value
                     ' leaves BcT6 at 0.
                     Case "BCFix6CBForm"
-                        BCFix6CBForm.TextBox43.Text = String.Format("{0:0.000000E+00}", Val(strec2) / Val(strvar) * Val(strds1))
+                        BCFix6CBForm.TextBox43.Text = String.Format("{0:0.000000E+00}", yieldValue)
                         BCFix6CBForm.TextBox44.Text = String.Format("{0:0.000000E+00}", Val(strec2) / 1000)
                         BCFix6CBForm.TextBox45.Text = String.Format("{0:0.000000E+00}", Val(strou2))
                         BCFix6CBForm.TextBox46.Text = String.Format("{0:0.000000E+00}", Val(strfypPlus4) / 1000)
@@ -428,23 +435,23 @@ Partial Public Class Dialog36
                             ' The larger of VcT6 and VsMaxT6 is written, so with FyT6 = 60 and
                             ' BwT6 = 1 the result is never below 18.
                             If VcT6 < VsMaxT6 Then
-                                BCFix6CBForm.TextBox42.Text = VsMaxT6
+                                BCFix6CBForm.TextBox42.Text = VsMaxT6.ToString(CultureInfo.InvariantCulture)
                             Else
-                                BCFix6CBForm.TextBox42.Text = VcT6
+                                BCFix6CBForm.TextBox42.Text = VcT6.ToString(CultureInfo.InvariantCulture)
                             End If
 
                             If ComboBox1.SelectedIndex = 0 Then
-                                BCFix6CBForm.TextBox47.Text = String.Format("{0:0.00000}", (Val(strou2) - Val(strec2) / Val(strvar) * Val(strds1)) * Val(BCFix6CBForm.TextBox42.Text))
+                                BCFix6CBForm.TextBox47.Text = String.Format("{0:0.00000}", (Val(strou2) - yieldValue) * Val(BCFix6CBForm.TextBox42.Text))
                             Else
                                 BCFix6CBForm.TextBox47.Text = ""
                             End If
 
                         End If
                         If ComboBox2.SelectedIndex = 1 Then
-                            BCFix6CBForm.TextBox42.Text = ""
+                            BCFix6CBForm.TextBox47.Text = ""
                             If ComboBox1.SelectedIndex = 0 Then
                                 If BCFix6CBForm.TextBox42.Text <> "" Then
-                                    BCFix6CBForm.TextBox47.Text = String.Format("{0:0.00000}", (Val(strou2) - Val(strec2) / Val(strvar) * Val(strds1)) * Val(BCFix6CBForm.TextBox42.Text))
+                                    BCFix6CBForm.TextBox47.Text = String.Format("{0:0.00000}", (Val(strou2) - yieldValue) * Val(BCFix6CBForm.TextBox42.Text))
                                 Else
                                     MsgBox("                            Please either change Plastic Rotation Capacity Option to 'From analysis result' or give 'Lp' value then you can get the Plastic Rotation Capacity value!                               ", MsgBoxStyle.Information)
                                 End If
@@ -456,7 +463,7 @@ Partial Public Class Dialog36
 
                     ' For the BC flexible six-bar form, TextBox14 accepts "1" to "6".
                     Case "BCFlex6CBForm"
-                        BCFlex6CBForm.TextBox43.Text = String.Format("{0:0.000000E+00}", Val(strec2) / Val(strvar) * Val(strds1))
+                        BCFlex6CBForm.TextBox43.Text = String.Format("{0:0.000000E+00}", yieldValue)
                         BCFlex6CBForm.TextBox44.Text = String.Format("{0:0.000000E+00}", Val(strec2) / 1000)
                         BCFlex6CBForm.TextBox45.Text = String.Format("{0:0.000000E+00}", Val(strou2))
                         BCFlex6CBForm.TextBox46.Text = String.Format("{0:0.000000E+00}", Val(strfypPlus4) / 1000)
@@ -491,23 +498,23 @@ Partial Public Class Dialog36
                             ' TextBox14.
                             VsMaxT6 = 0.3 * FyfT6 * BwT6
                             If VcT6 < VsMaxT6 Then
-                                BCFlex6CBForm.TextBox42.Text = VsMaxT6
+                                BCFlex6CBForm.TextBox42.Text = VsMaxT6.ToString(CultureInfo.InvariantCulture)
                             Else
-                                BCFlex6CBForm.TextBox42.Text = VcT6
+                                BCFlex6CBForm.TextBox42.Text = VcT6.ToString(CultureInfo.InvariantCulture)
                             End If
 
                             If ComboBox1.SelectedIndex = 0 Then
-                                BCFlex6CBForm.TextBox47.Text = String.Format("{0:0.00000}", (Val(strou2) - Val(strec2) / Val(strvar) * Val(strds1)) * Val(BCFlex6CBForm.TextBox42.Text))
+                                BCFlex6CBForm.TextBox47.Text = String.Format("{0:0.00000}", (Val(strou2) - yieldValue) * Val(BCFlex6CBForm.TextBox42.Text))
                             Else
                                 BCFlex6CBForm.TextBox47.Text = ""
                             End If
 
                         End If
                         If ComboBox2.SelectedIndex = 1 Then
-                            BCFlex6CBForm.TextBox42.Text = ""
+                            BCFlex6CBForm.TextBox47.Text = ""
                             If ComboBox1.SelectedIndex = 0 Then
                                 If BCFlex6CBForm.TextBox42.Text <> "" Then
-                                    BCFlex6CBForm.TextBox47.Text = String.Format("{0:0.00000}", (Val(strou2) - Val(strec2) / Val(strvar) * Val(strds1)) * Val(BCFlex6CBForm.TextBox42.Text))
+                                    BCFlex6CBForm.TextBox47.Text = String.Format("{0:0.00000}", (Val(strou2) - yieldValue) * Val(BCFlex6CBForm.TextBox42.Text))
                                 Else
                                     MsgBox("                            Please either change Plastic Rotation Capacity Option to 'From analysis result' or give 'Lp' value then you can get the Plastic Rotation Capacity value!                               ", MsgBoxStyle.Information)
                                 End If
@@ -520,7 +527,7 @@ Partial Public Class Dialog36
                     ' Five-bar forms have no L6TextBox, so TextBox14 accepts "1" to "5"; "6"
                     ' leaves Dcfive at 0.
                     Case "SELLEZOFix5CBForm"
-                        SELLEZOFix5CBForm.TextBox43.Text = String.Format("{0:0.000000E+00}", Val(strec2) / Val(strvar) * Val(strds1))
+                        SELLEZOFix5CBForm.TextBox43.Text = String.Format("{0:0.000000E+00}", yieldValue)
                         SELLEZOFix5CBForm.TextBox44.Text = String.Format("{0:0.000000E+00}", Val(strec2) / 1000)
                         SELLEZOFix5CBForm.TextBox45.Text = String.Format("{0:0.000000E+00}", Val(strou2))
                         SELLEZOFix5CBForm.TextBox46.Text = String.Format("{0:0.000000E+00}", Val(strfypPlus4) / 1000)
@@ -552,23 +559,23 @@ Partial Public Class Dialog36
                             Vcfive = 0.08 * ((Dcfive - Dsfive / 2) / 2) + 0.15 * Fyfive * Bwfive
                             VsMaxFive = 0.3 * Fyfive * Bwfive
                             If Vcfive < VsMaxFive Then
-                                SELLEZOFix5CBForm.TextBox42.Text = VsMaxFive
+                                SELLEZOFix5CBForm.TextBox42.Text = VsMaxFive.ToString(CultureInfo.InvariantCulture)
                             Else
-                                SELLEZOFix5CBForm.TextBox42.Text = Vcfive
+                                SELLEZOFix5CBForm.TextBox42.Text = Vcfive.ToString(CultureInfo.InvariantCulture)
                             End If
 
                             If ComboBox1.SelectedIndex = 0 Then
-                                SELLEZOFix5CBForm.TextBox47.Text = String.Format("{0:0.00000}", (Val(strou2) - Val(strec2) / Val(strvar) * Val(strds1)) * Val(SELLEZOFix5CBForm.TextBox42.Text))
+                                SELLEZOFix5CBForm.TextBox47.Text = String.Format("{0:0.00000}", (Val(strou2) - yieldValue) * Val(SELLEZOFix5CBForm.TextBox42.Text))
                             Else
                                 SELLEZOFix5CBForm.TextBox47.Text = ""
                             End If
 
                         End If
                         If ComboBox2.SelectedIndex = 1 Then
-                            SELLEZOFix5CBForm.TextBox42.Text = ""
+                            SELLEZOFix5CBForm.TextBox47.Text = ""
                             If ComboBox1.SelectedIndex = 0 Then
                                 If SELLEZOFix5CBForm.TextBox42.Text <> "" Then
-                                    SELLEZOFix5CBForm.TextBox47.Text = String.Format("{0:0.00000}", (Val(strou2) - Val(strec2) / Val(strvar) * Val(strds1)) * Val(SELLEZOFix5CBForm.TextBox42.Text))
+                                    SELLEZOFix5CBForm.TextBox47.Text = String.Format("{0:0.00000}", (Val(strou2) - yieldValue) * Val(SELLEZOFix5CBForm.TextBox42.Text))
                                 Else
                                     MsgBox("                            Please either change Plastic Rotation Capacity Option to 'From analysis result' or give 'Lp' value then you can get the Plastic Rotation Capacity value!                               ", MsgBoxStyle.Information)
                                 End If
@@ -581,7 +588,7 @@ Partial Public Class Dialog36
 
                     ' For the SELLEZO flexible five-bar form, TextBox14 accepts "1" to "5".
                     Case "SELLEZOFlex5CBForm"
-                        SELLEZOFlex5CBForm.TextBox43.Text = String.Format("{0:0.000000E+00}", Val(strec2) / Val(strvar) * Val(strds1))
+                        SELLEZOFlex5CBForm.TextBox43.Text = String.Format("{0:0.000000E+00}", yieldValue)
                         SELLEZOFlex5CBForm.TextBox44.Text = String.Format("{0:0.000000E+00}", Val(strec2) / 1000)
                         SELLEZOFlex5CBForm.TextBox45.Text = String.Format("{0:0.000000E+00}", Val(strou2))
                         SELLEZOFlex5CBForm.TextBox46.Text = String.Format("{0:0.000000E+00}", Val(strfypPlus4) / 1000)
@@ -610,23 +617,23 @@ Partial Public Class Dialog36
                             VcfiveF = 0.08 * ((DcfiveF - DsfiveF / 2) / 2) + 0.15 * FyfiveF * BwfiveF
                             VsMaxFiveF = 0.3 * FyfiveF * BwfiveF
                             If VcfiveF < VsMaxFiveF Then
-                                SELLEZOFlex5CBForm.TextBox42.Text = VsMaxFiveF
+                                SELLEZOFlex5CBForm.TextBox42.Text = VsMaxFiveF.ToString(CultureInfo.InvariantCulture)
                             Else
-                                SELLEZOFlex5CBForm.TextBox42.Text = VcfiveF
+                                SELLEZOFlex5CBForm.TextBox42.Text = VcfiveF.ToString(CultureInfo.InvariantCulture)
                             End If
 
                             If ComboBox1.SelectedIndex = 0 Then
-                                SELLEZOFlex5CBForm.TextBox47.Text = String.Format("{0:0.00000}", (Val(strou2) - Val(strec2) / Val(strvar) * Val(strds1)) * Val(SELLEZOFlex5CBForm.TextBox42.Text))
+                                SELLEZOFlex5CBForm.TextBox47.Text = String.Format("{0:0.00000}", (Val(strou2) - yieldValue) * Val(SELLEZOFlex5CBForm.TextBox42.Text))
                             Else
                                 SELLEZOFlex5CBForm.TextBox47.Text = ""
                             End If
 
                         End If
                         If ComboBox2.SelectedIndex = 1 Then
-                            SELLEZOFlex5CBForm.TextBox42.Text = ""
+                            SELLEZOFlex5CBForm.TextBox47.Text = ""
                             If ComboBox1.SelectedIndex = 0 Then
                                 If SELLEZOFlex5CBForm.TextBox42.Text <> "" Then
-                                    SELLEZOFlex5CBForm.TextBox47.Text = String.Format("{0:0.00000}", (Val(strou2) - Val(strec2) / Val(strvar) * Val(strds1)) * Val(SELLEZOFlex5CBForm.TextBox42.Text))
+                                    SELLEZOFlex5CBForm.TextBox47.Text = String.Format("{0:0.00000}", (Val(strou2) - yieldValue) * Val(SELLEZOFlex5CBForm.TextBox42.Text))
                                 Else
                                     MsgBox("                            Please either change Plastic Rotation Capacity Option to 'From analysis result' or give 'Lp' value then you can get the Plastic Rotation Capacity value!                               ", MsgBoxStyle.Information)
                                 End If
@@ -639,7 +646,7 @@ Partial Public Class Dialog36
                     ' For the BC fixed five-bar form, TextBox14 accepts "1" to "5". Any other
                     ' value leaves BcfiveT5 at 0.
                     Case "BCFix5CBForm"
-                        BCFix5CBForm.TextBox43.Text = String.Format("{0:0.000000E+00}", Val(strec2) / Val(strvar) * Val(strds1))
+                        BCFix5CBForm.TextBox43.Text = String.Format("{0:0.000000E+00}", yieldValue)
                         BCFix5CBForm.TextBox44.Text = String.Format("{0:0.000000E+00}", Val(strec2) / 1000)
                         BCFix5CBForm.TextBox45.Text = String.Format("{0:0.000000E+00}", Val(strou2))
                         BCFix5CBForm.TextBox46.Text = String.Format("{0:0.000000E+00}", Val(strfypPlus4) / 1000)
@@ -668,23 +675,23 @@ Partial Public Class Dialog36
                             VcfiveT5 = 0.08 * ((BcfiveT5 - DsfiveT5 / 2) / 2) + 0.15 * FyfiveT5 * BwfiveT5
                             VsMaxFiveT5 = 0.3 * FyfiveT5 * BwfiveT5
                             If VcfiveT5 < VsMaxFiveT5 Then
-                                BCFix5CBForm.TextBox42.Text = VsMaxFiveT5
+                                BCFix5CBForm.TextBox42.Text = VsMaxFiveT5.ToString(CultureInfo.InvariantCulture)
                             Else
-                                BCFix5CBForm.TextBox42.Text = VcfiveT5
+                                BCFix5CBForm.TextBox42.Text = VcfiveT5.ToString(CultureInfo.InvariantCulture)
                             End If
 
                             If ComboBox1.SelectedIndex = 0 Then
-                                BCFix5CBForm.TextBox47.Text = String.Format("{0:0.00000}", (Val(strou2) - Val(strec2) / Val(strvar) * Val(strds1)) * Val(BCFix5CBForm.TextBox42.Text))
+                                BCFix5CBForm.TextBox47.Text = String.Format("{0:0.00000}", (Val(strou2) - yieldValue) * Val(BCFix5CBForm.TextBox42.Text))
                             Else
                                 BCFix5CBForm.TextBox47.Text = ""
                             End If
 
                         End If
                         If ComboBox2.SelectedIndex = 1 Then
-                            BCFix5CBForm.TextBox42.Text = ""
+                            BCFix5CBForm.TextBox47.Text = ""
                             If ComboBox1.SelectedIndex = 0 Then
                                 If BCFix5CBForm.TextBox42.Text <> "" Then
-                                    BCFix5CBForm.TextBox47.Text = String.Format("{0:0.00000}", (Val(strou2) - Val(strec2) / Val(strvar) * Val(strds1)) * Val(BCFix5CBForm.TextBox42.Text))
+                                    BCFix5CBForm.TextBox47.Text = String.Format("{0:0.00000}", (Val(strou2) - yieldValue) * Val(BCFix5CBForm.TextBox42.Text))
                                 Else
                                     MsgBox("                            Please either change Plastic Rotation Capacity Option to 'From analysis result' or give 'Lp' value then you can get the Plastic Rotation Capacity value!                               ", MsgBoxStyle.Information)
                                 End If
@@ -697,7 +704,7 @@ Partial Public Class Dialog36
 
                     ' For the BC flexible five-bar form, TextBox14 accepts "1" to "5".
                     Case "BCFlex5CBForm"
-                        BCFlex5CBForm.TextBox43.Text = String.Format("{0:0.000000E+00}", Val(strec2) / Val(strvar) * Val(strds1))
+                        BCFlex5CBForm.TextBox43.Text = String.Format("{0:0.000000E+00}", yieldValue)
                         BCFlex5CBForm.TextBox44.Text = String.Format("{0:0.000000E+00}", Val(strec2) / 1000)
                         BCFlex5CBForm.TextBox45.Text = String.Format("{0:0.000000E+00}", Val(strou2))
                         BCFlex5CBForm.TextBox46.Text = String.Format("{0:0.000000E+00}", Val(strfypPlus4) / 1000)
@@ -726,23 +733,23 @@ Partial Public Class Dialog36
                             VcffiveT5 = 0.08 * ((BcffiveT5 - DsffiveT5 / 2) / 2) + 0.15 * FyffiveT5 * BwffiveT5
                             VsMaxffiveT5 = 0.3 * FyffiveT5 * BwffiveT5
                             If VcffiveT5 < VsMaxffiveT5 Then
-                                BCFlex5CBForm.TextBox42.Text = VsMaxffiveT5
+                                BCFlex5CBForm.TextBox42.Text = VsMaxffiveT5.ToString(CultureInfo.InvariantCulture)
                             Else
-                                BCFlex5CBForm.TextBox42.Text = VcffiveT5
+                                BCFlex5CBForm.TextBox42.Text = VcffiveT5.ToString(CultureInfo.InvariantCulture)
                             End If
 
                             If ComboBox1.SelectedIndex = 0 Then
-                                BCFlex5CBForm.TextBox47.Text = String.Format("{0:0.00000}", (Val(strou2) - Val(strec2) / Val(strvar) * Val(strds1)) * Val(BCFlex5CBForm.TextBox42.Text))
+                                BCFlex5CBForm.TextBox47.Text = String.Format("{0:0.00000}", (Val(strou2) - yieldValue) * Val(BCFlex5CBForm.TextBox42.Text))
                             Else
                                 BCFlex5CBForm.TextBox47.Text = ""
                             End If
 
                         End If
                         If ComboBox2.SelectedIndex = 1 Then
-                            BCFlex5CBForm.TextBox42.Text = ""
+                            BCFlex5CBForm.TextBox47.Text = ""
                             If ComboBox1.SelectedIndex = 0 Then
                                 If BCFlex5CBForm.TextBox42.Text <> "" Then
-                                    BCFlex5CBForm.TextBox47.Text = String.Format("{0:0.00000}", (Val(strou2) - Val(strec2) / Val(strvar) * Val(strds1)) * Val(BCFlex5CBForm.TextBox42.Text))
+                                    BCFlex5CBForm.TextBox47.Text = String.Format("{0:0.00000}", (Val(strou2) - yieldValue) * Val(BCFlex5CBForm.TextBox42.Text))
                                 Else
                                     MsgBox("                            Please either change Plastic Rotation Capacity Option to 'From analysis result' or give 'Lp' value then you can get the Plastic Rotation Capacity value!                               ", MsgBoxStyle.Information)
                                 End If
@@ -755,7 +762,7 @@ Partial Public Class Dialog36
                     ' Four-bar forms read only TextBox1 to TextBox4, so TextBox14 accepts "1" to
                     ' "4"; "5" or "6" leaves Dcfour at 0.
                     Case "SELLEZOFix4CBForm"
-                        SELLEZOFix4CBForm.TextBox43.Text = String.Format("{0:0.000000E+00}", Val(strec2) / Val(strvar) * Val(strds1))
+                        SELLEZOFix4CBForm.TextBox43.Text = String.Format("{0:0.000000E+00}", yieldValue)
                         SELLEZOFix4CBForm.TextBox44.Text = String.Format("{0:0.000000E+00}", Val(strec2) / 1000)
                         SELLEZOFix4CBForm.TextBox45.Text = String.Format("{0:0.000000E+00}", Val(strou2))
                         SELLEZOFix4CBForm.TextBox46.Text = String.Format("{0:0.000000E+00}", Val(strfypPlus4) / 1000)
@@ -785,23 +792,23 @@ Partial Public Class Dialog36
                             Vcfour = 0.08 * ((Dcfour - Dsfour / 2) / 2) + 0.15 * Fyfour * Bwfour
                             VsMaxFour = 0.3 * Fyfour * Bwfour
                             If Vcfour < VsMaxFour Then
-                                SELLEZOFix4CBForm.TextBox42.Text = VsMaxFour
+                                SELLEZOFix4CBForm.TextBox42.Text = VsMaxFour.ToString(CultureInfo.InvariantCulture)
                             Else
-                                SELLEZOFix4CBForm.TextBox42.Text = Vcfour
+                                SELLEZOFix4CBForm.TextBox42.Text = Vcfour.ToString(CultureInfo.InvariantCulture)
                             End If
 
                             If ComboBox1.SelectedIndex = 0 Then
-                                SELLEZOFix4CBForm.TextBox47.Text = String.Format("{0:0.00000}", (Val(strou2) - Val(strec2) / Val(strvar) * Val(strds1)) * Val(SELLEZOFix4CBForm.TextBox42.Text))
+                                SELLEZOFix4CBForm.TextBox47.Text = String.Format("{0:0.00000}", (Val(strou2) - yieldValue) * Val(SELLEZOFix4CBForm.TextBox42.Text))
                             Else
                                 SELLEZOFix4CBForm.TextBox47.Text = ""
                             End If
 
                         End If
                         If ComboBox2.SelectedIndex = 1 Then
-                            SELLEZOFix4CBForm.TextBox42.Text = ""
+                            SELLEZOFix4CBForm.TextBox47.Text = ""
                             If ComboBox1.SelectedIndex = 0 Then
                                 If SELLEZOFix4CBForm.TextBox42.Text <> "" Then
-                                    SELLEZOFix4CBForm.TextBox47.Text = String.Format("{0:0.00000}", (Val(strou2) - Val(strec2) / Val(strvar) * Val(strds1)) * Val(SELLEZOFix4CBForm.TextBox42.Text))
+                                    SELLEZOFix4CBForm.TextBox47.Text = String.Format("{0:0.00000}", (Val(strou2) - yieldValue) * Val(SELLEZOFix4CBForm.TextBox42.Text))
                                 Else
                                     MsgBox("                            Please either change Plastic Rotation Capacity Option to 'From analysis result' or give 'Lp' value then you can get the Plastic Rotation Capacity value!                               ", MsgBoxStyle.Information)
                                 End If
@@ -814,7 +821,7 @@ Partial Public Class Dialog36
 
                     ' For the SELLEZO flexible four-bar form, TextBox14 accepts "1" to "4".
                     Case "SELLEZOFlex4CBForm"
-                        SELLEZOFlex4CBForm.TextBox43.Text = String.Format("{0:0.000000E+00}", Val(strec2) / Val(strvar) * Val(strds1))
+                        SELLEZOFlex4CBForm.TextBox43.Text = String.Format("{0:0.000000E+00}", yieldValue)
                         SELLEZOFlex4CBForm.TextBox44.Text = String.Format("{0:0.000000E+00}", Val(strec2) / 1000)
                         SELLEZOFlex4CBForm.TextBox45.Text = String.Format("{0:0.000000E+00}", Val(strou2))
                         SELLEZOFlex4CBForm.TextBox46.Text = String.Format("{0:0.000000E+00}", Val(strfypPlus4) / 1000)
@@ -841,23 +848,23 @@ Partial Public Class Dialog36
                             VcfourF = 0.08 * ((DcfourF - DsfourF / 2) / 2) + 0.15 * FyfourF * BwfourF
                             VsMaxfourF = 0.3 * FyfourF * BwfourF
                             If VcfourF < VsMaxfourF Then
-                                SELLEZOFlex4CBForm.TextBox42.Text = VsMaxfourF
+                                SELLEZOFlex4CBForm.TextBox42.Text = VsMaxfourF.ToString(CultureInfo.InvariantCulture)
                             Else
-                                SELLEZOFlex4CBForm.TextBox42.Text = VcfourF
+                                SELLEZOFlex4CBForm.TextBox42.Text = VcfourF.ToString(CultureInfo.InvariantCulture)
                             End If
 
                             If ComboBox1.SelectedIndex = 0 Then
-                                SELLEZOFlex4CBForm.TextBox47.Text = String.Format("{0:0.00000}", (Val(strou2) - Val(strec2) / Val(strvar) * Val(strds1)) * Val(SELLEZOFlex4CBForm.TextBox42.Text))
+                                SELLEZOFlex4CBForm.TextBox47.Text = String.Format("{0:0.00000}", (Val(strou2) - yieldValue) * Val(SELLEZOFlex4CBForm.TextBox42.Text))
                             Else
                                 SELLEZOFlex4CBForm.TextBox47.Text = ""
                             End If
 
                         End If
                         If ComboBox2.SelectedIndex = 1 Then
-                            SELLEZOFlex4CBForm.TextBox42.Text = ""
+                            SELLEZOFlex4CBForm.TextBox47.Text = ""
                             If ComboBox1.SelectedIndex = 0 Then
                                 If SELLEZOFlex4CBForm.TextBox42.Text <> "" Then
-                                    SELLEZOFlex4CBForm.TextBox47.Text = String.Format("{0:0.00000}", (Val(strou2) - Val(strec2) / Val(strvar) * Val(strds1)) * Val(SELLEZOFlex4CBForm.TextBox42.Text))
+                                    SELLEZOFlex4CBForm.TextBox47.Text = String.Format("{0:0.00000}", (Val(strou2) - yieldValue) * Val(SELLEZOFlex4CBForm.TextBox42.Text))
                                 Else
                                     MsgBox("                            Please either change Plastic Rotation Capacity Option to 'From analysis result' or give 'Lp' value then you can get the Plastic Rotation Capacity value!                               ", MsgBoxStyle.Information)
                                 End If
@@ -869,7 +876,7 @@ Partial Public Class Dialog36
 
                     ' For the BC fixed four-bar form, TextBox14 accepts "1" to "4".
                     Case "BCFix4CBForm"
-                        BCFix4CBForm.TextBox43.Text = String.Format("{0:0.000000E+00}", Val(strec2) / Val(strvar) * Val(strds1))
+                        BCFix4CBForm.TextBox43.Text = String.Format("{0:0.000000E+00}", yieldValue)
                         BCFix4CBForm.TextBox44.Text = String.Format("{0:0.000000E+00}", Val(strec2) / 1000)
                         BCFix4CBForm.TextBox45.Text = String.Format("{0:0.000000E+00}", Val(strou2))
                         BCFix4CBForm.TextBox46.Text = String.Format("{0:0.000000E+00}", Val(strfypPlus4) / 1000)
@@ -896,23 +903,23 @@ Partial Public Class Dialog36
                             VcfourT4 = 0.08 * ((BcfourT4 - DsfourT4 / 2) / 2) + 0.15 * FyfourT4 * BwfourT4
                             VsMaxFourT4 = 0.3 * FyfourT4 * BwfourT4
                             If VcfourT4 < VsMaxFourT4 Then
-                                BCFix4CBForm.TextBox42.Text = VsMaxFourT4
+                                BCFix4CBForm.TextBox42.Text = VsMaxFourT4.ToString(CultureInfo.InvariantCulture)
                             Else
-                                BCFix4CBForm.TextBox42.Text = VcfourT4
+                                BCFix4CBForm.TextBox42.Text = VcfourT4.ToString(CultureInfo.InvariantCulture)
                             End If
 
                             If ComboBox1.SelectedIndex = 0 Then
-                                BCFix4CBForm.TextBox47.Text = String.Format("{0:0.00000}", (Val(strou2) - Val(strec2) / Val(strvar) * Val(strds1)) * Val(BCFix4CBForm.TextBox42.Text))
+                                BCFix4CBForm.TextBox47.Text = String.Format("{0:0.00000}", (Val(strou2) - yieldValue) * Val(BCFix4CBForm.TextBox42.Text))
                             Else
                                 BCFix4CBForm.TextBox47.Text = ""
                             End If
 
                         End If
                         If ComboBox2.SelectedIndex = 1 Then
-                            BCFix4CBForm.TextBox42.Text = ""
+                            BCFix4CBForm.TextBox47.Text = ""
                             If ComboBox1.SelectedIndex = 0 Then
                                 If BCFix4CBForm.TextBox42.Text <> "" Then
-                                    BCFix4CBForm.TextBox47.Text = String.Format("{0:0.00000}", (Val(strou2) - Val(strec2) / Val(strvar) * Val(strds1)) * Val(BCFix4CBForm.TextBox42.Text))
+                                    BCFix4CBForm.TextBox47.Text = String.Format("{0:0.00000}", (Val(strou2) - yieldValue) * Val(BCFix4CBForm.TextBox42.Text))
                                 Else
                                     MsgBox("                            Please either change Plastic Rotation Capacity Option to 'From analysis result' or give 'Lp' value then you can get the Plastic Rotation Capacity value!                               ", MsgBoxStyle.Information)
                                 End If
@@ -924,7 +931,7 @@ Partial Public Class Dialog36
 
                     ' For the BC flexible four-bar form, TextBox14 accepts "1" to "4".
                     Case "BCFlex4CBForm"
-                        BCFlex4CBForm.TextBox43.Text = String.Format("{0:0.000000E+00}", Val(strec2) / Val(strvar) * Val(strds1))
+                        BCFlex4CBForm.TextBox43.Text = String.Format("{0:0.000000E+00}", yieldValue)
                         BCFlex4CBForm.TextBox44.Text = String.Format("{0:0.000000E+00}", Val(strec2) / 1000)
                         BCFlex4CBForm.TextBox45.Text = String.Format("{0:0.000000E+00}", Val(strou2))
                         BCFlex4CBForm.TextBox46.Text = String.Format("{0:0.000000E+00}", Val(strfypPlus4) / 1000)
@@ -951,23 +958,23 @@ Partial Public Class Dialog36
                             VcffourT4 = 0.08 * ((BcffourT4 - DsffourT4 / 2) / 2) + 0.15 * FyffourT4 * BwffourT4
                             VsMaxffourT4 = 0.3 * FyffourT4 * BwffourT4
                             If VcffourT4 < VsMaxffourT4 Then
-                                BCFlex4CBForm.TextBox42.Text = VsMaxffourT4
+                                BCFlex4CBForm.TextBox42.Text = VsMaxffourT4.ToString(CultureInfo.InvariantCulture)
                             Else
-                                BCFlex4CBForm.TextBox42.Text = VcffourT4
+                                BCFlex4CBForm.TextBox42.Text = VcffourT4.ToString(CultureInfo.InvariantCulture)
                             End If
 
                             If ComboBox1.SelectedIndex = 0 Then
-                                BCFlex4CBForm.TextBox47.Text = String.Format("{0:0.00000}", (Val(strou2) - Val(strec2) / Val(strvar) * Val(strds1)) * Val(BCFlex4CBForm.TextBox42.Text))
+                                BCFlex4CBForm.TextBox47.Text = String.Format("{0:0.00000}", (Val(strou2) - yieldValue) * Val(BCFlex4CBForm.TextBox42.Text))
                             Else
                                 BCFlex4CBForm.TextBox47.Text = ""
                             End If
 
                         End If
                         If ComboBox2.SelectedIndex = 1 Then
-                            BCFlex4CBForm.TextBox42.Text = ""
+                            BCFlex4CBForm.TextBox47.Text = ""
                             If ComboBox1.SelectedIndex = 0 Then
                                 If BCFlex4CBForm.TextBox42.Text <> "" Then
-                                    BCFlex4CBForm.TextBox47.Text = String.Format("{0:0.00000}", (Val(strou2) - Val(strec2) / Val(strvar) * Val(strds1)) * Val(BCFlex4CBForm.TextBox42.Text))
+                                    BCFlex4CBForm.TextBox47.Text = String.Format("{0:0.00000}", (Val(strou2) - yieldValue) * Val(BCFlex4CBForm.TextBox42.Text))
                                 Else
                                     MsgBox("                            Please either change Plastic Rotation Capacity Option to 'From analysis result' or give 'Lp' value then you can get the Plastic Rotation Capacity value!                               ", MsgBoxStyle.Information)
                                 End If
@@ -980,7 +987,7 @@ Partial Public Class Dialog36
                     ' Three-bar forms read only TextBox1 to TextBox3, so TextBox14 accepts "1" to
                     ' "3".
                     Case "SELLEZOFix3CBForm"
-                        SELLEZOFix3CBForm.TextBox43.Text = String.Format("{0:0.000000E+00}", Val(strec2) / Val(strvar) * Val(strds1))
+                        SELLEZOFix3CBForm.TextBox43.Text = String.Format("{0:0.000000E+00}", yieldValue)
                         SELLEZOFix3CBForm.TextBox44.Text = String.Format("{0:0.000000E+00}", Val(strec2) / 1000)
                         SELLEZOFix3CBForm.TextBox45.Text = String.Format("{0:0.000000E+00}", Val(strou2))
                         SELLEZOFix3CBForm.TextBox46.Text = String.Format("{0:0.000000E+00}", Val(strfypPlus4) / 1000)
@@ -1007,23 +1014,23 @@ Partial Public Class Dialog36
                             Vcthree = 0.08 * ((Dcthree - Dsthree / 2) / 2) + 0.15 * Fythree * Bwthree
                             VsMaxthree = 0.3 * Fythree * Bwthree
                             If Vcthree < VsMaxthree Then
-                                SELLEZOFix3CBForm.TextBox42.Text = VsMaxthree
+                                SELLEZOFix3CBForm.TextBox42.Text = VsMaxthree.ToString(CultureInfo.InvariantCulture)
                             Else
-                                SELLEZOFix3CBForm.TextBox42.Text = Vcthree
+                                SELLEZOFix3CBForm.TextBox42.Text = Vcthree.ToString(CultureInfo.InvariantCulture)
                             End If
 
                             If ComboBox1.SelectedIndex = 0 Then
-                                SELLEZOFix3CBForm.TextBox47.Text = String.Format("{0:0.00000}", (Val(strou2) - Val(strec2) / Val(strvar) * Val(strds1)) * Val(SELLEZOFix3CBForm.TextBox42.Text))
+                                SELLEZOFix3CBForm.TextBox47.Text = String.Format("{0:0.00000}", (Val(strou2) - yieldValue) * Val(SELLEZOFix3CBForm.TextBox42.Text))
                             Else
                                 SELLEZOFix3CBForm.TextBox47.Text = ""
                             End If
 
                         End If
                         If ComboBox2.SelectedIndex = 1 Then
-                            SELLEZOFix3CBForm.TextBox42.Text = ""
+                            SELLEZOFix3CBForm.TextBox47.Text = ""
                             If ComboBox1.SelectedIndex = 0 Then
                                 If SELLEZOFix3CBForm.TextBox42.Text <> "" Then
-                                    SELLEZOFix3CBForm.TextBox47.Text = String.Format("{0:0.00000}", (Val(strou2) - Val(strec2) / Val(strvar) * Val(strds1)) * Val(SELLEZOFix3CBForm.TextBox42.Text))
+                                    SELLEZOFix3CBForm.TextBox47.Text = String.Format("{0:0.00000}", (Val(strou2) - yieldValue) * Val(SELLEZOFix3CBForm.TextBox42.Text))
                                 Else
                                     MsgBox("                            Please either change Plastic Rotation Capacity Option to 'From analysis result' or give 'Lp' value then you can get the Plastic Rotation Capacity value!                               ", MsgBoxStyle.Information)
                                 End If
@@ -1035,7 +1042,7 @@ Partial Public Class Dialog36
 
                     ' For the SELLEZO flexible three-bar form, TextBox14 accepts "1" to "3".
                     Case "SELLEZOFlex3CBForm"
-                        SELLEZOFlex3CBForm.TextBox43.Text = String.Format("{0:0.000000E+00}", Val(strec2) / Val(strvar) * Val(strds1))
+                        SELLEZOFlex3CBForm.TextBox43.Text = String.Format("{0:0.000000E+00}", yieldValue)
                         SELLEZOFlex3CBForm.TextBox44.Text = String.Format("{0:0.000000E+00}", Val(strec2) / 1000)
                         SELLEZOFlex3CBForm.TextBox45.Text = String.Format("{0:0.000000E+00}", Val(strou2))
                         SELLEZOFlex3CBForm.TextBox46.Text = String.Format("{0:0.000000E+00}", Val(strfypPlus4) / 1000)
@@ -1059,23 +1066,23 @@ Partial Public Class Dialog36
                             VcfiveF3 = 0.08 * ((DcfiveF3 - DsfiveF3 / 2) / 2) + 0.15 * FyfiveF3 * BwfiveF3
                             VsMaxFiveF3 = 0.3 * FyfiveF3 * BwfiveF3
                             If VcfiveF3 < VsMaxFiveF3 Then
-                                SELLEZOFlex3CBForm.TextBox42.Text = VsMaxFiveF3
+                                SELLEZOFlex3CBForm.TextBox42.Text = VsMaxFiveF3.ToString(CultureInfo.InvariantCulture)
                             Else
-                                SELLEZOFlex3CBForm.TextBox42.Text = VcfiveF3
+                                SELLEZOFlex3CBForm.TextBox42.Text = VcfiveF3.ToString(CultureInfo.InvariantCulture)
                             End If
 
                             If ComboBox1.SelectedIndex = 0 Then
-                                SELLEZOFlex3CBForm.TextBox47.Text = String.Format("{0:0.00000}", (Val(strou2) - Val(strec2) / Val(strvar) * Val(strds1)) * Val(SELLEZOFlex3CBForm.TextBox42.Text))
+                                SELLEZOFlex3CBForm.TextBox47.Text = String.Format("{0:0.00000}", (Val(strou2) - yieldValue) * Val(SELLEZOFlex3CBForm.TextBox42.Text))
                             Else
                                 SELLEZOFlex3CBForm.TextBox47.Text = ""
                             End If
 
                         End If
                         If ComboBox2.SelectedIndex = 1 Then
-                            SELLEZOFlex3CBForm.TextBox42.Text = ""
+                            SELLEZOFlex3CBForm.TextBox47.Text = ""
                             If ComboBox1.SelectedIndex = 0 Then
                                 If SELLEZOFlex3CBForm.TextBox42.Text <> "" Then
-                                    SELLEZOFlex3CBForm.TextBox47.Text = String.Format("{0:0.00000}", (Val(strou2) - Val(strec2) / Val(strvar) * Val(strds1)) * Val(SELLEZOFlex3CBForm.TextBox42.Text))
+                                    SELLEZOFlex3CBForm.TextBox47.Text = String.Format("{0:0.00000}", (Val(strou2) - yieldValue) * Val(SELLEZOFlex3CBForm.TextBox42.Text))
                                 Else
                                     MsgBox("                            Please either change Plastic Rotation Capacity Option to 'From analysis result' or give 'Lp' value then you can get the Plastic Rotation Capacity value!                               ", MsgBoxStyle.Information)
                                 End If
@@ -1087,7 +1094,7 @@ Partial Public Class Dialog36
 
                     ' For the BC fixed three-bar form, TextBox14 accepts "1" to "3".
                     Case "BCFix3CBForm"
-                        BCFix3CBForm.TextBox43.Text = String.Format("{0:0.000000E+00}", Val(strec2) / Val(strvar) * Val(strds1))
+                        BCFix3CBForm.TextBox43.Text = String.Format("{0:0.000000E+00}", yieldValue)
                         BCFix3CBForm.TextBox44.Text = String.Format("{0:0.000000E+00}", Val(strec2) / 1000)
                         BCFix3CBForm.TextBox45.Text = String.Format("{0:0.000000E+00}", Val(strou2))
                         BCFix3CBForm.TextBox46.Text = String.Format("{0:0.000000E+00}", Val(strfypPlus4) / 1000)
@@ -1111,23 +1118,23 @@ Partial Public Class Dialog36
                             VcthreeT3 = 0.08 * ((BcthreeT3 - DsthreeT3 / 2) / 2) + 0.15 * FythreeT3 * BwthreeT3
                             VsMaxthreeT3 = 0.3 * FythreeT3 * BwthreeT3
                             If VcthreeT3 < VsMaxthreeT3 Then
-                                BCFix3CBForm.TextBox42.Text = VsMaxthreeT3
+                                BCFix3CBForm.TextBox42.Text = VsMaxthreeT3.ToString(CultureInfo.InvariantCulture)
                             Else
-                                BCFix3CBForm.TextBox42.Text = VcthreeT3
+                                BCFix3CBForm.TextBox42.Text = VcthreeT3.ToString(CultureInfo.InvariantCulture)
                             End If
 
                             If ComboBox1.SelectedIndex = 0 Then
-                                BCFix3CBForm.TextBox47.Text = String.Format("{0:0.00000}", (Val(strou2) - Val(strec2) / Val(strvar) * Val(strds1)) * Val(BCFix3CBForm.TextBox42.Text))
+                                BCFix3CBForm.TextBox47.Text = String.Format("{0:0.00000}", (Val(strou2) - yieldValue) * Val(BCFix3CBForm.TextBox42.Text))
                             Else
                                 BCFix3CBForm.TextBox47.Text = ""
                             End If
 
                         End If
                         If ComboBox2.SelectedIndex = 1 Then
-                            BCFix3CBForm.TextBox42.Text = ""
+                            BCFix3CBForm.TextBox47.Text = ""
                             If ComboBox1.SelectedIndex = 0 Then
                                 If BCFix3CBForm.TextBox42.Text <> "" Then
-                                    BCFix3CBForm.TextBox47.Text = String.Format("{0:0.00000}", (Val(strou2) - Val(strec2) / Val(strvar) * Val(strds1)) * Val(BCFix3CBForm.TextBox42.Text))
+                                    BCFix3CBForm.TextBox47.Text = String.Format("{0:0.00000}", (Val(strou2) - yieldValue) * Val(BCFix3CBForm.TextBox42.Text))
                                 Else
                                     MsgBox("                            Please either change Plastic Rotation Capacity Option to 'From analysis result' or give 'Lp' value then you can get the Plastic Rotation Capacity value!                               ", MsgBoxStyle.Information)
                                 End If
@@ -1139,7 +1146,7 @@ Partial Public Class Dialog36
 
                     ' For the BC flexible three-bar form, TextBox14 accepts "1" to "3".
                     Case "BCFlex3CBForm"
-                        BCFlex3CBForm.TextBox43.Text = String.Format("{0:0.000000E+00}", Val(strec2) / Val(strvar) * Val(strds1))
+                        BCFlex3CBForm.TextBox43.Text = String.Format("{0:0.000000E+00}", yieldValue)
                         BCFlex3CBForm.TextBox44.Text = String.Format("{0:0.000000E+00}", Val(strec2) / 1000)
                         BCFlex3CBForm.TextBox45.Text = String.Format("{0:0.000000E+00}", Val(strou2))
                         BCFlex3CBForm.TextBox46.Text = String.Format("{0:0.000000E+00}", Val(strfypPlus4) / 1000)
@@ -1163,23 +1170,23 @@ Partial Public Class Dialog36
                             VcfthreeT3 = 0.08 * ((BcfthreeT3 - DsfthreeT3 / 2) / 2) + 0.15 * FyfthreeT3 * BwfthreeT3
                             VsMaxfthreeT3 = 0.3 * FyfthreeT3 * BwfthreeT3
                             If VcfthreeT3 < VsMaxfthreeT3 Then
-                                BCFlex3CBForm.TextBox42.Text = VsMaxfthreeT3
+                                BCFlex3CBForm.TextBox42.Text = VsMaxfthreeT3.ToString(CultureInfo.InvariantCulture)
                             Else
-                                BCFlex3CBForm.TextBox42.Text = VcfthreeT3
+                                BCFlex3CBForm.TextBox42.Text = VcfthreeT3.ToString(CultureInfo.InvariantCulture)
                             End If
 
                             If ComboBox1.SelectedIndex = 0 Then
-                                BCFlex3CBForm.TextBox47.Text = String.Format("{0:0.00000}", (Val(strou2) - Val(strec2) / Val(strvar) * Val(strds1)) * Val(BCFlex3CBForm.TextBox42.Text))
+                                BCFlex3CBForm.TextBox47.Text = String.Format("{0:0.00000}", (Val(strou2) - yieldValue) * Val(BCFlex3CBForm.TextBox42.Text))
                             Else
                                 BCFlex3CBForm.TextBox47.Text = ""
                             End If
 
                         End If
                         If ComboBox2.SelectedIndex = 1 Then
-                            BCFlex3CBForm.TextBox42.Text = ""
+                            BCFlex3CBForm.TextBox47.Text = ""
                             If ComboBox1.SelectedIndex = 0 Then
                                 If BCFlex3CBForm.TextBox42.Text <> "" Then
-                                    BCFlex3CBForm.TextBox47.Text = String.Format("{0:0.00000}", (Val(strou2) - Val(strec2) / Val(strvar) * Val(strds1)) * Val(BCFlex3CBForm.TextBox42.Text))
+                                    BCFlex3CBForm.TextBox47.Text = String.Format("{0:0.00000}", (Val(strou2) - yieldValue) * Val(BCFlex3CBForm.TextBox42.Text))
                                 Else
                                     MsgBox("                            Please either change Plastic Rotation Capacity Option to 'From analysis result' or give 'Lp' value then you can get the Plastic Rotation Capacity value!                               ", MsgBoxStyle.Information)
                                 End If
@@ -1192,7 +1199,7 @@ Partial Public Class Dialog36
                     ' Two-bar forms read only TextBox1 and TextBox2, so TextBox14 accepts "1" or
                     ' "2".
                     Case "SELLEZOFix2CBForm"
-                        SELLEZOFix2CBForm.TextBox43.Text = String.Format("{0:0.000000E+00}", Val(strec2) / Val(strvar) * Val(strds1))
+                        SELLEZOFix2CBForm.TextBox43.Text = String.Format("{0:0.000000E+00}", yieldValue)
                         SELLEZOFix2CBForm.TextBox44.Text = String.Format("{0:0.000000E+00}", Val(strec2) / 1000)
                         SELLEZOFix2CBForm.TextBox45.Text = String.Format("{0:0.000000E+00}", Val(strou2))
                         SELLEZOFix2CBForm.TextBox46.Text = String.Format("{0:0.000000E+00}", Val(strfypPlus4) / 1000)
@@ -1214,23 +1221,23 @@ Partial Public Class Dialog36
                             Vctwo = 0.08 * ((Dctwo - Dstwo / 2) / 2) + 0.15 * Fytwo * Bwtwo
                             VsMaxtwo = 0.3 * Fytwo * Bwtwo
                             If Vctwo < VsMaxtwo Then
-                                SELLEZOFix2CBForm.TextBox42.Text = VsMaxtwo
+                                SELLEZOFix2CBForm.TextBox42.Text = VsMaxtwo.ToString(CultureInfo.InvariantCulture)
                             Else
-                                SELLEZOFix2CBForm.TextBox42.Text = Vctwo
+                                SELLEZOFix2CBForm.TextBox42.Text = Vctwo.ToString(CultureInfo.InvariantCulture)
                             End If
 
                             If ComboBox1.SelectedIndex = 0 Then
-                                SELLEZOFix2CBForm.TextBox47.Text = String.Format("{0:0.00000}", (Val(strou2) - Val(strec2) / Val(strvar) * Val(strds1)) * Val(SELLEZOFix2CBForm.TextBox42.Text))
+                                SELLEZOFix2CBForm.TextBox47.Text = String.Format("{0:0.00000}", (Val(strou2) - yieldValue) * Val(SELLEZOFix2CBForm.TextBox42.Text))
                             Else
                                 SELLEZOFix2CBForm.TextBox47.Text = ""
                             End If
 
                         End If
                         If ComboBox2.SelectedIndex = 1 Then
-                            SELLEZOFix2CBForm.TextBox42.Text = ""
+                            SELLEZOFix2CBForm.TextBox47.Text = ""
                             If ComboBox1.SelectedIndex = 0 Then
                                 If SELLEZOFix2CBForm.TextBox42.Text <> "" Then
-                                    SELLEZOFix2CBForm.TextBox47.Text = String.Format("{0:0.00000}", (Val(strou2) - Val(strec2) / Val(strvar) * Val(strds1)) * Val(SELLEZOFix2CBForm.TextBox42.Text))
+                                    SELLEZOFix2CBForm.TextBox47.Text = String.Format("{0:0.00000}", (Val(strou2) - yieldValue) * Val(SELLEZOFix2CBForm.TextBox42.Text))
                                 Else
                                     MsgBox("                            Please either change Plastic Rotation Capacity Option to 'From analysis result' or give 'Lp' value then you can get the Plastic Rotation Capacity value!                               ", MsgBoxStyle.Information)
                                 End If
@@ -1242,7 +1249,7 @@ Partial Public Class Dialog36
 
                     ' For the SELLEZO flexible two-bar form, TextBox14 accepts "1" or "2".
                     Case "SELLEZOFlex2CBForm"
-                        SELLEZOFlex2CBForm.TextBox43.Text = String.Format("{0:0.000000E+00}", Val(strec2) / Val(strvar) * Val(strds1))
+                        SELLEZOFlex2CBForm.TextBox43.Text = String.Format("{0:0.000000E+00}", yieldValue)
                         SELLEZOFlex2CBForm.TextBox44.Text = String.Format("{0:0.000000E+00}", Val(strec2) / 1000)
                         SELLEZOFlex2CBForm.TextBox45.Text = String.Format("{0:0.000000E+00}", Val(strou2))
                         SELLEZOFlex2CBForm.TextBox46.Text = String.Format("{0:0.000000E+00}", Val(strfypPlus4) / 1000)
@@ -1262,23 +1269,23 @@ Partial Public Class Dialog36
                             VctwoF2 = 0.08 * ((DctwoF2 - DstwoF2 / 2) / 2) + 0.15 * FytwoF2 * BwtwoF2
                             VsMaxtwoF2 = 0.3 * FytwoF2 * BwtwoF2
                             If VctwoF2 < VsMaxtwoF2 Then
-                                SELLEZOFlex2CBForm.TextBox42.Text = VsMaxtwoF2
+                                SELLEZOFlex2CBForm.TextBox42.Text = VsMaxtwoF2.ToString(CultureInfo.InvariantCulture)
                             Else
-                                SELLEZOFlex2CBForm.TextBox42.Text = VctwoF2
+                                SELLEZOFlex2CBForm.TextBox42.Text = VctwoF2.ToString(CultureInfo.InvariantCulture)
                             End If
 
                             If ComboBox1.SelectedIndex = 0 Then
-                                SELLEZOFlex2CBForm.TextBox47.Text = String.Format("{0:0.00000}", (Val(strou2) - Val(strec2) / Val(strvar) * Val(strds1)) * Val(SELLEZOFlex2CBForm.TextBox42.Text))
+                                SELLEZOFlex2CBForm.TextBox47.Text = String.Format("{0:0.00000}", (Val(strou2) - yieldValue) * Val(SELLEZOFlex2CBForm.TextBox42.Text))
                             Else
                                 SELLEZOFlex2CBForm.TextBox47.Text = ""
                             End If
 
                         End If
                         If ComboBox2.SelectedIndex = 1 Then
-                            SELLEZOFlex2CBForm.TextBox42.Text = ""
+                            SELLEZOFlex2CBForm.TextBox47.Text = ""
                             If ComboBox1.SelectedIndex = 0 Then
                                 If SELLEZOFlex2CBForm.TextBox42.Text <> "" Then
-                                    SELLEZOFlex2CBForm.TextBox47.Text = String.Format("{0:0.00000}", (Val(strou2) - Val(strec2) / Val(strvar) * Val(strds1)) * Val(SELLEZOFlex2CBForm.TextBox42.Text))
+                                    SELLEZOFlex2CBForm.TextBox47.Text = String.Format("{0:0.00000}", (Val(strou2) - yieldValue) * Val(SELLEZOFlex2CBForm.TextBox42.Text))
                                 Else
                                     MsgBox("                            Please either change Plastic Rotation Capacity Option to 'From analysis result' or give 'Lp' value then you can get the Plastic Rotation Capacity value!                               ", MsgBoxStyle.Information)
                                 End If
@@ -1290,7 +1297,7 @@ Partial Public Class Dialog36
 
                     ' For the BC fixed two-bar form, TextBox14 accepts "1" or "2".
                     Case "BCFix2CBForm"
-                        BCFix2CBForm.TextBox43.Text = String.Format("{0:0.000000E+00}", Val(strec2) / Val(strvar) * Val(strds1))
+                        BCFix2CBForm.TextBox43.Text = String.Format("{0:0.000000E+00}", yieldValue)
                         BCFix2CBForm.TextBox44.Text = String.Format("{0:0.000000E+00}", Val(strec2) / 1000)
                         BCFix2CBForm.TextBox45.Text = String.Format("{0:0.000000E+00}", Val(strou2))
                         BCFix2CBForm.TextBox46.Text = String.Format("{0:0.000000E+00}", Val(strfypPlus4) / 1000)
@@ -1310,23 +1317,23 @@ Partial Public Class Dialog36
                             VctwoT2 = 0.08 * ((BctwoT2 - DstwoT2 / 2) / 2) + 0.15 * FytwoT2 * BwtwoT2
                             VsMaxtwoT2 = 0.3 * FytwoT2 * BwtwoT2
                             If VctwoT2 < VsMaxtwoT2 Then
-                                BCFix2CBForm.TextBox42.Text = VsMaxtwoT2
+                                BCFix2CBForm.TextBox42.Text = VsMaxtwoT2.ToString(CultureInfo.InvariantCulture)
                             Else
-                                BCFix2CBForm.TextBox42.Text = VctwoT2
+                                BCFix2CBForm.TextBox42.Text = VctwoT2.ToString(CultureInfo.InvariantCulture)
                             End If
 
                             If ComboBox1.SelectedIndex = 0 Then
-                                BCFix2CBForm.TextBox47.Text = String.Format("{0:0.00000}", (Val(strou2) - Val(strec2) / Val(strvar) * Val(strds1)) * Val(BCFix2CBForm.TextBox42.Text))
+                                BCFix2CBForm.TextBox47.Text = String.Format("{0:0.00000}", (Val(strou2) - yieldValue) * Val(BCFix2CBForm.TextBox42.Text))
                             Else
                                 BCFix2CBForm.TextBox47.Text = ""
                             End If
 
                         End If
                         If ComboBox2.SelectedIndex = 1 Then
-                            BCFix2CBForm.TextBox42.Text = ""
+                            BCFix2CBForm.TextBox47.Text = ""
                             If ComboBox1.SelectedIndex = 0 Then
                                 If BCFix2CBForm.TextBox42.Text <> "" Then
-                                    BCFix2CBForm.TextBox47.Text = String.Format("{0:0.00000}", (Val(strou2) - Val(strec2) / Val(strvar) * Val(strds1)) * Val(BCFix2CBForm.TextBox42.Text))
+                                    BCFix2CBForm.TextBox47.Text = String.Format("{0:0.00000}", (Val(strou2) - yieldValue) * Val(BCFix2CBForm.TextBox42.Text))
                                 Else
                                     MsgBox("                            Please either change Plastic Rotation Capacity Option to 'From analysis result' or give 'Lp' value then you can get the Plastic Rotation Capacity value!                               ", MsgBoxStyle.Information)
                                 End If
@@ -1338,7 +1345,7 @@ Partial Public Class Dialog36
 
                     ' For the BC flexible two-bar form, TextBox14 accepts "1" or "2".
                     Case "BCFlex2CBForm"
-                        BCFlex2CBForm.TextBox43.Text = String.Format("{0:0.000000E+00}", Val(strec2) / Val(strvar) * Val(strds1))
+                        BCFlex2CBForm.TextBox43.Text = String.Format("{0:0.000000E+00}", yieldValue)
                         BCFlex2CBForm.TextBox44.Text = String.Format("{0:0.000000E+00}", Val(strec2) / 1000)
                         BCFlex2CBForm.TextBox45.Text = String.Format("{0:0.000000E+00}", Val(strou2))
                         BCFlex2CBForm.TextBox46.Text = String.Format("{0:0.000000E+00}", Val(strfypPlus4) / 1000)
@@ -1358,23 +1365,23 @@ Partial Public Class Dialog36
                             VcftwoT2 = 0.08 * ((BcftwoT2 - DsftwoT2 / 2) / 2) + 0.15 * FyftwoT2 * BwftwoT2
                             VsMaxftwoT2 = 0.3 * FyftwoT2 * BwftwoT2
                             If VcftwoT2 < VsMaxftwoT2 Then
-                                BCFlex2CBForm.TextBox42.Text = VsMaxftwoT2
+                                BCFlex2CBForm.TextBox42.Text = VsMaxftwoT2.ToString(CultureInfo.InvariantCulture)
                             Else
-                                BCFlex2CBForm.TextBox42.Text = VcftwoT2
+                                BCFlex2CBForm.TextBox42.Text = VcftwoT2.ToString(CultureInfo.InvariantCulture)
                             End If
 
                             If ComboBox1.SelectedIndex = 0 Then
-                                BCFlex2CBForm.TextBox47.Text = String.Format("{0:0.00000}", (Val(strou2) - Val(strec2) / Val(strvar) * Val(strds1)) * Val(BCFlex2CBForm.TextBox42.Text))
+                                BCFlex2CBForm.TextBox47.Text = String.Format("{0:0.00000}", (Val(strou2) - yieldValue) * Val(BCFlex2CBForm.TextBox42.Text))
                             Else
                                 BCFlex2CBForm.TextBox47.Text = ""
                             End If
 
                         End If
                         If ComboBox2.SelectedIndex = 1 Then
-                            BCFlex2CBForm.TextBox42.Text = ""
+                            BCFlex2CBForm.TextBox47.Text = ""
                             If ComboBox1.SelectedIndex = 0 Then
                                 If BCFlex2CBForm.TextBox42.Text <> "" Then
-                                    BCFlex2CBForm.TextBox47.Text = String.Format("{0:0.00000}", (Val(strou2) - Val(strec2) / Val(strvar) * Val(strds1)) * Val(BCFlex2CBForm.TextBox42.Text))
+                                    BCFlex2CBForm.TextBox47.Text = String.Format("{0:0.00000}", (Val(strou2) - yieldValue) * Val(BCFlex2CBForm.TextBox42.Text))
                                 Else
                                     MsgBox("                            Please either change Plastic Rotation Capacity Option to 'From analysis result' or give 'Lp' value then you can get the Plastic Rotation Capacity value!                               ", MsgBoxStyle.Information)
                                 End If
@@ -1387,7 +1394,7 @@ Partial Public Class Dialog36
                     ' One-bar forms read only TextBox1, so any TextBox14 value other than "1"
                     ' leaves Dof at 0.
                     Case "SELLEZOFix1CBForm"
-                        SELLEZOFix1CBForm.TextBox43.Text = String.Format("{0:0.000000E+00}", Val(strec2) / Val(strvar) * Val(strds1))
+                        SELLEZOFix1CBForm.TextBox43.Text = String.Format("{0:0.000000E+00}", yieldValue)
                         SELLEZOFix1CBForm.TextBox44.Text = String.Format("{0:0.000000E+00}", Val(strec2) / 1000)
                         SELLEZOFix1CBForm.TextBox45.Text = String.Format("{0:0.000000E+00}", Val(strou2))
                         SELLEZOFix1CBForm.TextBox46.Text = String.Format("{0:0.000000E+00}", Val(strfypPlus4) / 1000)
@@ -1407,23 +1414,23 @@ Partial Public Class Dialog36
                             Vco = 0.08 * (Dof + Val(SELLEZOFix1CBForm.EsTextBox.Text)) + 0.15 * Fyo * Bwo
                             VsMaxo = 0.3 * Fyo * Bwo
                             If Vco < VsMaxo Then
-                                SELLEZOFix1CBForm.TextBox42.Text = VsMaxo
+                                SELLEZOFix1CBForm.TextBox42.Text = VsMaxo.ToString(CultureInfo.InvariantCulture)
                             Else
-                                SELLEZOFix1CBForm.TextBox42.Text = Vco
+                                SELLEZOFix1CBForm.TextBox42.Text = Vco.ToString(CultureInfo.InvariantCulture)
                             End If
 
                             If ComboBox1.SelectedIndex = 0 Then
-                                SELLEZOFix1CBForm.TextBox47.Text = String.Format("{0:0.00000}", (Val(strou2) - Val(strec2) / Val(strvar) * Val(strds1)) * Val(SELLEZOFix1CBForm.TextBox42.Text))
+                                SELLEZOFix1CBForm.TextBox47.Text = String.Format("{0:0.00000}", (Val(strou2) - yieldValue) * Val(SELLEZOFix1CBForm.TextBox42.Text))
                             Else
                                 SELLEZOFix1CBForm.TextBox47.Text = ""
                             End If
 
                         End If
                         If ComboBox2.SelectedIndex = 1 Then
-                            SELLEZOFix1CBForm.TextBox42.Text = ""
+                            SELLEZOFix1CBForm.TextBox47.Text = ""
                             If ComboBox1.SelectedIndex = 0 Then
                                 If SELLEZOFix1CBForm.TextBox42.Text <> "" Then
-                                    SELLEZOFix1CBForm.TextBox47.Text = String.Format("{0:0.00000}", (Val(strou2) - Val(strec2) / Val(strvar) * Val(strds1)) * Val(SELLEZOFix1CBForm.TextBox42.Text))
+                                    SELLEZOFix1CBForm.TextBox47.Text = String.Format("{0:0.00000}", (Val(strou2) - yieldValue) * Val(SELLEZOFix1CBForm.TextBox42.Text))
                                 Else
                                     MsgBox("                            Please either change Plastic Rotation Capacity Option to 'From analysis result' or give 'Lp' value then you can get the Plastic Rotation Capacity value!                               ", MsgBoxStyle.Information)
                                 End If
@@ -1435,7 +1442,7 @@ Partial Public Class Dialog36
 
                     ' For the SELLEZO flexible one-bar form, TextBox14 must be "1".
                     Case "SELLEZOFlex1CBForm"
-                        SELLEZOFlex1CBForm.TextBox43.Text = String.Format("{0:0.000000E+00}", Val(strec2) / Val(strvar) * Val(strds1))
+                        SELLEZOFlex1CBForm.TextBox43.Text = String.Format("{0:0.000000E+00}", yieldValue)
                         SELLEZOFlex1CBForm.TextBox44.Text = String.Format("{0:0.000000E+00}", Val(strec2) / 1000)
                         SELLEZOFlex1CBForm.TextBox45.Text = String.Format("{0:0.000000E+00}", Val(strou2))
                         SELLEZOFlex1CBForm.TextBox46.Text = String.Format("{0:0.000000E+00}", Val(strfypPlus4) / 1000)
@@ -1453,23 +1460,23 @@ Partial Public Class Dialog36
                             VcoF = 0.08 * (DofF + Val(SELLEZOFlex1CBForm.EsTextBox.Text)) + 0.15 * FyoF * BwoF
                             VsMaxoF = 0.3 * FyoF * BwoF
                             If VcoF < VsMaxoF Then
-                                SELLEZOFlex1CBForm.TextBox42.Text = VsMaxoF
+                                SELLEZOFlex1CBForm.TextBox42.Text = VsMaxoF.ToString(CultureInfo.InvariantCulture)
                             Else
-                                SELLEZOFlex1CBForm.TextBox42.Text = VcoF
+                                SELLEZOFlex1CBForm.TextBox42.Text = VcoF.ToString(CultureInfo.InvariantCulture)
                             End If
 
                             If ComboBox1.SelectedIndex = 0 Then
-                                SELLEZOFlex1CBForm.TextBox47.Text = String.Format("{0:0.00000}", (Val(strou2) - Val(strec2) / Val(strvar) * Val(strds1)) * Val(SELLEZOFlex1CBForm.TextBox42.Text))
+                                SELLEZOFlex1CBForm.TextBox47.Text = String.Format("{0:0.00000}", (Val(strou2) - yieldValue) * Val(SELLEZOFlex1CBForm.TextBox42.Text))
                             Else
                                 SELLEZOFlex1CBForm.TextBox47.Text = ""
                             End If
 
                         End If
                         If ComboBox2.SelectedIndex = 1 Then
-                            SELLEZOFlex1CBForm.TextBox42.Text = ""
+                            SELLEZOFlex1CBForm.TextBox47.Text = ""
                             If ComboBox1.SelectedIndex = 0 Then
                                 If SELLEZOFlex1CBForm.TextBox42.Text <> "" Then
-                                    SELLEZOFlex1CBForm.TextBox47.Text = String.Format("{0:0.00000}", (Val(strou2) - Val(strec2) / Val(strvar) * Val(strds1)) * Val(SELLEZOFlex1CBForm.TextBox42.Text))
+                                    SELLEZOFlex1CBForm.TextBox47.Text = String.Format("{0:0.00000}", (Val(strou2) - yieldValue) * Val(SELLEZOFlex1CBForm.TextBox42.Text))
                                 Else
                                     MsgBox("                            Please either change Plastic Rotation Capacity Option to 'From analysis result' or give 'Lp' value then you can get the Plastic Rotation Capacity value!                               ", MsgBoxStyle.Information)
                                 End If
@@ -1481,7 +1488,7 @@ Partial Public Class Dialog36
 
                     ' For the BC fixed one-bar form, TextBox14 must be "1".
                     Case "BCFix1CBForm"
-                        BCFix1CBForm.TextBox43.Text = String.Format("{0:0.000000E+00}", Val(strec2) / Val(strvar) * Val(strds1))
+                        BCFix1CBForm.TextBox43.Text = String.Format("{0:0.000000E+00}", yieldValue)
                         BCFix1CBForm.TextBox44.Text = String.Format("{0:0.000000E+00}", Val(strec2) / 1000)
                         BCFix1CBForm.TextBox45.Text = String.Format("{0:0.000000E+00}", Val(strou2))
                         BCFix1CBForm.TextBox46.Text = String.Format("{0:0.000000E+00}", Val(strfypPlus4) / 1000)
@@ -1500,23 +1507,23 @@ Partial Public Class Dialog36
                             VcoT1 = 0.08 * BcoT1 + 0.15 * FyoT1 * BwoT1
                             VsMaxoT1 = 0.3 * FyoT1 * BwoT1
                             If VcoT1 < VsMaxoT1 Then
-                                BCFix1CBForm.TextBox42.Text = VsMaxoT1
+                                BCFix1CBForm.TextBox42.Text = VsMaxoT1.ToString(CultureInfo.InvariantCulture)
                             Else
-                                BCFix1CBForm.TextBox42.Text = VcoT1
+                                BCFix1CBForm.TextBox42.Text = VcoT1.ToString(CultureInfo.InvariantCulture)
                             End If
 
                             If ComboBox1.SelectedIndex = 0 Then
-                                BCFix1CBForm.TextBox47.Text = String.Format("{0:0.00000}", (Val(strou2) - Val(strec2) / Val(strvar) * Val(strds1)) * Val(BCFix1CBForm.TextBox42.Text))
+                                BCFix1CBForm.TextBox47.Text = String.Format("{0:0.00000}", (Val(strou2) - yieldValue) * Val(BCFix1CBForm.TextBox42.Text))
                             Else
                                 BCFix1CBForm.TextBox47.Text = ""
                             End If
 
                         End If
                         If ComboBox2.SelectedIndex = 1 Then
-                            BCFix1CBForm.TextBox42.Text = ""
+                            BCFix1CBForm.TextBox47.Text = ""
                             If ComboBox1.SelectedIndex = 0 Then
                                 If BCFix1CBForm.TextBox42.Text <> "" Then
-                                    BCFix1CBForm.TextBox47.Text = String.Format("{0:0.00000}", (Val(strou2) - Val(strec2) / Val(strvar) * Val(strds1)) * Val(BCFix1CBForm.TextBox42.Text))
+                                    BCFix1CBForm.TextBox47.Text = String.Format("{0:0.00000}", (Val(strou2) - yieldValue) * Val(BCFix1CBForm.TextBox42.Text))
                                 Else
                                     MsgBox("                            Please either change Plastic Rotation Capacity Option to 'From analysis result' or give 'Lp' value then you can get the Plastic Rotation Capacity value!                               ", MsgBoxStyle.Information)
                                 End If
@@ -1528,7 +1535,7 @@ Partial Public Class Dialog36
 
                     ' For the BC flexible one-bar form, TextBox14 must be "1".
                     Case "BCFlex1CBForm"
-                        BCFlex1CBForm.TextBox43.Text = String.Format("{0:0.000000E+00}", Val(strec2) / Val(strvar) * Val(strds1))
+                        BCFlex1CBForm.TextBox43.Text = String.Format("{0:0.000000E+00}", yieldValue)
                         BCFlex1CBForm.TextBox44.Text = String.Format("{0:0.000000E+00}", Val(strec2) / 1000)
                         BCFlex1CBForm.TextBox45.Text = String.Format("{0:0.000000E+00}", Val(strou2))
                         BCFlex1CBForm.TextBox46.Text = String.Format("{0:0.000000E+00}", Val(strfypPlus4) / 1000)
@@ -1545,23 +1552,23 @@ Partial Public Class Dialog36
                             VcfoT1 = 0.08 * BcfoT1 + 0.15 * FyfoT1 * BwfoT1
                             VsMaxfoT1 = 0.3 * FyfoT1 * BwfoT1
                             If VcfoT1 < VsMaxfoT1 Then
-                                BCFlex1CBForm.TextBox42.Text = VsMaxfoT1
+                                BCFlex1CBForm.TextBox42.Text = VsMaxfoT1.ToString(CultureInfo.InvariantCulture)
                             Else
-                                BCFlex1CBForm.TextBox42.Text = VcfoT1
+                                BCFlex1CBForm.TextBox42.Text = VcfoT1.ToString(CultureInfo.InvariantCulture)
                             End If
 
                             If ComboBox1.SelectedIndex = 0 Then
-                                BCFlex1CBForm.TextBox47.Text = String.Format("{0:0.00000}", (Val(strou2) - Val(strec2) / Val(strvar) * Val(strds1)) * Val(BCFlex1CBForm.TextBox42.Text))
+                                BCFlex1CBForm.TextBox47.Text = String.Format("{0:0.00000}", (Val(strou2) - yieldValue) * Val(BCFlex1CBForm.TextBox42.Text))
                             Else
                                 BCFlex1CBForm.TextBox47.Text = ""
                             End If
 
                         End If
                         If ComboBox2.SelectedIndex = 1 Then
-                            BCFlex1CBForm.TextBox42.Text = ""
+                            BCFlex1CBForm.TextBox47.Text = ""
                             If ComboBox1.SelectedIndex = 0 Then
                                 If BCFlex1CBForm.TextBox42.Text <> "" Then
-                                    BCFlex1CBForm.TextBox47.Text = String.Format("{0:0.00000}", (Val(strou2) - Val(strec2) / Val(strvar) * Val(strds1)) * Val(BCFlex1CBForm.TextBox42.Text))
+                                    BCFlex1CBForm.TextBox47.Text = String.Format("{0:0.00000}", (Val(strou2) - yieldValue) * Val(BCFlex1CBForm.TextBox42.Text))
                                 Else
                                     MsgBox("                            Please either change Plastic Rotation Capacity Option to 'From analysis result' or give 'Lp' value then you can get the Plastic Rotation Capacity value!                               ", MsgBoxStyle.Information)
                                 End If
