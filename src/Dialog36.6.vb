@@ -97,7 +97,7 @@ Partial Public Class Dialog36
         Dim strx, vf As String
         Dim ii As Integer
         If fi_in0.Exists Then
-            Dim sInputFile As New System.IO.StreamReader(fin_in0)
+            Using sInputFile As New System.IO.StreamReader(fin_in0)
             vfq = ""
             vf = ""
             strx = ""
@@ -108,8 +108,9 @@ Partial Public Class Dialog36
             Do While Not sInputFile.EndOfStream
                 ii = 0
                 strLineString = sInputFile.ReadLine().Trim()
-                ' With no space at all, ix is 0, vfq becomes empty, and the line matches no pair.
+                ' With no space at all, ix is 0 and the line is skipped, as it matches no pair.
                 ix = InStr(strLineString, " ", CompareMethod.Text)
+                If ix = 0 Then Continue Do
                 vfq = Trim(Microsoft.VisualBasic.Left(strLineString, ix))
                 strx = Trim(Microsoft.VisualBasic.Right(strLineString, Len(strLineString) - ix))
                 ' The second field is skipped and never stored.
@@ -484,6 +485,7 @@ Partial Public Class Dialog36
 
             Loop
             sInputFile.Close()
+            End Using
 
             ' "A" fills Dialog32 and "B" fills Dialog34. Any other text fills neither, and no
             ' rerun is started.
