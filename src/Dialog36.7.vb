@@ -47,8 +47,11 @@ Partial Public Class Dialog36
         ' myConn is Shared by every Dialog36 and must already be assigned. Open throws if it is
         ' already open, so it has to be closed between saves.
         myConn.Open()
-        myCmd.ExecuteNonQuery()
-        myConn.Close()
+        Try
+            myCmd.ExecuteNonQuery()
+        Finally
+            myConn.Close()
+        End Try
     End Sub
 
     ''' <summary>
