@@ -87,8 +87,11 @@ Public Class Dialog39
         myCmd.Parameters.AddWithValue("@Project_Name", FN)
         myCmd.Parameters.AddWithValue("@Col_Num", CNum)
         myConn.Open()
-        myCmd.ExecuteNonQuery()
-        myConn.Close()
+        Try
+            myCmd.ExecuteNonQuery()
+        Finally
+            myConn.Close()
+        End Try
     End Sub
 
     ''' <summary>
