@@ -126,10 +126,14 @@ Partial Public Class BCFix5PForm
         myCmd.Parameters.AddWithValue("@Col_Num", TColNum.ToString)
         ' The connection is opened only around the single update and closed right after it.
         myConn.Open()
-        ' The affected-row count is discarded. If no row matches the project and column, nothing
-        ' is written and no error is raised.
-        myCmd.ExecuteNonQuery()
-        myConn.Close()
+        Try
+            ' The affected-row count is discarded. If no row matches the project and column, nothing
+            ' is written and no error is raised.
+            myCmd.ExecuteNonQuery()
+        Finally
+            myConn.Close()
+            myCmd.Dispose()
+        End Try
     End Sub
     ''' <summary>
     ''' Despite its name, this handler is wired to SelectionChangeCommitted, so it runs only when
