@@ -97,9 +97,12 @@ Public Class PrintForm
                       PageSetupDialog1.PrinterSettings.PrinterName
                 PrintDocument1.DefaultPageSettings = PageSetupDialog1.PageSettings
 
+                PrintDocument1.PrinterSettings.PrintRange = PrintRange.AllPages
+
                 ' Showing the preview raises BeginPrint and PrintPage, which draw the pages.
                 PrintPreviewDialog1.ShowDialog()
             Catch ex As Exception
+                MsgBox(ex.Message, MsgBoxStyle.Exclamation)
             Finally
                 ' This is the local reader. Closing a reader that is already closed has no effect.
                 If streamToPrint IsNot Nothing Then
@@ -171,11 +174,12 @@ Public Class PrintForm
                     printFont = New Font("Courier New", 6)
                     ' Brings the user's choice, including any page range, into the document.
                     PrintDocument1.PrinterSettings = PrintDialog1.PrinterSettings
+                    ' If printing throws, the Catch skips Close and the window stays open.
+                    PrintDocument1.Print()
+                    Me.Close()
                 End If
-                ' If printing throws, the Catch skips Close and the window stays open.
-                PrintDocument1.Print()
-                Me.Close()
             Catch ex As Exception
+                MsgBox(ex.Message, MsgBoxStyle.Exclamation)
             Finally
                 If streamToPrint IsNot Nothing Then
                     streamToPrint.Close()
@@ -195,8 +199,12 @@ Public Class PrintForm
         Handles PrintDocument1.BeginPrint
         'CHANGE THE FONT TO ANYTHING YOU WANT - 10 POINT FONTS WORK WELL AT 8.5 X 11
         printFont = New Font("Courier New", 6)
+        If streamToPrint IsNot Nothing Then
+            streamToPrint.Close()
+        End If
         If PrintDialog1.PrinterSettings.PrintRange = PrintRange.SomePages Then
             ' In a range job, page is the first page wanted and maxPage is the last.
+            realPage = 1
             page = PrintDocument1.PrinterSettings.FromPage
             maxPage = PrintDocument1.PrinterSettings.ToPage
             PrintDocument1.PrinterSettings.FromPage = 1
