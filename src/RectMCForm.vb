@@ -88,9 +88,9 @@ Public Class RectMCForm
         g1.DrawLine(Pens.Red, drawLayer0, len1 - drawLayer0, w1 - drawLayer0, len1 - drawLayer0)
         N1 = CInt(Val(Me.TextBox7.Text))
         ' This is the gap between adjacent top bars across the clear width. E.g. width 348 px,
-        ' cover 19.3 px, bar 9.7 px and 4 bars give (348 − 38.7 − 38.7) / 3 ≈ 90.2 px. A count of
-        ' 1 makes the divisor zero.
-        remain1 = (w1 - drawLayer0 * 2 - drawLayer3 * N1) / (N1 - 1)
+        ' cover 19.3 px, bar 9.7 px and 4 bars give (348 − 38.7 − 38.7) / 3 ≈ 90.2 px. A single
+        ' bar needs no gap.
+        If N1 > 1 Then remain1 = (w1 - drawLayer0 * 2 - drawLayer3 * N1) / (N1 - 1)
 
         For i = 0 To N1 - 1 Step 1
             ' Top bars are placed from the right inner edge leftwards.
@@ -101,7 +101,7 @@ Public Class RectMCForm
         Next
 
         N2 = CInt(Val(Me.TextBox9.Text))
-        remain2 = (w1 - drawLayer0 * 2 - drawLayer1 * N2) / (N2 - 1)
+        If N2 > 1 Then remain2 = (w1 - drawLayer0 * 2 - drawLayer1 * N2) / (N2 - 1)
 
         For j = 0 To N2 - 1 Step 1
             Dim drawbotArr As Object = (w1 - drawLayer0 - j * remain2 - (j + 1) * drawLayer1)
@@ -126,19 +126,18 @@ Public Class RectMCForm
 
         Next
 
-        e.Dispose()
-
     End Sub
     Private Sub draw()
         If Not (Me.TextBox1.Text = "") Then
 
             ' The 0.005 default lands in a bound box, so it is what gets saved if the user never
             ' changes it.
-            If Me.SPLICELTTextBox.Text = "" Then Me.Value1TextBox.Text = "0.005"
+            If Me.Value1TextBox.Text = "" Then Me.Value1TextBox.Text = "0.005"
 
             Me.Panel1.Controls.Clear()
             pictureBox1.Dock = DockStyle.Fill
 
+            RemoveHandler pictureBox1.Paint, AddressOf pictureBox1_Paint
             AddHandler pictureBox1.Paint, AddressOf pictureBox1_Paint
 
             ' A control has only one parent, so the Add to Panel1 below moves the picture box out
@@ -189,8 +188,11 @@ Public Class RectMCForm
         ' The connection is Shared by every instance of this form. It must be closed when this
         ' runs, because opening an already open OleDbConnection throws.
         myConn.Open()
-        myCommand.ExecuteNonQuery()
-        myConn.Close()
+        Try
+            myCommand.ExecuteNonQuery()
+        Finally
+            myConn.Close()
+        End Try
 
     End Sub
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
@@ -420,6 +422,7 @@ Public Class RectMCForm
         Dim block2 As Object = Nothing
         Dim block3 As Object = Nothing
 
+        Try
         Do Until defaultReader.EndOfStream
 
             textLine = defaultReader.ReadLine
@@ -702,10 +705,12 @@ Public Class RectMCForm
 
         tempWriter.Flush()
 
+        Finally
         tempWriter.Close()
         DefaultSource.Close()
         TempSource.Close()
         defaultReader.Close()
+        End Try
 
     End Sub
 
@@ -727,7 +732,7 @@ Public Class RectMCForm
         ' file name and the output file name, each closed by Enter. The keystrokes go to whichever
         ' window has focus, so the half-second wait gives the new console time to open and take
         ' focus first. The order of the three answers must match its prompts.
-        SendKeys.SendWait(baseDir & "{ENTER}" & tempName & "{ENTER}" & eeName & "{ENTER}")
+        SendKeys.SendWait(System.Text.RegularExpressions.Regex.Replace(baseDir, "[+^%~(){}\[\]]", "{$0}") & "{ENTER}" & tempName & "{ENTER}" & eeName & "{ENTER}")
 
         ' This blocks the UI thread until the program exits, so the form does not repaint during
         ' the analysis.
@@ -1122,13 +1127,15 @@ Public Class RectMCForm
             Dim s4 As String = ""
             Dim s3 As Integer = 0
 
+            Try
             Do While Not objReader.EndOfStream
                 temp2 = objReader.ReadLine.Trim
 
                 ' Each control point line must hold at least seven space-separated fields: the
-                ' third is the point code, the fifth the moment and the sixth the curvature. With
-                ' fewer, InStr returns 0, Left gets a length of -1, and that throws.
+                ' third is the point code, the fifth the moment and the sixth the curvature. A line
+                ' with no space is skipped; with fewer fields, Left gets a length of -1 and throws.
                 s3 = InStr(temp2, " ", CompareMethod.Text)
+                If s3 = 0 Then Continue Do
                 s1 = Microsoft.VisualBasic.Left(temp2, s3).Trim
                 s4 = Microsoft.VisualBasic.Right(temp2, Microsoft.VisualBasic.Len(temp2) - s3).Trim
                 s3 = InStr(s4, " ", CompareMethod.Text)
@@ -1169,7 +1176,9 @@ Public Class RectMCForm
                 End If
             Loop
 
+            Finally
             objReader.Close()
+            End Try
 
             If solutionPoint3 = "3.00" Then
                 Dialog45.Label58.Text = "Concrete extreme fiber strain reaches 0.004."
@@ -1228,7 +1237,7 @@ Public Class RectMCForm
                 ' point 3.00 or 3.50. E.g. moment1 2000, curvature1 0.0002 and moment3 2500 give
                 ' 0.00025. Moments are divided by 1000 for display, undoing the ×1000 applied to
                 ' the inputs.
-                Dialog45.TextBox43.Text = String.Format("{0:0.000000E+00}", Val(moment3) / Val(moment1) * Val(curvature1))
+                Dialog45.TextBox43.Text = String.Format("{0:0.000000E+00}", If(Val(moment1) = 0, 0, Val(moment3) / Val(moment1) * Val(curvature1)))
                 Dialog45.TextBox44.Text = String.Format("{0:0.000000E+00}", Val(moment3) / 1000)
                 ' A missing point 3 leaves moment3 empty, and Val reads that as 0. TextBox44 then
                 ' shows zero and this message appears.
