@@ -159,8 +159,11 @@ Partial Public Class SELLEZOFix1CBForm
         myCommand.Parameters.AddWithValue("@Project_Name", pn)
         'Open your connection here
         myConn.Open()
-        myCommand.ExecuteNonQuery()
-        myConn.Close()
+        Try
+            myCommand.ExecuteNonQuery()
+        Finally
+            myConn.Close()
+        End Try
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
