@@ -42,10 +42,11 @@ Partial Public Class SELLEZOFix1CBForm
         ' The answers go in the order the solver asks for them: working directory, input file,
         ' output file, each ended by ENTER. The file names are sent without a path, so they are
         ' taken relative to the directory typed first.
-        SendKeys.SendWait(Dirname & "{ENTER}" & dataFile2 & "{ENTER}" & dataFileTemp & "{ENTER}")
+        SendKeys.SendWait(EscapeSendKeys(Dirname) & "{ENTER}" & EscapeSendKeys(dataFile2) & "{ENTER}" & EscapeSendKeys(dataFileTemp) & "{ENTER}")
         ' This blocks the UI thread until the solver closes, so the form cannot respond while the
         ' solver runs.
         p.WaitForExit()
+        p.Dispose()
         System.Threading.Thread.Sleep(500)
         ' The form is hidden before the output window is shown, and it stays hidden after this
         ' method returns.
@@ -72,6 +73,9 @@ Partial Public Class SELLEZOFix1CBForm
         tempFileCopy()
         tempFileDelete()
     End Sub
+    Private Shared Function EscapeSendKeys(ByVal text As String) As String
+        Return System.Text.RegularExpressions.Regex.Replace(text, "[+^%~(){}\[\]]", "{$0}")
+    End Function
     ''' <summary>
     ''' Copies each file listed in this form's combo boxes to the path at the same index in Form2's
     ''' matching combo box.
@@ -98,7 +102,8 @@ Partial Public Class SELLEZOFix1CBForm
 
                 ' CopyFile without the overwrite flag throws when the destination already exists,
                 ' so any existing file is deleted first.
-                If fileObj.Exists(fileName) Then
+                If Not fileObj.Exists(tempFilename) Then
+                ElseIf fileObj.Exists(fileName) Then
                     My.Computer.FileSystem.DeleteFile(fileName)
                     My.Computer.FileSystem.CopyFile(tempFilename, fileName)
                 Else
@@ -125,7 +130,8 @@ Partial Public Class SELLEZOFix1CBForm
                 ' items as Me.ComboBox2.
                 Filename2 = Form2.ComboBox2.Items(x2).ToString
 
-                If fileObj.Exists(Filename2) Then
+                If Not fileObj.Exists(tempFilename2) Then
+                ElseIf fileObj.Exists(Filename2) Then
                     My.Computer.FileSystem.DeleteFile(Filename2)
                     My.Computer.FileSystem.CopyFile(tempFilename2, Filename2)
                 Else
