@@ -193,11 +193,16 @@ Partial Public Class SELLEZOFix1CBForm
                 MaxRi = DL_ML
                 MsgBox("                            The value of Location Ri on 'Dead Load' page cannot be greater than " & MaxRi & ".  Please change the value and try again!                               ", MsgBoxStyle.Information)
 
-                ' Within saveNew only this path assigns saveNewFail; a completed save leaves
+                ' Within saveNew only these checks assign saveNewFail; a completed save leaves
                 ' it unchanged.
                 saveNewFail = 1 'Value of 1 indicates the save failed and value of 0 indicates success
                 Exit Sub 'Cancel the saving
 
+            End If
+            If Ri < -DL_LL Then
+                MsgBox("                            The value of Location Ri on 'Dead Load' page cannot be less than " & -DL_LL & ".  Please change the value and try again!                               ", MsgBoxStyle.Information)
+                saveNewFail = 1
+                Exit Sub
             End If
         Next
 
@@ -566,14 +571,11 @@ Partial Public Class SELLEZOFix1CBForm
                 PRESI = String.Format("{0:0.0000}", Val((DL_LL + CDbl(RiText)) / DL_LL))
 
             End If
-            ' Ri exactly 0 or exactly DL_ML matches neither branch. FNAMEINS, FAXI and PRESI
-            ' then keep the previous row's values, or Nothing on the first row, and are
-            ' written again.
-            If Val(RiText) > 0 And Val(RiText) < DL_ML Then
+            If Val(RiText) >= 0 And Val(RiText) <= DL_ML Then
                 FNAMEINS = "3"
                 FAXI = (-DeadLoadDataGridView.Rows(idx).Cells(2).Value).ToString
-                ' Ri = 6 with DL_ML = 20 gives "0.3000". The strict bounds keep this fraction
-                ' between 0 and 1 when DL_ML is positive.
+                ' Ri = 6 with DL_ML = 20 gives "0.3000". The bounds keep this fraction between
+                ' 0 and 1 when DL_ML is positive.
                 PRESI = String.Format("{0:0.0000}", Val(RiText) / DL_ML)
 
             End If

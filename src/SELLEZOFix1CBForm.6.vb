@@ -27,6 +27,7 @@ Partial Public Class SELLEZOFix1CBForm
         ' All WHERE clauses filter on this name, so the form caption must equal the
         ' Project_Name stored in the tables.
         pn = Me.Text
+        Try
 
         ' ***************************************************************
         ' *  Step 1: modify the data in Database
@@ -65,8 +66,8 @@ Partial Public Class SELLEZOFix1CBForm
         Pdl = Val(EsTextBox.Text)
 
         ' Every location is checked before the first write, so a rejected save leaves all
-        ' tables unchanged. Only the upper bound is enforced: a location equal to Pu_X passes,
-        ' and negative locations pass and are stored as load case 2 further down.
+        ' tables unchanged. A location from -Pi_X to Pu_X passes; negative locations are stored
+        ' as load case 2 further down.
         For kSOL01 = 0 To nJoint - 1
 
             Loc_Ri = DeadLoadDataGridView.Rows(kSOL01).Cells(3).Value
@@ -74,6 +75,11 @@ Partial Public Class SELLEZOFix1CBForm
             If Loc_Ri > Pu_X Then
                 Loc_Ri2 = Pu_X
                 MsgBox("                            The value of Location Ri on 'Dead Load' page cannot be greater than " & Loc_Ri2 & ".  Please change the value and try again!                               ", MsgBoxStyle.Information)
+                saveOldFail = 1
+                Exit Sub
+            End If
+            If Loc_Ri < -Pi_X Then
+                MsgBox("                            The value of Location Ri on 'Dead Load' page cannot be less than " & -Pi_X & ".  Please change the value and try again!                               ", MsgBoxStyle.Information)
                 saveOldFail = 1
                 Exit Sub
             End If
@@ -228,9 +234,9 @@ Partial Public Class SELLEZOFix1CBForm
                 Z_String = Pdl
             End If
 
-            ' The coordinates are concatenated into the SQL text and take the current
-            ' culture's number format. Only the project name is passed as a parameter.
-            myCommandString1 = "UPDATE Coordinates SET X = " & X_String & ", Y = " & Y_String & " , Z = " & Z_String & "  " & _
+            ' The coordinates are concatenated into the SQL text in the invariant number
+            ' format. Only the project name is passed as a parameter.
+            myCommandString1 = "UPDATE Coordinates SET X = " & CDbl(X_String).ToString(System.Globalization.CultureInfo.InvariantCulture) & ", Y = " & CDbl(Y_String).ToString(System.Globalization.CultureInfo.InvariantCulture) & " , Z = " & CDbl(Z_String).ToString(System.Globalization.CultureInfo.InvariantCulture) & "  " & _
                        "Where Project_Name = ? AND Joint_ID = " & Joint_ID & " "
 
             myParComjoint = New OleDbCommand(myCommandString1, myConn)
@@ -571,7 +577,7 @@ Partial Public Class SELLEZOFix1CBForm
                 SOL01_Q_Value = String.Format("{0:0.0000}", Val((Pi_X + Dap_string) / (Pi_X)))
 
             End If
-            If Val(Dap_string) > 0 And Val(Dap_string) < Pu_X Then
+            If Val(Dap_string) >= 0 And Val(Dap_string) <= Pu_X Then
 
                 SOL01_LD = "3"
                 SOL01_M_Value = (-DeadLoadDataGridView.Rows(kdead).Cells(2).Value).ToString
@@ -656,6 +662,10 @@ Partial Public Class SELLEZOFix1CBForm
         myConn.Open()
         myAdapter25.ExecuteNonQuery()
         myConn.Close()
+
+        Finally
+            myConn.Close()
+        End Try
 
     End Sub
 End Class
