@@ -63,11 +63,12 @@ Partial Public Class SELLEZOFix1CBForm
             ' If several rows match, the last row's V1 wins. If none match, the box keeps whatever
             ' text it already had.
             While myReader.Read()
-                V1TextBox.Text = myReader("V1")
+                V1TextBox.Text = myReader("V1").ToString()
             End While
         Catch myException As Exception
-            ' Catch any errors here as desired
-
+            ' The stored V1 could not be read, so nothing is opened or saved.
+            MsgBox(myException.Message)
+            Exit Sub
         Finally
             ' Clean up is always a good idea!
             myReader.Close()
@@ -160,8 +161,11 @@ Partial Public Class SELLEZOFix1CBForm
 
         myUpdateCommand.CommandType = CommandType.Text
         myConn.Open()
-        myUpdateCommand.ExecuteNonQuery()
-        myConn.Close()
+        Try
+            myUpdateCommand.ExecuteNonQuery()
+        Finally
+            myConn.Close()
+        End Try
 
     End Sub
 

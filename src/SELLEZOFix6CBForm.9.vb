@@ -83,13 +83,15 @@ Partial Public Class SELLEZOFix6CBForm
             ' If several rows match, the last row's V1 is kept. If none match, the text box keeps
             ' its earlier text.
             Do While myReader.Read()
-                V1TextBox.Text = myReader.Item("V1")
+                V1TextBox.Text = myReader.Item("V1").ToString()
 
             Loop
         Catch ex As Exception
+            ' The stored V1 could not be read, so nothing is opened or saved.
+            MsgBox(ex.Message)
+            Exit Sub
         Finally
-            ' Reader and connection are closed even when reading fails, because the error is
-            ' caught and dropped.
+            ' Reader and connection are closed even when reading fails.
             myReader.Close()
             myConn.Close()
         End Try
@@ -233,9 +235,11 @@ Partial Public Class SELLEZOFix6CBForm
         myConn.Open()
 
         ' Execute the UPDATE method.
-        myCMD.ExecuteNonQuery()
-
-        myConn.Close()
+        Try
+            myCMD.ExecuteNonQuery()
+        Finally
+            myConn.Close()
+        End Try
     End Sub
 
 
