@@ -385,6 +385,7 @@ Partial Public Class SELLEZOFix1CBForm
 
             End While
         Catch myerror As Exception
+            Throw
         Finally
             ' The reader is closed before the connection. Doing both in Finally leaves myConn
             ' closed for the next Open, because opening an already open connection throws.
@@ -453,8 +454,11 @@ Partial Public Class SELLEZOFix1CBForm
         ' above sends AA exactly as typed.
         myCommand1.Parameters.AddWithValue("?", CStr(Val(AA)))
         myConn.Open()
-        myCommand1.ExecuteNonQuery()
-        myConn.Close()
+        Try
+            myCommand1.ExecuteNonQuery()
+        Finally
+            myConn.Close()
+        End Try
 
         '-----------------------------'
         Dim myCommand2 As New OleDbCommand(mySqlString, myConn)
@@ -468,8 +472,11 @@ Partial Public Class SELLEZOFix1CBForm
         myCommand2.Parameters.AddWithValue("?", pn)
         myCommand2.Parameters.AddWithValue("?", TextBox68.Text)
         myConn.Open()
-        myCommand2.ExecuteNonQuery()
-        myConn.Close()
+        Try
+            myCommand2.ExecuteNonQuery()
+        Finally
+            myConn.Close()
+        End Try
 
     End Sub
     'end of update 1
@@ -555,8 +562,11 @@ Partial Public Class SELLEZOFix1CBForm
             myCommand3.Parameters.AddWithValue("?", If(updateValue, ""))
         Next
         myConn.Open()
-        myCommand3.ExecuteNonQuery()
-        myConn.Close()
+        Try
+            myCommand3.ExecuteNonQuery()
+        Finally
+            myConn.Close()
+        End Try
 
     End Sub
 End Class
