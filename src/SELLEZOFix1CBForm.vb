@@ -96,6 +96,7 @@ Partial Public Class SELLEZOFix1CBForm
             End If
         Catch ex As Exception
             myConn.Close()
+            MsgBox("The project could not be saved: " & ex.Message, MsgBoxStyle.Critical, Me.Text)
         End Try
     End Sub
 End Class

@@ -101,7 +101,7 @@ Partial Public Class SELLEZOFix2CBForm
     End Sub
 
     ''' <summary>
-    ''' Closing always saves, with no prompt. Any error is swallowed inside saveAll.
+    ''' Closing always saves, with no prompt. Any error is reported to the user inside saveAll.
     ''' </summary>
     Private Sub SELLEZOFix2CBForm_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         ' Under Mono an MDI child's window, and with it its grids' rows, is gone by FormClosed, so
@@ -161,6 +161,7 @@ Partial Public Class SELLEZOFix2CBForm
             ' The shared connection may have been left open by a failed command, so it is closed
             ' before the next use.
             myConn.Close()
+            MsgBox("The project could not be saved: " & ex.Message, MsgBoxStyle.Critical, Me.Text)
 
         End Try
 
