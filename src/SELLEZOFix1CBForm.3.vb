@@ -530,7 +530,7 @@ Partial Public Class SELLEZOFix1CBForm
                 If Dialog17.DialogResult = System.Windows.Forms.DialogResult.OK Then
 
                     ' The wait cursor is reset only at the end of this block. The early exits on a
-                    ' save failure return before that reset.
+                    ' read or save failure return before that reset.
                     Cursor.Current = Cursors.WaitCursor
 
                     ' Count starts at 1, meaning no stored project has this name. It becomes 0
@@ -559,6 +559,8 @@ Partial Public Class SELLEZOFix1CBForm
                         End While
 
                     Catch myException
+                        MsgBox(myException.Message, MsgBoxStyle.Information)
+                        Exit Sub
                     Finally
                         myReader2.Close()
                         myConn.Close()
@@ -569,26 +571,24 @@ Partial Public Class SELLEZOFix1CBForm
                     ' to saveOld.
                     If Count = 1 Then
 
-                        ' A saveNewFail of 1 ends the click before saving and is reset to 0, so
-                        ' the next click goes on.
+                        ' A saveNewFail of 1 from this save ends the click before the data file
+                        ' and the run, and is reset to 0, so the next click tries again.
+                        saveNew()
                         If saveNewFail = 1 Then
                             saveNewFail = 0
                             Exit Sub
                         End If
-
-                        saveNew()
 
                     End If
 
                     If Count = 0 Then
 
                         ' saveOldFail works the same way for the existing project path.
+                        saveOld()
                         If saveOldFail = 1 Then
                             saveOldFail = 0
                             Exit Sub
                         End If
-
-                        saveOld()
 
                     End If
 

@@ -357,6 +357,9 @@ Partial Public Class SELLEZOFix2CBForm
                         End While
 
                     Catch ex As Exception
+                        Cursor.Current = Cursors.Default
+                        MsgBox(ex.Message, MsgBoxStyle.Information)
+                        Exit Sub
                     Finally
                         ' The reader is closed before the connection. Finally runs after both a
                         ' normal end and a caught error, so myConn is closed again before the save
@@ -367,27 +370,28 @@ Partial Public Class SELLEZOFix2CBForm
 
                     ' Call subroutine to save into database
                     If yes_or_no = 1 Then
-                        ' saveNewFail is read before saveNew runs in this click, so it can only
-                        ' hold a failure left by an earlier call. It is reset to 0 before leaving,
-                        ' so one click is dropped per recorded failure and the next click tries
-                        ' the save again. By this point the old data files are already deleted and
-                        ' Dialog17 has been confirmed.
+                        ' saveNewFail is read after saveNew runs in this click, so a failed save
+                        ' stops before the text file and analysis. It is reset to 0 before leaving,
+                        ' so the next click tries the save again. By this point the old data files
+                        ' are already deleted and Dialog17 has been confirmed.
+                        Call saveNew()
                         If saveNewFail = 1 Then
                             saveNewFail = 0
+                            Cursor.Current = Cursors.Default
                             Exit Sub
                         End If
-                        Call saveNew()
                     End If
                     ' yes_or_no is only ever 0 or 1, so exactly one of saveNew and saveOld runs.
                     ' Both paths then write the text file and start the analysis.
                     If yes_or_no = 0 Then
                         ' This handles saveOldFail the same way saveNewFail is handled above, on
                         ' the path where the project name already exists.
+                        Call saveOld()
                         If saveOldFail = 1 Then
                             saveOldFail = 0
+                            Cursor.Current = Cursors.Default
                             Exit Sub
                         End If
-                        Call saveOld()
                     End If
 
                     ' Call subroutine to write data to text file
