@@ -28,9 +28,10 @@ Partial Public Class SELLEZOFix2CBForm
         ' and must stay in that order.
         System.Threading.Thread.Sleep(500)
         ' Respond to all keystrokes at once with this command:
-        System.Windows.Forms.SendKeys.SendWait(filedir + "{ENTER}" + filetext3 + "{ENTER}" + filename + "{ENTER}")
+        System.Windows.Forms.SendKeys.SendWait(EscapeSendKeys(filedir) + "{ENTER}" + EscapeSendKeys(filetext3) + "{ENTER}" + EscapeSendKeys(filename) + "{ENTER}")
         ' Wait for the application to exit.
         phandle.WaitForExit()
+        phandle.Dispose()
         ' WaitForExit returns when the process ends; the extra half second comes before the output
         ' file is opened.
         System.Threading.Thread.Sleep(500) 'Wait so file I/O finishes 500 = 0.5 seconds
@@ -42,14 +43,14 @@ Partial Public Class SELLEZOFix2CBForm
         OutputText.Text = filetext4
         OutputText.TextBox1.Text = filetext4
 
-        ' Every exception from opening or reading the file ends up in the same "File not found!"
-        ' message. The list is cleared only after the file opens, so if opening fails the list
-        ' keeps its previous lines.
+        ' A missing file or folder gives the "File not found!" message; any other error shows its
+        ' own message. The list is cleared before the file is opened, so if opening fails the list
+        ' is left empty.
+        OutputText.ListBox1.Items.Clear()
         Try
 
             Using MyReader As System.IO.StreamReader = My.Computer.FileSystem.OpenTextFileReader(filetext4)
 
-                OutputText.ListBox1.Items.Clear()
                 Do Until MyReader.EndOfStream = True
                     OutputText.ListBox1.Items.Add(MyReader.ReadLine)
                 Loop
@@ -57,7 +58,11 @@ Partial Public Class SELLEZOFix2CBForm
             End Using
 
         Catch ex As Exception
-            MsgBox("                      File not found!                  ")
+            If TypeOf ex Is System.IO.FileNotFoundException OrElse TypeOf ex Is System.IO.DirectoryNotFoundException Then
+                MsgBox("                      File not found!                  ")
+            Else
+                MsgBox(ex.Message)
+            End If
         End Try
 
         ' The copy runs before the delete, so any list entry that names one of the deleted temp
@@ -66,6 +71,10 @@ Partial Public Class SELLEZOFix2CBForm
         tempFileCopy() 'copy all temp files to the form 2 box
         tempFileDelete()
     End Sub
+
+    Private Shared Function EscapeSendKeys(ByVal s As String) As String
+        Return System.Text.RegularExpressions.Regex.Replace(s, "[+^%~(){}\[\]]", "{$0}")
+    End Function
 
     ''' <summary>
     ''' Copies each file in this form's lists to the path at the same index in Form2's matching
