@@ -79,6 +79,11 @@ Partial Public Class SELLEZOFix2CBForm
                 saveNewFail = 1
                 Exit Sub
             End If
+            If Ri < -SOL04_Rt Then
+                MsgBox("                            The value of Location Ri on 'Dead Load' page cannot be less than " & -SOL04_Rt & ".  Please change the value and try again!                               ", MsgBoxStyle.Information)
+                saveNewFail = 1
+                Exit Sub
+            End If
         Next
 
         item1 = ModelRichTextBox.Text
@@ -490,14 +495,14 @@ Partial Public Class SELLEZOFix2CBForm
                 double2 = String.Format("{0:0.0000}", Val((SOL04_Rt + sign0) / SOL04_Rt))
             End If
             ' Locations between 0 and Rh fall on member 4, as a fraction of Rh.
-            If Val(sign0) > 0 And Val(sign0) < SOL04_Rh Then
+            If Val(sign0) >= 0 And Val(sign0) < SOL04_Rh Then
                 char4 = "4"
                 double1 = (-DeadLoadDataGridView.Rows(i).Cells(2).Value).ToString
                 double2 = String.Format("{0:0.0000}", Val(sign0) / SOL04_Rh)
             End If
             ' Locations between Rh and Rh + Lc fall on member 5, measured from joint 7 as a
             ' fraction of Lc.
-            If Val(sign0) > SOL04_Rh And Val(sign0) < SOL04_Rh + SOL04_Lc Then
+            If Val(sign0) >= SOL04_Rh And Val(sign0) <= SOL04_Rh + SOL04_Lc Then
                 char4 = "5"
                 double1 = (-DeadLoadDataGridView.Rows(i).Cells(2).Value).ToString
                 double2 = String.Format("{0:0.0000}", (Val(sign0) - SOL04_Rh) / SOL04_Lc)

@@ -5,8 +5,8 @@ Partial Public Class SELLEZOFix2CBForm
 
     ''' <summary>
     ''' Writes the form's bent model into the project database, keyed by the form caption. If
-    ''' any dead-load location exceeds Ad0 + Ad1, it sets saveOldFail = 1 and jumps to the end
-    ''' before any statement runs.
+    ''' any dead-load location lies outside -OB0 to Ad0 + Ad1, it sets saveOldFail = 1 and jumps
+    ''' to the end before any statement runs.
     ''' </summary>
     Private Sub saveOld()
         Dim x1 As Integer
@@ -14,6 +14,7 @@ Partial Public Class SELLEZOFix2CBForm
         ' Every statement below filters on Project_Name = pn, so the caption must equal the
         ' stored project name or nothing is updated.
         pn = Me.Text
+        Try
 
         Dim MySR1, MySR2, MyJO2, MyJO3, fc, fck, MyEm0, My23AS, My25AS, My26IS, My26IO, MyEm As String
 
@@ -69,11 +70,16 @@ Partial Public Class SELLEZOFix2CBForm
             ' unchanged.
             RiLoc = DeadLoadDataGridView.Rows(i).Cells(3).Value
 
-            ' Only the upper bound is checked. Negative locations pass and are later placed on
+            ' A location from -OB0 to Ad0 + Ad1 passes. Negative locations are later placed on
             ' element 3.
             If RiLoc > Ad0 + Ad1 Then
                 RiMax = Ad0 + Ad1
                 MsgBox("                            The value of Location Ri on 'Dead Load' page cannot be greater than " & RiMax & ".  Please change the value and try again!                               ", MsgBoxStyle.Information)
+                saveOldFail = 1
+                GoTo noPeelForPlate
+            End If
+            If RiLoc < -OB0 Then
+                MsgBox("                            The value of Location Ri on 'Dead Load' page cannot be less than " & -OB0 & ".  Please change the value and try again!                               ", MsgBoxStyle.Information)
                 saveOldFail = 1
                 GoTo noPeelForPlate
             End If
@@ -690,7 +696,6 @@ Partial Public Class SELLEZOFix2CBForm
 
             ' A negative location falls on element 3, the span from joint 5 to joint 6,
             ' measured from joint 5 as (OB0 + s) / OB0; e.g. OB0 = 2 and s = -0.5 give 0.7500.
-            ' Locations left of joint 5 still take this branch.
             If Val(s) < 0 Then
 
                 Mye1 = "3"
@@ -699,26 +704,23 @@ Partial Public Class SELLEZOFix2CBForm
 
             End If
 
-            ' Locations strictly inside 0 to Ad0 go on element 4 as s / Ad0; e.g. Ad0 = 6 and
-            ' s = 3 give 0.5000.
-            If Val(s) > 0 And Val(s) < Ad0 Then
+            ' Locations from 0 up to Ad0 go on element 4 as s / Ad0; e.g. Ad0 = 6 and s = 3
+            ' give 0.5000.
+            If Val(s) >= 0 And Val(s) < Ad0 Then
 
                 Mye1 = "4"
                 My27pd = (-DeadLoadDataGridView.Rows(i).Cells(2).Value).ToString()
                 My29 = String.Format("{0:0.0000}", Val(s) / Ad0)
             End If
 
-            ' Locations strictly inside Ad0 to Ad0 + Ad1 go on element 5 as (s - Ad0) / Ad1;
-            ' e.g. Ad0 = 6, Ad1 = 6 and s = 9 give 0.5000.
-            If Val(s) > Ad0 And Val(s) < Ad0 + Ad1 Then
+            ' Locations from Ad0 to Ad0 + Ad1 go on element 5 as (s - Ad0) / Ad1; e.g. Ad0 =
+            ' 6, Ad1 = 6 and s = 9 give 0.5000.
+            If Val(s) >= Ad0 And Val(s) <= Ad0 + Ad1 Then
                 Mye1 = "5"
                 My27pd = (-DeadLoadDataGridView.Rows(i).Cells(2).Value).ToString()
                 My29 = String.Format("{0:0.0000}", (Val(s) - Ad0) / Ad1)
             End If
 
-            ' A location of exactly 0, Ad0 or Ad0 + Ad1 matches no branch, so the row is
-            ' inserted with the previous row's element, load and ratio. On the first row,
-            ' CInt(Nothing) gives element 0.
             dAdapter.Insert(pn, CInt("1"), CInt(Mye1), CInt("0"), CInt("0"), Mye, "Concentrated Load", "'FZ'", My29Z, My27pd, My29, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing)
 
         Next
@@ -791,6 +793,9 @@ Partial Public Class SELLEZOFix2CBForm
 ' Reached both after a rejected location and after a full save. saveOldFail is only ever set here,
 ' never cleared.
 noPeelForPlate:
+        Finally
+            myConn.Close()
+        End Try
     End Sub
 
 End Class
