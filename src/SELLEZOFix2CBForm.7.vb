@@ -166,7 +166,7 @@ Partial Public Class SELLEZOFix2CBForm
         ' with its own connection session.
         myConn.Open()
         Dim Myreader11 As OleDbDataReader = mycmd11.ExecuteReader()
-        ' If no row matches, or reading fails, these fields stay Nothing. They are then written as
+        ' If no row matches, these fields stay Nothing. They are then written as
         ' empty strings by both updates below. If several rows match, the last one read wins.
         Try
             While Myreader11.Read()
@@ -260,7 +260,7 @@ Partial Public Class SELLEZOFix2CBForm
                 Value1 = Myreader11("Value1").ToString()
             End While
         Catch ex As Exception
-
+            Throw
         Finally
             Myreader11.Close()
             myConn.Close()
@@ -281,8 +281,11 @@ Partial Public Class SELLEZOFix2CBForm
         AddInelasticParameters(mycmd10, pn, CStr(Val(dialogstring)))
 
         myConn.Open()
-        mycmd10.ExecuteNonQuery()
-        myConn.Close()
+        Try
+            mycmd10.ExecuteNonQuery()
+        Finally
+            myConn.Close()
+        End Try
 
         ' Same statement as above, applied to the target column. The values are copied unchanged.
         Dim strSQl12 As String = "UPDATE Inelastic SET Lp = ?, Jn = ?, Mn = ?, Ju = ?, Mu = ?, PRC = ?, EA = ?, JG = ?, Interaction = ?, A0 = ?, A1 = ?, A2 = ?, A3 = ?, B0 = ?, B1 = ?, B2 = ?, B3 = ?, PA1 = ?, PA2 = ?, PA3 = ?, PA4 = ?, PA5 = ?, PA6 = ?, PA7 = ?, M1 = ?, M2 = ?, M3 = ?, M4 = ?, M5 = ?, M6 = ?, M7 = ?, PB1 = ?, PB2 = ?, PB3 = ?, PB4 = ?, PB5 = ?, PB6 = ?, PB7 = ?, Qp1 = ?, Qp2 = ?, Qp3 = ?, Qp4 = ?, Qp5 = ?, Qp6 = ?, Qp7 = ?, HH = ?, UU = ?, ST = ?, G = ?, IREV4 = ?, NLBAR = ?, YS = ?, IREV1 = ?, IREV2 = ?, YSHOOP = ?, EM = ?, RATIO3 = ?, PRC_replace = ?, PHL_replace = ?, SMAT31 = ?, NLBARB = ?, SMAT33 = ?, NLBARS = ?, SMAT35 = ?, ECU = ?, ESU = ?, RHOOPDIA = ?, RHOOPSPA = ?, STRPERIOD = ?, SPLICELT = ?, f1 = ?, f2 = ?, f3 = ?, f4 = ?, f5 = ?, f6 = ?, f7 = ?, f8 = ?, f9 = ?, f10 = ?, f11 = ?, f12 = ?, f13 = ?, f14 = ?, ICHOICE3 = ?, VCI = ?, VCF = ?, VS = ?, C = ?, ALFA = ?, ENDI = ?, PTII = ?, HCI = ?, BCI = ?, HBI = ?, BBI = ?, PRESI = ?, ENDJ = ?, PTIJ = ?, HCJ = ?, BCJ = ?, HBJ = ?, BBJ = ?, PRESJ = ?, Value1 = ? Where Project_Name = ? AND Col_Num = ?"
@@ -294,8 +297,11 @@ Partial Public Class SELLEZOFix2CBForm
         AddInelasticParameters(mycmd12, pn, TextBox68.Text)
 
         myConn.Open()
-        mycmd12.ExecuteNonQuery()
-        myConn.Close()
+        Try
+            mycmd12.ExecuteNonQuery()
+        Finally
+            myConn.Close()
+        End Try
 
     End Sub
 
@@ -382,8 +388,11 @@ Partial Public Class SELLEZOFix2CBForm
             AddInelasticParameters(mycmd3, Dgv(0), Dgv(1), Dgv(2), Dgv(3), Dgv(4), Dgv(5), Dgv(6), Dgv(7), Dgv(8), Dgv(9), Dgv(10), Dgv(11), Dgv(12), Dgv(13), Dgv(14), Dgv(15), Dgv(16), pn, CStr(p))
 
             myConn.Open()
-            mycmd3.ExecuteNonQuery()
-            myConn.Close()
+            Try
+                mycmd3.ExecuteNonQuery()
+            Finally
+                myConn.Close()
+            End Try
         Next
 
     End Sub

@@ -162,9 +162,9 @@ Partial Public Class SELLEZOFix6CBForm
         myConn.Open()
         dr = prpty1.ExecuteReader()
 
-        ' An error raised while reading is caught and dropped. Fields read before it keep their
-        ' values, and the rest stay Nothing and are written as empty strings. The Finally closes
-        ' reader and connection so the updates below can open myConn again.
+        ' An error raised while reading is passed on, so nothing is written. If no row matches,
+        ' the fields stay Nothing and are written as empty strings. The Finally closes reader and
+        ' connection so the updates below can open myConn again.
         Try
 
             ' If several rows match, the last one read wins. If none match, every field below
@@ -262,7 +262,7 @@ Partial Public Class SELLEZOFix6CBForm
 
             Loop
         Catch ex As Exception
-
+            Throw
         Finally
             dr.Close()
             myConn.Close()
@@ -406,8 +406,11 @@ Partial Public Class SELLEZOFix6CBForm
         ' into plain digits, e.g. "3" stays "3".
         mycmd9.Parameters.AddWithValue("?", CStr(Val(strcolumnumber)))
         myConn.Open()
-        mycmd9.ExecuteNonQuery()
-        myConn.Close()
+        Try
+            mycmd9.ExecuteNonQuery()
+        Finally
+            myConn.Close()
+        End Try
 
         '*********************************************************************
         ' Copy the edited row from col#(ComboBox1) to TextBox68.
@@ -422,8 +425,11 @@ Partial Public Class SELLEZOFix6CBForm
         ' receives the source's full set of fields.
         mycmd10.Parameters.AddWithValue("?", TextBox68.Text)
         myConn.Open()
-        mycmd10.ExecuteNonQuery()
-        myConn.Close()
+        Try
+            mycmd10.ExecuteNonQuery()
+        Finally
+            myConn.Close()
+        End Try
 
     End Sub
 
@@ -531,8 +537,11 @@ Partial Public Class SELLEZOFix6CBForm
             mycmd10.Parameters.AddWithValue("?", CStr(I + 1))
             ' The connection is opened and closed once per column, six times in all.
             myConn.Open()
-            mycmd10.ExecuteNonQuery()
-            myConn.Close()
+            Try
+                mycmd10.ExecuteNonQuery()
+            Finally
+                myConn.Close()
+            End Try
 
         Next
 
