@@ -139,7 +139,7 @@ Partial Public Class SELLEZOFix4PDHForm
 
     Private Sub saveAll()
         ' Order is template first, then inelastic, then dead loads. An exception in any step skips
-        ' the remaining steps and is swallowed after the connection is closed.
+        ' the remaining steps and is reported after the connection is closed.
         Try
             templateUpdate()
             InelasticUpdate2()
@@ -183,6 +183,7 @@ Partial Public Class SELLEZOFix4PDHForm
         Catch ex As Exception
 
             myConn.Close()
+            MsgBox("The project could not be saved: " & ex.Message, MsgBoxStyle.Critical, Me.Text)
 
         End Try
     End Sub
