@@ -336,12 +336,24 @@ Partial Public Class SELLEZOFix4PDHForm
         End If
 
 
+        'Save data files?
+
+        pn = Text
+        ' The window title is the project name. A title of "Frame1" shows "Frame1.dat" and
+        ' "Frame1Out.dat" in the dialog.
+        Dialog17.Text = pn
+        Dialog17.Label3.Text = pn & ".dat"
+        Dialog17.Label5.Text = pn & "Out.dat"
+
+        Dialog17.ShowDialog()
+
+        If Dialog17.DialogResult <> Windows.Forms.DialogResult.OK Then Exit Sub
+
         'Delete the temporary data file
         'before re-running
         m = Form2.ComboBox1.Items.Count
         ' Each combo box item is taken as a file path. The existence check means paths already
-        ' gone are skipped. These deletions happen before the save dialog, so the files are gone
-        ' even if the user then cancels.
+        ' gone are skipped. These deletions happen only once the save dialog is confirmed.
         If m > 0 Then
             For k = 0 To m - 1
                 Fname1 = Form2.ComboBox1.Items(k).ToString
@@ -365,17 +377,6 @@ Partial Public Class SELLEZOFix4PDHForm
             Next j
         End If
 
-        'Save data files?
-
-        pn = Text
-        ' The window title is the project name. A title of "Frame1" shows "Frame1.dat" and
-        ' "Frame1Out.dat" in the dialog.
-        Dialog17.Text = pn
-        Dialog17.Label3.Text = pn & ".dat"
-        Dialog17.Label5.Text = pn & "Out.dat"
-
-        Dialog17.ShowDialog()
-
         ' Any result other than OK ends the handler with no save and no run.
         If Dialog17.DialogResult = Windows.Forms.DialogResult.OK Then
 
@@ -393,9 +394,8 @@ Partial Public Class SELLEZOFix4PDHForm
             myConn.Open()
             DR = Conn.ExecuteReader
             Try
-                ' Any error while reading is caught and ignored, so v keeps the value it had
-                ' reached. A failure before a match is found sends the project down the
-                ' new-project path.
+                ' Any error while reading is reported and ends this click with nothing saved,
+                ' written or run.
                 Do While (DR.Read())
                     'verify field by field if project already exists
                     PnameDB = DR("Project_Name")
@@ -407,6 +407,8 @@ Partial Public Class SELLEZOFix4PDHForm
                     End If
                 Loop
             Catch ex
+                MsgBox(Space(28) & ex.Message & Space(31), MsgBoxStyle.Exclamation)
+                Exit Sub
             Finally
                 'close both db and datareader
                 DR.Close()
@@ -419,29 +421,28 @@ Partial Public Class SELLEZOFix4PDHForm
             'open save form
             If v = 1 Then
                 'new project
+                saveNew()
                 If saveNewFail = 1 Then
-                    ' The flag is read before saveNew runs, so it reflects an earlier attempt.
-                    ' Reading it resets it and ends this click with nothing saved, written or run.
-                    ' A flag that saveNew sets during this call is only seen on the next click.
+                    ' The flag is read after saveNew runs, so it reflects this attempt.
+                    ' Reading it resets it and ends this click with nothing written or run.
                     saveNewFail = 0
                     Exit Sub
                 End If
-                saveNew()
 
             End If
 
             ' v is only ever 0 or 1, so exactly one of the two save branches runs.
             If v = 0 Then
                 'existing project
-                If saveOldFail = 1 Then
-                    ' Same rule as the new-project flag: it is reset and the click ends without
-                    ' saving, writing the file or running the analysis.
-                    saveOldFail = 0
-                    Exit Sub
-                End If
                 ' The input file is written only after the save, and the analysis runs only after
                 ' the file is written; the run reads that file.
                 saveOld()
+                If saveOldFail = 1 Then
+                    ' Same rule as the new-project flag: it is reset and the click ends without
+                    ' writing the file or running the analysis.
+                    saveOldFail = 0
+                    Exit Sub
+                End If
 
             End If
 

@@ -157,13 +157,20 @@ Partial Public Class SELLEZOFix4PHForm
                 ElseIf InelasticDataGridView.Rows(0).Cells(80).Value.ToString = "" Then
                     MsgBox("                            Missing 'Horizontal Bracing, Cross Section Shape' data ! Please enter data then try again !                               ", MsgBoxStyle.Information)
                 Else
+                    ' The form caption is the project name and the base of both file names; for
+                    ' example, a caption of Frame1 gives Frame1.dat and Frame1Out.dat.
+                    pn = Me.Text
+                    Dialog17.Text = pn
+                    Dialog17.Label3.Text = pn & ".dat"
+                    Dialog17.Label5.Text = pn & "Out.dat"
+                    Dialog17.ShowDialog()
+                    If Dialog17.DialogResult <> Windows.Forms.DialogResult.OK Then Exit Sub
                     b = Form2.ComboBox1.Items.Count
                     If b > 0 Then
                         For f = 0 To b - 1
                             SAPplink = Form2.ComboBox1.Items(f).ToString
                             ' Each list item is used as a file path and missing files are skipped.
-                            ' Deletion happens before the name dialog, so the old files are gone
-                            ' even if the user then cancels.
+                            ' Deletion happens only after the name dialog is confirmed.
                             If File.Exists(SAPplink) Then
                                 My.Computer.FileSystem.DeleteFile(SAPplink)
                             End If
@@ -182,13 +189,6 @@ Partial Public Class SELLEZOFix4PHForm
                         Next
                     End If
 
-                    ' The form caption is the project name and the base of both file names; for
-                    ' example, a caption of Frame1 gives Frame1.dat and Frame1Out.dat.
-                    pn = Me.Text
-                    Dialog17.Text = pn
-                    Dialog17.Label3.Text = pn & ".dat"
-                    Dialog17.Label5.Text = pn & "Out.dat"
-                    Dialog17.ShowDialog()
                     If Dialog17.DialogResult = Windows.Forms.DialogResult.OK Then
                         Cursor.Current = Cursors.WaitCursor
 
@@ -205,6 +205,8 @@ Partial Public Class SELLEZOFix4PHForm
                                 If project_name = pn Then Exist_List_App = 0
                             End While
                         Catch ex As Exception
+                            MsgBox(ex.Message, MsgBoxStyle.Critical)
+                            Exit Sub
                         Finally
                             ' Finally closes the reader and the shared connection on every path,
                             ' so the next Open on myConn does not find it already open.
@@ -215,23 +217,23 @@ Partial Public Class SELLEZOFix4PHForm
                         ' Exist_List_App is always 0 or 1 here, so exactly one of saveNew or
                         ' saveOld is reached.
                         If Exist_List_App = 1 Then
-                            ' A set flag is cleared and this click ends without saving, writing
-                            ' the data file or running the solver, so the next click tries the
-                            ' save again.
+                            ' A flag set by this save is cleared and this click ends without
+                            ' writing the data file or running the solver, so the next click tries
+                            ' the save again.
+                            saveNew()
                             If saveNewFail = 1 Then
                                 saveNewFail = 0
                                 Exit Sub
                             End If
-                            saveNew()
                         End If
                         If Exist_List_App = 0 Then
                             ' Same rule for an existing project: a set flag is cleared and the
-                            ' click stops before saveOld, TextFile and runFORTRAN.
+                            ' click stops before TextFile and runFORTRAN.
+                            saveOld()
                             If saveOldFail = 1 Then
                                 saveOldFail = 0
                                 Exit Sub
                             End If
-                            saveOld()
                         End If
 
                         ' The input data file is written before the solver starts, and only after

@@ -217,10 +217,20 @@ Partial Public Class SELLEZOFix5PDHForm
 
                 Else
 
+                    ' The project name is the form caption. For example, "Frame1" shows as
+                    ' "Frame1.dat" and "Frame1Out.dat" in the dialog.
+                    pn = Me.Text
+                    Dialog17.Text = pn
+                    Dialog17.Label3.Text = pn & ".dat"
+                    Dialog17.Label5.Text = pn & "Out.dat"
+
+                    Dialog17.ShowDialog()
+                    If Dialog17.DialogResult <> Windows.Forms.DialogResult.OK Then Exit Sub
+
                     Dim g As Integer
 
-                    ' Each ComboBox1 item is used as a file path. The deletion happens before
-                    ' Dialog17 is shown, so the files are gone even if the user then cancels.
+                    ' Each ComboBox1 item is used as a file path. The deletion happens only after
+                    ' Dialog17 is confirmed.
                     Dim numDotDat As Integer = Form2.ComboBox1.Items.Count 'Count the number input load data in the current project  
                     If numDotDat > 0 Then
                         For g = 0 To numDotDat - 1
@@ -251,14 +261,6 @@ Partial Public Class SELLEZOFix5PDHForm
                         Next
                     End If
 
-                    ' The project name is the form caption. For example, "Frame1" shows as
-                    ' "Frame1.dat" and "Frame1Out.dat" in the dialog.
-                    pn = Me.Text
-                    Dialog17.Text = pn
-                    Dialog17.Label3.Text = pn & ".dat"
-                    Dialog17.Label5.Text = pn & "Out.dat"
-
-                    Dialog17.ShowDialog()
                     ' Saving, writing the file and running the solver happen only when the dialog
                     ' returns OK.
                     If Dialog17.DialogResult = Windows.Forms.DialogResult.OK Then
@@ -279,9 +281,7 @@ Partial Public Class SELLEZOFix5PDHForm
                         myConn.Open()
                         Dim read As OleDbDataReader = command.ExecuteReader()
 
-                        ' Any exception while reading is discarded. The flag keeps the value it
-                        ' had when reading stopped, so a failure before the matching row leads to
-                        ' saveNew.
+                        ' Any exception while reading is reported and ends this click.
                         Try
                             While read.Read
 
@@ -293,7 +293,8 @@ Partial Public Class SELLEZOFix5PDHForm
                             End While
 
                         Catch ex As Exception
-
+                            MsgBox(ex.Message, MsgBoxStyle.Critical)
+                            Exit Sub
                         Finally
                             ' The connection is closed on every path so myConn can be opened again
                             ' on the next click.
@@ -303,14 +304,13 @@ Partial Public Class SELLEZOFix5PDHForm
                         End Try
 
                         If ifConut = 1 Then
-                            ' The flag is tested before saveNew is called. A value of 1 left by
-                            ' earlier code is cleared and ends this run without saving or starting
-                            ' the solver, so the next click proceeds.
+                            ' The flag is tested after saveNew is called. A value of 1 set by
+                            ' this save is cleared and ends this run without starting the solver,
+                            ' so the next click tries again.
+                            Call saveNew()
                             If saveNewFail = 1 Then
                                 saveNewFail = 0
                                 Exit Sub
-                            Else
-                                Call saveNew()
                             End If
                         End If
 
@@ -319,11 +319,10 @@ Partial Public Class SELLEZOFix5PDHForm
                         If ifConut = 0 Then
                             ' This works like saveNewFail above: a value of 1 is cleared and the
                             ' run stops before TextFile and runFORTRAN.
+                            Call saveOld()
                             If saveOldFail = 1 Then
                                 saveOldFail = 0
                                 Exit Sub
-                            Else
-                                Call saveOld()
                             End If
                         End If
 
