@@ -36,10 +36,12 @@ Partial Public Class SELLEZOFix4PDHForm
         ' whatever window is active. The 350 ms pause above gives it time to open. The three
         ' answers go in this order: directory, input file name, output file name, each followed by
         ' Enter.
-        SendKeys.SendWait(Directory + "{ENTER}" + InputFileName + "{ENTER}" + OutputFileName + "{ENTER}")
+        ' + ^ % ~ ( ) { } [ ] are SendKeys codes, so they are sent in braces to be typed as they are.
+        SendKeys.SendWait(System.Text.RegularExpressions.Regex.Replace(Directory & vbLf & InputFileName & vbLf & OutputFileName & vbLf, "[+^%~(){}\[\]]", "{$0}").Replace(vbLf, "{ENTER}"))
 
         ' This blocks the UI thread until the solver exits. No timeout is set.
         solverProcess.WaitForExit()
+        solverProcess.Dispose()
         System.Threading.Thread.Sleep(350)
         Me.Hide()
         OutputText.MdiParent = Struct
