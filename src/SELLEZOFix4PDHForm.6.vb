@@ -260,22 +260,22 @@ Partial Public Class SELLEZOFix4PDHForm
                 LOC = (-DeadLoadDataGridView.Rows(i).Cells(2).Value).ToString
                 LOC4 = String.Format("{0:0.0000}", ((dconc + load1) / dconc))
             End If
-            If load1 > 0 And load1 < Lb1 Then
+            If load1 >= 0 And load1 < Lb1 Then
                 n15 = 6
                 LOC = (-DeadLoadDataGridView.Rows(i).Cells(2).Value).ToString
                 LOC4 = String.Format("{0:0.0000}", load1 / Lb1)
             End If
-            If load1 > Lb1 And load1 < Lb1 + Lb2 Then
+            If load1 >= Lb1 And load1 < Lb1 + Lb2 Then
                 n15 = 7
                 LOC = (-DeadLoadDataGridView.Rows(i).Cells(2).Value).ToString
                 LOC4 = String.Format("{0:0.0000}", (load1 - Lb1) / Lb2)
             End If
-            If load1 > Lb1 + Lb2 And load1 < Lb1 + Lb2 + Lb3 Then
+            If load1 >= Lb1 + Lb2 And load1 < Lb1 + Lb2 + Lb3 Then
                 n15 = 8
                 LOC = (-DeadLoadDataGridView.Rows(i).Cells(2).Value).ToString
                 LOC4 = String.Format("{0:0.0000}", (load1 - Lb1 - Lb2) / Lb3)
             End If
-            If load1 > Lb1 + Lb2 + Lb3 And load1 < Lb1 + Lb2 + Lb3 + Lb4 Then
+            If load1 >= Lb1 + Lb2 + Lb3 And load1 <= Lb1 + Lb2 + Lb3 + Lb4 Then
                 n15 = 9
                 LOC = (-DeadLoadDataGridView.Rows(i).Cells(2).Value).ToString
                 LOC4 = String.Format("{0:0.0000}", (load1 - Lb1 - Lb2 - Lb3) / Lb4)
@@ -319,6 +319,7 @@ Partial Public Class SELLEZOFix4PDHForm
     ''' statement.
     ''' </summary>
     Private Sub saveOld()
+        Try
         Dim ilocate As Integer
         Dim Joint_Num As Integer
         Dim ss As Single
@@ -852,25 +853,25 @@ Partial Public Class SELLEZOFix4PDHForm
             End If
 
 
-            If PPPP > 0 And PPPP < rectLen Then
+            If PPPP >= 0 And PPPP < rectLen Then
                 ilocate = AAATest_ele_num + 1
                 One_Value = (-DeadLoadDataGridView.Rows(I).Cells(2).Value).ToString
                 Two_Value = String.Format("{0:0.0000}", (PPPP) / rectLen)
             End If
 
-            If PPPP > rectLen And PPPP < rectLen + rectWidth Then
+            If PPPP >= rectLen And PPPP < rectLen + rectWidth Then
                 ilocate = AAATest_ele_num + 2
                 One_Value = (-DeadLoadDataGridView.Rows(I).Cells(2).Value).ToString
                 Two_Value = String.Format("{0:0.0000}", (PPPP - rectLen) / rectWidth)
             End If
 
-            If PPPP > rectLen + rectWidth And PPPP < rectLen + rectWidth + diameter Then
+            If PPPP >= rectLen + rectWidth And PPPP < rectLen + rectWidth + diameter Then
                 ilocate = AAATest_ele_num + 3
                 One_Value = (-DeadLoadDataGridView.Rows(I).Cells(2).Value).ToString
                 Two_Value = String.Format("{0:0.0000}", (PPPP - rectLen - rectWidth) / diameter)
             End If
 
-            If PPPP > rectLen + rectWidth + diameter And PPPP < rectLen + rectWidth + diameter + skewAngleD Then
+            If PPPP >= rectLen + rectWidth + diameter And PPPP <= rectLen + rectWidth + diameter + skewAngleD Then
                 ilocate = AAATest_ele_num + 4
                 One_Value = (-DeadLoadDataGridView.Rows(I).Cells(2).Value).ToString
                 Two_Value = String.Format("{0:0.0000}", (PPPP - rectLen - rectWidth - diameter) / skewAngleD)
@@ -935,5 +936,8 @@ Partial Public Class SELLEZOFix4PDHForm
         myConn.Close()
 ' This is the jump target when validation fails. Everything after the check is skipped.
 LL:
+        Finally
+            myConn.Close()
+        End Try
     End Sub
 End Class

@@ -210,22 +210,22 @@ Partial Public Class SELLEZOFix4PHForm
                 GeneralLoadCase = (-DeadLoadDataGridView.Rows(LoadNumber).Cells(2).Value).ToString
                 GeneralLoadScale = String.Format("{0:0.0000}", (W1 + LoadLocation) / W1)
             End If
-            If LoadLocation > 0 And LoadLocation < W2 Then
+            If LoadLocation >= 0 And LoadLocation < W2 Then
                 LoadType = 6
                 GeneralLoadCase = (-DeadLoadDataGridView.Rows(LoadNumber).Cells(2).Value).ToString
                 GeneralLoadScale = String.Format("{0:0.0000}", LoadLocation / W2)
             End If
-            If LoadLocation > W2 And LoadLocation < W2 + W3 Then
+            If LoadLocation >= W2 And LoadLocation < W2 + W3 Then
                 LoadType = 7
                 GeneralLoadCase = (-DeadLoadDataGridView.Rows(LoadNumber).Cells(2).Value).ToString
                 GeneralLoadScale = String.Format("{0:0.0000}", (LoadLocation - W2) / W3)
             End If
-            If LoadLocation > W2 + W3 And LoadLocation < W2 + W3 + W4 Then
+            If LoadLocation >= W2 + W3 And LoadLocation < W2 + W3 + W4 Then
                 LoadType = 8
                 GeneralLoadCase = (-DeadLoadDataGridView.Rows(LoadNumber).Cells(2).Value).ToString
                 GeneralLoadScale = String.Format("{0:0.0000}", (LoadLocation - W2 - W3) / W4)
             End If
-            If LoadLocation > W2 + W3 + W4 And LoadLocation < W2 + W3 + W4 + W5 Then
+            If LoadLocation >= W2 + W3 + W4 And LoadLocation <= W2 + W3 + W4 + W5 Then
                 LoadType = 9
                 GeneralLoadCase = (-DeadLoadDataGridView.Rows(LoadNumber).Cells(2).Value).ToString
                 GeneralLoadScale = String.Format("{0:0.0000}", (LoadLocation - W2 - W3 - W4) / W5)
@@ -268,6 +268,7 @@ Partial Public Class SELLEZOFix4PHForm
     ''' write.
     ''' </summary>
     Private Sub saveOld()
+        Try
 
         pn = Me.Text
 
@@ -378,9 +379,9 @@ Partial Public Class SELLEZOFix4PHForm
         ModelQueryCommand.Parameters.AddWithValue("?", title)
         ModelQueryCommand.Parameters.AddWithValue("?", MaximumNumberOfCorrectorIterations)
         ModelQueryCommand.Parameters.AddWithValue("?", pn)
-        ' Each command opens and closes the shared connection itself. If a command throws, Close
-        ' is skipped and the connection stays open. Earlier updates are not rolled back, since no
-        ' transaction is used.
+        ' Each command opens and closes the shared connection itself; if a command throws, the
+        ' Finally below closes it. Earlier updates are not rolled back, since no transaction is
+        ' used.
         myConn.Open()
         ModelQueryCommand.ExecuteNonQuery()
         myConn.Close()
@@ -834,9 +835,6 @@ Partial Public Class SELLEZOFix4PHForm
 
         For LoadNumber = 0 To (n - 1)
 
-            ' A location of exactly 0, W2, W2+W3, W2+W3+W4 or the full total matches none of the
-            ' branches below. The row is still inserted, keeping the element, magnitude and scale
-            ' from the previous row, or element 0 and Nothing values on the first row.
             Dim LoadLocation As Double = DeadLoadDataGridView.Rows(LoadNumber).Cells(3).Value
 
             ' Each range maps to one element, with a scale giving the position along it as a
@@ -851,27 +849,27 @@ Partial Public Class SELLEZOFix4PHForm
 
 
             End If
-            If LoadLocation > 0 And LoadLocation < W2 Then
+            If LoadLocation >= 0 And LoadLocation < W2 Then
                 LoadType = 6
                 GeneralLoadCase = (-DeadLoadDataGridView.Rows(LoadNumber).Cells(2).Value).ToString
                 GeneralLoadScale = String.Format("{0:0.0000}", LoadLocation / W2)
 
             End If
 
-            If LoadLocation > W2 And LoadLocation < W2 + W3 Then
+            If LoadLocation >= W2 And LoadLocation < W2 + W3 Then
                 LoadType = 7
                 GeneralLoadCase = (-DeadLoadDataGridView.Rows(LoadNumber).Cells(2).Value).ToString
                 GeneralLoadScale = String.Format("{0:0.0000}", (LoadLocation - W2) / W3)
 
             End If
 
-            If LoadLocation > W2 + W3 And LoadLocation < W2 + W3 + W4 Then
+            If LoadLocation >= W2 + W3 And LoadLocation < W2 + W3 + W4 Then
                 LoadType = 8
                 GeneralLoadCase = (-DeadLoadDataGridView.Rows(LoadNumber).Cells(2).Value).ToString
                 GeneralLoadScale = String.Format("{0:0.0000}", (LoadLocation - W2 - W3) / W4)
 
             End If
-            If LoadLocation > W2 + W3 + W4 And LoadLocation < W2 + W3 + W4 + W5 Then
+            If LoadLocation >= W2 + W3 + W4 And LoadLocation <= W2 + W3 + W4 + W5 Then
                 LoadType = 9
                 GeneralLoadCase = (-DeadLoadDataGridView.Rows(LoadNumber).Cells(2).Value).ToString
                 GeneralLoadScale = String.Format("{0:0.0000}", (LoadLocation - W2 - W3 - W4) / W5)
@@ -945,5 +943,8 @@ Partial Public Class SELLEZOFix4PHForm
         SOL01FactorQueryCommand.ExecuteNonQuery()
         myConn.Close()
 
+        Finally
+            myConn.Close()
+        End Try
     End Sub
 End Class

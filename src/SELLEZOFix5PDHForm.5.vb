@@ -273,27 +273,27 @@ Partial Public Class SELLEZOFix5PDHForm
                 actionValue = (-DeadLoadDataGridView.Rows(jointValue).Cells(2).Value).ToString()
                 faxValue = String.Format("{0:0.0000}", (s10val + dLoc) / (s10val))
             End If
-            If dLoc > 0 And dLoc < s5Val Then
+            If dLoc >= 0 And dLoc < s5Val Then
                 iqmainjoint = 7
                 actionValue = (-DeadLoadDataGridView.Rows(jointValue).Cells(2).Value).ToString()
                 faxValue = String.Format("{0:0.0000}", (dLoc) / (s5Val))
             End If
-            If dLoc > s5Val And dLoc < s5Val + s6Val Then
+            If dLoc >= s5Val And dLoc < s5Val + s6Val Then
                 iqmainjoint = 8
                 actionValue = (-DeadLoadDataGridView.Rows(jointValue).Cells(2).Value).ToString()
                 faxValue = String.Format("{0:0.0000}", (dLoc - s5Val) / (s6Val))
             End If
-            If dLoc > s5Val + s6Val And dLoc < s5Val + s6Val + s7Val Then
+            If dLoc >= s5Val + s6Val And dLoc < s5Val + s6Val + s7Val Then
                 iqmainjoint = 9
                 actionValue = (-DeadLoadDataGridView.Rows(jointValue).Cells(2).Value).ToString()
                 faxValue = String.Format("{0:0.0000}", (dLoc - s5Val - s6Val) / (s7Val))
             End If
-            If dLoc > s5Val + s6Val + s7Val And dLoc < L Then
+            If dLoc >= s5Val + s6Val + s7Val And dLoc < L Then
                 iqmainjoint = 10
                 actionValue = (-DeadLoadDataGridView.Rows(jointValue).Cells(2).Value).ToString()
                 faxValue = String.Format("{0:0.0000}", (dLoc - s5Val - s6Val - s7Val) / (s8Val))
             End If
-            If dLoc > L And dLoc < L + s9Val Then
+            If dLoc >= L And dLoc <= L + s9Val Then
                 iqmainjoint = 11
                 actionValue = (-DeadLoadDataGridView.Rows(jointValue).Cells(2).Value).ToString()
                 faxValue = String.Format("{0:0.0000}", (dLoc - L) / (s9Val))
@@ -337,6 +337,7 @@ Partial Public Class SELLEZOFix5PDHForm
     ''' material and element number must already exist. SOL01_Element is the only table rebuilt.
     ''' </summary>
     Private Sub saveOld()
+        Try
         ' The form caption is used as Project_Name in every WHERE clause, so it must equal the
         ' stored project name. If it does not, the UPDATEs match no rows and raise no error.
         pn = Me.Text
@@ -924,37 +925,33 @@ Partial Public Class SELLEZOFix5PDHForm
                 actionValue = (-DeadLoadDataGridView.Rows(EL).Cells(2).Value).ToString()
                 faxValue = String.Format("{0:0.0000}", (s10val + dLoc) / (s10val))
             End If
-            If dLoc > 0 And dLoc < s5Val Then
+            If dLoc >= 0 And dLoc < s5Val Then
                 iqmainjoint = 7
                 actionValue = (-DeadLoadDataGridView.Rows(EL).Cells(2).Value).ToString()
                 faxValue = String.Format("{0:0.0000}", (dLoc) / (s5Val))
 
             End If
-            If dLoc > s5Val And dLoc < s5Val + s6Val Then
+            If dLoc >= s5Val And dLoc < s5Val + s6Val Then
                 iqmainjoint = 8
                 actionValue = (-DeadLoadDataGridView.Rows(EL).Cells(2).Value).ToString()
                 faxValue = String.Format("{0:0.0000}", (dLoc - s5Val) / (s6Val))
             End If
-            If dLoc > s5Val + s6Val And dLoc < s5Val + s6Val + s7Val Then
+            If dLoc >= s5Val + s6Val And dLoc < s5Val + s6Val + s7Val Then
                 iqmainjoint = 9
                 actionValue = (-DeadLoadDataGridView.Rows(EL).Cells(2).Value).ToString()
                 faxValue = String.Format("{0:0.0000}", (dLoc - s5Val - s6Val) / (s7Val))
             End If
-            If dLoc > s5Val + s6Val + s7Val And dLoc < s5Val + s6Val + s7Val + s8Val Then
+            If dLoc >= s5Val + s6Val + s7Val And dLoc < s5Val + s6Val + s7Val + s8Val Then
                 iqmainjoint = 10
                 actionValue = (-DeadLoadDataGridView.Rows(EL).Cells(2).Value).ToString()
                 faxValue = String.Format("{0:0.0000}", (dLoc - s5Val - s6Val - s7Val) / (s8Val))
             End If
-            If dLoc > s5Val + s6Val + s7Val + s8Val And dLoc < s5Val + s6Val + s7Val + s8Val + s9Val Then
+            If dLoc >= s5Val + s6Val + s7Val + s8Val And dLoc <= s5Val + s6Val + s7Val + s8Val + s9Val Then
                 iqmainjoint = 11
                 actionValue = (-DeadLoadDataGridView.Rows(EL).Cells(2).Value).ToString()
                 faxValue = String.Format("{0:0.0000}", (dLoc - s5Val - s6Val - s7Val - s8Val) / (s9Val))
             End If
 
-            ' All the range tests are strict, so a location of exactly 0 or exactly on a span end
-            ' matches no branch. That row is then inserted with the joint, action and fraction
-            ' left over from the previous row, or with joint 0 and empty values if it is the first
-            ' row.
             intETS1Element.Insert(pn, 1, iqmainjoint, 0, 0, ftyValue, "Concentrated Load", "'FZ'", varComment, actionValue, faxValue, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing)
 
         Next EL
@@ -1024,5 +1021,8 @@ Partial Public Class SELLEZOFix5PDHForm
         SOL04_Factor.ExecuteNonQuery()
         myConn.Close()
 
+        Finally
+            myConn.Close()
+        End Try
     End Sub
 End Class
