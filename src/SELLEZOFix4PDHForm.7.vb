@@ -118,7 +118,12 @@ Partial Public Class SELLEZOFix4PDHForm
         myConn.Open()
 
         ' execute query and load into sql data reader
-        reader = dbcomm.ExecuteReader()
+        Try
+            reader = dbcomm.ExecuteReader()
+        Catch
+            myConn.Close()
+            Throw
+        End Try
 
         ' If no row matches, PA1 through Value1 stay Nothing and are written below as empty
         ' strings. If several rows match, the last one wins. A read error is caught here, and any
@@ -289,8 +294,11 @@ Partial Public Class SELLEZOFix4PDHForm
         ' The shared connection is opened and closed around each command, so it is never left open
         ' between the two updates.
         myConn.Open()
-        objcmd.ExecuteNonQuery()
-        myConn.Close()
+        Try
+            objcmd.ExecuteNonQuery()
+        Finally
+            myConn.Close()
+        End Try
 
         dbsql = "UPDATE Inelastic SET " & _
                 "Lp = ?, Jn = ?, Mn = ?, Ju = ?, Mu = ?, " & _
@@ -342,8 +350,11 @@ Partial Public Class SELLEZOFix4PDHForm
 
 
         myConn.Open()
-        newobjcmd.ExecuteNonQuery()
-        myConn.Close()
+        Try
+            newobjcmd.ExecuteNonQuery()
+        Finally
+            myConn.Close()
+        End Try
 
     End Sub
     Private Sub InelasticUpdate2()
@@ -447,8 +458,11 @@ Partial Public Class SELLEZOFix4PDHForm
             pn, Counter1.ToString)
 
         myConn.Open()
-        objcmd.ExecuteNonQuery()
-        myConn.Close()
+        Try
+            objcmd.ExecuteNonQuery()
+        Finally
+            myConn.Close()
+        End Try
 
     End Sub
     Private Sub Button12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
@@ -495,6 +509,8 @@ Partial Public Class SELLEZOFix4PDHForm
                 ' The form's edits are saved to column 1 before the copy runs. That way, a copy
                 ' whose source is column 1 reads the just-saved values from the database.
                 Call InelasticUpdate2()
+
+                Me.InelasticTableAdapter.FillByProjectName(Me.AccessDatabase1DataSet.Inelastic, pn)
 
                 Call InelasticUpdate1()
 
