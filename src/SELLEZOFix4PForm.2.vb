@@ -191,9 +191,10 @@ Partial Public Class SELLEZOFix4PForm
 
 
         Catch ex As Exception
-            ' Errors are not reported. Closing here frees the shared connection, since Open on an
+            ' Errors are shown to the user. Closing here frees the shared connection, since Open on an
             ' already open connection throws.
             myConn.Close()
+            MsgBox("The project could not be saved: " & ex.Message, MsgBoxStyle.Critical, Me.Text)
         End Try
 
 
