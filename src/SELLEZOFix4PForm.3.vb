@@ -391,6 +391,11 @@ Partial Public Class SELLEZOFix4PForm
         Dim xsa As Double = Val(XsTextBox.Text)
         Dim esa As Double
         esa = Val(EsTextBox.Text)
+        ' These are read with CDbl here, ahead of every insert, so blank or non-numeric text
+        ' throws before any row of the project is written.
+        Dim textBox44Value As Double = CDbl(TextBox44.Text)
+        Dim textBox45Value As Double = CDbl(TextBox45.Text)
+        Dim textBox49Value As Double = CDbl(TextBox49.Text)
 
         '1. Panel loads
         panelloadcount = DeadLoadDataGridView.RowCount - 1
@@ -411,6 +416,11 @@ Partial Public Class SELLEZOFix4PForm
                 ' The failure flag is set and the method returns before the first Insert, so
                 ' nothing is written for this project. The check must stay ahead of the
                 ' Project_Info insert.
+                saveNewFail = 1
+                Exit Sub
+            End If
+            If distancefromi < -overhangLength Then
+                MsgBox("                            The value of Location Ri on 'Dead Load' page cannot be less than " & CStr(-overhangLength) & ".  Please change the value and try again!                               ", MsgBoxStyle.OkOnly + MsgBoxStyle.Information)
                 saveNewFail = 1
                 Exit Sub
             End If
@@ -657,16 +667,16 @@ Partial Public Class SELLEZOFix4PForm
 
         For MaterialTest = 4 To 7
             If (MaterialTest = 4) Or (MaterialTest = 5) Then
-                ' CDbl throws on blank or non-numeric text, where Val would give 0. SELLEZO is a
+                ' The values were read with CDbl before any row was written. SELLEZO is a
                 ' Single, so the product keeps only about seven significant digits. For example,
                 ' 200 and 0.5 give 100 for materials 4 and 5 and 200 for material 6.
-                SELLEZO = CDbl(TextBox44.Text) * CDbl(TextBox45.Text)
+                SELLEZO = textBox44Value * textBox45Value
             End If
             If (MaterialTest = 6) Then
-                SELLEZO = 2.0 * CDbl(TextBox44.Text) * CDbl(TextBox45.Text)
+                SELLEZO = 2.0 * textBox44Value * textBox45Value
             End If
             If (MaterialTest = 7) Then
-                SELLEZO = CDbl(TextBox44.Text) * CDbl(TextBox49.Text)
+                SELLEZO = textBox44Value * textBox49Value
             End If
             bil2pcon = SELLEZO.ToString
             MaterialTableAdapter3.Insert(pn, "IA_BILN", MaterialTest.ToString,
@@ -834,7 +844,7 @@ Partial Public Class SELLEZOFix4PForm
 
             End If
 
-            If elementDistance > 0 And elementDistance < span1 Then
+            If elementDistance >= 0 And elementDistance < span1 Then
                 KInput = 6
 
                 Names =
@@ -844,7 +854,7 @@ Partial Public Class SELLEZOFix4PForm
 
             End If
 
-            If elementDistance > span1 And elementDistance < span1 + span2 Then
+            If elementDistance >= span1 And elementDistance < span1 + span2 Then
                 KInput = 7
 
                 Names =
@@ -856,7 +866,7 @@ Partial Public Class SELLEZOFix4PForm
 
             End If
 
-            If elementDistance > span1 + span2 And elementDistance <
+            If elementDistance >= span1 + span2 And elementDistance <
                 span1 + span2 + span3 Then
                 KInput = 8
 
@@ -867,8 +877,8 @@ Partial Public Class SELLEZOFix4PForm
 
             End If
 
-            If elementDistance > span1 + span2 + span3 And
-                elementDistance < span1 + span2 + span3 + span4 Then
+            If elementDistance >= span1 + span2 + span3 And
+                elementDistance <= span1 + span2 + span3 + span4 Then
                 KInput = 9
 
                 Names =
