@@ -18,6 +18,7 @@ Partial Public Class SELLEZOFix4PForm
     ''' exception partway leaves the tables written before it already updated.
     ''' </summary>
     Private Sub saveOld()
+        Try
         ' The caption is the Project_Name used in every WHERE clause and insert, so changing the
         ' window text changes which project is written.
         pn = Me.Text
@@ -75,18 +76,29 @@ Partial Public Class SELLEZOFix4PForm
         'DEAD LOAD
         For Load_IDO = 0 To RowNum - 1
             Location_Ri = CDbl(DeadLoadDataGridView.Rows(Load_IDO).Cells(3).Value)
-            ' Only the upper end is checked, against joint 10 at Span1+Span2+Span3+Span4. Span0
-            ' lies left of X = 0 and is not part of this limit.
+            ' The upper end is checked against joint 10 at Span1+Span2+Span3+Span4, and the lower
+            ' end against joint 5 at -Span0.
+            If Location_Ri < -Span0 Then
+                MsgBox("                            The value of Location Ri on 'Dead Load' page cannot be less than " & (-Span0) & ".  Please change the value and try again!                               ", MsgBoxStyle.Information)
+                saveOldFail = 1
+                Exit Sub
+            End If
             If Location_Ri > Span1 + Span2 + Span3 + Span4 Then
                 RY_value = Span1 + Span2 + Span3 + Span4
                 MsgBox("                            The value of Location Ri on 'Dead Load' page cannot be greater than " & RY_value & ".  Please change the value and try again!                               ", MsgBoxStyle.Information)
                 ' Tells the caller the save failed. This check runs before any database write, so
-                ' nothing has been changed when it exits. saveOldFail is set only here and never
+                ' nothing has been changed when it exits. saveOldFail is never
                 ' cleared in this method.
                 saveOldFail = 1
                 Exit Sub
             End If
         Next
+
+        If Not IsNumeric(TextBox44.Text) Or Not IsNumeric(TextBox45.Text) Or Not IsNumeric(TextBox49.Text) Then
+            MsgBox("                            The moment values must be numbers.  Please change the value and try again!                               ", MsgBoxStyle.Information)
+            saveOldFail = 1
+            Exit Sub
+        End If
 
         Model = ModelRichTextBox.Text
         Title = TitleRichTextBox.Text
@@ -234,7 +246,7 @@ Partial Public Class SELLEZOFix4PForm
 
             ' Rows must already exist. An UPDATE with no matching Joint_ID changes nothing and
             ' raises no error, and the same holds for every UPDATE below.
-            Dim sqls2 As String = "UPDATE Coordinates SET X = " & Coor_X1 & ", Y = " & Coor_Y1 & " , Z = " & Coor_Z1 & "  Where Project_Name = ? AND Joint_ID = " & Joint_ID & " "
+            Dim sqls2 As String = "UPDATE Coordinates SET X = " & CDbl(Coor_X1).ToString(System.Globalization.CultureInfo.InvariantCulture) & ", Y = " & CDbl(Coor_Y1).ToString(System.Globalization.CultureInfo.InvariantCulture) & " , Z = " & CDbl(Coor_Z1).ToString(System.Globalization.CultureInfo.InvariantCulture) & "  Where Project_Name = ? AND Joint_ID = " & Joint_ID & " "
             Dim cmd_coordinates As New OleDb.OleDbCommand(sqls2, myConn)
             cmd_coordinates.CommandType = CommandType.Text
             cmd_coordinates.Parameters.AddWithValue("@Project_Name", pn)
@@ -505,22 +517,22 @@ Partial Public Class SELLEZOFix4PForm
                 Load_Code_ID = (-Me.DeadLoadDataGridView.Rows.Item(Load_IDO).Cells(2).Value).ToString
                 Load_Code_Value = (String.Format("{0:0.0000}", ((Span0 + Load_Location) / Span0)))
             End If
-            If Load_Location > 0 And Load_Location < Span1 Then
+            If Load_Location >= 0 And Load_Location < Span1 Then
                 Load_ID = 6
                 Load_Code_ID = (-Me.DeadLoadDataGridView.Rows.Item(Load_IDO).Cells(2).Value).ToString
                 Load_Code_Value = (String.Format("{0:0.0000}", (Load_Location / Span1)))
             End If
-            If Load_Location > Span1 And Load_Location < Span1 + Span2 Then
+            If Load_Location >= Span1 And Load_Location < Span1 + Span2 Then
                 Load_ID = 7
                 Load_Code_ID = (-Me.DeadLoadDataGridView.Rows.Item(Load_IDO).Cells(2).Value).ToString
                 Load_Code_Value = (String.Format("{0:0.0000}", ((Load_Location - Span1) / Span2)))
             End If
-            If Load_Location > Span1 + Span2 And Load_Location < Span1 + Span2 + Span3 Then
+            If Load_Location >= Span1 + Span2 And Load_Location < Span1 + Span2 + Span3 Then
                 Load_ID = 8
                 Load_Code_ID = (-Me.DeadLoadDataGridView.Rows.Item(Load_IDO).Cells(2).Value).ToString
                 Load_Code_Value = (String.Format("{0:0.0000}", ((Load_Location - Span1 - Span2) / Span3)))
             End If
-            If Load_Location > Span1 + Span2 + Span3 And Load_Location < Span1 + Span2 + Span3 + Span4 Then
+            If Load_Location >= Span1 + Span2 + Span3 And Load_Location <= Span1 + Span2 + Span3 + Span4 Then
                 Load_ID = 9
                 Load_Code_ID = (-Me.DeadLoadDataGridView.Rows.Item(Load_IDO).Cells(2).Value).ToString
                 Load_Code_Value = (String.Format("{0:0.0000}", ((Load_Location - Span1 - Span2 - Span3) / Span4)))
@@ -580,5 +592,8 @@ Partial Public Class SELLEZOFix4PForm
         cmdf4.ExecuteNonQuery()
         myConn.Close()
 
+        Finally
+            If myConn.State = ConnectionState.Open Then myConn.Close()
+        End Try
     End Sub
 End Class

@@ -510,7 +510,7 @@ Partial Public Class SELLEZOFix4PHForm
                     Y1 = "0"
                     sz = Es.ToString
             End Select
-            CoordinateQuery = "UPDATE Coordinates SET X = " & X1 & ", Y = " & Y1 & " , Z = " & sz & "  Where Project_Name = ? AND Joint_ID = " & intf & " "
+            CoordinateQuery = "UPDATE Coordinates SET X = " & CDbl(X1).ToString(System.Globalization.CultureInfo.InvariantCulture) & ", Y = " & CDbl(Y1).ToString(System.Globalization.CultureInfo.InvariantCulture) & " , Z = " & CDbl(sz).ToString(System.Globalization.CultureInfo.InvariantCulture) & "  Where Project_Name = ? AND Joint_ID = " & intf & " "
             Dim CoordinateQueryCommand As New OleDbCommand(CoordinateQuery, myConn)
             CoordinateQueryCommand.CommandType = CommandType.Text
             CoordinateQueryCommand.Parameters.AddWithValue("?", pn)

@@ -611,7 +611,7 @@ Partial Public Class SELLEZOFix5PDHForm
                 zValue = E5Val.ToString()
 
             End If
-            strSQL = "UPDATE Coordinates SET X = " & xValue & ", Y = " & yValue & " , Z = " & zValue & "  Where Project_Name = ? AND Joint_ID = " & jointNum & " "
+            strSQL = "UPDATE Coordinates SET X = " & CDbl(xValue).ToString(System.Globalization.CultureInfo.InvariantCulture) & ", Y = " & CDbl(yValue).ToString(System.Globalization.CultureInfo.InvariantCulture) & " , Z = " & CDbl(zValue).ToString(System.Globalization.CultureInfo.InvariantCulture) & "  Where Project_Name = ? AND Joint_ID = " & jointNum & " "
             sqlcom = New OleDbCommand(strSQL, myConn)
             sqlcom.CommandType = CommandType.Text
             sqlcom.Parameters.AddWithValue("?", pn)
