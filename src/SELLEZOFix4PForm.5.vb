@@ -318,9 +318,12 @@ Partial Public Class SELLEZOFix4PForm
         ' current cells 4 to 20 together with the fields just read, so grid entries for that
         ' column reach the database.
         myConn.Open()
-        ' If no row matches, nothing is written and no error is raised.
-        cmd11.ExecuteNonQuery()
-        myConn.Close()
+        Try
+            ' If no row matches, nothing is written and no error is raised.
+            cmd11.ExecuteNonQuery()
+        Finally
+            myConn.Close()
+        End Try
 
         'Update current column in inelastic table
 
