@@ -185,6 +185,22 @@ Partial Public Class SELLEZOFix4PForm
             End If
         End If
 
+        ' The form title is the project name. It is the key matched against Project_Name and the
+        ' base of both data file names.
+        pn = Me.Text
+        Dialog17.Text = pn
+        ' These labels show the same names that runFORTRAN later gives the solver: title & ".dat"
+        ' and title & "Out.dat".
+        Dialog17.Label3.Text = pn & ".dat"
+        Dialog17.Label5.Text = pn & "Out.dat"
+
+        Dialog17.ShowDialog()
+
+        ' Cancel returns here, before the Form2 files below are deleted.
+        If Dialog17.DialogResult <> Windows.Forms.DialogResult.OK Then
+            Exit Sub
+        End If
+
         'to get the number of items added to a combobox that you want to delete
         Dim ComboBox1ItemsCount As Integer
         ' The files listed in Form2's combo boxes are deleted before the run, and tempFileCopy
@@ -232,19 +248,7 @@ Partial Public Class SELLEZOFix4PForm
 
         End If
 
-        ' The form title is the project name. It is the key matched against Project_Name and the
-        ' base of both data file names.
-        pn = Me.Text
-        Dialog17.Text = pn
-        ' These labels show the same names that runFORTRAN later gives the solver: title & ".dat"
-        ' and title & "Out.dat".
-        Dialog17.Label3.Text = pn & ".dat"
-        Dialog17.Label5.Text = pn & "Out.dat"
-
-        Dialog17.ShowDialog()
-
-        ' Saving, file writing and the solver run happen only on OK. Cancel returns after the
-        ' Form2 files above have already been deleted.
+        ' Saving, file writing and the solver run happen only on OK.
         If Dialog17.DialogResult = Windows.Forms.DialogResult.OK Then
             Cursor.Current = Cursors.WaitCursor
 
@@ -254,17 +258,17 @@ Partial Public Class SELLEZOFix4PForm
             Dim command As New OleDbCommand(sql1, myConn)
             ' The connection is shared by all instances of this form. It is opened only for this
             ' scan and closed in Finally, even when the read fails.
-            myConn.Open()
-            Dim reader As OleDbDataReader
+            Dim reader As OleDbDataReader = Nothing
             Dim name1 As String
-            reader = command.ExecuteReader
 
             Try
+                myConn.Open()
+                reader = command.ExecuteReader
 
                 ' Every project name is scanned. A match marks the project as existing, so it is
                 ' updated instead of inserted.
                 Do While reader.Read
-                    name1 = reader.Item("Project_Name")
+                    name1 = reader.Item("Project_Name").ToString()
 
                     If name1 = pn Then
                         NewFileFlag = 0
@@ -273,30 +277,30 @@ Partial Public Class SELLEZOFix4PForm
                 Loop
 
             Catch ex As Exception
+                MsgBox(ex.Message, MsgBoxStyle.Critical)
+                Cursor.Current = Cursors.Default
+                Exit Sub
 
             Finally
-                reader.Close()
+                If reader IsNot Nothing Then reader.Close()
                 myConn.Close()
             End Try
 
-            ' A fail flag left at 1 abandons this run without saving, writing or solving. It is
-            ' reset to 0 here, so the next click tries the save again.
+            ' A save that fails sets its flag to 1. The flag is reset to 0 here and the run ends
+            ' without writing or solving, so the next click tries the save again.
             If NewFileFlag = 1 Then
+                saveNew()
                 If saveNewFail = 1 Then
                     saveNewFail = 0
                     Exit Sub
-                Else
-                    saveNew()
                 End If
             End If
 
             If NewFileFlag = 0 Then
+                saveOld()
                 If saveOldFail = 1 Then
                     saveOldFail = 0
                     Exit Sub
-                Else
-                    saveOld()
-
                 End If
 
             End If
@@ -361,11 +365,12 @@ Partial Public Class SELLEZOFix4PForm
         ' Gives the process 0.35 seconds to boot up.
         System.Threading.Thread.Sleep(350)
 
-        ' Sends the keys 
-        SendKeys.SendWait(pname & "{ENTER}" & pn2 & "{ENTER}" & pn3 & "{ENTER}")
+        ' Sends the keys; + ^ % ~ ( ) { } [ ] go in braces so that they are typed as they are.
+        SendKeys.SendWait(System.Text.RegularExpressions.Regex.Replace(pname & vbLf & pn2 & vbLf & pn3 & vbLf, "[+^%~(){}\[\]]", "{$0}").Replace(vbLf, "{ENTER}"))
 
         ' This cmd waits for all the FORTRAN windows has terminated before proceeding.
         MyProces.WaitForExit()
+        MyProces.Dispose()
 
         ' Gives the process 0.35 seconds to close before process next step
         System.Threading.Thread.Sleep(350)
