@@ -207,6 +207,7 @@ Partial Public Class SELLEZOFix4PHForm
             ' Keeps the shared connection from staying open after a failed command, which would
             ' make the next Open throw. Close on an already closed connection does nothing.
             myConn.Close()
+            MsgBox("The project could not be saved: " & ex.Message, MsgBoxStyle.Critical, Me.Text)
 
         End Try
 
