@@ -256,6 +256,7 @@ Partial Public Class SELLEZOFix4PHForm
                 Value1 = Dr.Item("Value1").ToString
             End While
         Catch myerror As Exception
+            Throw
         Finally
             ' Closing here frees the connection before the updates below open it again.
             Dr.Close()
@@ -271,8 +272,11 @@ Partial Public Class SELLEZOFix4PHForm
         ' is stored as "3".
         AddTextParameters(sqlCmd, Lp, Jn, Mn, Ju, Mu, PRC, EA, JG, Interaction, A0, A1, A2, A3, B0, B1, B2, B3, PA1, PA2, PA3, PA4, PA5, PA6, PA7, M1, M2, M3, M4, M5, M6, M7, PB1, PB2, PB3, PB4, PB5, PB6, PB7, Qp1, Qp2, Qp3, Qp4, Qp5, Qp6, Qp7, HH, UU, ST, G, IREV4, NLBAR, YS, IREV1, IREV2, YSHOOP, EM, RATIO3, PRC_replace, PHL_replace, SMAT31, NLBARB, SMAT33, NLBARS, SMAT35, ECU, ESU, RHOOPDIA, RHOOPSPA, STRPERIOD, SPLICELT, f1, f2, f3, f4, f5, f6, f7, f8, f9, f10, f11, f12, f13, f14, ICHOICE3, VCI, VCF, VS, C, ALFA, ENDI, PTII, HCI, BCI, HBI, BBI, PRESI, ENDJ, PTIJ, HCJ, BCJ, HBJ, BBJ, PRESJ, Value1, pn, CStr(Val(Cot)))
         myConn.Open()
-        sqlCmd.ExecuteNonQuery()
-        myConn.Close()
+        Try
+            sqlCmd.ExecuteNonQuery()
+        Finally
+            myConn.Close()
+        End Try
         '--------------------------------------------------------------------------------------
         sqlCmd = New OleDb.OleDbCommand(readquery, myConn)
         sqlCmd.CommandType = CommandType.Text
@@ -280,8 +284,11 @@ Partial Public Class SELLEZOFix4PHForm
         ' exists for that column, nothing is updated and no row is inserted.
         AddTextParameters(sqlCmd, Lp, Jn, Mn, Ju, Mu, PRC, EA, JG, Interaction, A0, A1, A2, A3, B0, B1, B2, B3, PA1, PA2, PA3, PA4, PA5, PA6, PA7, M1, M2, M3, M4, M5, M6, M7, PB1, PB2, PB3, PB4, PB5, PB6, PB7, Qp1, Qp2, Qp3, Qp4, Qp5, Qp6, Qp7, HH, UU, ST, G, IREV4, NLBAR, YS, IREV1, IREV2, YSHOOP, EM, RATIO3, PRC_replace, PHL_replace, SMAT31, NLBARB, SMAT33, NLBARS, SMAT35, ECU, ESU, RHOOPDIA, RHOOPSPA, STRPERIOD, SPLICELT, f1, f2, f3, f4, f5, f6, f7, f8, f9, f10, f11, f12, f13, f14, ICHOICE3, VCI, VCF, VS, C, ALFA, ENDI, PTII, HCI, BCI, HBI, BBI, PRESI, ENDJ, PTIJ, HCJ, BCJ, HBJ, BBJ, PRESJ, Value1, pn, TextBox68.Text)
         myConn.Open()
-        sqlCmd.ExecuteNonQuery()
-        myConn.Close()
+        Try
+            sqlCmd.ExecuteNonQuery()
+        Finally
+            myConn.Close()
+        End Try
     End Sub
 
     ''' <summary>
@@ -347,8 +354,11 @@ Partial Public Class SELLEZOFix4PHForm
         sqlCmd.CommandType = CommandType.Text
         AddTextParameters(sqlCmd, Jn, Mn, Ju, Mu, PRC, EA, JG, Interaction, A0, A1, A2, A3, f1, f2, f3, f4, f5, f7, f8, f9, f10, f11, f12, f14, pn, i.ToString)
         myConn.Open()
-        sqlCmd.ExecuteNonQuery()
-        myConn.Close()
+        Try
+            sqlCmd.ExecuteNonQuery()
+        Finally
+            myConn.Close()
+        End Try
     End Sub
 
     Private Sub Button12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
@@ -377,6 +387,7 @@ Partial Public Class SELLEZOFix4PHForm
             ' The form values are saved to column 1 before the copy reads the database. That way,
             ' when column 1 is the source, the copied f fields include the values just entered.
             InelasticUpdate2()
+            Me.InelasticTableAdapter.FillByProjectName(Me.AccessDatabase1DataSet.Inelastic, pn)
             InelasticUpdate1()
             ' Refilling replaces the grid rows and resets the current cell. Restoring by index
             ' assumes the refill returns the same number of rows in the same order.
