@@ -122,7 +122,7 @@ Partial Public Class SELLEZOFix5PDHForm
 
     ''' <summary>
     ''' This runs on close. An exception at any step skips the steps after it, including the
-    ''' dead-load save, and the user sees nothing. The catch closes the shared connection so a later
+    ''' dead-load save, and the user is shown the error message. The catch closes the shared connection so a later
     ''' Open can succeed.
     ''' </summary>
     Private Sub saveAll()
@@ -177,6 +177,7 @@ Partial Public Class SELLEZOFix5PDHForm
 
         Catch ex As Exception
             myConn.Close()
+            MsgBox("The project could not be saved: " & ex.Message, MsgBoxStyle.Critical, Me.Text)
         End Try
 
     End Sub 'saveAll
