@@ -141,8 +141,11 @@ Partial Public Class SELLEZOFix5PDHForm
         cmd.Parameters.AddWithValue("@Col_Num", col.ToString())
         ' The connection is opened only for this single statement and closed right after it.
         myConn.Open()
-        cmd.ExecuteNonQuery()
-        myConn.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            myConn.Close()
+        End Try
 
 
     End Sub
