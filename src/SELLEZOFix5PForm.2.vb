@@ -135,8 +135,8 @@ Partial Public Class SELLEZOFix5PForm
     End Sub
     ''' <summary>
     ''' The template is saved first, then the inelastic settings, then the dead loads. An exception
-    ''' in any step skips the later steps. The catch only closes the shared connection so the next
-    ''' Open can succeed.
+    ''' in any step skips the later steps. The catch closes the shared connection so the next
+    ''' Open can succeed, and shows the error message.
     ''' </summary>
     Private Sub saveAll() ' Upadate all tables
 
@@ -189,6 +189,7 @@ Partial Public Class SELLEZOFix5PForm
         Catch ex As Exception
 
             myConn.Close()
+            MsgBox("The project could not be saved: " & ex.Message, MsgBoxStyle.Critical, Me.Text)
 
         End Try
     End Sub
