@@ -218,11 +218,23 @@ Partial Public Class SELLEZOFix5PForm
             End If
         End If
 
+        ' The form caption is the project name, and the file names derive from it. A caption of
+        ' Frame1 gives Frame1.dat and Frame1Out.dat. runFORTRAN reads Me.Text again, so the
+        ' caption must not change between here and the run.
+        pn = Me.Text
+        Dialog17.Text = pn
+        Dialog17.Label3.Text = pn & ".dat"
+        Dialog17.Label5.Text = pn & "Out.dat"
+
+        Dialog17.ShowDialog()
+
+        If Dialog17.DialogResult <> Windows.Forms.DialogResult.OK Then Exit Sub
+
         Dim i, j, m, n As Integer
         Dim fileName As String
         Dim fileName1 As String
 
-        ' The files listed in Form2's combo boxes are removed before the dialog opens.
+        ' The files listed in Form2's combo boxes are removed once the dialog is confirmed.
         ' tempFileCopy later writes them back from this form's lists by index.
         m = Form2.ComboBox1.Items.Count
         If m > 0 Then
@@ -248,16 +260,6 @@ Partial Public Class SELLEZOFix5PForm
             Next
         End If
 
-        ' The form caption is the project name, and the file names derive from it. A caption of
-        ' Frame1 gives Frame1.dat and Frame1Out.dat. runFORTRAN reads Me.Text again, so the
-        ' caption must not change between here and the run.
-        pn = Me.Text
-        Dialog17.Text = pn
-        Dialog17.Label3.Text = pn & ".dat"
-        Dialog17.Label5.Text = pn & "Out.dat"
-
-        Dialog17.ShowDialog()
-
         If Dialog17.DialogResult = Windows.Forms.DialogResult.OK Then
             Cursor.Current = Cursors.WaitCursor
             Dim ok As Integer = 1
@@ -266,8 +268,7 @@ Partial Public Class SELLEZOFix5PForm
             myConn.Open()
 
             ' Any number of matching rows gives ok = 0, which selects saveOld; no match selects
-            ' saveNew. An exception while reading is swallowed, and ok keeps the value reached so
-            ' far.
+            ' saveNew. An exception while reading is reported and ends this click.
             Dim myReader As OleDbDataReader = myCommand.ExecuteReader()
             Try
                 While myReader.Read()
@@ -277,27 +278,29 @@ Partial Public Class SELLEZOFix5PForm
                     End If
                 End While
             Catch ex As Exception
+                MsgBox(ex.Message, MsgBoxStyle.Critical)
+                Exit Sub
             Finally
                 myReader.Close()
                 myConn.Close()
             End Try
 
             If ok = 1 Then
-                ' A flag of 1 stops this click before saving and resets the flag to 0, so only the
-                ' next click saves. saveOldFail works the same way for existing projects.
+                ' A save that fails sets the flag to 1; it is reset to 0 and this click ends before
+                ' the file is written. saveOldFail works the same way for existing projects.
+                saveNew()
                 If saveNewFail = 1 Then
                     saveNewFail = 0
                     Exit Sub
                 End If
-                saveNew()
             End If
 
             If ok = 0 Then
+                saveOld()
                 If saveOldFail = 1 Then
                     saveOldFail = 0
                     Exit Sub
                 End If
-                saveOld()
             End If
 
             TextFile()
@@ -350,13 +353,13 @@ Partial Public Class SELLEZOFix5PForm
         ' solver must own the foreground when this runs. It expects three answers: the directory,
         ' the input file name and the output file name. For example, a directory D:\Jobs and a
         ' caption Frame1 send "D:\Jobs", Enter, "Frame1.dat", Enter, "Frame1Out.dat", Enter. The
-        ' characters + ^ % ~ ( ) { } [ ] are SendKeys codes, so names containing them reach the
-        ' solver altered.
-        System.Windows.Forms.SendKeys.SendWait(d1 + "{ENTER}" + p + "{ENTER}" + oo + "{ENTER}")
+        ' characters + ^ % ~ ( ) { } [ ] are SendKeys codes, so they are sent enclosed in braces.
+        System.Windows.Forms.SendKeys.SendWait(SendKeysText(d1) + "{ENTER}" + SendKeysText(p) + "{ENTER}" + SendKeysText(oo) + "{ENTER}")
 
         ' WaitForExit blocks the UI thread until the solver ends, so the form does not repaint
         ' during the run.
         myProcessA.WaitForExit()
+        myProcessA.Dispose()
         System.Threading.Thread.Sleep(500)
 
         ' The form is hidden, not closed, so its fields and grids keep their values.
@@ -387,6 +390,10 @@ Partial Public Class SELLEZOFix5PForm
         tempFileDelete()
 
     End Sub
+
+    Private Function SendKeysText(ByVal s As String) As String
+        Return System.Text.RegularExpressions.Regex.Replace(s, "[+^%~(){}\[\]]", "{$0}")
+    End Function
 
 
     ''' <summary>
