@@ -172,6 +172,7 @@ Partial Public Class SELLEZOFix5PHForm
         Catch ex As Exception
 
             myConn.Close()
+            MsgBox("The project could not be saved: " & ex.Message, MsgBoxStyle.Critical, Me.Text)
 
         End Try
 
