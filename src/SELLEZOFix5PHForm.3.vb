@@ -228,8 +228,17 @@ Private Sub ToolStripButton131_Click(ByVal sender As System.Object, ByVal e As S
             Exit Sub
         End If
 
-        ' Earlier result files named in Form2's two lists are deleted before the confirmation
-        ' dialog, so they are gone even if the user then cancels at Dialog17.
+        ' The form caption is the project key and the base of both file names. For example, the
+        ' caption "Frame1" gives "Frame1.dat" and "Frame1Out.dat".
+        pn = Me.Text
+
+        Dialog17.Text = pn
+        Dialog17.Label3.Text = pn & ".dat"
+        Dialog17.Label5.Text = pn & "Out.dat"
+        Dialog17.ShowDialog()
+        If Dialog17.DialogResult <> Windows.Forms.DialogResult.OK Then Exit Sub
+        ' Earlier result files named in Form2's two lists are deleted only after the user
+        ' confirms at Dialog17.
         mylComboRowCount = Form2.ComboBox1.Items.Count
         If mylComboRowCount > 0 Then
             For k = 0 To mylComboRowCount - 1
@@ -246,16 +255,8 @@ Private Sub ToolStripButton131_Click(ByVal sender As System.Object, ByVal e As S
                 myvFileName = ""
             Next
         End If
-        ' The form caption is the project key and the base of both file names. For example, the
-        ' caption "Frame1" gives "Frame1.dat" and "Frame1Out.dat".
-        pn = Me.Text
-
-        Dialog17.Text = pn
-        Dialog17.Label3.Text = pn & ".dat"
-        Dialog17.Label5.Text = pn & "Out.dat"
-        Dialog17.ShowDialog()
-        ' Cancelling skips the save, file writing and solver run. The earlier result files have
-        ' already been deleted by then.
+        ' Cancelling skips the save, file writing and solver run. The earlier result files are
+        ' left in place in that case.
         If Dialog17.DialogResult = Windows.Forms.DialogResult.OK Then
             Cursor.Current = Cursors.WaitCursor
 
@@ -266,14 +267,15 @@ Private Sub ToolStripButton131_Click(ByVal sender As System.Object, ByVal e As S
             myCmd = New OleDbCommand(qry, myConn)
             myConn.Open()
             reader = myCmd.ExecuteReader()
-            ' The empty Catch swallows any error while reading rows. i then keeps whatever value
-            ' it had, so a failed read before a match sends the project down the saveNew path.
+            ' An error while reading rows is reported and ends this click.
             Try
                 While reader.Read()
                     strPN = reader("Project_Name")
                     If strPN = pn Then i = 0
                 End While
             Catch ex As Exception
+                MsgBox(ex.Message, MsgBoxStyle.Critical)
+                Exit Sub
             Finally
                 ' Finally closes the reader and the shared connection on every path, so myConn is
                 ' closed again before saveNew or saveOld runs.
@@ -283,22 +285,19 @@ Private Sub ToolStripButton131_Click(ByVal sender As System.Object, ByVal e As S
             ' Exactly one branch runs: i = 1 inserts a new project, i = 0 updates the existing
             ' one.
             If i = 1 Then
-                ' A flag value of 1 stops this run before anything is saved, written or run, and
-                ' is reset to 0. One recorded failure therefore blocks only one attempt.
+                ' A flag value of 1 set by this save stops this run before anything is written or
+                ' run, and is reset to 0, so the next click tries the save again.
+                saveNew()
                 If saveNewFail = 1 Then
                     saveNewFail = 0
                     Exit Sub
-                Else
-                    saveNew()
-
                 End If
             End If
             If i = 0 Then
+                saveOld()
                 If saveOldFail = 1 Then
                     saveOldFail = 0
                     Exit Sub
-                Else
-                    saveOld()
                 End If
             End If
             ' The input file is written only after the save succeeds and before runFORTRAN. The
