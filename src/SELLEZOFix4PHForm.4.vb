@@ -41,10 +41,12 @@ Partial Public Class SELLEZOFix4PHForm
         System.Threading.Thread.Sleep(350)
 
         ' Send commands to this process.
-        System.Windows.Forms.SendKeys.SendWait(pathName & "{ENTER}" & sourceFile & "{ENTER}" & sourceFileOut & "{ENTER}")
+        ' + ^ % ~ ( ) { } [ ] are SendKeys codes, so they are sent in braces to be typed as they are.
+        System.Windows.Forms.SendKeys.SendWait(System.Text.RegularExpressions.Regex.Replace(pathName & vbLf & sourceFile & vbLf & sourceFileOut & vbLf, "[+^%~(){}\[\]]", "{$0}").Replace(vbLf, "{ENTER}"))
 
         ' Wait for the processes to finish.
         exitFORTRAN.WaitForExit()
+        exitFORTRAN.Dispose()
         ' Short pause after the solver exits, before its output file is opened.
         System.Threading.Thread.Sleep(350)
         ' This form is hidden before the viewer is shown and is not closed.

@@ -47,12 +47,13 @@ Partial Public Class SELLEZOFix5PDHForm
         ' there.
         Threading.Thread.Sleep(500)
         ' The three entries must follow the order of the solver's prompts: directory, input file,
-        ' output file. The directory and names must not contain characters that SendKeys reads as
-        ' key codes (+ ^ % ~ ( ) { } [ ]), because they are passed unescaped.
-        SendKeys.SendWait(drcty + "{ENTER}" + path4 + "{ENTER}" + fileName + "{ENTER}")
+        ' output file. Characters that SendKeys reads as key codes (+ ^ % ~ ( ) { } [ ]) are sent in
+        ' braces, so they are typed as they are.
+        SendKeys.SendWait(System.Text.RegularExpressions.Regex.Replace(drcty & vbLf & path4 & vbLf & fileName & vbLf, "[+^%~(){}\[\]]", "{$0}").Replace(vbLf, "{ENTER}"))
         ' This blocks the UI thread until the solver exits, so the form does not repaint while the
         ' solver runs.
         pidAutoCad.WaitForExit()
+        pidAutoCad.Dispose()
         Threading.Thread.Sleep(500)
         Me.Hide()
 

@@ -47,11 +47,12 @@ Partial Public Class SELLEZOFix5PHForm
 
         ' The three answers, each ended by Enter, must stay in the order the program prompts for
         ' them: directory, input file, output file.
-        System.Windows.Forms.SendKeys.SendWait(sourcepath & "{ENTER}" & outName & "{ENTER}" & fileoute & "{ENTER}")
+        System.Windows.Forms.SendKeys.SendWait(escapeSendKeys(sourcepath) & "{ENTER}" & escapeSendKeys(outName) & "{ENTER}" & escapeSendKeys(fileoute) & "{ENTER}")
 
         ' This blocks the UI thread until the program exits, so the form does not repaint while
         ' the analysis runs.
         thisProcess.WaitForExit()
+        thisProcess.Dispose()
 
         System.Threading.Thread.Sleep(500)
 
@@ -87,6 +88,13 @@ Partial Public Class SELLEZOFix5PHForm
         tempFileDelete()
 
     End Sub
+
+    ''' <summary>
+    ''' Wraps each character that SendKeys treats as a key code in braces so it is typed literally.
+    ''' </summary>
+    Private Function escapeSendKeys(ByVal text As String) As String
+        Return System.Text.RegularExpressions.Regex.Replace(text, "[+^%~(){}\[\]]", "{$0}")
+    End Function
 
     ''' <summary>
     ''' Item i of this form's ComboBox1 is copied onto the path in item i of Form2.ComboBox1, and
