@@ -149,8 +149,11 @@ Partial Public Class SELLEZOFix5PHForm
         ' The shared connection is opened only for this one statement and closed right after it.
         myConn.Open()
 
-        sqlupdateto.ExecuteNonQuery()
-        myConn.Close()
+        Try
+            sqlupdateto.ExecuteNonQuery()
+        Finally
+            myConn.Close()
+        End Try
     End Sub
 
     ''' <summary>
@@ -829,6 +832,7 @@ Partial Public Class SELLEZOFix5PHForm
     ''' written anew. Each statement opens and closes the shared connection on its own.
     ''' </summary>
     Private Sub saveOld()
+        Try
         pn = Me.Text
         Dim L As Double = Val(TextBox6.Text) + Val(TextBox7.Text) + Val(TextBox8.Text) + Val(TextBox9.Text) + Val(S6TextBox.Text)
 
@@ -976,6 +980,9 @@ Partial Public Class SELLEZOFix5PHForm
         sqlcom.ExecuteNonQuery()
         myConn.Close()
 
+        Finally
+            myConn.Close()
+        End Try
     End Sub
 
     ''' <summary>
@@ -1042,10 +1049,11 @@ Partial Public Class SELLEZOFix5PHForm
                 actionValue = (-DeadLoadDataGridView.Rows(EL).Cells(2).Value).ToString()
                 faxValue = String.Format("{0:0.0000}", (spans(0) + dLoc) / spans(0))
             End If
-            ' x0 is the left end of span k; the bounds are strict, as in saveOld of the siblings.
+            ' x0 is the left end of span k; a load on a joint goes on the span that starts there, and one at
+            ' the far end on span 5.
             x0 = 0
             For k = 1 To 5
-                If dLoc > x0 And dLoc < x0 + spans(k) Then
+                If dLoc >= x0 And (dLoc < x0 + spans(k) Or k = 5) Then
                     iqmainjoint = 6 + k
                     actionValue = (-DeadLoadDataGridView.Rows(EL).Cells(2).Value).ToString()
                     faxValue = String.Format("{0:0.0000}", (dLoc - x0) / spans(k))
