@@ -198,6 +198,7 @@ Partial Public Class SELLEZOFix6CBForm
             ' The exception is caught and not rethrown. Closing here stops a failed delete from
             ' leaving the shared connection open.
             myConn.Close()
+            MsgBox("The project could not be saved: " & ex.Message, MsgBoxStyle.Critical, Me.Text)
 
         End Try
 
