@@ -206,9 +206,12 @@ Partial Public Class SELLEZOFix6CBForm
         ' myConn is shared by every instance of this form. It is opened only for this one command
         ' and closed again.
         myConn.Open()
-        ' If this call throws, Close below is not reached and the shared connection stays open.
-        myCmds.ExecuteNonQuery()
-        myConn.Close()
+        ' Close runs in Finally, so the shared connection is closed even if this call throws.
+        Try
+            myCmds.ExecuteNonQuery()
+        Finally
+            myConn.Close()
+        End Try
 
     End Sub
 
