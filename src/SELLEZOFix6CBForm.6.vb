@@ -555,8 +555,19 @@ Partial Public Class SELLEZOFix6CBForm
 
         Next
 
-        ' Old result files are deleted only after every check has passed. They are deleted before
-        ' the confirmation dialog, so cancelling that dialog still leaves them deleted. Each
+        ' The form caption is the project name. It names the input and output files and is the key
+        ' looked up in Project_Info. For example, a caption of "Frame1" gives "Frame1.dat" and
+        ' "Frame1Out.dat".
+        pn = Me.Text
+
+        Dialog17.Text = pn
+        Dialog17.Label3.Text = pn & ".dat"
+        Dialog17.Label5.Text = pn & "Out.dat"
+        Dialog17.ShowDialog()
+        If Dialog17.DialogResult <> Windows.Forms.DialogResult.OK Then Exit Sub
+
+        ' Old result files are deleted only after every check has passed and the confirmation
+        ' dialog has been accepted, so cancelling that dialog leaves them in place. Each
         ' item's text is used as a file path, and a path that does not exist is skipped.
         Dim ptable, row_id As Integer
 
@@ -587,15 +598,6 @@ Partial Public Class SELLEZOFix6CBForm
             Next
         End If
 
-        ' The form caption is the project name. It names the input and output files and is the key
-        ' looked up in Project_Info. For example, a caption of "Frame1" gives "Frame1.dat" and
-        ' "Frame1Out.dat".
-        pn = Me.Text
-
-        Dialog17.Text = pn
-        Dialog17.Label3.Text = pn & ".dat"
-        Dialog17.Label5.Text = pn & "Out.dat"
-        Dialog17.ShowDialog()
         ' Only OK continues. Any other result ends the click with nothing saved or run.
         If Dialog17.DialogResult = Windows.Forms.DialogResult.OK Then
 
@@ -615,9 +617,8 @@ Partial Public Class SELLEZOFix6CBForm
             command = New OleDbCommand(queryString, myConn)
             myConn.Open()
             dataReader = command.ExecuteReader()
-            ' The Catch is empty, so an error while reading leaves intRecordPosn at 1 and the
-            ' project is treated as new. The Finally closes both the reader and the connection
-            ' before saving starts.
+            ' An error while reading shows a message and ends the click without saving or
+            ' running. The Finally closes both the reader and the connection before saving starts.
             Try
 
                 While dataReader.Read() = True
@@ -628,29 +629,32 @@ Partial Public Class SELLEZOFix6CBForm
                 End While
 
             Catch ex As Exception
+                System.Windows.Forms.Cursor.Current = System.Windows.Forms.Cursors.Default
+                MsgBox(ex.Message, MsgBoxStyle.Information, )
+                Exit Sub
             Finally
                 dataReader.Close()
                 myConn.Close()
             End Try
 
 
-            ' When a new-record save is already flagged as failed, the run stops here and the flag
-            ' is cleared so the next click can try again. saveNew is not called in that case.
+            ' When this click's new-record save fails, the run stops here and the flag is cleared
+            ' so the next click can try again.
             If intRecordPosn = 1 Then
+                Call saveNew()
                 If saveNewFail = 1 Then
                     saveNewFail = 0
                     Exit Sub
                 End If
-                Call saveNew()
             End If
 
             ' intRecordPosn is only ever 0 or 1, so exactly one of these two branches is taken.
             If intRecordPosn = 0 Then
+                Call saveOld()
                 If saveOldFail = 1 Then
                     saveOldFail = 0
                     Exit Sub
                 End If
-                Call saveOld()
             End If
 
             ' The input file is written before the analysis program is started, because the
