@@ -31,7 +31,7 @@ Partial Public Class SELLEZOFix6CBForm
             System.Threading.Thread.Sleep(500)
             ' SendWait types into whichever window has focus. The program must take three answers
             ' in this order, each ended by Enter: folder, input file name, output file name.
-            System.Windows.Forms.SendKeys.SendWait(path & "{ENTER}" & filenameDat & "{ENTER}" & filenameOut & "{ENTER}")
+            System.Windows.Forms.SendKeys.SendWait(EscapeSendKeys(path) & "{ENTER}" & EscapeSendKeys(filenameDat) & "{ENTER}" & EscapeSendKeys(filenameOut) & "{ENTER}")
             System.Threading.Thread.Sleep(500)
         End If
         ' This blocks the UI thread for the whole analysis. With the pauses, every run takes at
@@ -46,22 +46,25 @@ Partial Public Class SELLEZOFix6CBForm
         OutputText.Show()
         OutputText.Text = pathfilenameOut
         OutputText.TextBox1.Text = pathfilenameOut
-        ' Any read failure is ignored. If the file can't be opened, Clear is never reached and the
-        ' list keeps its earlier lines.
+        ' A read failure is reported. The list is cleared first, so it never keeps lines from an
+        ' earlier run.
+        OutputText.ListBox1.Items.Clear()
         Try
             Using TheFile As System.IO.StreamReader = My.Computer.FileSystem.OpenTextFileReader(pathfilenameOut)
-                OutputText.ListBox1.Items.Clear()
                 Do While Not TheFile.EndOfStream
                     OutputText.ListBox1.Items.Add(TheFile.ReadLine())
                 Loop
             End Using
         Catch ex As Exception
-
+            MsgBox("The output file could not be read: " & pathfilenameOut & vbCrLf & ex.Message)
         End Try
         ' Copying and deleting run whether or not the output was read.
         tempFileCopy()
         tempFileDelete()
     End Sub
+    Private Shared Function EscapeSendKeys(ByVal text As String) As String
+        Return System.Text.RegularExpressions.Regex.Replace(text, "[+^%~(){}\[\]]", "{$0}")
+    End Function
     ''' <summary>
     ''' Pairs each entry in this form's combo boxes with the entry at the same index in Form2's
     ''' matching combo box, as source and destination paths. Form2's lists need at least as many
