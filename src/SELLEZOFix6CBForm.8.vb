@@ -42,6 +42,11 @@ Partial Public Class SELLEZOFix6CBForm
                 saveNewFail = 1
                 Exit Sub
             End If
+            If CDbl(DeadLoadDataGridView.Rows(x).Cells(3).Value) < -D7 Then
+                MsgBox("                            The value of Location Ri on 'Dead Load' page cannot be less than " & -D7 & ".  Please change the value and try again!                               ", MsgBoxStyle.Information)
+                saveNewFail = 1
+                Exit Sub
+            End If
         Next
 
         'adding data to 'Project_Info' table
@@ -213,7 +218,8 @@ Partial Public Class SELLEZOFix6CBForm
         'Add concentrated load values using adapter
         '*****************************************************'
         ' A negative location goes on element 7, measured from X = -D7; span k on element 7 + k,
-        ' as a fraction of its length. The bounds are strict, as in saveOld.
+        ' as a fraction of its length. As in saveOld, a load on a span boundary goes on the lower
+        ' span, and a load at 0 on span 1.
         Dim spans() As Double = {D1, D2, D3, D4, D5, D6}
         Dim SOL01_Load_ID As String = Nothing
         Dim Material_Type As String = Nothing
@@ -230,10 +236,11 @@ Partial Public Class SELLEZOFix6CBForm
             End If
             x0 = 0
             For i = 0 To 5
-                If Loc > x0 And Loc < x0 + spans(i) Then
+                If Loc >= x0 And Loc <= x0 + spans(i) Then
                     SOL01_Load_ID = CStr(8 + i)
                     Material_Type = (-DeadLoadDataGridView.Rows(x).Cells(2).Value).ToString
                     VALUE3 = String.Format("{0:0.0000}", (Loc - x0) / spans(i))
+                    Exit For
                 End If
                 x0 = x0 + spans(i)
             Next
@@ -277,6 +284,7 @@ Partial Public Class SELLEZOFix6CBForm
         ' The form caption is the project key for every statement below. Changing the caption
         ' changes which project's rows are written.
         pn = Me.Text
+        Try
 
         Dim ModelDes, Title, Model_Num, SOL04_Nincr, SOL07MID, SOL01_GLOBAL_SSFC, SOL04_TYPE, SOL04_ID, SOL04_Joint_ID, SOL01_PLOD As String
         Dim PlotStep, NumberOfModes, SSFC, RPRTK, RPRTW, RPRTM, RPRTTI, NodeCount, UIstep, TITLE1, TITLE2 As String
@@ -327,8 +335,8 @@ Partial Public Class SELLEZOFix6CBForm
         Dim cmddel As OleDbCommand
 
         ' This check runs before any write, so a rejected location leaves the database untouched.
-        ' Only rows 0 to RowCount − 2 are checked, which is the same range saved later. Only the
-        ' upper bound is tested: a negative location passes and is placed on element 7 below.
+        ' Only rows 0 to RowCount − 2 are checked, which is the same range saved later. A location
+        ' from -D7 up passes; a negative one is placed on element 7 below.
         For x = 0 To LastRow - 1
             Dim Ttt As Double = CDbl(DeadLoadDataGridView.Rows(x).Cells(3).Value)
             If Ttt > D1 + D2 + D3 + D4 + D5 + D6 Then
@@ -337,6 +345,11 @@ Partial Public Class SELLEZOFix6CBForm
                 MsgBox("                            The value of Location Ri on 'Dead Load' page cannot be " & _
                                        "greater than " & dtemp & ".  Please change the value and try again!                               ", MsgBoxStyle.Information)
                 ' This flag is the only signal that the save was refused.
+                saveOldFail = 1
+                Exit Sub
+            End If
+            If Ttt < -D7 Then
+                MsgBox("                            The value of Location Ri on 'Dead Load' page cannot be less than " & -D7 & ".  Please change the value and try again!                               ", MsgBoxStyle.Information)
                 saveOldFail = 1
                 Exit Sub
             End If
@@ -1297,36 +1310,35 @@ Partial Public Class SELLEZOFix6CBForm
                 VALUE3 = String.Format("{0:0.0000}", Val((D7 + CDbl(Loc)) / D7))
             End If
             ' Each span k uses element 7 + k and the fraction of that span's own length. With D1 =
-            ' 10 and D2 = 12, Loc = 16 lies in span 2 (element 9) at (16 − 10) / 12 = 0.5000. All
-            ' bounds are strict, so no branch matches a load at exactly 0, on a span boundary such
-            ' as 10, or at the full length. Such a row is inserted with the previous row's
-            ' element, magnitude and fraction, which are Nothing for the first row.
-            If Val(Loc) > 0 And Val(Loc) < D1 Then
+            ' 10 and D2 = 12, Loc = 16 lies in span 2 (element 9) at (16 − 10) / 12 = 0.5000. Each
+            ' span includes its upper end, and span 1 also includes 0. A load on a span boundary
+            ' such as 10 therefore goes on the lower span at fraction 1.0000.
+            If Val(Loc) >= 0 And Val(Loc) <= D1 Then
                 SOL01_Load_ID = "8"
                 Material_Type = (-DeadLoadDataGridView.Rows(x).Cells(2).Value).ToString
                 VALUE3 = String.Format("{0:0.0000}", Val(Loc) / D1)
             End If
-            If Val(Loc) > D1 And Val(Loc) < D1 + D2 Then
+            If Val(Loc) > D1 And Val(Loc) <= D1 + D2 Then
                 SOL01_Load_ID = "9"
                 Material_Type = (-DeadLoadDataGridView.Rows(x).Cells(2).Value).ToString
                 VALUE3 = String.Format("{0:0.0000}", (Val(Loc) - D1) / D2)
             End If
-            If Val(Loc) > D1 + D2 And Val(Loc) < D1 + D2 + D3 Then
+            If Val(Loc) > D1 + D2 And Val(Loc) <= D1 + D2 + D3 Then
                 SOL01_Load_ID = "10"
                 Material_Type = (-DeadLoadDataGridView.Rows(x).Cells(2).Value).ToString
                 VALUE3 = String.Format("{0:0.0000}", (Val(Loc) - D1 - D2) / D3)
             End If
-            If Val(Loc) > D1 + D2 + D3 And Val(Loc) < D1 + D2 + D3 + D4 Then
+            If Val(Loc) > D1 + D2 + D3 And Val(Loc) <= D1 + D2 + D3 + D4 Then
                 SOL01_Load_ID = "11"
                 Material_Type = (-DeadLoadDataGridView.Rows(x).Cells(2).Value).ToString
                 VALUE3 = String.Format("{0:0.0000}", (Val(Loc) - D1 - D2 - D3) / D4)
             End If
-            If Val(Loc) > D1 + D2 + D3 + D4 And Val(Loc) < D1 + D2 + D3 + D4 + D5 Then
+            If Val(Loc) > D1 + D2 + D3 + D4 And Val(Loc) <= D1 + D2 + D3 + D4 + D5 Then
                 SOL01_Load_ID = "12"
                 Material_Type = (-DeadLoadDataGridView.Rows(x).Cells(2).Value).ToString
                 VALUE3 = String.Format("{0:0.0000}", (Val(Loc) - D1 - D2 - D3 - D4) / D5)
             End If
-            If Val(Loc) > D1 + D2 + D3 + D4 + D5 And Val(Loc) < D1 + D2 + D3 + D4 + D5 + D6 Then
+            If Val(Loc) > D1 + D2 + D3 + D4 + D5 And Val(Loc) <= D1 + D2 + D3 + D4 + D5 + D6 Then
                 SOL01_Load_ID = "13"
                 Material_Type = (-DeadLoadDataGridView.Rows(x).Cells(2).Value).ToString
                 VALUE3 = String.Format("{0:0.0000}", (Val(Loc) - D1 - D2 - D3 - D4 - D5) / D6)
@@ -1395,6 +1407,9 @@ Partial Public Class SELLEZOFix6CBForm
         myConn.Open()
         Cmdmin.ExecuteNonQuery()
         myConn.Close()
+        Finally
+            myConn.Close()
+        End Try
     End Sub
 
 End Class
