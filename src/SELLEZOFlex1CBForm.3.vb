@@ -177,6 +177,7 @@ Partial Public Class SELLEZOFlex1CBForm
             ' skips all later steps, so an error in templateUpdate also skips the Inelastic and
             ' DeadLoad writes.
             myConn.Close()
+            MsgBox("The project could not be saved: " & ex.Message, MsgBoxStyle.Critical, Me.Text)
         End Try
     End Sub
 
