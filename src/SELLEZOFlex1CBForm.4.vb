@@ -46,9 +46,10 @@ Partial Public Class SELLEZOFlex1CBForm
         '   Pause the program to all program to catch up 
         System.Threading.Thread.Sleep(500)
         '   Set input file name in FORTRAN and enter necessary ENTERS
-        SendKeys.SendWait(InputsDirectory + "{ENTER}" + InputFile2 + "{ENTER}" + OutputFile + "{ENTER}")
+        SendKeys.SendWait(EscapeSendKeys(InputsDirectory) + "{ENTER}" + EscapeSendKeys(InputFile2) + "{ENTER}" + EscapeSendKeys(OutputFile) + "{ENTER}")
         '   Tell procces to wait for FORTRAN to be completed
         Flex1CBFR.WaitForExit()
+        Flex1CBFR.Dispose()
         '   Pause the program to allow FORTRAN to catch up 
         System.Threading.Thread.Sleep(500)
 
@@ -82,12 +83,17 @@ Partial Public Class SELLEZOFlex1CBForm
 
     End Sub 'End of Sub to execute FORTRAN
 
+    ' Encloses each character that SendKeys treats as a key code in braces so it is typed literally.
+    Private Function EscapeSendKeys(ByVal text As String) As String
+        Return System.Text.RegularExpressions.Regex.Replace(text, "[+^%~(){}\[\]]", "{$0}")
+    End Function
+
 
     ''' <summary>
     ''' Copies each working file to its destination by index. Item i of ComboBox1 is copied to item
     ''' i of Form2.ComboBox1, and ComboBox2 pairs with Form2.ComboBox2 the same way. Form2's lists
     ''' must have at least as many items as this form's, or the item lookup throws. A missing source
-    ''' file also throws.
+    ''' file is not copied.
     ''' </summary>
     Private Sub tempFileCopy()
 
@@ -105,9 +111,9 @@ Partial Public Class SELLEZOFlex1CBForm
                 ' existing file is deleted first.
                 If System.IO.File.Exists(q) = True Then
                     My.Computer.FileSystem.DeleteFile(q)
-                    My.Computer.FileSystem.CopyFile(p, q)
+                    If System.IO.File.Exists(p) Then My.Computer.FileSystem.CopyFile(p, q)
                 Else
-                    My.Computer.FileSystem.CopyFile(p, q)
+                    If System.IO.File.Exists(p) Then My.Computer.FileSystem.CopyFile(p, q)
                 End If
                 p = ""
                 q = ""
@@ -125,9 +131,9 @@ Partial Public Class SELLEZOFlex1CBForm
                 zz = Form2.ComboBox2.Items.Item(y).ToString()
                 If System.IO.File.Exists(zz) = True Then
                     My.Computer.FileSystem.DeleteFile(zz)
-                    My.Computer.FileSystem.CopyFile(z, zz)
+                    If System.IO.File.Exists(z) Then My.Computer.FileSystem.CopyFile(z, zz)
                 Else
-                    My.Computer.FileSystem.CopyFile(z, zz)
+                    If System.IO.File.Exists(z) Then My.Computer.FileSystem.CopyFile(z, zz)
                 End If
                 z = ""
                 zz = ""
