@@ -51,7 +51,13 @@ Partial Public Class SELLEZOFlex1CBForm
         Dim myCommand As New OleDb.OleDbCommand(stStatement, myConn)
         myCommand.Parameters.AddWithValue("@Project_Name", projectName)
         myConn.Open()
-        Dim myReader As OleDb.OleDbDataReader = myCommand.ExecuteReader
+        Dim myReader As OleDb.OleDbDataReader
+        Try
+            myReader = myCommand.ExecuteReader
+        Catch
+            myConn.Close()
+            Throw
+        End Try
         Try
             ' If several rows share the project name, the last one read wins. Errors while reading
             ' are ignored, so V1TextBox keeps its earlier text.
@@ -135,8 +141,11 @@ Partial Public Class SELLEZOFlex1CBForm
         myCommand.Parameters.AddWithValue("@Project_Name", projectName)
         myCommand.CommandType = CommandType.Text
         myConn.Open()
-        myCommand.ExecuteNonQuery()
-        myConn.Close()
+        Try
+            myCommand.ExecuteNonQuery()
+        Finally
+            myConn.Close()
+        End Try
     End Sub
     Private Sub showDialog36()
         saveV1()
