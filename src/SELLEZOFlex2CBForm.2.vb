@@ -126,8 +126,11 @@ Partial Public Class SELLEZOFlex2CBForm
         ' The shared connection is opened only around this single statement. It must be closed
         ' when this runs, because Open on an already open connection throws.
         myConn.Open()
-        command.ExecuteNonQuery()
-        myConn.Close()
+        Try
+            command.ExecuteNonQuery()
+        Finally
+            myConn.Close()
+        End Try
     End Sub
 
 #Region " TabPages Sync sub "
