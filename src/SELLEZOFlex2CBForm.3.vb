@@ -63,11 +63,12 @@ Partial Public Class SELLEZOFlex2CBForm
         ' for exactly three answers in this order: working folder, input file name, output file
         ' name. The two file names are given without a folder and are taken relative to the first
         ' answer.
-        SendKeys.SendWait(defaultDirectory & "{ENTER}" & currentInputFile & "{ENTER}" & currentOutputFile & "{ENTER}")
+        SendKeys.SendWait(EscapeSendKeys(defaultDirectory) & "{ENTER}" & EscapeSendKeys(currentInputFile) & "{ENTER}" & EscapeSendKeys(currentOutputFile) & "{ENTER}")
 
         ' This blocks the UI thread until the solver exits, so the form does not repaint or
         ' respond meanwhile.
         ExampleProcess.WaitForExit()
+        ExampleProcess.Dispose()
 
         Thread.Sleep(500)
 
@@ -98,6 +99,10 @@ Partial Public Class SELLEZOFlex2CBForm
 
     End Sub
 
+    Private Function EscapeSendKeys(ByVal value As String) As String
+        Return System.Text.RegularExpressions.Regex.Replace(value, "[+^%~(){}\[\]]", "{$0}")
+    End Function
+
 #End Region
 
 #Region "Temp File Handling"
@@ -118,12 +123,11 @@ Partial Public Class SELLEZOFlex2CBForm
                 Dim file_copy_from As String = Form2.ComboBox1.Items(n).ToString
                 If System.IO.File.Exists(file_copy_from) Then
                     ' CopyFile is called without overwrite and throws if the destination exists,
-                    ' so any old copy is removed first. A missing source throws, and nothing here
-                    ' catches it.
+                    ' so any old copy is removed first. A missing source is not copied.
                     My.Computer.FileSystem.DeleteFile(file_copy_from)
-                    My.Computer.FileSystem.CopyFile(file_copy_to, file_copy_from)
+                    If System.IO.File.Exists(file_copy_to) Then My.Computer.FileSystem.CopyFile(file_copy_to, file_copy_from)
                 Else
-                    My.Computer.FileSystem.CopyFile(file_copy_to, file_copy_from)
+                    If System.IO.File.Exists(file_copy_to) Then My.Computer.FileSystem.CopyFile(file_copy_to, file_copy_from)
                 End If
                 file_copy_to = ""
                 file_copy_from = ""
@@ -137,9 +141,9 @@ Partial Public Class SELLEZOFlex2CBForm
                 Dim file_copy_fromShear As String = Form2.ComboBox2.Items(n).ToString
                 If System.IO.File.Exists(file_copy_fromShear) Then
                     My.Computer.FileSystem.DeleteFile(file_copy_fromShear)
-                    My.Computer.FileSystem.CopyFile(file_copy_toShear, file_copy_fromShear)
+                    If System.IO.File.Exists(file_copy_toShear) Then My.Computer.FileSystem.CopyFile(file_copy_toShear, file_copy_fromShear)
                 Else
-                    My.Computer.FileSystem.CopyFile(file_copy_toShear, file_copy_fromShear)
+                    If System.IO.File.Exists(file_copy_toShear) Then My.Computer.FileSystem.CopyFile(file_copy_toShear, file_copy_fromShear)
                 End If
                 file_copy_toShear = ""
                 file_copy_fromShear = ""
