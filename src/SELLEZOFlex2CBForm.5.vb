@@ -78,6 +78,7 @@ Partial Public Class SELLEZOFlex2CBForm
             End If
         Catch ex As Exception
             myConn.Close()
+            MsgBox("The project could not be saved: " & ex.Message, MsgBoxStyle.Critical, Me.Text)
         End Try
     End Sub
 

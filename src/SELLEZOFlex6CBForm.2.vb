@@ -170,6 +170,7 @@ Partial Public Class SELLEZOFlex6CBForm
             End If
         Catch ex As Exception
             myConn.Close()
+            MsgBox("The project could not be saved: " & ex.Message, MsgBoxStyle.Critical, Me.Text)
         End Try
 
     End Sub
