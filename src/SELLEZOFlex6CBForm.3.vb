@@ -43,7 +43,7 @@ Partial Public Class SELLEZOFlex6CBForm
             ' Keystrokes go to whichever window has focus, so the program's window must be active.
             ' The order must match its prompts: directory, input file, output file, each followed
             ' by Enter.
-            SendKeys.SendWait(dirName & "{ENTER}" & Datfile2 & "{ENTER}" & INOUTfile & "{ENTER}")
+            SendKeys.SendWait(EscapeSendKeys(dirName) & "{ENTER}" & EscapeSendKeys(Datfile2) & "{ENTER}" & EscapeSendKeys(INOUTfile) & "{ENTER}")
             System.Threading.Thread.Sleep(500)
         End If
         ' Blocks the UI thread until the program ends, so the form does not repaint or respond
@@ -62,8 +62,8 @@ Partial Public Class SELLEZOFlex6CBForm
 
         Try
 
-            ' If the file is missing or cannot be read, the exception is dropped. The list keeps
-            ' whatever lines were added, and the copy and delete steps below still run.
+            ' If the file is missing or cannot be read, the user is told, and the copy and
+            ' delete steps below still run.
             reader = My.Computer.FileSystem.OpenTextFileReader(outfile1)
 
             Dim str As String
@@ -76,7 +76,7 @@ Partial Public Class SELLEZOFlex6CBForm
             Loop
 
         Catch ex As Exception
-
+            MsgBox("                      File not found!                  ")
         Finally
 
             ' reader is Nothing when OpenTextFileReader threw, so it is checked before disposing.
@@ -90,6 +90,10 @@ Partial Public Class SELLEZOFlex6CBForm
         tempFileCopy()
         tempFileDelete()
     End Sub
+
+    Private Function EscapeSendKeys(ByVal value As String) As String
+        Return System.Text.RegularExpressions.Regex.Replace(value, "[+^%~(){}\[\]]", "{$0}")
+    End Function
 
     ''' <summary>
     ''' Copies each path in this form's combo boxes to the path at the same index in Form2's
@@ -125,9 +129,9 @@ Partial Public Class SELLEZOFlex6CBForm
                 ' existing target is deleted first. Both branches end in the same copy.
                 If System.IO.File.Exists(Combo1) = True Then
                     My.Computer.FileSystem.DeleteFile(Combo1)
-                    My.Computer.FileSystem.CopyFile(Combo, Combo1)
+                    If System.IO.File.Exists(Combo) Then My.Computer.FileSystem.CopyFile(Combo, Combo1)
                 Else
-                    My.Computer.FileSystem.CopyFile(Combo, Combo1)
+                    If System.IO.File.Exists(Combo) Then My.Computer.FileSystem.CopyFile(Combo, Combo1)
                 End If
                 Combo = ""
                 Combo1 = ""
@@ -148,9 +152,9 @@ Partial Public Class SELLEZOFlex6CBForm
 
                 If System.IO.File.Exists(Combo3) = True Then
                     My.Computer.FileSystem.DeleteFile(Combo3)
-                    My.Computer.FileSystem.CopyFile(Combo2, Combo3)
+                    If System.IO.File.Exists(Combo2) Then My.Computer.FileSystem.CopyFile(Combo2, Combo3)
                 Else
-                    My.Computer.FileSystem.CopyFile(Combo2, Combo3)
+                    If System.IO.File.Exists(Combo2) Then My.Computer.FileSystem.CopyFile(Combo2, Combo3)
                 End If
                 Combo2 = ""
                 Combo3 = ""
