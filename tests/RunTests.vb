@@ -68,12 +68,20 @@ Public Class RunTests
         Assert.Equal(New String() {"File not found!"}, messages.ToArray())
     End Sub
 
+    <Fact>
+    Public Sub DeadLoadAtTheColumnTopIsWrittenOnTheCapBeam()
+        ' A load at Ri = 0 lies at joint 6, the start of member 3 (6 to 7): ratio 0, its Pi negated.
+        Dim folder As String = FreshDatabase()
+        Run(folder, "", Sub(output) Return, Sub(form) AddDeadLoad(form, "40", "0"))
+        Assert.Contains("1  3  0  0  'CONC'  'FZ'  -40  0.0000", File.ReadAllLines(Path.Combine(folder, "P1.dat")))
+    End Sub
+
     ''' <summary>
     ''' Saves project P1 as a BCFix1CB model, opens it from the main window, fills every input, clicks its run button with
     ''' the answers on standard input and the folder given in Dialog17, and hands OutputText to the
     ''' check. Returns the message boxes' texts.
     ''' </summary>
-    Private Shared Function Run(folder As String, answers As String, check As Action(Of OutputText)) As List(Of String)
+    Private Shared Function Run(folder As String, answers As String, check As Action(Of OutputText), Optional fill As Action(Of BCFix1CBForm) = Nothing) As List(Of String)
         Insert(New AccessDatabase1DataSetTableAdapters.TemplateTableAdapter(), "P1", "BCFix1CB")
         ' The Inelastic row: Interaction (column 12) and the three shear checks left off.
         Insert(New AccessDatabase1DataSetTableAdapters.InelasticTableAdapter(), "P1", "BCFix1CB", "1",
@@ -97,6 +105,7 @@ Public Class RunTests
                        For Each entry In {form.TextBox1, form.TextBox5, form.TextBox6, form.TextBox10, form.TextBox11}.Zip({"10", "4", "8", "12", "3"}, Function(t, v) Tuple.Create(t, v))
                            entry.Item1.Text = entry.Item2
                        Next
+                       If fill IsNot Nothing Then fill(form)
                        Using modal As New ModalAnswers(Sub(dialog)
                                                            CType(dialog, Dialog17).DirectoryTextBox.Text = folder
                                                            CType(dialog, Dialog17).OK_Button.PerformClick()
