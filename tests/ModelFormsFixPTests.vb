@@ -130,25 +130,27 @@ Public Class ModelFormsFixPTests
 
     ''' <summary>
     ''' Dead loads on joints of the cap as saveNew stores them: one at the cap's start (Ri = 0) and one
-    ''' at the end of the second span, each on the member that starts there.
+    ''' on a later joint (the end of the second span, or BCFix5PDH's first pile line), each on the member
+    ''' that starts there.
     ''' </summary>
     <Theory>
-    <InlineData(GetType(BCFix4PForm), "BCFix4P")>
-    <InlineData(GetType(BCFix4PDHForm), "BCFix4PDH")>
-    Public Sub SaveNewPutsADeadLoadOnAJointOnTheMemberStartingThere(formType As Type, type As String)
+    <InlineData(GetType(BCFix4PForm), "BCFix4P", 4, "", "10", "6 -15 0.0000|8 -7 0.0000")>
+    <InlineData(GetType(BCFix4PDHForm), "BCFix4PDH", 4, "", "10", "6 -15 0.0000|8 -7 0.0000")>
+    <InlineData(GetType(BCFix5PDHForm), "BCFix5PDH", 5, "TextBox1=10 TextBox2=4 S6TextBox=2", "5", "7 -15 0.0000|8 -7 0.0000")>
+    Public Sub SaveNewPutsADeadLoadOnAJointOnTheMemberStartingThere(formType As Type, type As String, piles As Integer, more As String, joint As String, expected As String)
         FreshDatabase()
         OnUiThread(Sub()
-                       NewProject("J1", type, 4)
+                       NewProject("J1", type, piles)
                        Dim f = DirectCast(Activator.CreateInstance(formType), Form)
                        f.Text = "J1"
                        f.Show()
-                       For Each entry In {"TextBox5=2", "TextBox6=5", "TextBox7=5", "TextBox8=5", "TextBox9=5", "TextBox44=1500", "TextBox45=0.01", "TextBox49=0.02"}
+                       For Each entry In (more & " TextBox5=2 TextBox6=5 TextBox7=5 TextBox8=5 TextBox9=5 TextBox44=1500 TextBox45=0.01 TextBox49=0.02").Split({" "c}, StringSplitOptions.RemoveEmptyEntries)
                            TypeInto(f, entry.Split("="c)(0), entry.Split("="c)(1))
                        Next
                        AddDeadLoad(f, "15", "0")
-                       AddDeadLoad(f, "7", "10")
+                       AddDeadLoad(f, "7", joint)
                        formType.GetMethod("saveNew", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(f, Nothing)
-                       Assert.Equal({"6 -15 0.0000", "8 -7 0.0000"}, Query("Select SOL01Ele_IELE, VALUE1, VALUE2 from SOL01_Element Where Project_Name = ? And TYPEOpt = 'Concentrated Load' Order by ID", "J1").Select(Function(r) String.Join(" ", r)))
+                       Assert.Equal(expected.Split("|"c), Query("Select SOL01Ele_IELE, VALUE1, VALUE2 from SOL01_Element Where Project_Name = ? And TYPEOpt = 'Concentrated Load' Order by VALUE1", "J1").Select(Function(r) String.Join(" ", r)))
                        f.Close()
                    End Sub)
     End Sub
