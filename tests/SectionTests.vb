@@ -130,10 +130,13 @@ Public Class SectionTests
 
     ''' <summary>
     ''' From the model's inelastic page: Dialog37 (circular), Dialog31's run, Dialog38's OK, and the
-    ''' results with the hinge length and plastic rotation land in the model's boxes.
+    ''' results with the hinge length and plastic rotation land in the model's boxes. With the hinge
+    ''' length "User supplied", the Lp typed in the model stays and the rotation uses it.
     ''' </summary>
-    <Fact>
-    Public Sub CircularSectionDialogPutsItsResultsIntoTheModel()
+    <Theory>
+    <InlineData(0, "", 30.63)>
+    <InlineData(1, "20", 20.0)>
+    Public Sub CircularSectionDialogPutsItsResultsIntoTheModel(hingeOption As Integer, typedLp As String, lp As Double)
         FreshDatabase()
         Dim shown As String() = Nothing
         Dim model As BCFix1CBForm = Nothing
@@ -142,6 +145,7 @@ Public Class SectionTests
                        main.Show()
                        model = NewOneColumnBent(main, "C1")
                        model.TextBox1.Text = "240"
+                       model.TextBox42.Text = typedLp
                        Using answers As New ModalAnswers(Sub(d)
                                                              DirectCast(d, Dialog37).RadioButton1.Checked = True
                                                              d.DialogResult = DialogResult.OK
@@ -152,7 +156,7 @@ Public Class SectionTests
                                                                    c.TextBox9, c.TextBox10, c.STRPERIODTextBox, c.TextBox11, c.TextBox12, c.SPLICELTTextBox, c.Value1TextBox},
                                                                   {"36", "2", "4", "1600", "1.27", "20", "60", "0.5", "4", "60", "0.5", "29000", "0.01", "-1", "0.005"})
                                                              c.ComboBox1.SelectedIndex = 0
-                                                             c.ComboBox2.SelectedIndex = 0
+                                                             c.ComboBox2.SelectedIndex = hingeOption
                                                              c.BeginInvoke(Sub() c.Button3.PerformClick())
                                                          End Sub,
                                                          Sub(d)
@@ -166,8 +170,8 @@ Public Class SectionTests
                        Assert.NotNull(shown)
                        Assert.Equal(shown, {model.TextBox43.Text, model.TextBox44.Text, model.TextBox45.Text, model.TextBox46.Text})
                        ' Lp = 0.08 L + 0.15 fy db = 19.2 + 11.43 in, above 0.3 fy db; rotation = (phi u - phi y) Lp.
-                       Assert.Equal(30.63, Val(model.TextBox42.Text), 2)
-                       Assert.Equal((Val(shown(2)) - Val(shown(0))) * 30.63, Val(model.TextBox47.Text), 0.00002)
+                       Assert.Equal(lp, Val(model.TextBox42.Text), 2)
+                       Assert.Equal((Val(shown(2)) - Val(shown(0))) * lp, Val(model.TextBox47.Text), 0.00002)
                        main.Dispose()
                    End Sub)
         Assert.True(Val(shown(1)) > 0 AndAlso Val(shown(2)) > Val(shown(0)))
