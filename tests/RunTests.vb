@@ -77,6 +77,60 @@ Public Class RunTests
     End Sub
 
     ''' <summary>
+    ''' A BCFlex2CB run with a dead load at 5 and one at 0, where element 4 begins: the first run stores the
+    ''' new model, the second stores it over the old one. Each time the load at 0 is its own row, not a copy
+    ''' of the row before it.
+    ''' </summary>
+    <Fact>
+    Public Sub DeadLoadAtTheSpansStartIsStoredOnItsOwnElementAndPlace()
+        Dim folder As String = FreshDatabase()
+        Insert(New AccessDatabase1DataSetTableAdapters.TemplateTableAdapter(), "P1", "BCFlex2CB")
+        For Each column In {"1", "2"}
+            Insert(New AccessDatabase1DataSetTableAdapters.InelasticTableAdapter(), "P1", "BCFlex2CB", column,
+                   New KeyValuePair(Of Integer, String)(11, "No Interaction"), New KeyValuePair(Of Integer, String)(90, "0"),
+                   New KeyValuePair(Of Integer, String)(96, "0"), New KeyValuePair(Of Integer, String)(103, "0"))
+        Next
+        OnUiThread(Sub()
+                       Dim main As Struct = Global.Instruct.My.MyProject.Forms.Struct
+                       main.Show()
+                       Using New ModalAnswers(Sub(d)
+                                                  CType(d, Dialog15).ComboBox1.SelectedItem = "P1"
+                                                  CType(d, Dialog15).OK_Button.PerformClick()
+                                              End Sub)
+                           main.OpenToolStripMenuItem.PerformClick()
+                       End Using
+                       Dim form = CType(main.ActiveMdiChild, BCFlex2CBForm)
+                       form.ModelRichTextBox.Text = "Bent"
+                       form.TitleRichTextBox.Text = "Title"
+                       For Each entry In {form.TextBox1, form.TextBox2, form.TextBox5, form.TextBox6, form.TextBox7, form.TextBox10}.Zip({"10", "10", "4", "20", "4", "3"}, Function(t, v) Tuple.Create(t, v))
+                           entry.Item1.Text = entry.Item2
+                       Next
+                       AddDeadLoad(form, "30", "5")
+                       AddDeadLoad(form, "50", "0")
+                       For run As Integer = 1 To 2
+                           Using New ModalAnswers(Sub(d)
+                                                      CType(d, Dialog17).DirectoryTextBox.Text = folder
+                                                      CType(d, Dialog17).OK_Button.PerformClick()
+                                                  End Sub)
+                               WithStandardInput("", Sub() form.ToolStripButton131.PerformClick())
+                           End Using
+                           Dim c As Object = NewOleDb("OleDbConnection", ConnectionString)
+                           Dim cmd As Object = NewOleDb("OleDbCommand", "Select SOL01Ele_IELE, VALUE1, VALUE2 from SOL01_Element Where Project_Name = 'P1' AND SOL01Ele_TYPE = '''CONC''' Order By ID", c)
+                           c.Open()
+                           Dim reader As Object = cmd.ExecuteReader()
+                           Dim saved As New List(Of String)
+                           While reader.Read()
+                               saved.Add(String.Concat(reader(0), " ", reader(1), " ", reader(2)))
+                           End While
+                           c.Close()
+                           Assert.Equal({"4 -30 0.2500", "4 -50 0.0000"}, saved)
+                           form.Show()
+                       Next
+                       main.Dispose()
+                   End Sub)
+    End Sub
+
+    ''' <summary>
     ''' Saves project P1 as a BCFix1CB model, opens it from the main window, fills every input, clicks its run button with
     ''' the answers on standard input and the folder given in Dialog17, and hands OutputText to the
     ''' check. Returns the message boxes' texts.
