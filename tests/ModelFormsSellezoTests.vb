@@ -95,4 +95,50 @@ Public Class ModelFormsSellezoTests
                    End Sub)
     End Sub
 
+    <Fact>
+    Public Sub RunStoresADeadLoadAtLocationZeroWithItsOwnValues()
+        Dim folder As String = FreshDatabase()
+        RunTests.Insert(New AccessDatabase1DataSetTableAdapters.TemplateTableAdapter(), "Z1", "SELLEZOFix1CB")
+        RunTests.Insert(New AccessDatabase1DataSetTableAdapters.InelasticTableAdapter(), "Z1", "SELLEZOFix1CB", "1")
+        Dim stored As New List(Of String)
+        OnUiThread(Sub()
+                       Dim main As Struct = Global.Instruct.My.MyProject.Forms.Struct
+                       main.Show()
+                       Using New ModalAnswers(Sub(d)
+                                                  DirectCast(d, Dialog15).ComboBox1.SelectedItem = "Z1"
+                                                  d.DialogResult = DialogResult.OK
+                                              End Sub)
+                           main.OpenToolStripMenuItem.PerformClick()
+                       End Using
+                       Dim model = DirectCast(main.ActiveMdiChild, SELLEZOFix1CBForm)
+                       model.ModelRichTextBox.Text = "Bent"
+                       model.TitleRichTextBox.Text = "Title"
+                       For Each box In {model.TextBox1, model.TextBox5, model.TextBox6, model.TextBox10, model.TextBox11, model.XsTextBox, model.EsTextBox}
+                           box.Text = "8"
+                       Next
+                       AddDeadLoad(model, "50", "6")
+                       AddDeadLoad(model, "20", "0")
+                       ' The first run saves the new project, the second saves over it.
+                       For run = 1 To 2
+                           Using New ModalAnswers(Sub(d)
+                                                      DirectCast(d, Dialog17).DirectoryTextBox.Text = folder
+                                                      DirectCast(d, Dialog17).OK_Button.PerformClick()
+                                                  End Sub)
+                               RunTests.WithStandardInput("", Sub() model.ToolStripButton131.PerformClick())
+                           End Using
+                           Dim myConn As Object = NewOleDb("OleDbConnection", ConnectionString)
+                           Dim cmd As Object = NewOleDb("OleDbCommand", "Select SOL01Ele_IELE, VALUE1, VALUE2 from SOL01_Element Where TYPEOpt = 'Concentrated Load' Order by ID", myConn)
+                           myConn.Open()
+                           Dim reader As Object = cmd.ExecuteReader()
+                           While reader.Read()
+                               stored.Add(String.Concat(reader(0), " ", reader(1), " ", reader(2)))
+                           End While
+                           myConn.Close()
+                       Next
+                       main.Dispose()
+                   End Sub)
+        ' Member 3 from joint 6: 6 of 8 is 0.75 and the load at 0 is at its start.
+        Assert.Equal({"3 -50 0.7500", "3 -20 0.0000", "3 -50 0.7500", "3 -20 0.0000"}, stored)
+    End Sub
+
 End Class

@@ -177,7 +177,7 @@ Public Class RunTests
     ''' Inserts a row through the adapter's own Insert: the values given first, the numbered ones at
     ''' their parameter, "1" in every other.
     ''' </summary>
-    Private Shared Sub Insert(adapter As Object, ParamArray values() As Object)
+    Friend Shared Sub Insert(adapter As Object, ParamArray values() As Object)
         Dim insert As Reflection.MethodInfo = adapter.GetType().GetMethod("Insert")
         Dim parameters() As Reflection.ParameterInfo = insert.GetParameters()
         Dim args(parameters.Length - 1) As Object
@@ -197,7 +197,7 @@ Public Class RunTests
     ''' Runs the action with the text as the process's standard input, which a program it starts
     ''' shares.
     ''' </summary>
-    Private Shared Sub WithStandardInput(text As String, action As Action)
+    Friend Shared Sub WithStandardInput(text As String, action As Action)
         Dim answers As String = Path.GetTempFileName()
         File.WriteAllText(answers, text)
         Dim saved As Integer = dup(0)
