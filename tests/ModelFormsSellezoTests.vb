@@ -141,4 +141,42 @@ Public Class ModelFormsSellezoTests
         Assert.Equal({"3 -50 0.7500", "3 -20 0.0000", "3 -50 0.7500", "3 -20 0.0000"}, stored)
     End Sub
 
+    ''' <summary>
+    ''' A dead load at Ri = 0, the left end of the first span, is stored on that span's element at
+    ''' fraction 0 when a new model is saved, not on element 0 with no load.
+    ''' </summary>
+    <Theory>
+    <InlineData(1, "SELLEZOFix4PForm", "6")>
+    <InlineData(2, "SELLEZOFix4PHForm", "6")>
+    <InlineData(3, "SELLEZOFix4PDHForm", "6")>
+    <InlineData(4, "SELLEZOFix5PForm", "7")>
+    <InlineData(5, "SELLEZOFix5PHForm", "7")>
+    <InlineData(6, "SELLEZOFix5PDHForm", "7")>
+    Public Sub DeadLoadAtTheStartOfTheFirstSpanIsSavedOnItsElement(frame As Integer, formName As String, element As String)
+        FreshDatabase()
+        OnUiThread(Sub()
+                       Dim main As Struct = Global.Instruct.My.MyProject.Forms.Struct
+                       main.Show()
+                       Dim model As Form = NewModel(main, 2, frame, "L1")
+                       Assert.Equal(formName, model.GetType().Name)
+                       For Each entry In {"TextBox6=5", "TextBox7=5", "TextBox44=1500", "TextBox45=0.01", "TextBox49=0.02"}
+                           DirectCast(Part(model, entry.Split("="c)(0)), Control).Text = entry.Split("="c)(1)
+                       Next
+                       AddDeadLoad(model, "15", "0")
+                       model.GetType().GetMethod("saveNew", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(model, Nothing)
+
+                       Dim conn As Object = NewOleDb("OleDbConnection", ConnectionString)
+                       Dim cmd As Object = NewOleDb("OleDbCommand", "Select SOL01Ele_IELE, VALUE1, VALUE2 from SOL01_Element Where Project_Name = 'L1' And TYPEOpt = 'Concentrated Load'", conn)
+                       conn.Open()
+                       Dim reader As Object = cmd.ExecuteReader()
+                       Dim saved As New List(Of String)
+                       While reader.Read()
+                           saved.Add(String.Concat(reader(0), " ", reader(1), " ", reader(2)))
+                       End While
+                       conn.Close()
+                       Assert.Equal({element & " -15 0.0000"}, saved)
+                       main.Dispose()
+                   End Sub)
+    End Sub
+
 End Class
