@@ -341,11 +341,11 @@ Partial Public Class BCFix1CBForm
             ' most one of the two saves runs per click.
             If I3 = 0 Then
                 ' Same one-time stop and reset as above, for the flag of the update path.
+                saveOld()
                 If saveOldFail = 1 Then
                     saveOldFail = 0
                     Exit Sub
                 End If
-                saveOld()
             End If
             ' The analysis data file is written before the solver starts, after the model has been
             ' saved.

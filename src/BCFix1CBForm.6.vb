@@ -97,14 +97,14 @@ Partial Public Class BCFix1CBForm
                 & JointValueDl2 & ".  Please change the value and try again!                               ", _
                 MsgBoxStyle.Information)
                 ' This method sets it to 1 on a rejected location and never back to 0.
-                saveNewFail = 1
+                saveOldFail = 1
                 Exit Sub
             End If
             If ValueDl2 < -ValueDeq Then
                 MsgBox("                            The value of Location Ri on 'Dead Load' page cannot be less than " _
                 & -ValueDeq & ".  Please change the value and try again!                               ", _
                 MsgBoxStyle.Information)
-                saveNewFail = 1
+                saveOldFail = 1
                 Exit Sub
             End If
         Next I9

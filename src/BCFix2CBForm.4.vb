@@ -352,11 +352,11 @@ Partial Public Class BCFix2CBForm
 
                             If z = 0 Then
                                 'save old
+                                saveOld()
                                 If saveOldFail = 1 Then
                                     saveOldFail = 0
                                     Exit Sub
                                 End If
-                                saveOld()
                             End If
 
                             ' The input file is written before the engine runs, since the run

@@ -6,7 +6,7 @@ Partial Public Class BCFix2CBForm
     ''' <summary>
     ''' Saves the form's model under the project named by the form caption. It checks every dead
     ''' load location before writing anything, then runs a fixed series of updates. It sets
-    ''' saveNewFail to 1 and returns with no database change when a location is out of range.
+    ''' saveOldFail to 1 and returns with no database change when a location is out of range.
     ''' </summary>
     Private Sub saveOld()
         Dim SJoint As Integer
@@ -88,13 +88,13 @@ Partial Public Class BCFix2CBForm
                 tdd = ta2 + ta3
                 Call MsgBox("                            The value of Location Ri on 'Dead Load' page cannot be greater than " & tdd & ".  Please change the value and try again!                               ", MsgBoxStyle.Information, Nothing)
 
-                saveNewFail = 1
+                saveOldFail = 1
 
                 Exit Sub
             End If
             If ta5 < -ta1 Then
                 Call MsgBox("                            The value of Location Ri on 'Dead Load' page cannot be less than " & -ta1 & ".  Please change the value and try again!                               ", MsgBoxStyle.Information, Nothing)
-                saveNewFail = 1
+                saveOldFail = 1
                 Exit Sub
             End If
             Ti1 = Ti1 + 1

@@ -455,11 +455,11 @@ Partial Public Class BCFix3CBForm
                 End If
             End If
             If ln21 = 0 Then
+                Call saveOld()
                 If saveOldFail = 1 Then
                     saveOldFail = 0
                     Exit Sub
                 End If
-                Call saveOld()
             End If
             ' TextFile has to run before runFORTRAN so that the solver reads the input file just
             ' generated from the saved data.

@@ -39,12 +39,12 @@ Partial Public Class BCFix3CBForm
                 MsgBox("                            The value of Location Ri on 'Dead Load' page cannot be greater than " + CStr(maxlocation) + ".  Please change the value and try again!                               ", MsgBoxStyle.Information)
                 ' This method only ever sets the flag to 1 and never clears it, so the caller must
                 ' reset it before a new attempt.
-                saveNewFail = 1
+                saveOldFail = 1
                 GoTo SaveOldFail
             End If
             If deadlocation < -capbeamlength Then
                 MsgBox("                            The value of Location Ri on 'Dead Load' page cannot be less than " + CStr(-capbeamlength) + ".  Please change the value and try again!                               ", MsgBoxStyle.Information)
-                saveNewFail = 1
+                saveOldFail = 1
                 GoTo SaveOldFail
             End If
         Next
