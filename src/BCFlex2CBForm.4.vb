@@ -78,7 +78,7 @@ Partial Public Class BCFlex2CBForm
 
             If Q1 < -LeftCantilever Then
                 MsgBox("                            The value of Location Ri on 'Dead Load' page cannot be less than " & -LeftCantilever & ".  Please change the value and try again!                               ", MsgBoxStyle.Information)
-                saveNewFail = 1
+                saveOldFail = 1
                 Exit Sub
             End If
 
@@ -87,7 +87,7 @@ Partial Public Class BCFlex2CBForm
                 MsgBox("                            The value of Location Ri on 'Dead Load' page cannot be greater than " & Q2 & ".  Please change the value and try again!                               ", MsgBoxStyle.Information)
                 ' Exits before the first database write, so a rejected location leaves the stored
                 ' project unchanged.
-                saveNewFail = 1
+                saveOldFail = 1
                 Exit Sub
             End If
 

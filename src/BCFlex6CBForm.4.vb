@@ -43,7 +43,7 @@ Partial Public Class BCFlex6CBForm
                 ' -S1 is refused too.
                 Case Is < -HPRVathLeft
                     MsgBox("                            The value of Location Ri on 'Dead Load' page cannot be less than " & -HPRVathLeft & ".  Please change the value and try again!                               ", vbInformation)
-                    saveNewFail = 1
+                    saveOldFail = 1
                     Exit Sub
                 Case Is > Dpanelright + Dpanelleft + Dpanel1 + Dpanel2 + Hcapbeam + Hrampstub
                     Dim maxRi = Dpanelright + Dpanelleft + Dpanel1 + Dpanel2 + Hcapbeam + Hrampstub
@@ -51,7 +51,7 @@ Partial Public Class BCFlex6CBForm
                     ' Validation runs before any database write, so a rejected location leaves
                     ' every table untouched. The flag tells the caller the save did not
                     ' happen.
-                    saveNewFail = 1
+                    saveOldFail = 1
                     Exit Sub
             End Select
         Next

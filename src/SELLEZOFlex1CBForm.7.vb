@@ -85,19 +85,19 @@ Partial Public Class SELLEZOFlex1CBForm
             myConn.Open()
             Dim isNew As Boolean = CInt(check.ExecuteScalar()) = 0
             myConn.Close()
-            ' A save that failed on the last click uses up this click and clears its flag.
+            ' A save refused on this click ends it and clears its flag for the next click.
             If isNew Then
+                Call saveNew()
                 If saveNewFail = 1 Then
                     saveNewFail = 0
                     Exit Sub
                 End If
-                Call saveNew()
             Else
+                Call saveOld()
                 If saveOldFail = 1 Then
                     saveOldFail = 0
                     Exit Sub
                 End If
-                Call saveOld()
             End If
             Call TextFile()
             Call runFORTRAN()

@@ -59,14 +59,14 @@ Partial Public Class SELLEZOFlex1CBForm
             Loc_Ri = DeadLoadDataGridView.Rows(kSOL01).Cells(3).Value
             If Loc_Ri < -Pi_X Then
                 MsgBox("                            The value of Location Ri on 'Dead Load' page cannot be less than " & -Pi_X & ".  Please change the value and try again!                               ", MsgBoxStyle.Information)
-                saveNewFail = 1
+                saveOldFail = 1
                 Exit Sub
             End If
 
             If Loc_Ri > Pu_X Then
                 Loc_Ri2 = Pu_X
                 MsgBox("                            The value of Location Ri on 'Dead Load' page cannot be greater than " & Loc_Ri2 & ".  Please change the value and try again!                               ", MsgBoxStyle.Information)
-                saveNewFail = 1
+                saveOldFail = 1
                 Exit Sub
             End If
         Next

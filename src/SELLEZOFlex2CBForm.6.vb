@@ -77,7 +77,7 @@ Partial Public Class SELLEZOFlex2CBForm
             Q1 = DeadLoadDataGridView.Rows(i).Cells(3).Value
             If Q1 < -LeftCantilever Then
                 MsgBox("                            The value of Location Ri on 'Dead Load' page cannot be less than " & -LeftCantilever & ".  Please change the value and try again!                               ", MsgBoxStyle.Information)
-                saveNewFail = 1
+                saveOldFail = 1
                 Exit Sub
             End If
 
@@ -86,7 +86,7 @@ Partial Public Class SELLEZOFlex2CBForm
                 MsgBox("                            The value of Location Ri on 'Dead Load' page cannot be greater than " & Q2 & ".  Please change the value and try again!                               ", MsgBoxStyle.Information)
                 ' Exits before the first database write, so a rejected location leaves the stored
                 ' project unchanged.
-                saveNewFail = 1
+                saveOldFail = 1
                 Exit Sub
             End If
 

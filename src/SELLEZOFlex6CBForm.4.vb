@@ -74,13 +74,13 @@ Partial Public Class SELLEZOFlex6CBForm
             ' checked before any write.
             If DeadLoad < -cbeam_Depth Then
                 MsgBox("                            The value of Location Ri on 'Dead Load' page cannot be less than " & -cbeam_Depth & ".  Please change the value and try again!                               ", MsgBoxStyle.Information)
-                saveNewFail = 1
+                saveOldFail = 1
                 Exit Sub
             End If
             If (DeadLoad > (cbeam_slope1 + cbeam_slope2 + cbeam_span3 + cbeam_span4 + cbeam_span5 + cbeam_span6)) Then
                 ss = (cbeam_slope1 + cbeam_slope2 + cbeam_span3 + cbeam_span4 + cbeam_span5 + cbeam_span6)
                 MsgBox("                            The value of Location Ri on 'Dead Load' page cannot be greater than " & ss & ".  Please change the value and try again!                               ", MsgBoxStyle.Information)
-                saveNewFail = 1
+                saveOldFail = 1
                 Exit Sub
             End If
 
