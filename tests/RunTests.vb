@@ -68,12 +68,74 @@ Public Class RunTests
         Assert.Equal(New String() {"File not found!"}, messages.ToArray())
     End Sub
 
+    <Fact>
+    Public Sub DeadLoadAtTheColumnTopIsWrittenOnTheCapBeam()
+        ' A load at Ri = 0 lies at joint 6, the start of member 3 (6 to 7): ratio 0, its Pi negated.
+        Dim folder As String = FreshDatabase()
+        Run(folder, "", Sub(output) Return, Sub(form) AddDeadLoad(form, "40", "0"))
+        Assert.Contains("1  3  0  0  'CONC'  'FZ'  -40  0.0000", File.ReadAllLines(Path.Combine(folder, "P1.dat")))
+    End Sub
+
+    ''' <summary>
+    ''' A BCFlex2CB run with a dead load at 5 and one at 0, where element 4 begins: the first run stores the
+    ''' new model, the second stores it over the old one. Each time the load at 0 is its own row, not a copy
+    ''' of the row before it.
+    ''' </summary>
+    <Fact>
+    Public Sub DeadLoadAtTheSpansStartIsStoredOnItsOwnElementAndPlace()
+        Dim folder As String = FreshDatabase()
+        Insert(New AccessDatabase1DataSetTableAdapters.TemplateTableAdapter(), "P1", "BCFlex2CB")
+        For Each column In {"1", "2"}
+            Insert(New AccessDatabase1DataSetTableAdapters.InelasticTableAdapter(), "P1", "BCFlex2CB", column,
+                   New KeyValuePair(Of Integer, String)(11, "No Interaction"), New KeyValuePair(Of Integer, String)(90, "0"),
+                   New KeyValuePair(Of Integer, String)(96, "0"), New KeyValuePair(Of Integer, String)(103, "0"))
+        Next
+        OnUiThread(Sub()
+                       Dim main As Struct = Global.Instruct.My.MyProject.Forms.Struct
+                       main.Show()
+                       Using New ModalAnswers(Sub(d)
+                                                  CType(d, Dialog15).ComboBox1.SelectedItem = "P1"
+                                                  CType(d, Dialog15).OK_Button.PerformClick()
+                                              End Sub)
+                           main.OpenToolStripMenuItem.PerformClick()
+                       End Using
+                       Dim form = CType(main.ActiveMdiChild, BCFlex2CBForm)
+                       form.ModelRichTextBox.Text = "Bent"
+                       form.TitleRichTextBox.Text = "Title"
+                       For Each entry In {form.TextBox1, form.TextBox2, form.TextBox5, form.TextBox6, form.TextBox7, form.TextBox10}.Zip({"10", "10", "4", "20", "4", "3"}, Function(t, v) Tuple.Create(t, v))
+                           entry.Item1.Text = entry.Item2
+                       Next
+                       AddDeadLoad(form, "30", "5")
+                       AddDeadLoad(form, "50", "0")
+                       For run As Integer = 1 To 2
+                           Using New ModalAnswers(Sub(d)
+                                                      CType(d, Dialog17).DirectoryTextBox.Text = folder
+                                                      CType(d, Dialog17).OK_Button.PerformClick()
+                                                  End Sub)
+                               WithStandardInput("", Sub() form.ToolStripButton131.PerformClick())
+                           End Using
+                           Dim c As Object = NewOleDb("OleDbConnection", ConnectionString)
+                           Dim cmd As Object = NewOleDb("OleDbCommand", "Select SOL01Ele_IELE, VALUE1, VALUE2 from SOL01_Element Where Project_Name = 'P1' AND SOL01Ele_TYPE = '''CONC''' Order By ID", c)
+                           c.Open()
+                           Dim reader As Object = cmd.ExecuteReader()
+                           Dim saved As New List(Of String)
+                           While reader.Read()
+                               saved.Add(String.Concat(reader(0), " ", reader(1), " ", reader(2)))
+                           End While
+                           c.Close()
+                           Assert.Equal({"4 -30 0.2500", "4 -50 0.0000"}, saved)
+                           form.Show()
+                       Next
+                       main.Dispose()
+                   End Sub)
+    End Sub
+
     ''' <summary>
     ''' Saves project P1 as a BCFix1CB model, opens it from the main window, fills every input, clicks its run button with
     ''' the answers on standard input and the folder given in Dialog17, and hands OutputText to the
     ''' check. Returns the message boxes' texts.
     ''' </summary>
-    Private Shared Function Run(folder As String, answers As String, check As Action(Of OutputText)) As List(Of String)
+    Private Shared Function Run(folder As String, answers As String, check As Action(Of OutputText), Optional fill As Action(Of BCFix1CBForm) = Nothing) As List(Of String)
         Insert(New AccessDatabase1DataSetTableAdapters.TemplateTableAdapter(), "P1", "BCFix1CB")
         ' The Inelastic row: Interaction (column 12) and the three shear checks left off.
         Insert(New AccessDatabase1DataSetTableAdapters.InelasticTableAdapter(), "P1", "BCFix1CB", "1",
@@ -97,6 +159,7 @@ Public Class RunTests
                        For Each entry In {form.TextBox1, form.TextBox5, form.TextBox6, form.TextBox10, form.TextBox11}.Zip({"10", "4", "8", "12", "3"}, Function(t, v) Tuple.Create(t, v))
                            entry.Item1.Text = entry.Item2
                        Next
+                       If fill IsNot Nothing Then fill(form)
                        Using modal As New ModalAnswers(Sub(dialog)
                                                            CType(dialog, Dialog17).DirectoryTextBox.Text = folder
                                                            CType(dialog, Dialog17).OK_Button.PerformClick()
@@ -114,7 +177,7 @@ Public Class RunTests
     ''' Inserts a row through the adapter's own Insert: the values given first, the numbered ones at
     ''' their parameter, "1" in every other.
     ''' </summary>
-    Private Shared Sub Insert(adapter As Object, ParamArray values() As Object)
+    Friend Shared Sub Insert(adapter As Object, ParamArray values() As Object)
         Dim insert As Reflection.MethodInfo = adapter.GetType().GetMethod("Insert")
         Dim parameters() As Reflection.ParameterInfo = insert.GetParameters()
         Dim args(parameters.Length - 1) As Object
@@ -134,7 +197,7 @@ Public Class RunTests
     ''' Runs the action with the text as the process's standard input, which a program it starts
     ''' shares.
     ''' </summary>
-    Private Shared Sub WithStandardInput(text As String, action As Action)
+    Friend Shared Sub WithStandardInput(text As String, action As Action)
         Dim answers As String = Path.GetTempFileName()
         File.WriteAllText(answers, text)
         Dim saved As Integer = dup(0)
