@@ -108,26 +108,6 @@ Public Class ModelFormsFixPTests
         FillSaveReopen(Of BCFix5PDHForm)("BCFix5PDH", 5)
     End Sub
 
-    ''' <summary>Rows the query finds for a project, through the program's own OleDb classes.</summary>
-    Private Shared Function Query(sql As String, project As String) As List(Of String())
-        Dim conn As Object = NewOleDb("OleDbConnection", ConnectionString)
-        Dim rows As New List(Of String())
-        conn.Open()
-        Dim cmd As Object = NewOleDb("OleDbCommand", sql, conn)
-        cmd.Parameters.AddWithValue("?", project)
-        Dim reader As Object = cmd.ExecuteReader()
-        While reader.Read()
-            Dim row(sql.Substring(0, sql.IndexOf(" from ")).Split(","c).Length - 1) As String
-            For i As Integer = 0 To row.Length - 1
-                row(i) = reader(i).ToString()
-            Next
-            rows.Add(row)
-        End While
-        reader.Close()
-        conn.Close()
-        Return rows
-    End Function
-
     ''' <summary>
     ''' Dead loads on joints of the cap as saveNew stores them: one at the cap's start (Ri = 0) and one
     ''' on a later joint (the end of the second span, or BCFix5PDH's first pile line), each on the member

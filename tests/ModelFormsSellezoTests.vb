@@ -126,14 +126,7 @@ Public Class ModelFormsSellezoTests
                                                   End Sub)
                                RunTests.WithStandardInput("", Sub() model.ToolStripButton131.PerformClick())
                            End Using
-                           Dim myConn As Object = NewOleDb("OleDbConnection", ConnectionString)
-                           Dim cmd As Object = NewOleDb("OleDbCommand", "Select SOL01Ele_IELE, VALUE1, VALUE2 from SOL01_Element Where TYPEOpt = 'Concentrated Load' Order by ID", myConn)
-                           myConn.Open()
-                           Dim reader As Object = cmd.ExecuteReader()
-                           While reader.Read()
-                               stored.Add(String.Concat(reader(0), " ", reader(1), " ", reader(2)))
-                           End While
-                           myConn.Close()
+                           stored.AddRange(Query("Select SOL01Ele_IELE, VALUE1, VALUE2 from SOL01_Element Where Project_Name = ? And TYPEOpt = 'Concentrated Load' Order by ID", "Z1").Select(Function(r) String.Join(" ", r)))
                        Next
                        main.Dispose()
                    End Sub)
@@ -165,16 +158,7 @@ Public Class ModelFormsSellezoTests
                        AddDeadLoad(model, "15", "0")
                        model.GetType().GetMethod("saveNew", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(model, Nothing)
 
-                       Dim conn As Object = NewOleDb("OleDbConnection", ConnectionString)
-                       Dim cmd As Object = NewOleDb("OleDbCommand", "Select SOL01Ele_IELE, VALUE1, VALUE2 from SOL01_Element Where Project_Name = 'L1' And TYPEOpt = 'Concentrated Load'", conn)
-                       conn.Open()
-                       Dim reader As Object = cmd.ExecuteReader()
-                       Dim saved As New List(Of String)
-                       While reader.Read()
-                           saved.Add(String.Concat(reader(0), " ", reader(1), " ", reader(2)))
-                       End While
-                       conn.Close()
-                       Assert.Equal({element & " -15 0.0000"}, saved)
+                       Assert.Equal({element & " -15 0.0000"}, Query("Select SOL01Ele_IELE, VALUE1, VALUE2 from SOL01_Element Where Project_Name = ? And TYPEOpt = 'Concentrated Load'", "L1").Select(Function(r) String.Join(" ", r)))
                        main.Dispose()
                    End Sub)
     End Sub

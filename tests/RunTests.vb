@@ -114,16 +114,7 @@ Public Class RunTests
                                                   End Sub)
                                WithStandardInput("", Sub() form.ToolStripButton131.PerformClick())
                            End Using
-                           Dim c As Object = NewOleDb("OleDbConnection", ConnectionString)
-                           Dim cmd As Object = NewOleDb("OleDbCommand", "Select SOL01Ele_IELE, VALUE1, VALUE2 from SOL01_Element Where Project_Name = 'P1' AND SOL01Ele_TYPE = '''CONC''' Order By ID", c)
-                           c.Open()
-                           Dim reader As Object = cmd.ExecuteReader()
-                           Dim saved As New List(Of String)
-                           While reader.Read()
-                               saved.Add(String.Concat(reader(0), " ", reader(1), " ", reader(2)))
-                           End While
-                           c.Close()
-                           Assert.Equal({"4 -30 0.2500", "4 -50 0.0000"}, saved)
+                           Assert.Equal({"4 -30 0.2500", "4 -50 0.0000"}, Query("Select SOL01Ele_IELE, VALUE1, VALUE2 from SOL01_Element Where Project_Name = ? AND SOL01Ele_TYPE = '''CONC''' Order By ID", "P1").Select(Function(r) String.Join(" ", r)))
                            form.Show()
                        Next
                        main.Dispose()

@@ -92,6 +92,26 @@ Friend Module TestSupport
     ''' Makes one of the program's own OleDb classes (the stand-in compiled into Instruct.exe), which
     ''' the tests cannot name: System.Data holds classes of the same names.
     ''' </summary>
+    ''' <summary>Rows the query finds for a project, through the program's own OleDb classes.</summary>
+    Friend Function Query(sql As String, project As String) As List(Of String())
+        Dim conn As Object = NewOleDb("OleDbConnection", ConnectionString)
+        Dim rows As New List(Of String())
+        conn.Open()
+        Dim cmd As Object = NewOleDb("OleDbCommand", sql, conn)
+        cmd.Parameters.AddWithValue("?", project)
+        Dim reader As Object = cmd.ExecuteReader()
+        While reader.Read()
+            Dim row(sql.Substring(0, sql.IndexOf(" from ")).Split(","c).Length - 1) As String
+            For i As Integer = 0 To row.Length - 1
+                row(i) = reader(i).ToString()
+            Next
+            rows.Add(row)
+        End While
+        reader.Close()
+        conn.Close()
+        Return rows
+    End Function
+
     Friend Function NewOleDb(ByVal name As String, ByVal ParamArray args() As Object) As Object
         Return Activator.CreateInstance(GetType(Instruct.Struct).Assembly.GetType("System.Data.OleDb." & name), args)
     End Function
