@@ -75,15 +75,16 @@ Partial Public Class SELLEZOFlex6CBForm
         Dim cmd As New OleDbCommand(sqlstring, myConn)
         cmd.Parameters.AddWithValue("@Project_Name", ProjectName)
         myConn.Open()
-        Dim reader As OleDbDataReader = cmd.ExecuteReader()
+        Dim reader As OleDbDataReader = Nothing
         Try
+            reader = cmd.ExecuteReader()
             ' If several rows match the project name, the last row read wins.
             While reader.Read()
                 V1TextBox.Text = reader.Item("V1")
             End While
         Catch ex As Exception
         Finally
-            reader.Close()
+            If reader IsNot Nothing Then reader.Close()
             myConn.Close()
         End Try
 
@@ -197,8 +198,11 @@ Partial Public Class SELLEZOFlex6CBForm
         cmd.Parameters.AddWithValue("@V1", V1TextBox.Text)
         cmd.Parameters.AddWithValue("@Project_Name", ProjectName)
         myConn.Open()
-        cmd.ExecuteNonQuery()
-        myConn.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            myConn.Close()
+        End Try
     End Sub
 
     Private Sub showDialog36()
