@@ -30,14 +30,14 @@ Partial Public Class Struct
             Dialog16.ShowDialog()
             If Dialog16.DialogResult = Windows.Forms.DialogResult.OK Then
 
-                ' Gives one retry only. If the name is still empty after the second dialog,
-                ' nothing is stored or opened.
+                ' Gives one retry only. If the name is still empty after the second dialog, or
+                ' that dialog is cancelled, nothing is stored or opened.
                 If Dialog16.TextBox1.Text = "" Then
                     MsgBox("                    Please enter a Project Name.                    ", MsgBoxStyle.Information)
                     Dialog16.ShowDialog()
                 End If
 
-                If Dialog16.TextBox1.Text <> "" Then
+                If Dialog16.TextBox1.Text <> "" AndAlso Dialog16.DialogResult = Windows.Forms.DialogResult.OK Then
                     projectName = Dialog16.TextBox1.Text
                     Dim numOfItems As Integer = Dialog16.ListBox1.Items.Count
                     ' The name is checked against the names listed above, so the list must be
@@ -140,18 +140,20 @@ Partial Public Class Struct
         ' The shared connection is opened here and closed in Finally, even when reading
         ' fails.
         myConn.Open()
-        Dim reader As OleDbDataReader = cmd.ExecuteReader()
+        Dim reader As OleDbDataReader
         Dim ls As String
         Try
-            ' A read error ends the loop without a message, and the list keeps only the
-            ' names read so far.
+            reader = cmd.ExecuteReader()
+            ' A row with no Project_Name is skipped. A read error ends the loop without a
+            ' message, and the list keeps only the names read so far.
             While reader.Read()
+                If IsDBNull(reader("Project_Name")) Then Continue While
                 ls = CStr(reader("Project_Name"))
                 Dialog16.ListBox1.Items.Add(ls)
             End While
         Catch ex As Exception
         Finally
-            reader.Close()
+            If reader IsNot Nothing Then reader.Close()
             myConn.Close()
         End Try
     End Sub
