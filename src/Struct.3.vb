@@ -43,14 +43,16 @@ Partial Public Class Struct
         Dim project As String
 
         myConn.Open()
-        drs = cmdS.ExecuteReader()
         ' Any error while reading is swallowed, so the dialog still opens, possibly with an empty
         ' or partial list.
         Try
+            drs = cmdS.ExecuteReader()
             While drs.Read
-                ' Item returns an Object that is converted to String here; a row whose
-                ' Project_Name cannot be converted throws, the Catch ends the loop, and the list
-                ' keeps only the names added before that row.
+                ' Item returns an Object that is converted to String here; a row with no
+                ' Project_Name is skipped. Any other row whose Project_Name cannot be converted
+                ' throws, the Catch ends the loop, and the list keeps only the names added before
+                ' that row.
+                If IsDBNull(drs.Item("Project_Name")) Then Continue While
                 project = drs.Item("Project_Name")
                 Dialog15.ComboBox1.Items.Add(project)
             End While
@@ -58,7 +60,7 @@ Partial Public Class Struct
         Finally
             ' The reader is closed before the shared connection, and both close even after an
             ' error, so the next call to myConn.Open does not find the connection already open.
-            drs.Close()
+            If drs IsNot Nothing Then drs.Close()
             myConn.Close()
         End Try
 
