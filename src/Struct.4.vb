@@ -33,20 +33,22 @@ Partial Public Class Struct
 
         Dim cmd As OleDbCommand = New OleDbCommand(selectStr, myConn)
         myConn.Open()
-        Dim queryDataReader As OleDb.OleDbDataReader = cmd.ExecuteReader()
+        Dim queryDataReader As OleDb.OleDbDataReader = Nothing
 
         'Put data into the combo box.
         Try
+            queryDataReader = cmd.ExecuteReader()
             While queryDataReader.Read
+                If IsDBNull(queryDataReader("Project_Name")) Then Continue While
                 Dim myProject As String = CStr(queryDataReader("Project_Name"))
                 Dialog18.ComboBox1.Items.Add(myProject)
             End While
         Catch ex As Exception
-
+            MsgBox("                    The project list could not be read completely.                    ", MsgBoxStyle.Exclamation)
         Finally
             ' The reader must be closed before the connection, and both must be closed before the
             ' delete step reopens the shared connection.
-            queryDataReader.Close()
+            If queryDataReader IsNot Nothing Then queryDataReader.Close()
             myConn.Close()
 
         End Try
