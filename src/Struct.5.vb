@@ -34,12 +34,13 @@ Partial Public Class Struct
         cmd = New OleDbCommand(sql, myConn)
 
         myConn.Open()
-        reader = cmd.ExecuteReader()
 
-        ' A read error ends the listing at that row. The dialog then offers only the names read so
-        ' far.
+        ' A row with no Project_Name is skipped. A read error ends the listing at that row. The
+        ' dialog then offers only the names read so far.
         Try
+            reader = cmd.ExecuteReader()
             While reader.Read()
+                If IsDBNull(reader("Project_Name")) Then Continue While
                 user = reader("Project_Name")
 
                 Dialog16.ListBox1.Items.Add(user)
@@ -47,7 +48,7 @@ Partial Public Class Struct
         Catch ex As Exception
 
         Finally
-            reader.Close()
+            If reader IsNot Nothing Then reader.Close()
             myConn.Close()
         End Try
 
@@ -86,9 +87,9 @@ Partial Public Class Struct
             ' The connection is opened again for each of the three reads and closed in their
             ' Finally blocks. Each read starts with myConn closed.
             myConn.Open()
-            readerTemplate = cmdTemplate.ExecuteReader()
 
             Try
+                readerTemplate = cmdTemplate.ExecuteReader()
                 While readerTemplate.Read()
 #Region "Model Information"
                     Dim Model As String = readerTemplate("Model").ToString
@@ -140,7 +141,7 @@ Partial Public Class Struct
 #End Region
                     ' Each row is inserted as soon as it is read. If an error occurs part way
                     ' through, the rows already written stay under the new name, and the Catch
-                    ' skips the rest without notice.
+                    ' shows the error and ends the Save As.
                     Dim Obj As New Instruct.AccessDatabase1DataSetTableAdapters.TemplateTableAdapter
                     ' The arguments must follow the adapter's Insert column order exactly. The new
                     ' row takes fName and the current fType rather than the source row's name and
@@ -151,9 +152,10 @@ Partial Public Class Struct
 
                 End While
             Catch ex As Exception
-
+                MsgBox(ex.Message)
+                Return
             Finally
-                readerTemplate.Close()
+                If readerTemplate IsNot Nothing Then readerTemplate.Close()
                 myConn.Close()
             End Try
 
@@ -166,9 +168,9 @@ Partial Public Class Struct
             cmdDeadLoad.Parameters.AddWithValue("@Project_Name", If(projectName, ""))
 
             myConn.Open()
-            readerDeadLoad = cmdDeadLoad.ExecuteReader()
 
             Try
+                readerDeadLoad = cmdDeadLoad.ExecuteReader()
                 While readerDeadLoad.Read()
 
                     Dim Pi As String = readerDeadLoad("Pi").ToString
@@ -178,9 +180,10 @@ Partial Public Class Struct
 
                 End While
             Catch ex As Exception
-
+                MsgBox(ex.Message)
+                Return
             Finally
-                readerDeadLoad.Close()
+                If readerDeadLoad IsNot Nothing Then readerDeadLoad.Close()
                 myConn.Close()
             End Try
 
@@ -193,9 +196,9 @@ Partial Public Class Struct
             cmdInelastic.Parameters.AddWithValue("@Project_Name", If(projectName, ""))
 
             myConn.Open()
-            readerInelastic = cmdInelastic.ExecuteReader()
 
             Try
+                readerInelastic = cmdInelastic.ExecuteReader()
                 While readerInelastic.Read()
 #Region "Information = interaction"
                     ' Col_Num is copied unchanged. The copy's Col_Num '1' row is what makes the
@@ -356,9 +359,10 @@ Partial Public Class Struct
 
                 End While
             Catch ex As Exception
-
+                MsgBox(ex.Message)
+                Return
             Finally
-                readerInelastic.Close()
+                If readerInelastic IsNot Nothing Then readerInelastic.Close()
 
                 myConn.Close()
             End Try
