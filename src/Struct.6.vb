@@ -15,7 +15,7 @@ Partial Public Class Struct
                 ' Clearing first means a failed copy leaves the clipboard empty rather than
                 ' holding older text. SetText throws on an empty string, so copying an empty field
                 ' shows the retry message.
-                System.Windows.Forms.Clipboard.Clear()
+                If TypeOf ActiveS.ActiveControl Is TextBox OrElse TypeOf ActiveS.ActiveControl Is ComboBox OrElse TypeOf ActiveS.ActiveControl Is RichTextBox OrElse TypeOf ActiveS.ActiveControl Is ListBox Then System.Windows.Forms.Clipboard.Clear()
 
                 If TypeOf ActiveS.ActiveControl Is TextBox Then
                     System.Windows.Forms.Clipboard.SetText(ActiveS.ActiveControl.Text)
