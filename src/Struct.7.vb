@@ -34,10 +34,9 @@ Partial Public Class Struct
                 ' ActiveMdiChild, so exactly one of the two blocks runs.
                 If Not ActiveMdiChild Is My.Forms.m_SELLEZOFlex5PDHForm Then
                     ' Hide rather than Close leaves the previous child undisposed, so its My.Forms
-                    ' default instance and the values entered in it are kept. This expects some
-                    ' MDI child to be active when the menu is used, since Hide is called on it
-                    ' directly.
-                    ActiveMdiChild.Hide()
+                    ' default instance and the values entered in it are kept. When no MDI child
+                    ' is active there is nothing to hide.
+                    If ActiveMdiChild IsNot Nothing Then ActiveMdiChild.Hide()
                     ' MdiParent has to be set before Show, or the form would open as a separate
                     ' top-level window instead of inside this one. Using the bare form name
                     ' creates the default instance here if it was never made or was disposed.
@@ -58,7 +57,7 @@ Partial Public Class Struct
                     SELLEZOFlex5PHForm.TabControl1.SelectTab(0)
                 End If
                 If Not ActiveMdiChild Is My.Forms.m_SELLEZOFlex5PHForm Then
-                    ActiveMdiChild.Hide()
+                    If ActiveMdiChild IsNot Nothing Then ActiveMdiChild.Hide()
                     SELLEZOFlex5PHForm.MdiParent = Me
                     SELLEZOFlex5PHForm.Text = projectName
                     SELLEZOFlex5PHForm.TabControl1.SelectTab(0)
@@ -69,7 +68,7 @@ Partial Public Class Struct
                     SELLEZOFlex5PForm.TabControl1.SelectTab(0)
                 End If
                 If Not ActiveMdiChild Is My.Forms.m_SELLEZOFlex5PForm Then
-                    ActiveMdiChild.Hide()
+                    If ActiveMdiChild IsNot Nothing Then ActiveMdiChild.Hide()
                     SELLEZOFlex5PForm.MdiParent = Me
                     SELLEZOFlex5PForm.Text = projectName
                     SELLEZOFlex5PForm.TabControl1.SelectTab(0)
@@ -80,7 +79,7 @@ Partial Public Class Struct
                     BCFlex5PDHForm.TabControl1.SelectTab(0)
                 End If
                 If Not ActiveMdiChild Is My.Forms.m_BCFlex5PDHForm Then
-                    ActiveMdiChild.Hide()
+                    If ActiveMdiChild IsNot Nothing Then ActiveMdiChild.Hide()
                     BCFlex5PDHForm.MdiParent = Me
                     BCFlex5PDHForm.Text = projectName
                     BCFlex5PDHForm.TabControl1.SelectTab(0)
@@ -91,7 +90,7 @@ Partial Public Class Struct
                     BCFlex5PHForm.TabControl1.SelectTab(0)
                 End If
                 If Not ActiveMdiChild Is My.Forms.m_BCFlex5PHForm Then
-                    ActiveMdiChild.Hide()
+                    If ActiveMdiChild IsNot Nothing Then ActiveMdiChild.Hide()
                     BCFlex5PHForm.MdiParent = Me
                     BCFlex5PHForm.Text = projectName
                     BCFlex5PHForm.TabControl1.SelectTab(0)
@@ -102,7 +101,7 @@ Partial Public Class Struct
                     BCFlex5PForm.TabControl1.SelectTab(0)
                 End If
                 If Not ActiveMdiChild Is My.Forms.m_BCFlex5PForm Then
-                    ActiveMdiChild.Hide()
+                    If ActiveMdiChild IsNot Nothing Then ActiveMdiChild.Hide()
                     BCFlex5PForm.MdiParent = Me
                     BCFlex5PForm.Text = projectName
                     BCFlex5PForm.TabControl1.SelectTab(0)
@@ -113,7 +112,7 @@ Partial Public Class Struct
                     SELLEZOFix5PDHForm.TabControl1.SelectTab(0)
                 End If
                 If Not ActiveMdiChild Is My.Forms.m_SELLEZOFix5PDHForm Then
-                    ActiveMdiChild.Hide()
+                    If ActiveMdiChild IsNot Nothing Then ActiveMdiChild.Hide()
                     SELLEZOFix5PDHForm.MdiParent = Me
                     SELLEZOFix5PDHForm.Text = projectName
                     SELLEZOFix5PDHForm.TabControl1.SelectTab(0)
@@ -124,7 +123,7 @@ Partial Public Class Struct
                     SELLEZOFix5PHForm.TabControl1.SelectTab(0)
                 End If
                 If Not ActiveMdiChild Is My.Forms.m_SELLEZOFix5PHForm Then
-                    ActiveMdiChild.Hide()
+                    If ActiveMdiChild IsNot Nothing Then ActiveMdiChild.Hide()
                     SELLEZOFix5PHForm.MdiParent = Me
                     SELLEZOFix5PHForm.Text = projectName
                     SELLEZOFix5PHForm.TabControl1.SelectTab(0)
@@ -135,7 +134,7 @@ Partial Public Class Struct
                     SELLEZOFix5PForm.TabControl1.SelectTab(0)
                 End If
                 If Not ActiveMdiChild Is My.Forms.m_SELLEZOFix5PForm Then
-                    ActiveMdiChild.Hide()
+                    If ActiveMdiChild IsNot Nothing Then ActiveMdiChild.Hide()
                     SELLEZOFix5PForm.MdiParent = Me
                     SELLEZOFix5PForm.Text = projectName
                     SELLEZOFix5PForm.TabControl1.SelectTab(0)
@@ -146,7 +145,7 @@ Partial Public Class Struct
                     BCFix5PDHForm.TabControl1.SelectTab(0)
                 End If
                 If Not ActiveMdiChild Is My.Forms.m_BCFix5PDHForm Then
-                    ActiveMdiChild.Hide()
+                    If ActiveMdiChild IsNot Nothing Then ActiveMdiChild.Hide()
                     BCFix5PDHForm.MdiParent = Me
                     BCFix5PDHForm.Text = projectName
                     BCFix5PDHForm.TabControl1.SelectTab(0)
@@ -157,7 +156,7 @@ Partial Public Class Struct
                     BCFix5PHForm.TabControl1.SelectTab(0)
                 End If
                 If Not ActiveMdiChild Is My.Forms.m_BCFix5PHForm Then
-                    ActiveMdiChild.Hide()
+                    If ActiveMdiChild IsNot Nothing Then ActiveMdiChild.Hide()
                     BCFix5PHForm.MdiParent = Me
                     BCFix5PHForm.Text = projectName
                     BCFix5PHForm.TabControl1.SelectTab(0)
@@ -168,7 +167,7 @@ Partial Public Class Struct
                     BCFix5PForm.TabControl1.SelectTab(0)
                 End If
                 If Not ActiveMdiChild Is My.Forms.m_BCFix5PForm Then
-                    ActiveMdiChild.Hide()
+                    If ActiveMdiChild IsNot Nothing Then ActiveMdiChild.Hide()
                     BCFix5PForm.MdiParent = Me
                     BCFix5PForm.Text = projectName
                     BCFix5PForm.TabControl1.SelectTab(0)
@@ -179,7 +178,7 @@ Partial Public Class Struct
                     SELLEZOFlex4PDHForm.TabControl1.SelectTab(0)
                 End If
                 If Not ActiveMdiChild Is My.Forms.m_SELLEZOFlex4PDHForm Then
-                    ActiveMdiChild.Hide()
+                    If ActiveMdiChild IsNot Nothing Then ActiveMdiChild.Hide()
                     SELLEZOFlex4PDHForm.MdiParent = Me
                     SELLEZOFlex4PDHForm.Text = projectName
                     SELLEZOFlex4PDHForm.TabControl1.SelectTab(0)
@@ -190,7 +189,7 @@ Partial Public Class Struct
                     SELLEZOFlex4PHForm.TabControl1.SelectTab(0)
                 End If
                 If Not ActiveMdiChild Is My.Forms.m_SELLEZOFlex4PHForm Then
-                    ActiveMdiChild.Hide()
+                    If ActiveMdiChild IsNot Nothing Then ActiveMdiChild.Hide()
                     SELLEZOFlex4PHForm.MdiParent = Me
                     SELLEZOFlex4PHForm.Text = projectName
                     SELLEZOFlex4PHForm.TabControl1.SelectTab(0)
@@ -201,7 +200,7 @@ Partial Public Class Struct
                     SELLEZOFlex4PForm.TabControl1.SelectTab(0)
                 End If
                 If Not ActiveMdiChild Is My.Forms.m_SELLEZOFlex4PForm Then
-                    ActiveMdiChild.Hide()
+                    If ActiveMdiChild IsNot Nothing Then ActiveMdiChild.Hide()
                     SELLEZOFlex4PForm.MdiParent = Me
                     SELLEZOFlex4PForm.Text = projectName
                     SELLEZOFlex4PForm.TabControl1.SelectTab(0)
@@ -212,7 +211,7 @@ Partial Public Class Struct
                     BCFlex4PDHForm.TabControl1.SelectTab(0)
                 End If
                 If Not ActiveMdiChild Is My.Forms.m_BCFlex4PDHForm Then
-                    ActiveMdiChild.Hide()
+                    If ActiveMdiChild IsNot Nothing Then ActiveMdiChild.Hide()
                     BCFlex4PDHForm.MdiParent = Me
                     BCFlex4PDHForm.Text = projectName
                     BCFlex4PDHForm.TabControl1.SelectTab(0)
@@ -223,7 +222,7 @@ Partial Public Class Struct
                     BCFlex4PHForm.TabControl1.SelectTab(0)
                 End If
                 If Not ActiveMdiChild Is My.Forms.m_BCFlex4PHForm Then
-                    ActiveMdiChild.Hide()
+                    If ActiveMdiChild IsNot Nothing Then ActiveMdiChild.Hide()
                     BCFlex4PHForm.MdiParent = Me
                     BCFlex4PHForm.Text = projectName
                     BCFlex4PHForm.TabControl1.SelectTab(0)
@@ -234,7 +233,7 @@ Partial Public Class Struct
                     BCFlex4PForm.TabControl1.SelectTab(0)
                 End If
                 If Not ActiveMdiChild Is My.Forms.m_BCFlex4PForm Then
-                    ActiveMdiChild.Hide()
+                    If ActiveMdiChild IsNot Nothing Then ActiveMdiChild.Hide()
                     BCFlex4PForm.MdiParent = Me
                     BCFlex4PForm.Text = projectName
                     BCFlex4PForm.TabControl1.SelectTab(0)
@@ -245,7 +244,7 @@ Partial Public Class Struct
                     SELLEZOFix4PDHForm.TabControl1.SelectTab(0)
                 End If
                 If Not ActiveMdiChild Is My.Forms.m_SELLEZOFix4PDHForm Then
-                    ActiveMdiChild.Hide()
+                    If ActiveMdiChild IsNot Nothing Then ActiveMdiChild.Hide()
                     SELLEZOFix4PDHForm.MdiParent = Me
                     SELLEZOFix4PDHForm.Text = projectName
                     SELLEZOFix4PDHForm.TabControl1.SelectTab(0)
@@ -256,7 +255,7 @@ Partial Public Class Struct
                     SELLEZOFix4PHForm.TabControl1.SelectTab(0)
                 End If
                 If Not ActiveMdiChild Is My.Forms.m_SELLEZOFix4PHForm Then
-                    ActiveMdiChild.Hide()
+                    If ActiveMdiChild IsNot Nothing Then ActiveMdiChild.Hide()
                     SELLEZOFix4PHForm.MdiParent = Me
                     SELLEZOFix4PHForm.Text = projectName
                     SELLEZOFix4PHForm.TabControl1.SelectTab(0)
@@ -267,7 +266,7 @@ Partial Public Class Struct
                     SELLEZOFix4PForm.TabControl1.SelectTab(0)
                 End If
                 If Not ActiveMdiChild Is My.Forms.m_SELLEZOFix4PForm Then
-                    ActiveMdiChild.Hide()
+                    If ActiveMdiChild IsNot Nothing Then ActiveMdiChild.Hide()
                     SELLEZOFix4PForm.MdiParent = Me
                     SELLEZOFix4PForm.Text = projectName
                     SELLEZOFix4PForm.TabControl1.SelectTab(0)
@@ -278,7 +277,7 @@ Partial Public Class Struct
                     BCFix4PDHForm.TabControl1.SelectTab(0)
                 End If
                 If Not ActiveMdiChild Is My.Forms.m_BCFix4PDHForm Then
-                    ActiveMdiChild.Hide()
+                    If ActiveMdiChild IsNot Nothing Then ActiveMdiChild.Hide()
                     BCFix4PDHForm.MdiParent = Me
                     BCFix4PDHForm.Text = projectName
                     BCFix4PDHForm.TabControl1.SelectTab(0)
@@ -289,7 +288,7 @@ Partial Public Class Struct
                     BCFix4PHForm.TabControl1.SelectTab(0)
                 End If
                 If Not ActiveMdiChild Is My.Forms.m_BCFix4PHForm Then
-                    ActiveMdiChild.Hide()
+                    If ActiveMdiChild IsNot Nothing Then ActiveMdiChild.Hide()
                     BCFix4PHForm.MdiParent = Me
                     BCFix4PHForm.Text = projectName
                     BCFix4PHForm.TabControl1.SelectTab(0)
@@ -300,7 +299,7 @@ Partial Public Class Struct
                     BCFix4PForm.TabControl1.SelectTab(0)
                 End If
                 If Not ActiveMdiChild Is My.Forms.m_BCFix4PForm Then
-                    ActiveMdiChild.Hide()
+                    If ActiveMdiChild IsNot Nothing Then ActiveMdiChild.Hide()
                     BCFix4PForm.MdiParent = Me
                     BCFix4PForm.Text = projectName
                     BCFix4PForm.TabControl1.SelectTab(0)
@@ -311,7 +310,7 @@ Partial Public Class Struct
                     SELLEZOFix6CBForm.TabControl1.SelectTab(0)
                 End If
                 If Not ActiveMdiChild Is My.Forms.m_SELLEZOFix6CBForm Then
-                    ActiveMdiChild.Hide()
+                    If ActiveMdiChild IsNot Nothing Then ActiveMdiChild.Hide()
                     SELLEZOFix6CBForm.MdiParent = Me
                     SELLEZOFix6CBForm.Text = projectName
                     SELLEZOFix6CBForm.TabControl1.SelectTab(0)
@@ -322,7 +321,7 @@ Partial Public Class Struct
                     SELLEZOFlex6CBForm.TabControl1.SelectTab(0)
                 End If
                 If Not ActiveMdiChild Is My.Forms.m_SELLEZOFlex6CBForm Then
-                    ActiveMdiChild.Hide()
+                    If ActiveMdiChild IsNot Nothing Then ActiveMdiChild.Hide()
                     SELLEZOFlex6CBForm.MdiParent = Me
                     SELLEZOFlex6CBForm.Text = projectName
                     SELLEZOFlex6CBForm.TabControl1.SelectTab(0)
@@ -333,7 +332,7 @@ Partial Public Class Struct
                     BCFix6CBForm.TabControl1.SelectTab(0)
                 End If
                 If Not ActiveMdiChild Is My.Forms.m_BCFix6CBForm Then
-                    ActiveMdiChild.Hide()
+                    If ActiveMdiChild IsNot Nothing Then ActiveMdiChild.Hide()
                     BCFix6CBForm.MdiParent = Me
                     BCFix6CBForm.Text = projectName
                     BCFix6CBForm.TabControl1.SelectTab(0)
@@ -344,7 +343,7 @@ Partial Public Class Struct
                     BCFlex6CBForm.TabControl1.SelectTab(0)
                 End If
                 If Not ActiveMdiChild Is My.Forms.m_BCFlex6CBForm Then
-                    ActiveMdiChild.Hide()
+                    If ActiveMdiChild IsNot Nothing Then ActiveMdiChild.Hide()
                     BCFlex6CBForm.MdiParent = Me
                     BCFlex6CBForm.Text = projectName
                     BCFlex6CBForm.TabControl1.SelectTab(0)
@@ -355,7 +354,7 @@ Partial Public Class Struct
                     SELLEZOFix5CBForm.TabControl1.SelectTab(0)
                 End If
                 If Not ActiveMdiChild Is My.Forms.m_SELLEZOFix5CBForm Then
-                    ActiveMdiChild.Hide()
+                    If ActiveMdiChild IsNot Nothing Then ActiveMdiChild.Hide()
                     SELLEZOFix5CBForm.MdiParent = Me
                     SELLEZOFix5CBForm.Text = projectName
                     SELLEZOFix5CBForm.TabControl1.SelectTab(0)
@@ -366,7 +365,7 @@ Partial Public Class Struct
                     SELLEZOFlex5CBForm.TabControl1.SelectTab(0)
                 End If
                 If Not ActiveMdiChild Is My.Forms.m_SELLEZOFlex5CBForm Then
-                    ActiveMdiChild.Hide()
+                    If ActiveMdiChild IsNot Nothing Then ActiveMdiChild.Hide()
                     SELLEZOFlex5CBForm.MdiParent = Me
                     SELLEZOFlex5CBForm.Text = projectName
                     SELLEZOFlex5CBForm.TabControl1.SelectTab(0)
@@ -377,7 +376,7 @@ Partial Public Class Struct
                     BCFix5CBForm.TabControl1.SelectTab(0)
                 End If
                 If Not ActiveMdiChild Is My.Forms.m_BCFix5CBForm Then
-                    ActiveMdiChild.Hide()
+                    If ActiveMdiChild IsNot Nothing Then ActiveMdiChild.Hide()
                     BCFix5CBForm.MdiParent = Me
                     BCFix5CBForm.Text = projectName
                     BCFix5CBForm.TabControl1.SelectTab(0)
@@ -388,7 +387,7 @@ Partial Public Class Struct
                     BCFlex5CBForm.TabControl1.SelectTab(0)
                 End If
                 If Not ActiveMdiChild Is My.Forms.m_BCFlex5CBForm Then
-                    ActiveMdiChild.Hide()
+                    If ActiveMdiChild IsNot Nothing Then ActiveMdiChild.Hide()
                     BCFlex5CBForm.MdiParent = Me
                     BCFlex5CBForm.Text = projectName
                     BCFlex5CBForm.TabControl1.SelectTab(0)
@@ -399,7 +398,7 @@ Partial Public Class Struct
                     SELLEZOFix4CBForm.TabControl1.SelectTab(0)
                 End If
                 If Not ActiveMdiChild Is My.Forms.m_SELLEZOFix4CBForm Then
-                    ActiveMdiChild.Hide()
+                    If ActiveMdiChild IsNot Nothing Then ActiveMdiChild.Hide()
                     SELLEZOFix4CBForm.MdiParent = Me
                     SELLEZOFix4CBForm.Text = projectName
                     SELLEZOFix4CBForm.TabControl1.SelectTab(0)
@@ -410,7 +409,7 @@ Partial Public Class Struct
                     SELLEZOFlex4CBForm.TabControl1.SelectTab(0)
                 End If
                 If Not ActiveMdiChild Is My.Forms.m_SELLEZOFlex4CBForm Then
-                    ActiveMdiChild.Hide()
+                    If ActiveMdiChild IsNot Nothing Then ActiveMdiChild.Hide()
                     SELLEZOFlex4CBForm.MdiParent = Me
                     SELLEZOFlex4CBForm.Text = projectName
                     SELLEZOFlex4CBForm.TabControl1.SelectTab(0)
@@ -421,7 +420,7 @@ Partial Public Class Struct
                     BCFix4CBForm.TabControl1.SelectTab(0)
                 End If
                 If Not ActiveMdiChild Is My.Forms.m_BCFix4CBForm Then
-                    ActiveMdiChild.Hide()
+                    If ActiveMdiChild IsNot Nothing Then ActiveMdiChild.Hide()
                     BCFix4CBForm.MdiParent = Me
                     BCFix4CBForm.Text = projectName
                     BCFix4CBForm.TabControl1.SelectTab(0)
@@ -432,7 +431,7 @@ Partial Public Class Struct
                     BCFlex4CBForm.TabControl1.SelectTab(0)
                 End If
                 If Not ActiveMdiChild Is My.Forms.m_BCFlex4CBForm Then
-                    ActiveMdiChild.Hide()
+                    If ActiveMdiChild IsNot Nothing Then ActiveMdiChild.Hide()
                     BCFlex4CBForm.MdiParent = Me
                     BCFlex4CBForm.Text = projectName
                     BCFlex4CBForm.TabControl1.SelectTab(0)
@@ -443,7 +442,7 @@ Partial Public Class Struct
                     SELLEZOFix3CBForm.TabControl1.SelectTab(0)
                 End If
                 If Not ActiveMdiChild Is My.Forms.m_SELLEZOFix3CBForm Then
-                    ActiveMdiChild.Hide()
+                    If ActiveMdiChild IsNot Nothing Then ActiveMdiChild.Hide()
                     SELLEZOFix3CBForm.MdiParent = Me
                     SELLEZOFix3CBForm.Text = projectName
                     SELLEZOFix3CBForm.TabControl1.SelectTab(0)
@@ -454,7 +453,7 @@ Partial Public Class Struct
                     SELLEZOFlex3CBForm.TabControl1.SelectTab(0)
                 End If
                 If Not ActiveMdiChild Is My.Forms.m_SELLEZOFlex3CBForm Then
-                    ActiveMdiChild.Hide()
+                    If ActiveMdiChild IsNot Nothing Then ActiveMdiChild.Hide()
                     SELLEZOFlex3CBForm.MdiParent = Me
                     SELLEZOFlex3CBForm.Text = projectName
                     SELLEZOFlex3CBForm.TabControl1.SelectTab(0)
@@ -465,7 +464,7 @@ Partial Public Class Struct
                     BCFix3CBForm.TabControl1.SelectTab(0)
                 End If
                 If Not ActiveMdiChild Is My.Forms.m_BCFix3CBForm Then
-                    ActiveMdiChild.Hide()
+                    If ActiveMdiChild IsNot Nothing Then ActiveMdiChild.Hide()
                     BCFix3CBForm.MdiParent = Me
                     BCFix3CBForm.Text = projectName
                     BCFix3CBForm.TabControl1.SelectTab(0)
@@ -476,7 +475,7 @@ Partial Public Class Struct
                     BCFlex3CBForm.TabControl1.SelectTab(0)
                 End If
                 If Not ActiveMdiChild Is My.Forms.m_BCFlex3CBForm Then
-                    ActiveMdiChild.Hide()
+                    If ActiveMdiChild IsNot Nothing Then ActiveMdiChild.Hide()
                     BCFlex3CBForm.MdiParent = Me
                     BCFlex3CBForm.Text = projectName
                     BCFlex3CBForm.TabControl1.SelectTab(0)
@@ -487,7 +486,7 @@ Partial Public Class Struct
                     SELLEZOFix2CBForm.TabControl1.SelectTab(0)
                 End If
                 If Not ActiveMdiChild Is My.Forms.m_SELLEZOFix2CBForm Then
-                    ActiveMdiChild.Hide()
+                    If ActiveMdiChild IsNot Nothing Then ActiveMdiChild.Hide()
                     SELLEZOFix2CBForm.MdiParent = Me
                     SELLEZOFix2CBForm.Text = projectName
                     SELLEZOFix2CBForm.TabControl1.SelectTab(0)
@@ -498,7 +497,7 @@ Partial Public Class Struct
                     SELLEZOFlex2CBForm.TabControl1.SelectTab(0)
                 End If
                 If Not ActiveMdiChild Is My.Forms.m_SELLEZOFlex2CBForm Then
-                    ActiveMdiChild.Hide()
+                    If ActiveMdiChild IsNot Nothing Then ActiveMdiChild.Hide()
                     SELLEZOFlex2CBForm.MdiParent = Me
                     SELLEZOFlex2CBForm.Text = projectName
                     SELLEZOFlex2CBForm.TabControl1.SelectTab(0)
@@ -509,7 +508,7 @@ Partial Public Class Struct
                     BCFix2CBForm.TabControl1.SelectTab(0)
                 End If
                 If Not ActiveMdiChild Is My.Forms.m_BCFix2CBForm Then
-                    ActiveMdiChild.Hide()
+                    If ActiveMdiChild IsNot Nothing Then ActiveMdiChild.Hide()
                     BCFix2CBForm.MdiParent = Me
                     BCFix2CBForm.Text = projectName
                     BCFix2CBForm.TabControl1.SelectTab(0)
@@ -520,7 +519,7 @@ Partial Public Class Struct
                     BCFlex2CBForm.TabControl1.SelectTab(0)
                 End If
                 If Not ActiveMdiChild Is My.Forms.m_BCFlex2CBForm Then
-                    ActiveMdiChild.Hide()
+                    If ActiveMdiChild IsNot Nothing Then ActiveMdiChild.Hide()
                     BCFlex2CBForm.MdiParent = Me
                     BCFlex2CBForm.Text = projectName
                     BCFlex2CBForm.TabControl1.SelectTab(0)
@@ -531,7 +530,7 @@ Partial Public Class Struct
                     SELLEZOFix1CBForm.TabControl1.SelectTab(0)
                 End If
                 If Not ActiveMdiChild Is My.Forms.m_SELLEZOFix1CBForm Then
-                    ActiveMdiChild.Hide()
+                    If ActiveMdiChild IsNot Nothing Then ActiveMdiChild.Hide()
                     SELLEZOFix1CBForm.MdiParent = Me
                     SELLEZOFix1CBForm.Text = projectName
                     SELLEZOFix1CBForm.TabControl1.SelectTab(0)
@@ -542,7 +541,7 @@ Partial Public Class Struct
                     SELLEZOFlex1CBForm.TabControl1.SelectTab(0)
                 End If
                 If Not ActiveMdiChild Is My.Forms.m_SELLEZOFlex1CBForm Then
-                    ActiveMdiChild.Hide()
+                    If ActiveMdiChild IsNot Nothing Then ActiveMdiChild.Hide()
                     SELLEZOFlex1CBForm.MdiParent = Me
                     SELLEZOFlex1CBForm.Text = projectName
                     SELLEZOFlex1CBForm.TabControl1.SelectTab(0)
@@ -553,7 +552,7 @@ Partial Public Class Struct
                     BCFix1CBForm.TabControl1.SelectTab(0)
                 End If
                 If Not ActiveMdiChild Is My.Forms.m_BCFix1CBForm Then
-                    ActiveMdiChild.Hide()
+                    If ActiveMdiChild IsNot Nothing Then ActiveMdiChild.Hide()
                     BCFix1CBForm.MdiParent = Me
                     BCFix1CBForm.Text = projectName
                     BCFix1CBForm.TabControl1.SelectTab(0)
@@ -564,7 +563,7 @@ Partial Public Class Struct
                     BCFlex1CBForm.TabControl1.SelectTab(0)
                 End If
                 If Not ActiveMdiChild Is My.Forms.m_BCFlex1CBForm Then
-                    ActiveMdiChild.Hide()
+                    If ActiveMdiChild IsNot Nothing Then ActiveMdiChild.Hide()
                     BCFlex1CBForm.MdiParent = Me
                     BCFlex1CBForm.Text = projectName
                     BCFlex1CBForm.TabControl1.SelectTab(0)
