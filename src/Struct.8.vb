@@ -11,7 +11,7 @@ Partial Public Class Struct
                 ' Compares against the My.Forms backing field rather than the default instance
                 ' property, so this check never creates the form. When the target is already the
                 ' active child, it stays visible instead of being hidden and shown again.
-                If Not (ActiveMdiChild Is My.Forms.m_SELLEZOFlex5PDHForm) Then
+                If ActiveMdiChild IsNot Nothing AndAlso Not (ActiveMdiChild Is My.Forms.m_SELLEZOFlex5PDHForm) Then
                     ' Hide rather than Close keeps the other child alive with its state, so it can
                     ' be shown later.
                     ActiveMdiChild.Hide()
@@ -27,7 +27,7 @@ Partial Public Class Struct
                 ' Shown last, so the caption, parent and tab are already in place when it appears.
                 SELLEZOFlex5PDHForm.Show()
             Case "SELLEZOFlex5PHForm"
-                If Not (ActiveMdiChild Is My.Forms.m_SELLEZOFlex5PHForm) Then
+                If ActiveMdiChild IsNot Nothing AndAlso Not (ActiveMdiChild Is My.Forms.m_SELLEZOFlex5PHForm) Then
                     ActiveMdiChild.Hide()
                 End If
                 SELLEZOFlex5PHForm.MdiParent = Me
@@ -35,7 +35,7 @@ Partial Public Class Struct
                 SELLEZOFlex5PHForm.TabControl1.SelectTab(1)
                 SELLEZOFlex5PHForm.Show()
             Case "SELLEZOFlex5PForm"
-                If Not (ActiveMdiChild Is My.Forms.m_SELLEZOFlex5PForm) Then
+                If ActiveMdiChild IsNot Nothing AndAlso Not (ActiveMdiChild Is My.Forms.m_SELLEZOFlex5PForm) Then
                     ActiveMdiChild.Hide()
                 End If
 
@@ -44,7 +44,7 @@ Partial Public Class Struct
                 SELLEZOFlex5PForm.TabControl1.SelectTab(1)
                 SELLEZOFlex5PForm.Show()
             Case "BCFlex5PDHForm"
-                If Not (ActiveMdiChild Is My.Forms.m_BCFlex5PDHForm) Then
+                If ActiveMdiChild IsNot Nothing AndAlso Not (ActiveMdiChild Is My.Forms.m_BCFlex5PDHForm) Then
                     ActiveMdiChild.Hide()
                 End If
 
@@ -53,7 +53,7 @@ Partial Public Class Struct
                 BCFlex5PDHForm.TabControl1.SelectTab(1)
                 BCFlex5PDHForm.Show()
             Case "BCFlex5PHForm"
-                If Not (ActiveMdiChild Is My.Forms.m_BCFlex5PHForm) Then
+                If ActiveMdiChild IsNot Nothing AndAlso Not (ActiveMdiChild Is My.Forms.m_BCFlex5PHForm) Then
                     ActiveMdiChild.Hide()
                 End If
 
@@ -62,7 +62,7 @@ Partial Public Class Struct
                 BCFlex5PHForm.TabControl1.SelectTab(1)
                 BCFlex5PHForm.Show()
             Case "BCFlex5PForm"
-                If Not (ActiveMdiChild Is My.Forms.m_BCFlex5PForm) Then
+                If ActiveMdiChild IsNot Nothing AndAlso Not (ActiveMdiChild Is My.Forms.m_BCFlex5PForm) Then
                     ActiveMdiChild.Hide()
                 End If
 
@@ -71,7 +71,7 @@ Partial Public Class Struct
                 BCFlex5PForm.TabControl1.SelectTab(1)
                 BCFlex5PForm.Show()
             Case "SELLEZOFlex4PDHForm"
-                If Not (ActiveMdiChild Is My.Forms.m_SELLEZOFlex4PDHForm) Then
+                If ActiveMdiChild IsNot Nothing AndAlso Not (ActiveMdiChild Is My.Forms.m_SELLEZOFlex4PDHForm) Then
                     ActiveMdiChild.Hide()
                 End If
 
@@ -80,7 +80,7 @@ Partial Public Class Struct
                 SELLEZOFlex4PDHForm.TabControl1.SelectTab(1)
                 SELLEZOFlex4PDHForm.Show()
             Case "SELLEZOFlex4PHForm"
-                If Not (ActiveMdiChild Is My.Forms.m_SELLEZOFlex4PHForm) Then
+                If ActiveMdiChild IsNot Nothing AndAlso Not (ActiveMdiChild Is My.Forms.m_SELLEZOFlex4PHForm) Then
                     ActiveMdiChild.Hide()
                 End If
 
@@ -89,7 +89,7 @@ Partial Public Class Struct
                 SELLEZOFlex4PHForm.TabControl1.SelectTab(1)
                 SELLEZOFlex4PHForm.Show()
             Case "SELLEZOFlex4PForm"
-                If Not (ActiveMdiChild Is My.Forms.m_SELLEZOFlex4PForm) Then
+                If ActiveMdiChild IsNot Nothing AndAlso Not (ActiveMdiChild Is My.Forms.m_SELLEZOFlex4PForm) Then
                     ActiveMdiChild.Hide()
                 End If
 
@@ -98,7 +98,7 @@ Partial Public Class Struct
                 SELLEZOFlex4PForm.TabControl1.SelectTab(1)
                 SELLEZOFlex4PForm.Show()
             Case "BCFlex4PDHForm"
-                If Not (ActiveMdiChild Is My.Forms.m_BCFlex4PDHForm) Then
+                If ActiveMdiChild IsNot Nothing AndAlso Not (ActiveMdiChild Is My.Forms.m_BCFlex4PDHForm) Then
                     ActiveMdiChild.Hide()
                 End If
 
@@ -107,7 +107,7 @@ Partial Public Class Struct
                 BCFlex4PDHForm.TabControl1.SelectTab(1)
                 BCFlex4PDHForm.Show()
             Case "BCFlex4PHForm"
-                If Not (ActiveMdiChild Is My.Forms.m_BCFlex4PHForm) Then
+                If ActiveMdiChild IsNot Nothing AndAlso Not (ActiveMdiChild Is My.Forms.m_BCFlex4PHForm) Then
                     ActiveMdiChild.Hide()
                 End If
 
@@ -116,7 +116,7 @@ Partial Public Class Struct
                 BCFlex4PHForm.TabControl1.SelectTab(1)
                 BCFlex4PHForm.Show()
             Case "BCFlex4PForm"
-                If Not (ActiveMdiChild Is My.Forms.m_BCFlex4PForm) Then
+                If ActiveMdiChild IsNot Nothing AndAlso Not (ActiveMdiChild Is My.Forms.m_BCFlex4PForm) Then
                     ActiveMdiChild.Hide()
                 End If
 
@@ -125,7 +125,7 @@ Partial Public Class Struct
                 BCFlex4PForm.TabControl1.SelectTab(1)
                 BCFlex4PForm.Show()
             Case "SELLEZOFlex6CBForm"
-                If Not (ActiveMdiChild Is My.Forms.m_SELLEZOFlex6CBForm) Then
+                If ActiveMdiChild IsNot Nothing AndAlso Not (ActiveMdiChild Is My.Forms.m_SELLEZOFlex6CBForm) Then
                     ActiveMdiChild.Hide()
                 End If
                 SELLEZOFlex6CBForm.MdiParent = Me
@@ -133,7 +133,7 @@ Partial Public Class Struct
                 SELLEZOFlex6CBForm.TabControl1.SelectTab(1)
                 SELLEZOFlex6CBForm.Show()
             Case "BCFlex6CBForm"
-                If Not (ActiveMdiChild Is My.Forms.m_BCFlex6CBForm) Then
+                If ActiveMdiChild IsNot Nothing AndAlso Not (ActiveMdiChild Is My.Forms.m_BCFlex6CBForm) Then
                     ActiveMdiChild.Hide()
                 End If
                 BCFlex6CBForm.MdiParent = Me
@@ -141,7 +141,7 @@ Partial Public Class Struct
                 BCFlex6CBForm.TabControl1.SelectTab(1)
                 BCFlex6CBForm.Show()
             Case "SELLEZOFlex5CBForm"
-                If Not (ActiveMdiChild Is My.Forms.m_SELLEZOFlex5CBForm) Then
+                If ActiveMdiChild IsNot Nothing AndAlso Not (ActiveMdiChild Is My.Forms.m_SELLEZOFlex5CBForm) Then
                     ActiveMdiChild.Hide()
                 End If
                 SELLEZOFlex5CBForm.MdiParent = Me
@@ -149,7 +149,7 @@ Partial Public Class Struct
                 SELLEZOFlex5CBForm.TabControl1.SelectTab(1)
                 SELLEZOFlex5CBForm.Show()
             Case "BCFlex5CBForm"
-                If Not (ActiveMdiChild Is My.Forms.m_BCFlex5CBForm) Then
+                If ActiveMdiChild IsNot Nothing AndAlso Not (ActiveMdiChild Is My.Forms.m_BCFlex5CBForm) Then
                     ActiveMdiChild.Hide()
                 End If
                 BCFlex5CBForm.MdiParent = Me
@@ -157,7 +157,7 @@ Partial Public Class Struct
                 BCFlex5CBForm.TabControl1.SelectTab(1)
                 BCFlex5CBForm.Show()
             Case "SELLEZOFlex4CBForm"
-                If Not (ActiveMdiChild Is My.Forms.m_SELLEZOFlex4CBForm) Then
+                If ActiveMdiChild IsNot Nothing AndAlso Not (ActiveMdiChild Is My.Forms.m_SELLEZOFlex4CBForm) Then
                     ActiveMdiChild.Hide()
                 End If
                 SELLEZOFlex4CBForm.MdiParent = Me
@@ -165,7 +165,7 @@ Partial Public Class Struct
                 SELLEZOFlex4CBForm.TabControl1.SelectTab(1)
                 SELLEZOFlex4CBForm.Show()
             Case "BCFlex4CBForm"
-                If Not (ActiveMdiChild Is My.Forms.m_BCFlex4CBForm) Then
+                If ActiveMdiChild IsNot Nothing AndAlso Not (ActiveMdiChild Is My.Forms.m_BCFlex4CBForm) Then
                     ActiveMdiChild.Hide()
                 End If
                 BCFlex4CBForm.MdiParent = Me
@@ -173,7 +173,7 @@ Partial Public Class Struct
                 BCFlex4CBForm.TabControl1.SelectTab(1)
                 BCFlex4CBForm.Show()
             Case "SELLEZOFlex3CBForm"
-                If Not (ActiveMdiChild Is My.Forms.m_SELLEZOFlex3CBForm) Then
+                If ActiveMdiChild IsNot Nothing AndAlso Not (ActiveMdiChild Is My.Forms.m_SELLEZOFlex3CBForm) Then
                     ActiveMdiChild.Hide()
                 End If
                 SELLEZOFlex3CBForm.MdiParent = Me
@@ -181,7 +181,7 @@ Partial Public Class Struct
                 SELLEZOFlex3CBForm.TabControl1.SelectTab(1)
                 SELLEZOFlex3CBForm.Show()
             Case "BCFlex3CBForm"
-                If Not (ActiveMdiChild Is My.Forms.m_BCFlex3CBForm) Then
+                If ActiveMdiChild IsNot Nothing AndAlso Not (ActiveMdiChild Is My.Forms.m_BCFlex3CBForm) Then
                     ActiveMdiChild.Hide()
                 End If
                 BCFlex3CBForm.MdiParent = Me
@@ -189,7 +189,7 @@ Partial Public Class Struct
                 BCFlex3CBForm.TabControl1.SelectTab(1)
                 BCFlex3CBForm.Show()
             Case "SELLEZOFlex2CBForm"
-                If Not (ActiveMdiChild Is My.Forms.m_SELLEZOFlex2CBForm) Then
+                If ActiveMdiChild IsNot Nothing AndAlso Not (ActiveMdiChild Is My.Forms.m_SELLEZOFlex2CBForm) Then
                     ActiveMdiChild.Hide()
                 End If
                 SELLEZOFlex2CBForm.MdiParent = Me
@@ -197,7 +197,7 @@ Partial Public Class Struct
                 SELLEZOFlex2CBForm.TabControl1.SelectTab(1)
                 SELLEZOFlex2CBForm.Show()
             Case "BCFlex2CBForm"
-                If Not (ActiveMdiChild Is My.Forms.m_BCFlex2CBForm) Then
+                If ActiveMdiChild IsNot Nothing AndAlso Not (ActiveMdiChild Is My.Forms.m_BCFlex2CBForm) Then
                     ActiveMdiChild.Hide()
                 End If
                 BCFlex2CBForm.MdiParent = Me
@@ -205,7 +205,7 @@ Partial Public Class Struct
                 BCFlex2CBForm.TabControl1.SelectTab(1)
                 BCFlex2CBForm.Show()
             Case "SELLEZOFlex1CBForm"
-                If Not (ActiveMdiChild Is My.Forms.m_SELLEZOFlex1CBForm) Then
+                If ActiveMdiChild IsNot Nothing AndAlso Not (ActiveMdiChild Is My.Forms.m_SELLEZOFlex1CBForm) Then
                     ActiveMdiChild.Hide()
                 End If
                 SELLEZOFlex1CBForm.MdiParent = Me
@@ -213,7 +213,7 @@ Partial Public Class Struct
                 SELLEZOFlex1CBForm.TabControl1.SelectTab(1)
                 SELLEZOFlex1CBForm.Show()
             Case "BCFlex1CBForm"
-                If Not (ActiveMdiChild Is My.Forms.m_BCFlex1CBForm) Then
+                If ActiveMdiChild IsNot Nothing AndAlso Not (ActiveMdiChild Is My.Forms.m_BCFlex1CBForm) Then
                     ActiveMdiChild.Hide()
                 End If
                 BCFlex1CBForm.MdiParent = Me
