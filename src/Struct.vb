@@ -135,9 +135,9 @@ Partial Public Class Struct
         myCommand.Parameters.AddWithValue("@Project_Name", projectName)
         ' Col_Num is passed as the string "1", not a number.
         myCommand.Parameters.AddWithValue("@Col_Num", p)
-        myConn.Open()
-        myReader = myCommand.ExecuteReader
         Try
+            myConn.Open()
+            myReader = myCommand.ExecuteReader
             ' When several rows match, the last row read sets fType and f. When no row matches,
             ' both keep their earlier values.
             While myReader.Read
@@ -148,7 +148,7 @@ Partial Public Class Struct
             End While
         Catch ex As Exception
         Finally
-            myReader.Close()
+            If myReader IsNot Nothing Then myReader.Close()
             myConn.Close()
         End Try
 
