@@ -20,9 +20,8 @@ Partial Public Class Struct
          Case "SELLEZOFlex5PDHForm"
             ' This compares against the My.Forms backing field (m_ prefix), not the
             ' default-instance property. Reading the property would create the form just to make
-            ' the comparison. If no child is active and the form was never created, both sides are
-            ' Nothing and Hide is skipped.
-            If ActiveMdiChild IsNot My.Forms.m_SELLEZOFlex5PDHForm Then
+            ' the comparison. If no child is active, Hide is skipped.
+            If ActiveMdiChild IsNot Nothing AndAlso ActiveMdiChild IsNot My.Forms.m_SELLEZOFlex5PDHForm Then
                ' Hide keeps the other form's instance and its entered values, so showing that form
                ' again later picks up where it left off. Close would discard them.
                ActiveMdiChild.Hide()
@@ -45,7 +44,7 @@ Partial Public Class Struct
             SELLEZOFlex5PDHForm.Show()
 
          Case "SELLEZOFlex5PHForm"
-            If ActiveMdiChild IsNot My.Forms.m_SELLEZOFlex5PHForm Then
+            If ActiveMdiChild IsNot Nothing AndAlso ActiveMdiChild IsNot My.Forms.m_SELLEZOFlex5PHForm Then
                ActiveMdiChild.Hide()
             End If
             SELLEZOFlex5PHForm.MdiParent = Me
@@ -53,7 +52,7 @@ Partial Public Class Struct
             SELLEZOFlex5PHForm.TabControl1.SelectTab(2)
             SELLEZOFlex5PHForm.Show()
          Case "SELLEZOFlex5PForm"
-            If ActiveMdiChild IsNot My.Forms.m_SELLEZOFlex5PForm Then
+            If ActiveMdiChild IsNot Nothing AndAlso ActiveMdiChild IsNot My.Forms.m_SELLEZOFlex5PForm Then
                ActiveMdiChild.Hide()
             End If
             SELLEZOFlex5PForm.MdiParent = Me
@@ -63,7 +62,7 @@ Partial Public Class Struct
 
 
          Case "BCFlex5PDHForm"
-            If ActiveMdiChild IsNot My.Forms.m_BCFlex5PDHForm Then
+            If ActiveMdiChild IsNot Nothing AndAlso ActiveMdiChild IsNot My.Forms.m_BCFlex5PDHForm Then
                ActiveMdiChild.Hide()
             End If
             BCFlex5PDHForm.MdiParent = Me
@@ -72,7 +71,7 @@ Partial Public Class Struct
             BCFlex5PDHForm.Show()
 
          Case "BCFlex5PHForm"
-            If ActiveMdiChild IsNot My.Forms.m_BCFlex5PHForm Then
+            If ActiveMdiChild IsNot Nothing AndAlso ActiveMdiChild IsNot My.Forms.m_BCFlex5PHForm Then
                ActiveMdiChild.Hide()
             End If
             BCFlex5PHForm.MdiParent = Me
@@ -80,7 +79,7 @@ Partial Public Class Struct
             BCFlex5PHForm.TabControl1.SelectTab(2)
             BCFlex5PHForm.Show()
          Case "BCFlex5PForm"
-            If ActiveMdiChild IsNot My.Forms.m_BCFlex5PForm Then
+            If ActiveMdiChild IsNot Nothing AndAlso ActiveMdiChild IsNot My.Forms.m_BCFlex5PForm Then
                ActiveMdiChild.Hide()
             End If
             BCFlex5PForm.MdiParent = Me
@@ -91,7 +90,7 @@ Partial Public Class Struct
 
          ' Fix forms open on index 1, the second tab. Their TabControl1 needs at least 2 tabs.
          Case "SELLEZOFix5PDHForm"
-            If ActiveMdiChild IsNot My.Forms.m_SELLEZOFix5PDHForm Then
+            If ActiveMdiChild IsNot Nothing AndAlso ActiveMdiChild IsNot My.Forms.m_SELLEZOFix5PDHForm Then
                ActiveMdiChild.Hide()
             End If
             SELLEZOFix5PDHForm.MdiParent = Me
@@ -100,7 +99,7 @@ Partial Public Class Struct
             SELLEZOFix5PDHForm.Show()
 
          Case "SELLEZOFix5PHForm"
-            If ActiveMdiChild IsNot My.Forms.m_SELLEZOFix5PHForm Then
+            If ActiveMdiChild IsNot Nothing AndAlso ActiveMdiChild IsNot My.Forms.m_SELLEZOFix5PHForm Then
                ActiveMdiChild.Hide()
             End If
             SELLEZOFix5PHForm.MdiParent = Me
@@ -108,7 +107,7 @@ Partial Public Class Struct
             SELLEZOFix5PHForm.TabControl1.SelectTab(1)
             SELLEZOFix5PHForm.Show()
          Case "SELLEZOFix5PForm"
-            If ActiveMdiChild IsNot My.Forms.m_SELLEZOFix5PForm Then
+            If ActiveMdiChild IsNot Nothing AndAlso ActiveMdiChild IsNot My.Forms.m_SELLEZOFix5PForm Then
                ActiveMdiChild.Hide()
             End If
             SELLEZOFix5PForm.MdiParent = Me
@@ -118,7 +117,7 @@ Partial Public Class Struct
 
 
          Case "BCFix5PDHForm"
-            If ActiveMdiChild IsNot My.Forms.m_BCFix5PDHForm Then
+            If ActiveMdiChild IsNot Nothing AndAlso ActiveMdiChild IsNot My.Forms.m_BCFix5PDHForm Then
                ActiveMdiChild.Hide()
             End If
             BCFix5PDHForm.MdiParent = Me
@@ -128,7 +127,7 @@ Partial Public Class Struct
 
 
          Case "BCFix5PHForm"
-            If ActiveMdiChild IsNot My.Forms.m_BCFix5PHForm Then
+            If ActiveMdiChild IsNot Nothing AndAlso ActiveMdiChild IsNot My.Forms.m_BCFix5PHForm Then
                ActiveMdiChild.Hide()
             End If
             BCFix5PHForm.MdiParent = Me
@@ -136,7 +135,7 @@ Partial Public Class Struct
             BCFix5PHForm.TabControl1.SelectTab(1)
             BCFix5PHForm.Show()
          Case "BCFix5PForm"
-            If ActiveMdiChild IsNot My.Forms.m_BCFix5PForm Then
+            If ActiveMdiChild IsNot Nothing AndAlso ActiveMdiChild IsNot My.Forms.m_BCFix5PForm Then
                ActiveMdiChild.Hide()
             End If
             BCFix5PForm.MdiParent = Me
@@ -148,7 +147,7 @@ Partial Public Class Struct
          ' The 4P group repeats the 5P pattern: Flex cases select tab 2 and Fix cases select tab
          ' 1.
          Case "SELLEZOFlex4PDHForm"
-            If ActiveMdiChild IsNot My.Forms.m_SELLEZOFlex4PDHForm Then
+            If ActiveMdiChild IsNot Nothing AndAlso ActiveMdiChild IsNot My.Forms.m_SELLEZOFlex4PDHForm Then
                ActiveMdiChild.Hide()
             End If
             SELLEZOFlex4PDHForm.MdiParent = Me
@@ -157,7 +156,7 @@ Partial Public Class Struct
             SELLEZOFlex4PDHForm.Show()
 
          Case "SELLEZOFlex4PHForm"
-            If ActiveMdiChild IsNot My.Forms.m_SELLEZOFlex4PHForm Then
+            If ActiveMdiChild IsNot Nothing AndAlso ActiveMdiChild IsNot My.Forms.m_SELLEZOFlex4PHForm Then
                ActiveMdiChild.Hide()
             End If
             SELLEZOFlex4PHForm.MdiParent = Me
@@ -165,7 +164,7 @@ Partial Public Class Struct
             SELLEZOFlex4PHForm.TabControl1.SelectTab(2)
             SELLEZOFlex4PHForm.Show()
          Case "SELLEZOFlex4PForm"
-            If ActiveMdiChild IsNot My.Forms.m_SELLEZOFlex4PForm Then
+            If ActiveMdiChild IsNot Nothing AndAlso ActiveMdiChild IsNot My.Forms.m_SELLEZOFlex4PForm Then
                ActiveMdiChild.Hide()
             End If
             SELLEZOFlex4PForm.MdiParent = Me
@@ -174,7 +173,7 @@ Partial Public Class Struct
             SELLEZOFlex4PForm.Show()
 
          Case "BCFlex4PDHForm"
-            If ActiveMdiChild IsNot My.Forms.m_BCFlex4PDHForm Then
+            If ActiveMdiChild IsNot Nothing AndAlso ActiveMdiChild IsNot My.Forms.m_BCFlex4PDHForm Then
                ActiveMdiChild.Hide()
             End If
             BCFlex4PDHForm.MdiParent = Me
@@ -183,7 +182,7 @@ Partial Public Class Struct
             BCFlex4PDHForm.Show()
 
          Case "BCFlex4PHForm"
-            If ActiveMdiChild IsNot My.Forms.m_BCFlex4PHForm Then
+            If ActiveMdiChild IsNot Nothing AndAlso ActiveMdiChild IsNot My.Forms.m_BCFlex4PHForm Then
                ActiveMdiChild.Hide()
             End If
             BCFlex4PHForm.MdiParent = Me
@@ -191,7 +190,7 @@ Partial Public Class Struct
             BCFlex4PHForm.TabControl1.SelectTab(2)
             BCFlex4PHForm.Show()
          Case "BCFlex4PForm"
-            If ActiveMdiChild IsNot My.Forms.m_BCFlex4PForm Then
+            If ActiveMdiChild IsNot Nothing AndAlso ActiveMdiChild IsNot My.Forms.m_BCFlex4PForm Then
                ActiveMdiChild.Hide()
             End If
             BCFlex4PForm.MdiParent = Me
@@ -201,7 +200,7 @@ Partial Public Class Struct
 
 
          Case "SELLEZOFix4PDHForm"
-            If ActiveMdiChild IsNot My.Forms.m_SELLEZOFix4PDHForm Then
+            If ActiveMdiChild IsNot Nothing AndAlso ActiveMdiChild IsNot My.Forms.m_SELLEZOFix4PDHForm Then
                ActiveMdiChild.Hide()
             End If
             SELLEZOFix4PDHForm.MdiParent = Me
@@ -211,7 +210,7 @@ Partial Public Class Struct
 
 
          Case "SELLEZOFix4PHForm"
-            If ActiveMdiChild IsNot My.Forms.m_SELLEZOFix4PHForm Then
+            If ActiveMdiChild IsNot Nothing AndAlso ActiveMdiChild IsNot My.Forms.m_SELLEZOFix4PHForm Then
                ActiveMdiChild.Hide()
             End If
             SELLEZOFix4PHForm.MdiParent = Me
@@ -219,7 +218,7 @@ Partial Public Class Struct
             SELLEZOFix4PHForm.TabControl1.SelectTab(1)
             SELLEZOFix4PHForm.Show()
          Case "SELLEZOFix4PForm"
-            If ActiveMdiChild IsNot My.Forms.m_SELLEZOFix4PForm Then
+            If ActiveMdiChild IsNot Nothing AndAlso ActiveMdiChild IsNot My.Forms.m_SELLEZOFix4PForm Then
                ActiveMdiChild.Hide()
             End If
             SELLEZOFix4PForm.MdiParent = Me
@@ -228,7 +227,7 @@ Partial Public Class Struct
             SELLEZOFix4PForm.Show()
 
          Case "BCFix4PDHForm"
-            If ActiveMdiChild IsNot My.Forms.m_BCFix4PDHForm Then
+            If ActiveMdiChild IsNot Nothing AndAlso ActiveMdiChild IsNot My.Forms.m_BCFix4PDHForm Then
                ActiveMdiChild.Hide()
             End If
             BCFix4PDHForm.MdiParent = Me
@@ -238,7 +237,7 @@ Partial Public Class Struct
 
 
          Case "BCFix4PHForm"
-            If ActiveMdiChild IsNot My.Forms.m_BCFix4PHForm Then
+            If ActiveMdiChild IsNot Nothing AndAlso ActiveMdiChild IsNot My.Forms.m_BCFix4PHForm Then
                ActiveMdiChild.Hide()
             End If
             BCFix4PHForm.MdiParent = Me
@@ -246,7 +245,7 @@ Partial Public Class Struct
             BCFix4PHForm.TabControl1.SelectTab(1)
             BCFix4PHForm.Show()
          Case "BCFix4PForm"
-            If ActiveMdiChild IsNot My.Forms.m_BCFix4PForm Then
+            If ActiveMdiChild IsNot Nothing AndAlso ActiveMdiChild IsNot My.Forms.m_BCFix4PForm Then
                ActiveMdiChild.Hide()
             End If
             BCFix4PForm.MdiParent = Me
@@ -258,7 +257,7 @@ Partial Public Class Struct
          ' variant. A new form added to this list needs its own Case string, its m_ field in the
          ' comparison and the tab index for its family.
          Case "SELLEZOFix6CBForm"
-            If ActiveMdiChild IsNot My.Forms.m_SELLEZOFix6CBForm Then
+            If ActiveMdiChild IsNot Nothing AndAlso ActiveMdiChild IsNot My.Forms.m_SELLEZOFix6CBForm Then
                ActiveMdiChild.Hide()
             End If
             SELLEZOFix6CBForm.MdiParent = Me
@@ -267,7 +266,7 @@ Partial Public Class Struct
             SELLEZOFix6CBForm.Show()
 
          Case "BCFix6CBForm"
-            If ActiveMdiChild IsNot My.Forms.m_BCFix6CBForm Then
+            If ActiveMdiChild IsNot Nothing AndAlso ActiveMdiChild IsNot My.Forms.m_BCFix6CBForm Then
                ActiveMdiChild.Hide()
             End If
             BCFix6CBForm.MdiParent = Me
@@ -276,7 +275,7 @@ Partial Public Class Struct
             BCFix6CBForm.Show()
 
          Case "SELLEZOFlex6CBForm"
-            If ActiveMdiChild IsNot My.Forms.m_SELLEZOFlex6CBForm Then
+            If ActiveMdiChild IsNot Nothing AndAlso ActiveMdiChild IsNot My.Forms.m_SELLEZOFlex6CBForm Then
                ActiveMdiChild.Hide()
             End If
             SELLEZOFlex6CBForm.MdiParent = Me
@@ -285,7 +284,7 @@ Partial Public Class Struct
             SELLEZOFlex6CBForm.Show()
 
          Case "BCFlex6CBForm"
-            If ActiveMdiChild IsNot My.Forms.m_BCFlex6CBForm Then
+            If ActiveMdiChild IsNot Nothing AndAlso ActiveMdiChild IsNot My.Forms.m_BCFlex6CBForm Then
                ActiveMdiChild.Hide()
             End If
             BCFlex6CBForm.MdiParent = Me
@@ -294,7 +293,7 @@ Partial Public Class Struct
             BCFlex6CBForm.Show()
 
          Case "SELLEZOFix5CBForm"
-            If ActiveMdiChild IsNot My.Forms.m_SELLEZOFix5CBForm Then
+            If ActiveMdiChild IsNot Nothing AndAlso ActiveMdiChild IsNot My.Forms.m_SELLEZOFix5CBForm Then
                ActiveMdiChild.Hide()
             End If
             SELLEZOFix5CBForm.MdiParent = Me
@@ -303,7 +302,7 @@ Partial Public Class Struct
             SELLEZOFix5CBForm.Show()
 
          Case "BCFix5CBForm"
-            If ActiveMdiChild IsNot My.Forms.m_BCFix5CBForm Then
+            If ActiveMdiChild IsNot Nothing AndAlso ActiveMdiChild IsNot My.Forms.m_BCFix5CBForm Then
                ActiveMdiChild.Hide()
             End If
             BCFix5CBForm.MdiParent = Me
@@ -312,7 +311,7 @@ Partial Public Class Struct
             BCFix5CBForm.Show()
 
          Case "SELLEZOFlex5CBForm"
-            If ActiveMdiChild IsNot My.Forms.m_SELLEZOFlex5CBForm Then
+            If ActiveMdiChild IsNot Nothing AndAlso ActiveMdiChild IsNot My.Forms.m_SELLEZOFlex5CBForm Then
                ActiveMdiChild.Hide()
             End If
             SELLEZOFlex5CBForm.MdiParent = Me
@@ -321,7 +320,7 @@ Partial Public Class Struct
             SELLEZOFlex5CBForm.Show()
 
          Case "BCFlex5CBForm"
-            If ActiveMdiChild IsNot My.Forms.m_BCFlex5CBForm Then
+            If ActiveMdiChild IsNot Nothing AndAlso ActiveMdiChild IsNot My.Forms.m_BCFlex5CBForm Then
                ActiveMdiChild.Hide()
             End If
             BCFlex5CBForm.MdiParent = Me
@@ -331,7 +330,7 @@ Partial Public Class Struct
 
 
          Case "SELLEZOFix4CBForm"
-            If ActiveMdiChild IsNot My.Forms.m_SELLEZOFix4CBForm Then
+            If ActiveMdiChild IsNot Nothing AndAlso ActiveMdiChild IsNot My.Forms.m_SELLEZOFix4CBForm Then
                ActiveMdiChild.Hide()
             End If
             SELLEZOFix4CBForm.MdiParent = Me
@@ -340,7 +339,7 @@ Partial Public Class Struct
             SELLEZOFix4CBForm.Show()
 
          Case "BCFix4CBForm"
-            If ActiveMdiChild IsNot My.Forms.m_BCFix4CBForm Then
+            If ActiveMdiChild IsNot Nothing AndAlso ActiveMdiChild IsNot My.Forms.m_BCFix4CBForm Then
                ActiveMdiChild.Hide()
             End If
             BCFix4CBForm.MdiParent = Me
@@ -349,7 +348,7 @@ Partial Public Class Struct
             BCFix4CBForm.Show()
 
          Case "SELLEZOFlex4CBForm"
-            If ActiveMdiChild IsNot My.Forms.m_SELLEZOFlex4CBForm Then
+            If ActiveMdiChild IsNot Nothing AndAlso ActiveMdiChild IsNot My.Forms.m_SELLEZOFlex4CBForm Then
                ActiveMdiChild.Hide()
             End If
             SELLEZOFlex4CBForm.MdiParent = Me
@@ -358,7 +357,7 @@ Partial Public Class Struct
             SELLEZOFlex4CBForm.Show()
 
          Case "BCFlex4CBForm"
-            If ActiveMdiChild IsNot My.Forms.m_BCFlex4CBForm Then
+            If ActiveMdiChild IsNot Nothing AndAlso ActiveMdiChild IsNot My.Forms.m_BCFlex4CBForm Then
                ActiveMdiChild.Hide()
             End If
             BCFlex4CBForm.MdiParent = Me
@@ -367,7 +366,7 @@ Partial Public Class Struct
             BCFlex4CBForm.Show()
 
          Case "SELLEZOFix3CBForm"
-            If ActiveMdiChild IsNot My.Forms.m_SELLEZOFix3CBForm Then
+            If ActiveMdiChild IsNot Nothing AndAlso ActiveMdiChild IsNot My.Forms.m_SELLEZOFix3CBForm Then
                ActiveMdiChild.Hide()
             End If
             SELLEZOFix3CBForm.MdiParent = Me
@@ -376,7 +375,7 @@ Partial Public Class Struct
             SELLEZOFix3CBForm.Show()
 
          Case "BCFix3CBForm"
-            If ActiveMdiChild IsNot My.Forms.m_BCFix3CBForm Then
+            If ActiveMdiChild IsNot Nothing AndAlso ActiveMdiChild IsNot My.Forms.m_BCFix3CBForm Then
                ActiveMdiChild.Hide()
             End If
             BCFix3CBForm.MdiParent = Me
@@ -385,7 +384,7 @@ Partial Public Class Struct
             BCFix3CBForm.Show()
 
          Case "SELLEZOFlex3CBForm"
-            If ActiveMdiChild IsNot My.Forms.m_SELLEZOFlex3CBForm Then
+            If ActiveMdiChild IsNot Nothing AndAlso ActiveMdiChild IsNot My.Forms.m_SELLEZOFlex3CBForm Then
                ActiveMdiChild.Hide()
             End If
             SELLEZOFlex3CBForm.MdiParent = Me
@@ -394,7 +393,7 @@ Partial Public Class Struct
             SELLEZOFlex3CBForm.Show()
 
          Case "BCFlex3CBForm"
-            If ActiveMdiChild IsNot My.Forms.m_BCFlex3CBForm Then
+            If ActiveMdiChild IsNot Nothing AndAlso ActiveMdiChild IsNot My.Forms.m_BCFlex3CBForm Then
                ActiveMdiChild.Hide()
             End If
             BCFlex3CBForm.MdiParent = Me
@@ -403,7 +402,7 @@ Partial Public Class Struct
             BCFlex3CBForm.Show()
 
          Case "SELLEZOFix2CBForm"
-            If ActiveMdiChild IsNot My.Forms.m_SELLEZOFix2CBForm Then
+            If ActiveMdiChild IsNot Nothing AndAlso ActiveMdiChild IsNot My.Forms.m_SELLEZOFix2CBForm Then
                ActiveMdiChild.Hide()
             End If
             SELLEZOFix2CBForm.MdiParent = Me
@@ -412,7 +411,7 @@ Partial Public Class Struct
             SELLEZOFix2CBForm.Show()
 
          Case "BCFix2CBForm"
-            If ActiveMdiChild IsNot My.Forms.m_BCFix2CBForm Then
+            If ActiveMdiChild IsNot Nothing AndAlso ActiveMdiChild IsNot My.Forms.m_BCFix2CBForm Then
                ActiveMdiChild.Hide()
             End If
             BCFix2CBForm.MdiParent = Me
@@ -421,7 +420,7 @@ Partial Public Class Struct
             BCFix2CBForm.Show()
 
          Case "SELLEZOFlex2CBForm"
-            If ActiveMdiChild IsNot My.Forms.m_SELLEZOFlex2CBForm Then
+            If ActiveMdiChild IsNot Nothing AndAlso ActiveMdiChild IsNot My.Forms.m_SELLEZOFlex2CBForm Then
                ActiveMdiChild.Hide()
             End If
             SELLEZOFlex2CBForm.MdiParent = Me
@@ -430,7 +429,7 @@ Partial Public Class Struct
             SELLEZOFlex2CBForm.Show()
 
          Case "BCFlex2CBForm"
-            If ActiveMdiChild IsNot My.Forms.m_BCFlex2CBForm Then
+            If ActiveMdiChild IsNot Nothing AndAlso ActiveMdiChild IsNot My.Forms.m_BCFlex2CBForm Then
                ActiveMdiChild.Hide()
             End If
             BCFlex2CBForm.MdiParent = Me
@@ -439,7 +438,7 @@ Partial Public Class Struct
             BCFlex2CBForm.Show()
 
          Case "SELLEZOFix1CBForm"
-            If ActiveMdiChild IsNot My.Forms.m_SELLEZOFix1CBForm Then
+            If ActiveMdiChild IsNot Nothing AndAlso ActiveMdiChild IsNot My.Forms.m_SELLEZOFix1CBForm Then
                ActiveMdiChild.Hide()
             End If
             SELLEZOFix1CBForm.MdiParent = Me
@@ -448,7 +447,7 @@ Partial Public Class Struct
             SELLEZOFix1CBForm.Show()
 
          Case "BCFix1CBForm"
-            If ActiveMdiChild IsNot My.Forms.m_BCFix1CBForm Then
+            If ActiveMdiChild IsNot Nothing AndAlso ActiveMdiChild IsNot My.Forms.m_BCFix1CBForm Then
                ActiveMdiChild.Hide()
             End If
             BCFix1CBForm.MdiParent = Me
@@ -457,7 +456,7 @@ Partial Public Class Struct
             BCFix1CBForm.Show()
 
          Case "SELLEZOFlex1CBForm"
-            If ActiveMdiChild IsNot My.Forms.m_SELLEZOFlex1CBForm Then
+            If ActiveMdiChild IsNot Nothing AndAlso ActiveMdiChild IsNot My.Forms.m_SELLEZOFlex1CBForm Then
                ActiveMdiChild.Hide()
             End If
             SELLEZOFlex1CBForm.MdiParent = Me
@@ -466,7 +465,7 @@ Partial Public Class Struct
             SELLEZOFlex1CBForm.Show()
 
          Case "BCFlex1CBForm"
-            If ActiveMdiChild IsNot My.Forms.m_BCFlex1CBForm Then
+            If ActiveMdiChild IsNot Nothing AndAlso ActiveMdiChild IsNot My.Forms.m_BCFlex1CBForm Then
                ActiveMdiChild.Hide()
             End If
             BCFlex1CBForm.MdiParent = Me
