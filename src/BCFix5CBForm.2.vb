@@ -537,14 +537,15 @@ Partial Public Class BCFix5CBForm
         Dim myCommand As New OleDbCommand("Select * from Template Where Project_Name = ?", myConn)
         myCommand.Parameters.AddWithValue("?", Me.Text)
         myConn.Open()
-        Dim myReader As OleDbDataReader = myCommand.ExecuteReader
+        Dim myReader As OleDbDataReader = Nothing
         Try
+            myReader = myCommand.ExecuteReader
             While myReader.Read
                 V1TextBox.Text = myReader.Item("V1").ToString
             End While
         Catch ex As Exception
         Finally
-            myReader.Close()
+            If myReader IsNot Nothing Then myReader.Close()
             myConn.Close()
         End Try
         If V1TextBox.Text = "" Then
@@ -595,8 +596,11 @@ Partial Public Class BCFix5CBForm
         myCommand.Parameters.AddWithValue("?", V1TextBox.Text)
         myCommand.Parameters.AddWithValue("?", Me.Text)
         myConn.Open()
-        myCommand.ExecuteNonQuery()
-        myConn.Close()
+        Try
+            myCommand.ExecuteNonQuery()
+        Finally
+            myConn.Close()
+        End Try
     End Sub
 
     Private Sub showDialog31()

@@ -10,13 +10,14 @@ Partial Public Class BCFlex2CBForm
         Dim myCommand As New OleDbCommand("Select * from Template Where Project_Name = ?", myConn)
         myCommand.Parameters.AddWithValue("@Project_Name", Me.Text)
         myConn.Open()
-        Dim myReader As OleDbDataReader = myCommand.ExecuteReader()
+        Dim myReader As OleDbDataReader = Nothing
         Try
+            myReader = myCommand.ExecuteReader()
             While myReader.Read
                 V1TextBox.Text = myReader("V1").ToString
             End While
         Finally
-            myReader.Close()
+            If myReader IsNot Nothing Then myReader.Close()
             myConn.Close()
         End Try
 
@@ -47,8 +48,11 @@ Partial Public Class BCFlex2CBForm
         v1Command.Parameters.AddWithValue("@V1", V1TextBox.Text)
         v1Command.Parameters.AddWithValue("@Project_Name", Me.Text)
         myConn.Open()
-        v1Command.ExecuteNonQuery()
-        myConn.Close()
+        Try
+            v1Command.ExecuteNonQuery()
+        Finally
+            myConn.Close()
+        End Try
 
         Dim load As Double = Val(TextBox69.Text) + Val(TextBox70.Text) + Val(TextBox78.Text) + Val(TextBox79.Text) + _
             Val(TextBox5.Text) * Val(TextBox73.Text) + Val(TextBox6.Text) * Val(TextBox74.Text) + Val(TextBox7.Text) * Val(TextBox75.Text)

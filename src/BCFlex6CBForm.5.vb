@@ -70,8 +70,9 @@ Partial Public Class BCFlex6CBForm
         Dim myCommand As New OleDbCommand(mySelectQuery, myConn)
         myCommand.Parameters.AddWithValue("@Project_Name", projectname)
         myConn.Open()
-        Dim myReader As OleDbDataReader = myCommand.ExecuteReader()
+        Dim myReader As OleDbDataReader = Nothing
         Try
+            myReader = myCommand.ExecuteReader()
             ' If several rows match, the last row's V1 wins. If none match, V1TextBox keeps
             ' whatever text it already had.
             While myReader.Read
@@ -80,7 +81,7 @@ Partial Public Class BCFlex6CBForm
         Catch ex As Exception
 
         Finally
-            myReader.Close()
+            If myReader IsNot Nothing Then myReader.Close()
             myConn.Close()
         End Try
 
@@ -188,8 +189,11 @@ Partial Public Class BCFlex6CBForm
         myCommand.Parameters.AddWithValue("@Project_Name", testproject)
 
         myConn.Open()
-        myCommand.ExecuteNonQuery()
-        myConn.Close()
+        Try
+            myCommand.ExecuteNonQuery()
+        Finally
+            myConn.Close()
+        End Try
     End Sub
 
     ''' <summary>

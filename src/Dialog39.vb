@@ -120,8 +120,11 @@ Public Class Dialog39
         myCmd.Parameters.AddWithValue("@Project_Name", F7)
         myCmd.Parameters.AddWithValue("@Col_Num", TextBox15.Text)
         myConn.Open()
-        myCmd.ExecuteNonQuery()
-        myConn.Close()
+        Try
+            myCmd.ExecuteNonQuery()
+        Finally
+            myConn.Close()
+        End Try
     End Sub
 
     ''' <summary>
@@ -136,8 +139,11 @@ Public Class Dialog39
         myCmd.Parameters.AddWithValue("@V1", TextBox16.Text)
         myCmd.Parameters.AddWithValue("@Project_Name", FN)
         myConn.Open()
-        myCmd.ExecuteNonQuery()
-        myConn.Close()
+        Try
+            myCmd.ExecuteNonQuery()
+        Finally
+            myConn.Close()
+        End Try
     End Sub
 
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click

@@ -56,9 +56,9 @@ Partial Public Class SELLEZOFix1CBForm
         mySelectCommand.Parameters.AddWithValue("?", myProject)
 
         myConn.Open()
-        Dim myReader As OleDbDataReader
-        myReader = mySelectCommand.ExecuteReader()
+        Dim myReader As OleDbDataReader = Nothing
         Try
+            myReader = mySelectCommand.ExecuteReader()
 
             ' If several rows match, the last row's V1 wins. If none match, the box keeps whatever
             ' text it already had.
@@ -71,7 +71,7 @@ Partial Public Class SELLEZOFix1CBForm
             Exit Sub
         Finally
             ' Clean up is always a good idea!
-            myReader.Close()
+            If myReader IsNot Nothing Then myReader.Close()
             myConn.Close()
         End Try
 

@@ -75,9 +75,8 @@ Partial Public Class SELLEZOFix6CBForm
 
         myConn.Open()
 
-        myReader = myCMD.ExecuteReader()
-
         Try
+            myReader = myCMD.ExecuteReader()
 
 
             ' If several rows match, the last row's V1 is kept. If none match, the text box keeps
@@ -92,7 +91,7 @@ Partial Public Class SELLEZOFix6CBForm
             Exit Sub
         Finally
             ' Reader and connection are closed even when reading fails.
-            myReader.Close()
+            If myReader IsNot Nothing Then myReader.Close()
             myConn.Close()
         End Try
 
