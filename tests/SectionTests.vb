@@ -84,18 +84,31 @@ Public Class SectionTests
         OnUiThread(Sub()
                        Dim main As Struct = Global.Instruct.My.MyProject.Forms.Struct
                        main.Show()
-                       Using New ModalAnswers(Sub(d)
-                                                  DirectCast(d, Dialog41).RadioButton3.Checked = True
-                                                  d.DialogResult = DialogResult.OK
-                                              End Sub,
+                       ' File > New > moment-curvature > rectangular, then Dialog16.
+                       Dim rectangular As Action(Of Form)() = {Sub(d)
+                                                                  DirectCast(d, Dialog41).RadioButton3.Checked = True
+                                                                  d.DialogResult = DialogResult.OK
+                                                              End Sub,
+                                                              Sub(d)
+                                                                  DirectCast(d, Dialog37).RadioButton2.Checked = True
+                                                                  d.DialogResult = DialogResult.OK
+                                                              End Sub}
+                       ' No name, then a name and Cancel in the second naming dialog: nothing is stored or opened.
+                       Using New ModalAnswers(rectangular.Concat({
+                                              Sub(d) DirectCast(d, Dialog16).OK_Button.PerformClick(),
                                               Sub(d)
-                                                  DirectCast(d, Dialog37).RadioButton2.Checked = True
-                                                  d.DialogResult = DialogResult.OK
-                                              End Sub,
+                                                  DirectCast(d, Dialog16).TextBox1.Text = "R0"
+                                                  DirectCast(d, Dialog16).Cancel_Button.PerformClick()
+                                              End Sub}).ToArray())
+                           main.NewToolStripMenuItem.PerformClick()
+                       End Using
+                       Assert.Empty(Query("Select Project_Name from Inelastic Where Project_Name = ?", "R0"))
+                       Assert.IsType(Of StartScreen)(main.ActiveMdiChild)
+                       Using New ModalAnswers(rectangular.Concat({
                                               Sub(d)
                                                   DirectCast(d, Dialog16).TextBox1.Text = "R1"
                                                   d.DialogResult = DialogResult.OK
-                                              End Sub)
+                                              End Sub}).ToArray())
                            main.NewToolStripMenuItem.PerformClick()
                        End Using
                        Dim form = DirectCast(main.ActiveMdiChild, RectMCForm)
