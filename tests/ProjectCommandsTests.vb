@@ -85,6 +85,9 @@ Public Class ProjectCommandsTests
                        Assert.IsType(Of BCFix4PForm)(main.ActiveMdiChild)
                        Assert.Equal(4, Rows("Inelastic", "S1").Count)
 
+                       ' A saved row with no name, sorted first, is skipped by the project lists below.
+                       Query("Insert into Inelastic (Project_Name, Template_Type, Col_Num) values (Null, ?, '1')", "BCFix1CB")
+
                        ' An existing name and an empty name are refused and create nothing.
                        Using answers As New ModalAnswers(Sub(d)
                                                              DirectCast(d, Dialog41).RadioButton2.Checked = True
