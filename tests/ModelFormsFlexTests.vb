@@ -222,6 +222,12 @@ Public Class ModelFormsFlexTests
                            menus(page).PerformClick()
                            Assert.Equal(page, form.TabControl1.SelectedIndex)
                        Next
+                       ' Closed by the user, the model's window comes back on each page menu's page.
+                       For Each page In {4, 0, 2, 1, 3}
+                           main.ActiveMdiChild.Close()
+                           menus(page).PerformClick()
+                           Assert.Equal(page, DirectCast(main.ActiveMdiChild, BCFlex3CBForm).TabControl1.SelectedIndex)
+                       Next
                        main.Dispose()
                    End Sub)
     End Sub
