@@ -43,7 +43,7 @@ Partial Public Class BCFlex2CBForm
     ''' the columns, on the capbeam and along it, over two columns) and the height of the column
     ''' shown in TextBox68.
     ''' </summary>
-    Private Sub showSectionDialog(ByVal dialog As Object)
+    Private Sub showSectionDialog(ByVal dialog As Form)
         Dim v1Command As New OleDbCommand("UPDATE Template SET V1 = ? Where Project_Name = ?", myConn)
         v1Command.Parameters.AddWithValue("@V1", V1TextBox.Text)
         v1Command.Parameters.AddWithValue("@Project_Name", Me.Text)
@@ -59,11 +59,13 @@ Partial Public Class BCFlex2CBForm
         For i As Integer = 0 To DeadLoadDataGridView.RowCount - 1
             load += Val(DeadLoadDataGridView.Rows(i).Cells(2).Value & "")
         Next
-        dialog.TextBox16.Text = load / 2
-        If TextBox68.Text = "1" Then dialog.LTextBox.Text = TextBox1.Text
-        If TextBox68.Text = "2" Then dialog.LTextBox.Text = TextBox2.Text
-        dialog.TextBox13.Text = "1"
-        dialog.TextBox14.Text = TextBox68.Text
+        ' The dialogs' boxes are Friend fields, which late binding does not reach, so they are found by name.
+        Dim box = Function(name As String) dialog.Controls.Find(name, True)(0)
+        box("TextBox16").Text = load / 2
+        If TextBox68.Text = "1" Then box("LTextBox").Text = TextBox1.Text
+        If TextBox68.Text = "2" Then box("LTextBox").Text = TextBox2.Text
+        box("TextBox13").Text = "1"
+        box("TextBox14").Text = TextBox68.Text
         dialog.Text = Me.Text
         dialog.ShowDialog()
     End Sub

@@ -203,6 +203,36 @@ Public Class ModelFormsFlexTests
                    End Sub)
     End Sub
 
+    ''' <summary>BCFlex2CB's Calculate Member Bilinear Parameters by Program: the rectangular section
+    ''' dialog opens for the column shown, with that column's length.</summary>
+    <Fact>
+    Public Sub CalculateByProgramHandsTheColumnToTheSectionDialog()
+        FreshDatabase()
+        OnUiThread(Sub()
+                       Dim main As Struct = Global.Instruct.My.MyProject.Forms.Struct
+                       main.Show()
+                       NewBent(main, "F2", 2, False)
+                       Dim form = DirectCast(main.ActiveMdiChild, BCFlex2CBForm)
+                       form.TextBox1.Text = "240"
+                       form.TabControl1.SelectedIndex = 4
+                       Dim shown As String() = Nothing
+                       Using answers As New ModalAnswers(Sub(d)
+                                                             DirectCast(d, Dialog37).RadioButton2.Checked = True
+                                                             d.DialogResult = DialogResult.OK
+                                                         End Sub,
+                                                         Sub(d)
+                                                             Dim r = DirectCast(d, Dialog36)
+                                                             shown = {r.LTextBox.Text, r.TextBox14.Text}
+                                                             d.DialogResult = DialogResult.Cancel
+                                                         End Sub)
+                           answers.MessageAnswer = DialogResult.OK
+                           form.Button11.PerformClick()
+                       End Using
+                       Assert.Equal({"240", "1"}, shown)
+                       main.Dispose()
+                   End Sub)
+    End Sub
+
     ''' <summary>
     ''' BCFlex3CB is one of the types the first commit names but does not hold: File > New opens its
     ''' form captioned with the project, and Struct's page menus select its pages.
