@@ -1,0 +1,1071 @@
+Partial Class BCFix2CBForm
+    Inherits System.Windows.Forms.Form
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponentPart3()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(BCFix2CBForm))
+        '
+        'Panel5
+        '
+        Me.Panel5.Location = New System.Drawing.Point(661, 177)
+        Me.Panel5.Name = "Panel5"
+        Me.Panel5.Size = New System.Drawing.Size(379, 361)
+        Me.Panel5.TabIndex = 1113
+        '
+        'Label84
+        '
+        Me.Label84.BackColor = System.Drawing.Color.Transparent
+        Me.Label84.Font = New System.Drawing.Font("Times New Roman", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label84.ForeColor = System.Drawing.Color.Black
+        Me.Label84.Location = New System.Drawing.Point(480, 284)
+        Me.Label84.Name = "Label84"
+        Me.Label84.Size = New System.Drawing.Size(14, 20)
+        Me.Label84.TabIndex = 1098
+        Me.Label84.Text = "2"
+        '
+        'Label62
+        '
+        Me.Label62.Font = New System.Drawing.Font("Times New Roman", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label62.Location = New System.Drawing.Point(303, 286)
+        Me.Label62.Name = "Label62"
+        Me.Label62.Size = New System.Drawing.Size(224, 20)
+        Me.Label62.TabIndex = 1097
+        Me.Label62.Text = "Torsional Rigidity GJ ( kip - in   )  :"
+        Me.Label62.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'Label11
+        '
+        Me.Label11.BackColor = System.Drawing.Color.Transparent
+        Me.Label11.Font = New System.Drawing.Font("Times New Roman", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label11.ForeColor = System.Drawing.Color.Black
+        Me.Label11.Location = New System.Drawing.Point(391, 181)
+        Me.Label11.Name = "Label11"
+        Me.Label11.Size = New System.Drawing.Size(18, 15)
+        Me.Label11.TabIndex = 1096
+        Me.Label11.Text = "-1"
+        '
+        'Label67
+        '
+        Me.Label67.AutoSize = True
+        Me.Label67.Font = New System.Drawing.Font("Times New Roman", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label67.Location = New System.Drawing.Point(364, 182)
+        Me.Label67.Name = "Label67"
+        Me.Label67.Size = New System.Drawing.Size(68, 19)
+        Me.Label67.TabIndex = 1095
+        Me.Label67.Text = "(  in     )  :"
+        '
+        'Label42
+        '
+        Me.Label42.BackColor = System.Drawing.Color.Transparent
+        Me.Label42.Font = New System.Drawing.Font("Times New Roman", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label42.ForeColor = System.Drawing.Color.Black
+        Me.Label42.Location = New System.Drawing.Point(391, 131)
+        Me.Label42.Name = "Label42"
+        Me.Label42.Size = New System.Drawing.Size(18, 15)
+        Me.Label42.TabIndex = 1094
+        Me.Label42.Text = "-1"
+        '
+        'Label44
+        '
+        Me.Label44.AutoSize = True
+        Me.Label44.Font = New System.Drawing.Font("Times New Roman", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label44.Location = New System.Drawing.Point(364, 132)
+        Me.Label44.Name = "Label44"
+        Me.Label44.Size = New System.Drawing.Size(68, 19)
+        Me.Label44.TabIndex = 1093
+        Me.Label44.Text = "(  in     )  :"
+        '
+        'Label47
+        '
+        Me.Label47.AutoSize = True
+        Me.Label47.Font = New System.Drawing.Font("Times New Roman", 9.75!, System.Drawing.FontStyle.Italic, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label47.Location = New System.Drawing.Point(337, 184)
+        Me.Label47.Name = "Label47"
+        Me.Label47.Size = New System.Drawing.Size(14, 15)
+        Me.Label47.TabIndex = 1087
+        Me.Label47.Text = "u"
+        Me.Label47.TextAlign = System.Drawing.ContentAlignment.TopCenter
+        '
+        'Label49
+        '
+        Me.Label49.AutoSize = True
+        Me.Label49.Font = New System.Drawing.Font("Times New Roman", 9.75!, System.Drawing.FontStyle.Italic, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label49.Location = New System.Drawing.Point(337, 210)
+        Me.Label49.Name = "Label49"
+        Me.Label49.Size = New System.Drawing.Size(14, 15)
+        Me.Label49.TabIndex = 1086
+        Me.Label49.Text = "u"
+        Me.Label49.TextAlign = System.Drawing.ContentAlignment.TopCenter
+        '
+        'Label63
+        '
+        Me.Label63.AutoSize = True
+        Me.Label63.Font = New System.Drawing.Font("Symbol", 11.25!, System.Drawing.FontStyle.Italic, System.Drawing.GraphicsUnit.Point, CType(2, Byte))
+        Me.Label63.Location = New System.Drawing.Point(458, 233)
+        Me.Label63.Name = "Label63"
+        Me.Label63.Size = New System.Drawing.Size(17, 19)
+        Me.Label63.TabIndex = 1085
+        Me.Label63.Text = "q"
+        '
+        'Label61
+        '
+        Me.Label61.Font = New System.Drawing.Font("Times New Roman", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label61.Location = New System.Drawing.Point(303, 260)
+        Me.Label61.Name = "Label61"
+        Me.Label61.Size = New System.Drawing.Size(224, 20)
+        Me.Label61.TabIndex = 1083
+        Me.Label61.Text = "Axial Rigidity   EA     ( kip )    :"
+        Me.Label61.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'Label60
+        '
+        Me.Label60.Font = New System.Drawing.Font("Times New Roman", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label60.Location = New System.Drawing.Point(303, 233)
+        Me.Label60.Name = "Label60"
+        Me.Label60.Size = New System.Drawing.Size(207, 20)
+        Me.Label60.TabIndex = 1082
+        Me.Label60.Text = "Plastic Rotation Capacity     p  :"
+        Me.Label60.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'Label45
+        '
+        Me.Label45.Font = New System.Drawing.Font("Times New Roman", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label45.Location = New System.Drawing.Point(303, 104)
+        Me.Label45.Name = "Label45"
+        Me.Label45.Size = New System.Drawing.Size(207, 20)
+        Me.Label45.TabIndex = 1075
+        Me.Label45.Text = "Plastic Hinge Length Lp   ( in )  :"
+        Me.Label45.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'Label50
+        '
+        Me.Label50.AutoSize = True
+        Me.Label50.Font = New System.Drawing.Font("Times New Roman", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label50.Location = New System.Drawing.Point(316, 207)
+        Me.Label50.Name = "Label50"
+        Me.Label50.Size = New System.Drawing.Size(127, 19)
+        Me.Label50.TabIndex = 1081
+        Me.Label50.Text = "M         ( kip - in ) :"
+        '
+        'Label46
+        '
+        Me.Label46.AutoSize = True
+        Me.Label46.Font = New System.Drawing.Font("Times New Roman", 9.75!, System.Drawing.FontStyle.Italic, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label46.Location = New System.Drawing.Point(336, 161)
+        Me.Label46.Name = "Label46"
+        Me.Label46.Size = New System.Drawing.Size(14, 15)
+        Me.Label46.TabIndex = 1079
+        Me.Label46.Text = "n"
+        Me.Label46.TextAlign = System.Drawing.ContentAlignment.BottomCenter
+        '
+        'Label48
+        '
+        Me.Label48.AutoSize = True
+        Me.Label48.Font = New System.Drawing.Font("Times New Roman", 9.75!, System.Drawing.FontStyle.Italic, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label48.Location = New System.Drawing.Point(334, 138)
+        Me.Label48.Name = "Label48"
+        Me.Label48.Size = New System.Drawing.Size(14, 15)
+        Me.Label48.TabIndex = 1077
+        Me.Label48.Text = "n"
+        Me.Label48.TextAlign = System.Drawing.ContentAlignment.BottomCenter
+        '
+        'Label157
+        '
+        Me.Label157.AutoSize = True
+        Me.Label157.Font = New System.Drawing.Font("Symbol", 12.0!, System.Drawing.FontStyle.Italic, System.Drawing.GraphicsUnit.Point, CType(2, Byte))
+        Me.Label157.Location = New System.Drawing.Point(314, 128)
+        Me.Label157.Name = "Label157"
+        Me.Label157.Size = New System.Drawing.Size(19, 20)
+        Me.Label157.TabIndex = 1076
+        Me.Label157.Text = "j"
+        '
+        'Label59
+        '
+        Me.Label59.AutoSize = True
+        Me.Label59.Font = New System.Drawing.Font("Symbol", 12.0!, System.Drawing.FontStyle.Italic, System.Drawing.GraphicsUnit.Point, CType(2, Byte))
+        Me.Label59.Location = New System.Drawing.Point(315, 177)
+        Me.Label59.Name = "Label59"
+        Me.Label59.Size = New System.Drawing.Size(19, 20)
+        Me.Label59.TabIndex = 1080
+        Me.Label59.Text = "j"
+        '
+        'Label64
+        '
+        Me.Label64.AutoSize = True
+        Me.Label64.Font = New System.Drawing.Font("Times New Roman", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label64.Location = New System.Drawing.Point(315, 157)
+        Me.Label64.Name = "Label64"
+        Me.Label64.Size = New System.Drawing.Size(127, 19)
+        Me.Label64.TabIndex = 1078
+        Me.Label64.Text = "M         ( kip - in ) :"
+        '
+        'GroupBox4
+        '
+        Me.GroupBox4.Controls.Add(Me.Label68)
+        Me.GroupBox4.Controls.Add(Me.Label73)
+        Me.GroupBox4.Controls.Add(Me.Label71)
+        Me.GroupBox4.Controls.Add(Me.Label82)
+        Me.GroupBox4.Controls.Add(Me.Label122)
+        Me.GroupBox4.Controls.Add(Me.Label123)
+        Me.GroupBox4.Controls.Add(Me.TextBox55)
+        Me.GroupBox4.Controls.Add(Me.Button13)
+        Me.GroupBox4.Controls.Add(Me.Label55)
+        Me.GroupBox4.Controls.Add(Me.TextBox54)
+        Me.GroupBox4.Controls.Add(Me.Label56)
+        Me.GroupBox4.Controls.Add(Me.TextBox53)
+        Me.GroupBox4.Controls.Add(Me.Label80)
+        Me.GroupBox4.Controls.Add(Me.Label81)
+        Me.GroupBox4.Controls.Add(Me.TextBox52)
+        Me.GroupBox4.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.GroupBox4.Location = New System.Drawing.Point(341, 365)
+        Me.GroupBox4.Name = "GroupBox4"
+        Me.GroupBox4.Size = New System.Drawing.Size(292, 173)
+        Me.GroupBox4.TabIndex = 1009
+        Me.GroupBox4.TabStop = False
+        Me.GroupBox4.Text = "Plastic Rotation Capacity-Axial Load Interaction B0 - B3"
+        '
+        'Label68
+        '
+        Me.Label68.BackColor = System.Drawing.Color.Transparent
+        Me.Label68.Font = New System.Drawing.Font("Times New Roman", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label68.ForeColor = System.Drawing.Color.Black
+        Me.Label68.Location = New System.Drawing.Point(243, 127)
+        Me.Label68.Name = "Label68"
+        Me.Label68.Size = New System.Drawing.Size(17, 15)
+        Me.Label68.TabIndex = 1087
+        Me.Label68.Text = "-3"
+        '
+        'Label73
+        '
+        Me.Label73.AutoSize = True
+        Me.Label73.Font = New System.Drawing.Font("Times New Roman", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label73.Location = New System.Drawing.Point(208, 131)
+        Me.Label73.Name = "Label73"
+        Me.Label73.Size = New System.Drawing.Size(66, 19)
+        Me.Label73.TabIndex = 1086
+        Me.Label73.Text = "(  kip    ) "
+        '
+        'Label71
+        '
+        Me.Label71.BackColor = System.Drawing.Color.Transparent
+        Me.Label71.Font = New System.Drawing.Font("Times New Roman", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label71.ForeColor = System.Drawing.Color.Black
+        Me.Label71.Location = New System.Drawing.Point(243, 101)
+        Me.Label71.Name = "Label71"
+        Me.Label71.Size = New System.Drawing.Size(17, 15)
+        Me.Label71.TabIndex = 1085
+        Me.Label71.Text = "-2"
+        '
+        'Label82
+        '
+        Me.Label82.AutoSize = True
+        Me.Label82.Font = New System.Drawing.Font("Times New Roman", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label82.Location = New System.Drawing.Point(208, 105)
+        Me.Label82.Name = "Label82"
+        Me.Label82.Size = New System.Drawing.Size(66, 19)
+        Me.Label82.TabIndex = 1084
+        Me.Label82.Text = "(  kip    ) "
+        '
+        'Label122
+        '
+        Me.Label122.BackColor = System.Drawing.Color.Transparent
+        Me.Label122.Font = New System.Drawing.Font("Times New Roman", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label122.ForeColor = System.Drawing.Color.Black
+        Me.Label122.Location = New System.Drawing.Point(243, 76)
+        Me.Label122.Name = "Label122"
+        Me.Label122.Size = New System.Drawing.Size(17, 15)
+        Me.Label122.TabIndex = 1083
+        Me.Label122.Text = "-1"
+        '
+        'Label123
+        '
+        Me.Label123.AutoSize = True
+        Me.Label123.Font = New System.Drawing.Font("Times New Roman", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label123.Location = New System.Drawing.Point(208, 80)
+        Me.Label123.Name = "Label123"
+        Me.Label123.Size = New System.Drawing.Size(66, 19)
+        Me.Label123.TabIndex = 1082
+        Me.Label123.Text = "(  kip    ) "
+        '
+        'TextBox55
+        '
+        Me.TextBox55.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InelasticBindingSource, "B3", True))
+        Me.TextBox55.Location = New System.Drawing.Point(87, 133)
+        Me.TextBox55.Name = "TextBox55"
+        Me.TextBox55.Size = New System.Drawing.Size(115, 20)
+        Me.TextBox55.TabIndex = 691
+        '
+        'InelasticBindingSource
+        '
+        Me.InelasticBindingSource.DataMember = "Inelastic"
+        Me.InelasticBindingSource.DataSource = Me.AccessDatabase1DataSet
+        '
+        'Button13
+        '
+        Me.Button13.Font = New System.Drawing.Font("Times New Roman", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Button13.ForeColor = System.Drawing.Color.Crimson
+        Me.Button13.Location = New System.Drawing.Point(38, 22)
+        Me.Button13.Name = "Button13"
+        Me.Button13.Size = New System.Drawing.Size(214, 22)
+        Me.Button13.TabIndex = 657
+        Me.Button13.Text = "Option to Calculate  B0,  B1,  B2,  B3 "
+        Me.Button13.UseVisualStyleBackColor = True
+        '
+        'Label55
+        '
+        Me.Label55.AutoSize = True
+        Me.Label55.Font = New System.Drawing.Font("Times New Roman", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label55.Location = New System.Drawing.Point(34, 56)
+        Me.Label55.Name = "Label55"
+        Me.Label55.Size = New System.Drawing.Size(42, 19)
+        Me.Label55.TabIndex = 683
+        Me.Label55.Text = "B0   :"
+        '
+        'TextBox54
+        '
+        Me.TextBox54.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InelasticBindingSource, "B2", True))
+        Me.TextBox54.Location = New System.Drawing.Point(87, 107)
+        Me.TextBox54.Name = "TextBox54"
+        Me.TextBox54.Size = New System.Drawing.Size(115, 20)
+        Me.TextBox54.TabIndex = 690
+        '
+        'Label56
+        '
+        Me.Label56.AutoSize = True
+        Me.Label56.Font = New System.Drawing.Font("Times New Roman", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label56.Location = New System.Drawing.Point(34, 80)
+        Me.Label56.Name = "Label56"
+        Me.Label56.Size = New System.Drawing.Size(42, 19)
+        Me.Label56.TabIndex = 684
+        Me.Label56.Text = "B1   :"
+        '
+        'TextBox53
+        '
+        Me.TextBox53.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InelasticBindingSource, "B1", True))
+        Me.TextBox53.Location = New System.Drawing.Point(87, 81)
+        Me.TextBox53.Name = "TextBox53"
+        Me.TextBox53.Size = New System.Drawing.Size(115, 20)
+        Me.TextBox53.TabIndex = 689
+        '
+        'Label80
+        '
+        Me.Label80.AutoSize = True
+        Me.Label80.Font = New System.Drawing.Font("Times New Roman", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label80.Location = New System.Drawing.Point(34, 132)
+        Me.Label80.Name = "Label80"
+        Me.Label80.Size = New System.Drawing.Size(42, 19)
+        Me.Label80.TabIndex = 686
+        Me.Label80.Text = "B3   :"
+        '
+        'Label81
+        '
+        Me.Label81.AutoSize = True
+        Me.Label81.Font = New System.Drawing.Font("Times New Roman", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label81.Location = New System.Drawing.Point(34, 106)
+        Me.Label81.Name = "Label81"
+        Me.Label81.Size = New System.Drawing.Size(42, 19)
+        Me.Label81.TabIndex = 685
+        Me.Label81.Text = "B2   :"
+        '
+        'TextBox52
+        '
+        Me.TextBox52.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InelasticBindingSource, "B0", True))
+        Me.TextBox52.Location = New System.Drawing.Point(87, 55)
+        Me.TextBox52.Name = "TextBox52"
+        Me.TextBox52.Size = New System.Drawing.Size(115, 20)
+        Me.TextBox52.TabIndex = 687
+        '
+        'GroupBox2
+        '
+        Me.GroupBox2.Controls.Add(Me.Label120)
+        Me.GroupBox2.Controls.Add(Me.Label121)
+        Me.GroupBox2.Controls.Add(Me.Label119)
+        Me.GroupBox2.Controls.Add(Me.Label118)
+        Me.GroupBox2.Controls.Add(Me.Label117)
+        Me.GroupBox2.Controls.Add(Me.Button7)
+        Me.GroupBox2.Controls.Add(Me.Label51)
+        Me.GroupBox2.Controls.Add(Me.TextBox51)
+        Me.GroupBox2.Controls.Add(Me.Label52)
+        Me.GroupBox2.Controls.Add(Me.Label54)
+        Me.GroupBox2.Controls.Add(Me.TextBox66)
+        Me.GroupBox2.Controls.Add(Me.Label53)
+        Me.GroupBox2.Controls.Add(Me.TextBox50)
+        Me.GroupBox2.Controls.Add(Me.TextBox67)
+        Me.GroupBox2.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.GroupBox2.Location = New System.Drawing.Point(41, 365)
+        Me.GroupBox2.Name = "GroupBox2"
+        Me.GroupBox2.Size = New System.Drawing.Size(281, 173)
+        Me.GroupBox2.TabIndex = 1008
+        Me.GroupBox2.TabStop = False
+        Me.GroupBox2.Text = "Nominal Moment-Axial Load Interaction A0 - A3"
+        '
+        'Label120
+        '
+        Me.Label120.BackColor = System.Drawing.Color.Transparent
+        Me.Label120.Font = New System.Drawing.Font("Times New Roman", 6.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label120.ForeColor = System.Drawing.Color.Black
+        Me.Label120.Location = New System.Drawing.Point(245, 128)
+        Me.Label120.Name = "Label120"
+        Me.Label120.Size = New System.Drawing.Size(8, 10)
+        Me.Label120.TabIndex = 1080
+        Me.Label120.Text = "2"
+        '
+        'Label121
+        '
+        Me.Label121.AutoSize = True
+        Me.Label121.Font = New System.Drawing.Font("Times New Roman", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label121.Location = New System.Drawing.Point(192, 130)
+        Me.Label121.Name = "Label121"
+        Me.Label121.Size = New System.Drawing.Size(76, 19)
+        Me.Label121.TabIndex = 1079
+        Me.Label121.Text = "( in / kip  ) "
+        '
+        'Label119
+        '
+        Me.Label119.AutoSize = True
+        Me.Label119.Font = New System.Drawing.Font("Times New Roman", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label119.Location = New System.Drawing.Point(192, 105)
+        Me.Label119.Name = "Label119"
+        Me.Label119.Size = New System.Drawing.Size(68, 19)
+        Me.Label119.TabIndex = 1078
+        Me.Label119.Text = "( in / kip )"
+        '
+        'Label118
+        '
+        Me.Label118.AutoSize = True
+        Me.Label118.Font = New System.Drawing.Font("Times New Roman", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label118.Location = New System.Drawing.Point(192, 80)
+        Me.Label118.Name = "Label118"
+        Me.Label118.Size = New System.Drawing.Size(69, 19)
+        Me.Label118.TabIndex = 1077
+        Me.Label118.Text = "(     in     )"
+        '
+        'Label117
+        '
+        Me.Label117.AutoSize = True
+        Me.Label117.Font = New System.Drawing.Font("Times New Roman", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label117.Location = New System.Drawing.Point(192, 55)
+        Me.Label117.Name = "Label117"
+        Me.Label117.Size = New System.Drawing.Size(70, 19)
+        Me.Label117.TabIndex = 1076
+        Me.Label117.Text = "( kip - in )"
+        '
+        'Button7
+        '
+        Me.Button7.Font = New System.Drawing.Font("Times New Roman", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Button7.ForeColor = System.Drawing.Color.Crimson
+        Me.Button7.Location = New System.Drawing.Point(33, 22)
+        Me.Button7.Name = "Button7"
+        Me.Button7.Size = New System.Drawing.Size(217, 22)
+        Me.Button7.TabIndex = 683
+        Me.Button7.Text = "Option to Calculate  A0,  A1,  A2,  A3 "
+        Me.Button7.UseVisualStyleBackColor = True
+        '
+        'Label51
+        '
+        Me.Label51.AutoSize = True
+        Me.Label51.Font = New System.Drawing.Font("Times New Roman", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label51.Location = New System.Drawing.Point(22, 56)
+        Me.Label51.Name = "Label51"
+        Me.Label51.Size = New System.Drawing.Size(43, 19)
+        Me.Label51.TabIndex = 623
+        Me.Label51.Text = "A0   :"
+        '
+        'TextBox51
+        '
+        Me.TextBox51.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InelasticBindingSource, "A1", True))
+        Me.TextBox51.Location = New System.Drawing.Point(71, 81)
+        Me.TextBox51.Name = "TextBox51"
+        Me.TextBox51.Size = New System.Drawing.Size(115, 20)
+        Me.TextBox51.TabIndex = 680
+        '
+        'Label52
+        '
+        Me.Label52.AutoSize = True
+        Me.Label52.Font = New System.Drawing.Font("Times New Roman", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label52.Location = New System.Drawing.Point(22, 80)
+        Me.Label52.Name = "Label52"
+        Me.Label52.Size = New System.Drawing.Size(43, 19)
+        Me.Label52.TabIndex = 625
+        Me.Label52.Text = "A1   :"
+        '
+        'Label54
+        '
+        Me.Label54.AutoSize = True
+        Me.Label54.Font = New System.Drawing.Font("Times New Roman", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label54.Location = New System.Drawing.Point(22, 131)
+        Me.Label54.Name = "Label54"
+        Me.Label54.Size = New System.Drawing.Size(43, 19)
+        Me.Label54.TabIndex = 629
+        Me.Label54.Text = "A3   :"
+        '
+        'TextBox66
+        '
+        Me.TextBox66.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InelasticBindingSource, "A2", True))
+        Me.TextBox66.Location = New System.Drawing.Point(71, 106)
+        Me.TextBox66.Name = "TextBox66"
+        Me.TextBox66.Size = New System.Drawing.Size(115, 20)
+        Me.TextBox66.TabIndex = 681
+        '
+        'Label53
+        '
+        Me.Label53.AutoSize = True
+        Me.Label53.Font = New System.Drawing.Font("Times New Roman", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label53.Location = New System.Drawing.Point(22, 105)
+        Me.Label53.Name = "Label53"
+        Me.Label53.Size = New System.Drawing.Size(43, 19)
+        Me.Label53.TabIndex = 627
+        Me.Label53.Text = "A2   :"
+        '
+        'TextBox50
+        '
+        Me.TextBox50.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InelasticBindingSource, "A0", True))
+        Me.TextBox50.Location = New System.Drawing.Point(71, 55)
+        Me.TextBox50.Name = "TextBox50"
+        Me.TextBox50.Size = New System.Drawing.Size(115, 20)
+        Me.TextBox50.TabIndex = 679
+        '
+        'TextBox67
+        '
+        Me.TextBox67.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InelasticBindingSource, "A3", True))
+        Me.TextBox67.Location = New System.Drawing.Point(71, 132)
+        Me.TextBox67.Name = "TextBox67"
+        Me.TextBox67.Size = New System.Drawing.Size(115, 20)
+        Me.TextBox67.TabIndex = 682
+        '
+        'Button16
+        '
+        Me.Button16.BackColor = System.Drawing.Color.LightCoral
+        Me.Button16.Font = New System.Drawing.Font("PMingLiU", 9.0!, System.Drawing.FontStyle.Bold)
+        Me.Button16.ForeColor = System.Drawing.Color.Black
+        Me.Button16.Location = New System.Drawing.Point(878, 62)
+        Me.Button16.Name = "Button16"
+        Me.Button16.Size = New System.Drawing.Size(69, 23)
+        Me.Button16.TabIndex = 1007
+        Me.Button16.Text = " Help"
+        Me.Button16.UseVisualStyleBackColor = False
+        '
+        'Button11
+        '
+        Me.Button11.Font = New System.Drawing.Font("Times New Roman", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Button11.ForeColor = System.Drawing.Color.Crimson
+        Me.Button11.Location = New System.Drawing.Point(306, 63)
+        Me.Button11.Name = "Button11"
+        Me.Button11.Size = New System.Drawing.Size(327, 22)
+        Me.Button11.TabIndex = 1001
+        Me.Button11.Text = "Calculate Member Bilinear Parameters by Program"
+        Me.Button11.UseVisualStyleBackColor = True
+        '
+        'Button8
+        '
+        Me.Button8.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Button8.ForeColor = System.Drawing.SystemColors.ActiveCaption
+        Me.Button8.Location = New System.Drawing.Point(971, 63)
+        Me.Button8.Name = "Button8"
+        Me.Button8.Size = New System.Drawing.Size(69, 22)
+        Me.Button8.TabIndex = 699
+        Me.Button8.Text = "Previous"
+        Me.Button8.UseVisualStyleBackColor = True
+        '
+        'BindingNavigator2
+        '
+        Me.BindingNavigator2.AddNewItem = Nothing
+        Me.BindingNavigator2.BindingSource = Me.InelasticBindingSource
+        Me.BindingNavigator2.CountItem = Me.BindingNavigatorCountItem1
+        Me.BindingNavigator2.DeleteItem = Nothing
+        Me.BindingNavigator2.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.BindingNavigatorMoveFirstItem1, Me.BindingNavigatorMovePreviousItem1, Me.BindingNavigatorSeparator3, Me.BindingNavigatorPositionItem1, Me.BindingNavigatorCountItem1, Me.BindingNavigatorSeparator4, Me.BindingNavigatorMoveNextItem1, Me.BindingNavigatorMoveLastItem1, Me.BindingNavigatorSeparator5, Me.ToolStripLabel25, Me.ToolStripSeparator4, Me.ToolStripButton131, Me.ToolStripSeparator5})
+        Me.BindingNavigator2.Location = New System.Drawing.Point(3, 3)
+        Me.BindingNavigator2.MoveFirstItem = Me.BindingNavigatorMoveFirstItem1
+        Me.BindingNavigator2.MoveLastItem = Me.BindingNavigatorMoveLastItem1
+        Me.BindingNavigator2.MoveNextItem = Me.BindingNavigatorMoveNextItem1
+        Me.BindingNavigator2.MovePreviousItem = Me.BindingNavigatorMovePreviousItem1
+        Me.BindingNavigator2.Name = "BindingNavigator2"
+        Me.BindingNavigator2.PositionItem = Me.BindingNavigatorPositionItem1
+        Me.BindingNavigator2.RenderMode = System.Windows.Forms.ToolStripRenderMode.System
+        Me.BindingNavigator2.Size = New System.Drawing.Size(1262, 25)
+        Me.BindingNavigator2.TabIndex = 694
+        Me.BindingNavigator2.Text = "BindingNavigator2"
+        '
+        'BindingNavigatorCountItem1
+        '
+        Me.BindingNavigatorCountItem1.Name = "BindingNavigatorCountItem1"
+        Me.BindingNavigatorCountItem1.Size = New System.Drawing.Size(36, 22)
+        Me.BindingNavigatorCountItem1.Text = "of {0}"
+        Me.BindingNavigatorCountItem1.ToolTipText = "Total number of items"
+        '
+        'BindingNavigatorMoveFirstItem1
+        '
+        Me.BindingNavigatorMoveFirstItem1.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.BindingNavigatorMoveFirstItem1.Image = CType(resources.GetObject("BindingNavigatorMoveFirstItem1.Image"), System.Drawing.Image)
+        Me.BindingNavigatorMoveFirstItem1.Name = "BindingNavigatorMoveFirstItem1"
+        Me.BindingNavigatorMoveFirstItem1.RightToLeftAutoMirrorImage = True
+        Me.BindingNavigatorMoveFirstItem1.Size = New System.Drawing.Size(23, 22)
+        Me.BindingNavigatorMoveFirstItem1.Text = "Move first"
+        '
+        'BindingNavigatorMovePreviousItem1
+        '
+        Me.BindingNavigatorMovePreviousItem1.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.BindingNavigatorMovePreviousItem1.Image = CType(resources.GetObject("BindingNavigatorMovePreviousItem1.Image"), System.Drawing.Image)
+        Me.BindingNavigatorMovePreviousItem1.Name = "BindingNavigatorMovePreviousItem1"
+        Me.BindingNavigatorMovePreviousItem1.RightToLeftAutoMirrorImage = True
+        Me.BindingNavigatorMovePreviousItem1.Size = New System.Drawing.Size(23, 22)
+        Me.BindingNavigatorMovePreviousItem1.Text = "Move previous"
+        '
+        'BindingNavigatorSeparator3
+        '
+        Me.BindingNavigatorSeparator3.Name = "BindingNavigatorSeparator3"
+        Me.BindingNavigatorSeparator3.Size = New System.Drawing.Size(6, 25)
+        '
+        'BindingNavigatorPositionItem1
+        '
+        Me.BindingNavigatorPositionItem1.AccessibleName = "Position"
+        Me.BindingNavigatorPositionItem1.AutoSize = False
+        Me.BindingNavigatorPositionItem1.Name = "BindingNavigatorPositionItem1"
+        Me.BindingNavigatorPositionItem1.Size = New System.Drawing.Size(50, 21)
+        Me.BindingNavigatorPositionItem1.Text = "0"
+        Me.BindingNavigatorPositionItem1.ToolTipText = "Current position"
+        '
+        'BindingNavigatorSeparator4
+        '
+        Me.BindingNavigatorSeparator4.Name = "BindingNavigatorSeparator4"
+        Me.BindingNavigatorSeparator4.Size = New System.Drawing.Size(6, 25)
+        '
+        'BindingNavigatorMoveNextItem1
+        '
+        Me.BindingNavigatorMoveNextItem1.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.BindingNavigatorMoveNextItem1.Image = CType(resources.GetObject("BindingNavigatorMoveNextItem1.Image"), System.Drawing.Image)
+        Me.BindingNavigatorMoveNextItem1.Name = "BindingNavigatorMoveNextItem1"
+        Me.BindingNavigatorMoveNextItem1.RightToLeftAutoMirrorImage = True
+        Me.BindingNavigatorMoveNextItem1.Size = New System.Drawing.Size(23, 22)
+        Me.BindingNavigatorMoveNextItem1.Text = "Move next"
+        '
+        'BindingNavigatorMoveLastItem1
+        '
+        Me.BindingNavigatorMoveLastItem1.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.BindingNavigatorMoveLastItem1.Image = CType(resources.GetObject("BindingNavigatorMoveLastItem1.Image"), System.Drawing.Image)
+        Me.BindingNavigatorMoveLastItem1.Name = "BindingNavigatorMoveLastItem1"
+        Me.BindingNavigatorMoveLastItem1.RightToLeftAutoMirrorImage = True
+        Me.BindingNavigatorMoveLastItem1.Size = New System.Drawing.Size(23, 22)
+        Me.BindingNavigatorMoveLastItem1.Text = "Move last"
+        '
+        'BindingNavigatorSeparator5
+        '
+        Me.BindingNavigatorSeparator5.Name = "BindingNavigatorSeparator5"
+        Me.BindingNavigatorSeparator5.Size = New System.Drawing.Size(6, 25)
+        '
+        'ToolStripLabel25
+        '
+        Me.ToolStripLabel25.BackColor = System.Drawing.SystemColors.ButtonFace
+        Me.ToolStripLabel25.Name = "ToolStripLabel25"
+        Me.ToolStripLabel25.Size = New System.Drawing.Size(451, 22)
+        Me.ToolStripLabel25.Text = "                                                                                                " & _
+            "                                                    "
+        '
+        'ToolStripSeparator4
+        '
+        Me.ToolStripSeparator4.Name = "ToolStripSeparator4"
+        Me.ToolStripSeparator4.Size = New System.Drawing.Size(6, 25)
+        '
+        'ToolStripButton131
+        '
+        Me.ToolStripButton131.AutoSize = False
+        Me.ToolStripButton131.AutoToolTip = False
+        Me.ToolStripButton131.BackColor = System.Drawing.Color.LightGray
+        Me.ToolStripButton131.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
+        Me.ToolStripButton131.Font = New System.Drawing.Font("PMingLiU", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(136, Byte))
+        Me.ToolStripButton131.ForeColor = System.Drawing.SystemColors.Highlight
+        Me.ToolStripButton131.Image = CType(resources.GetObject("ToolStripButton131.Image"), System.Drawing.Image)
+        Me.ToolStripButton131.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.ToolStripButton131.Name = "ToolStripButton131"
+        Me.ToolStripButton131.Size = New System.Drawing.Size(120, 22)
+        Me.ToolStripButton131.Text = "Execute"
+        '
+        'ToolStripSeparator5
+        '
+        Me.ToolStripSeparator5.Name = "ToolStripSeparator5"
+        Me.ToolStripSeparator5.Size = New System.Drawing.Size(6, 25)
+        '
+        'ComboBox4
+        '
+        Me.ComboBox4.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InelasticBindingSource, "Interaction", True))
+        Me.ComboBox4.Font = New System.Drawing.Font("Times New Roman", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.ComboBox4.FormattingEnabled = True
+        Me.ComboBox4.Items.AddRange(New Object() {"No Interaction", "Considering only Nominal Moment-Axial Load Interaction", "Considering only Plastic Rotation Capacity-Axial Load Interaction", "Considering both Interactions"})
+        Me.ComboBox4.Location = New System.Drawing.Point(181, 327)
+        Me.ComboBox4.Name = "ComboBox4"
+        Me.ComboBox4.Size = New System.Drawing.Size(451, 23)
+        Me.ComboBox4.TabIndex = 679
+        '
+        'Label58
+        '
+        Me.Label58.Font = New System.Drawing.Font("Times New Roman", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label58.Location = New System.Drawing.Point(38, 327)
+        Me.Label58.Name = "Label58"
+        Me.Label58.Size = New System.Drawing.Size(127, 20)
+        Me.Label58.TabIndex = 683
+        Me.Label58.Text = "Interaction Option :"
+        Me.Label58.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'TextBox44
+        '
+        Me.TextBox44.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InelasticBindingSource, "Mn", True))
+        Me.TextBox44.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.TextBox44.Location = New System.Drawing.Point(533, 157)
+        Me.TextBox44.Name = "TextBox44"
+        Me.TextBox44.Size = New System.Drawing.Size(100, 20)
+        Me.TextBox44.TabIndex = 655
+        '
+        'TextBox43
+        '
+        Me.TextBox43.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InelasticBindingSource, "Jn", True))
+        Me.TextBox43.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.TextBox43.Location = New System.Drawing.Point(533, 131)
+        Me.TextBox43.Name = "TextBox43"
+        Me.TextBox43.Size = New System.Drawing.Size(100, 20)
+        Me.TextBox43.TabIndex = 630
+        '
+        'TextBox49
+        '
+        Me.TextBox49.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InelasticBindingSource, "JG", True))
+        Me.TextBox49.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.TextBox49.Location = New System.Drawing.Point(533, 287)
+        Me.TextBox49.Name = "TextBox49"
+        Me.TextBox49.Size = New System.Drawing.Size(100, 20)
+        Me.TextBox49.TabIndex = 678
+        '
+        'TextBox45
+        '
+        Me.TextBox45.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InelasticBindingSource, "Ju", True))
+        Me.TextBox45.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.TextBox45.Location = New System.Drawing.Point(533, 183)
+        Me.TextBox45.Name = "TextBox45"
+        Me.TextBox45.Size = New System.Drawing.Size(100, 20)
+        Me.TextBox45.TabIndex = 656
+        '
+        'TextBox47
+        '
+        Me.TextBox47.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InelasticBindingSource, "PRC", True))
+        Me.TextBox47.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.TextBox47.Location = New System.Drawing.Point(533, 235)
+        Me.TextBox47.Name = "TextBox47"
+        Me.TextBox47.Size = New System.Drawing.Size(100, 20)
+        Me.TextBox47.TabIndex = 671
+        '
+        'TextBox48
+        '
+        Me.TextBox48.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InelasticBindingSource, "EA", True))
+        Me.TextBox48.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.TextBox48.Location = New System.Drawing.Point(533, 261)
+        Me.TextBox48.Name = "TextBox48"
+        Me.TextBox48.Size = New System.Drawing.Size(100, 20)
+        Me.TextBox48.TabIndex = 677
+        '
+        'TextBox42
+        '
+        Me.TextBox42.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InelasticBindingSource, "Lp", True))
+        Me.TextBox42.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.TextBox42.Location = New System.Drawing.Point(533, 105)
+        Me.TextBox42.Name = "TextBox42"
+        Me.TextBox42.Size = New System.Drawing.Size(100, 20)
+        Me.TextBox42.TabIndex = 628
+        '
+        'TextBox46
+        '
+        Me.TextBox46.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InelasticBindingSource, "Mu", True))
+        Me.TextBox46.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.TextBox46.Location = New System.Drawing.Point(533, 209)
+        Me.TextBox46.Name = "TextBox46"
+        Me.TextBox46.Size = New System.Drawing.Size(100, 20)
+        Me.TextBox46.TabIndex = 669
+        '
+        'Button12
+        '
+        Me.Button12.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Button12.ForeColor = System.Drawing.SystemColors.ActiveCaption
+        Me.Button12.Location = New System.Drawing.Point(661, 63)
+        Me.Button12.Name = "Button12"
+        Me.Button12.Size = New System.Drawing.Size(187, 22)
+        Me.Button12.TabIndex = 300
+        Me.Button12.Text = "Copy Data from Another Column"
+        Me.Button12.UseVisualStyleBackColor = True
+        '
+        'TextBox68
+        '
+        Me.TextBox68.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InelasticBindingSource, "Col_Num", True))
+        Me.TextBox68.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.TextBox68.Location = New System.Drawing.Point(174, 63)
+        Me.TextBox68.Name = "TextBox68"
+        Me.TextBox68.ReadOnly = True
+        Me.TextBox68.Size = New System.Drawing.Size(100, 20)
+        Me.TextBox68.TabIndex = 1000
+        Me.TextBox68.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'Label65
+        '
+        Me.Label65.AutoSize = True
+        Me.Label65.Font = New System.Drawing.Font("Times New Roman", 12.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label65.Location = New System.Drawing.Point(37, 62)
+        Me.Label65.Name = "Label65"
+        Me.Label65.Size = New System.Drawing.Size(131, 19)
+        Me.Label65.TabIndex = 664
+        Me.Label65.Text = "Coulmn Number :"
+        '
+        'Panel4
+        '
+        Me.Panel4.BackgroundImage = CType(resources.GetObject("Panel4.BackgroundImage"), System.Drawing.Image)
+        Me.Panel4.BackgroundImageLayout = System.Windows.Forms.ImageLayout.None
+        Me.Panel4.Location = New System.Drawing.Point(41, 105)
+        Me.Panel4.Name = "Panel4"
+        Me.Panel4.Size = New System.Drawing.Size(233, 202)
+        Me.Panel4.TabIndex = 689
+        '
+        'Label13
+        '
+        Me.Label13.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label13.Location = New System.Drawing.Point(655, 177)
+        Me.Label13.Name = "Label13"
+        Me.Label13.Size = New System.Drawing.Size(32, 20)
+        Me.Label13.TabIndex = 13
+        Me.Label13.Text = "L1 :"
+        Me.Label13.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Label14
+        '
+        Me.Label14.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label14.Location = New System.Drawing.Point(655, 281)
+        Me.Label14.Name = "Label14"
+        Me.Label14.Size = New System.Drawing.Size(32, 20)
+        Me.Label14.TabIndex = 17
+        Me.Label14.Text = "Xs :"
+        Me.Label14.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Label15
+        '
+        Me.Label15.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label15.Location = New System.Drawing.Point(655, 229)
+        Me.Label15.Name = "Label15"
+        Me.Label15.Size = New System.Drawing.Size(32, 20)
+        Me.Label15.TabIndex = 15
+        Me.Label15.Text = "L3 :"
+        Me.Label15.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Button5
+        '
+        Me.Button5.Location = New System.Drawing.Point(710, 549)
+        Me.Button5.Name = "Button5"
+        Me.Button5.Size = New System.Drawing.Size(100, 23)
+        Me.Button5.TabIndex = 25
+        Me.Button5.Text = "Next"
+        Me.Button5.UseVisualStyleBackColor = True
+        '
+        'Label16
+        '
+        Me.Label16.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label16.Location = New System.Drawing.Point(655, 463)
+        Me.Label16.Name = "Label16"
+        Me.Label16.Size = New System.Drawing.Size(32, 20)
+        Me.Label16.TabIndex = 24
+        Me.Label16.Text = "D :"
+        Me.Label16.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Label17
+        '
+        Me.Label17.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label17.Location = New System.Drawing.Point(655, 437)
+        Me.Label17.Name = "Label17"
+        Me.Label17.Size = New System.Drawing.Size(32, 20)
+        Me.Label17.TabIndex = 23
+        Me.Label17.Text = "S5 :"
+        Me.Label17.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'TextBox13
+        '
+        Me.TextBox13.Location = New System.Drawing.Point(710, 177)
+        Me.TextBox13.Name = "TextBox13"
+        Me.TextBox13.Size = New System.Drawing.Size(100, 20)
+        Me.TextBox13.TabIndex = 1
+        '
+        'Label18
+        '
+        Me.Label18.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label18.Location = New System.Drawing.Point(655, 411)
+        Me.Label18.Name = "Label18"
+        Me.Label18.Size = New System.Drawing.Size(32, 20)
+        Me.Label18.TabIndex = 22
+        Me.Label18.Text = "S4 :"
+        Me.Label18.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'TextBox14
+        '
+        Me.TextBox14.Location = New System.Drawing.Point(710, 203)
+        Me.TextBox14.Name = "TextBox14"
+        Me.TextBox14.Size = New System.Drawing.Size(100, 20)
+        Me.TextBox14.TabIndex = 2
+        '
+        'Label19
+        '
+        Me.Label19.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label19.Location = New System.Drawing.Point(655, 385)
+        Me.Label19.Name = "Label19"
+        Me.Label19.Size = New System.Drawing.Size(32, 20)
+        Me.Label19.TabIndex = 21
+        Me.Label19.Text = "S3 :"
+        Me.Label19.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'TextBox15
+        '
+        Me.TextBox15.Location = New System.Drawing.Point(710, 229)
+        Me.TextBox15.Name = "TextBox15"
+        Me.TextBox15.Size = New System.Drawing.Size(100, 20)
+        Me.TextBox15.TabIndex = 3
+        '
+        'Label20
+        '
+        Me.Label20.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label20.Location = New System.Drawing.Point(655, 359)
+        Me.Label20.Name = "Label20"
+        Me.Label20.Size = New System.Drawing.Size(32, 20)
+        Me.Label20.TabIndex = 20
+        Me.Label20.Text = "S2 :"
+        Me.Label20.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'TextBox16
+        '
+        Me.TextBox16.Location = New System.Drawing.Point(710, 255)
+        Me.TextBox16.Name = "TextBox16"
+        Me.TextBox16.Size = New System.Drawing.Size(100, 20)
+        Me.TextBox16.TabIndex = 4
+        '
+        'Label21
+        '
+        Me.Label21.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label21.Location = New System.Drawing.Point(655, 333)
+        Me.Label21.Name = "Label21"
+        Me.Label21.Size = New System.Drawing.Size(32, 20)
+        Me.Label21.TabIndex = 19
+        Me.Label21.Text = "S1 :"
+        Me.Label21.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'TextBox17
+        '
+        Me.TextBox17.Location = New System.Drawing.Point(710, 281)
+        Me.TextBox17.Name = "TextBox17"
+        Me.TextBox17.Size = New System.Drawing.Size(100, 20)
+        Me.TextBox17.TabIndex = 5
+        '
+        'Label22
+        '
+        Me.Label22.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label22.Location = New System.Drawing.Point(655, 307)
+        Me.Label22.Name = "Label22"
+        Me.Label22.Size = New System.Drawing.Size(32, 20)
+        Me.Label22.TabIndex = 18
+        Me.Label22.Text = "Es :"
+        Me.Label22.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'TextBox18
+        '
+        Me.TextBox18.Location = New System.Drawing.Point(710, 307)
+        Me.TextBox18.Name = "TextBox18"
+        Me.TextBox18.Size = New System.Drawing.Size(100, 20)
+        Me.TextBox18.TabIndex = 6
+        '
+        'TextBox19
+        '
+        Me.TextBox19.Location = New System.Drawing.Point(710, 333)
+        Me.TextBox19.Name = "TextBox19"
+        Me.TextBox19.Size = New System.Drawing.Size(100, 20)
+        Me.TextBox19.TabIndex = 7
+        '
+        'Label23
+        '
+        Me.Label23.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label23.Location = New System.Drawing.Point(655, 255)
+        Me.Label23.Name = "Label23"
+        Me.Label23.Size = New System.Drawing.Size(32, 20)
+        Me.Label23.TabIndex = 16
+        Me.Label23.Text = "L4 :"
+        Me.Label23.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'TextBox20
+        '
+        Me.TextBox20.Location = New System.Drawing.Point(710, 359)
+        Me.TextBox20.Name = "TextBox20"
+        Me.TextBox20.Size = New System.Drawing.Size(100, 20)
+        Me.TextBox20.TabIndex = 8
+        '
+        'TextBox21
+        '
+        Me.TextBox21.Location = New System.Drawing.Point(710, 385)
+        Me.TextBox21.Name = "TextBox21"
+        Me.TextBox21.Size = New System.Drawing.Size(100, 20)
+        Me.TextBox21.TabIndex = 9
+        '
+        'Label24
+        '
+        Me.Label24.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label24.Location = New System.Drawing.Point(655, 203)
+        Me.Label24.Name = "Label24"
+        Me.Label24.Size = New System.Drawing.Size(32, 20)
+        Me.Label24.TabIndex = 14
+        Me.Label24.Text = "L2 :"
+        Me.Label24.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'TextBox22
+        '
+        Me.TextBox22.Location = New System.Drawing.Point(710, 411)
+        Me.TextBox22.Name = "TextBox22"
+        Me.TextBox22.Size = New System.Drawing.Size(100, 20)
+        Me.TextBox22.TabIndex = 10
+        '
+        'TextBox23
+        '
+        Me.TextBox23.Location = New System.Drawing.Point(710, 437)
+        Me.TextBox23.Name = "TextBox23"
+        Me.TextBox23.Size = New System.Drawing.Size(100, 20)
+        Me.TextBox23.TabIndex = 11
+        '
+        'TextBox24
+        '
+        Me.TextBox24.Location = New System.Drawing.Point(710, 463)
+        Me.TextBox24.Name = "TextBox24"
+        Me.TextBox24.Size = New System.Drawing.Size(100, 20)
+        Me.TextBox24.TabIndex = 12
+        '
+        'Label25
+        '
+        Me.Label25.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label25.Location = New System.Drawing.Point(655, 177)
+        Me.Label25.Name = "Label25"
+        Me.Label25.Size = New System.Drawing.Size(32, 20)
+        Me.Label25.TabIndex = 13
+        Me.Label25.Text = "L1 :"
+        Me.Label25.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Label26
+        '
+        Me.Label26.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label26.Location = New System.Drawing.Point(655, 281)
+        Me.Label26.Name = "Label26"
+        Me.Label26.Size = New System.Drawing.Size(32, 20)
+        Me.Label26.TabIndex = 17
+        Me.Label26.Text = "Xs :"
+        Me.Label26.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Label27
+        '
+        Me.Label27.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label27.Location = New System.Drawing.Point(655, 229)
+        Me.Label27.Name = "Label27"
+    End Sub
+
+    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents Button10 As System.Windows.Forms.Button
+    Friend WithEvents Button2 As System.Windows.Forms.Button
+    Friend WithEvents Button3 As System.Windows.Forms.Button
+    Friend WithEvents Button9 As System.Windows.Forms.Button
+    Friend WithEvents ToolStripButton131 As System.Windows.Forms.ToolStripButton
+End Class
