@@ -136,8 +136,8 @@ Partial Public Class SELLEZOFlex6CBForm
         CoorSet5 = Nothing
         CoorSet6 = Nothing
 
-        ' sol01Vers ("14") is also the number of joints written here. The cases below give joint
-        ' numbers 1 to 6 and 11 to 18, so joints 7 to 10 are never written.
+        ' sol01Vers ("15") is also the number of joints written here. The cases below give joint
+        ' numbers 1 to 6, 11 to 18 and 21, so joints 7 to 10 are never written.
         For coordNo = 1 To CInt(sol01Vers)
             ' Joints 1 to 6 share X with joints 12 to 17 but sit at Z = -EI1 to -EI6, below the Z
             ' = 0 line of the cap joints.
