@@ -57,9 +57,9 @@ Partial Public Class BCFlex6CBForm
 
         Dim FzC1, FzC2, FzC3, FzC4, FzC5, FzC6, FzC7, FzC8, FzC9, FzC10, FzC11 As String
 
-        ' Each location is compared with S2 + ... + S7, the X of joint 18. This runs before any
-        ' Insert, so a rejected location leaves the database untouched. CDbl throws if a location
-        ' cell is empty or not a number.
+        ' Each location is compared with -S1, the X of joint 11, and with S2 + ... + S7, the X of
+        ' joint 18. This runs before any Insert, so a rejected location leaves the database
+        ' untouched. CDbl throws if a location cell is empty or not a number.
         For j = 0 To n - 1 'check valid data
             Load_L = CDbl(DeadLoadDataGridView.Rows(j).Cells(3).Value)
             If Load_L < -S1 Then
@@ -70,7 +70,7 @@ Partial Public Class BCFlex6CBForm
             If Load_L > S2 + S3 + S4 + S5 + S6 + S7 Then
                 Load_L_lim = S2 + S3 + S4 + S5 + S6 + S7
                 MsgBox("                            The value of Location Ri on 'Dead Load' page cannot be greater than " & Load_L_lim & ".  Please change the value and try again!                               ", MsgBoxStyle.Information)
-                ' saveNewFail is set here only; this method never clears it.
+                ' saveNewFail is set only by these two checks; this method never clears it.
                 saveNewFail = 1
                 Exit Sub
             End If

@@ -180,8 +180,8 @@ Partial Public Class SELLEZOFlex1CBForm
         NRows = DeadLoadDataGridView.RowCount - 1
 
         ' This check must finish before the first Insert below. Each Insert writes its row as
-        ' it runs, so this exit is the only point where nothing for pn has been stored. An Ri
-        ' equal to DL_ML passes.
+        ' it runs, so its two exits are the only points where nothing for pn has been stored.
+        ' An Ri equal to DL_ML passes.
         For idx = 0 To NRows - 1
             Ri = CDbl(DeadLoadDataGridView.Rows(idx).Cells(3).Value)
             If Ri < -DL_LL Then
@@ -193,8 +193,8 @@ Partial Public Class SELLEZOFlex1CBForm
                 MaxRi = DL_ML
                 MsgBox("                            The value of Location Ri on 'Dead Load' page cannot be greater than " & MaxRi & ".  Please change the value and try again!                               ", MsgBoxStyle.Information)
 
-                ' Within saveNew only this path assigns saveNewFail; a completed save leaves
-                ' it unchanged.
+                ' Within saveNew only the two location checks assign saveNewFail; a completed
+                ' save leaves it unchanged.
                 saveNewFail = 1 'Value of 1 indicates the save failed and value of 0 indicates success
                 Exit Sub 'Cancel the saving
 
