@@ -152,7 +152,7 @@ Partial Public Class BCFix1CBForm
     ''' <summary>
     ''' Saves on every close, with no prompt.
     ''' </summary>
-    Private Sub BCFix3CBForm_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub BCFix1CBForm_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         ' Under Mono an MDI child's window, and with it its grids' rows, is gone by FormClosed, so
         ' the save runs while the form is closing.
         saveAll()

@@ -143,7 +143,7 @@ Partial Public Class SELLEZOFix6CBForm
         V1TextBox.Visible = False
     End Sub
 
-    Private Sub SELLEZOFix4CBForm_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub SELLEZOFix6CBForm_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         ' Under Mono an MDI child's window, and with it its grids' rows, is gone by FormClosed, so
         ' the save runs while the form is closing.
         saveAll()
