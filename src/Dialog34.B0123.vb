@@ -7,7 +7,7 @@ Partial Public Class Dialog34
     ''' TextBox55 of the form whose Case matches f. The order is snapshot, fill, restore, save,
     ''' calculate, copy.
     ''' </summary>
-    Private Sub B0123()
+    Private Sub SaveDesign()
         ' In VB.NET the trailing As applies to every name in the list, so all of these are String.
         Dim A1, A3, A4, A5, A6, A7, A8, A9, A10, A11, A12, A13, A14, _
         A As String

@@ -40,7 +40,7 @@ Partial Public Class Dialog34
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         ' Saves the design and closes the dialog box. The dialog box returns OK.
-        Call B0123()
+        Call SaveDesign()
 
         Me.DialogResult = System.Windows.Forms.DialogResult.OK
         Me.Close()
