@@ -281,9 +281,6 @@ Partial Public Class BCFix5PForm
     Private Sub BCFix5PForm_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         ' Under Mono an MDI child's window, and with it its grids' rows, is gone by FormClosed, so
         ' the save runs while the form is closing.
-
-        ' Saving runs after the form has closed, and the form's controls are still readable at
-        ' that point.
         saveAll()
 
     End Sub

@@ -65,7 +65,7 @@ Partial Public Class BCFix6CBForm
             If Load_L > S2 + S3 + S4 + S5 + S6 + S7 Then
                 Load_L_lim = S2 + S3 + S4 + S5 + S6 + S7
                 MsgBox("                            The value of Location Ri on 'Dead Load' page cannot be greater than " & Load_L_lim & ".  Please change the value and try again!                               ", MsgBoxStyle.Information)
-                ' saveNewFail is set here only; this method never clears it.
+                ' saveNewFail is set only by these checks; this method never clears it.
                 saveNewFail = 1
                 Exit Sub
             End If

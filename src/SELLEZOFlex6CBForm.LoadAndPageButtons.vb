@@ -128,7 +128,7 @@ Partial Public Class SELLEZOFlex6CBForm
     End Sub
     Private Sub saveAll()
         ' Steps run in order and any exception skips the rest, so the template may be saved while
-        ' the inelastic or dead load data is not. The error is swallowed after the shared
+        ' the inelastic or dead load data is not. The error is shown after the shared
         ' connection is closed.
         Try
             templateUpdate()

@@ -5,7 +5,7 @@ Partial Public Class SELLEZOFlex6CBForm
 
     ''' <summary>
     ''' Writes the whole pier-bent model for the project named by the form caption. Every
-    ''' dead-load location is checked first, so a rejected save sets saveNewFail = 1 and returns
+    ''' dead-load location is checked first, so a rejected save sets saveOldFail = 1 and returns
     ''' before anything is written. After that, each statement opens and closes myConn by
     ''' itself, so myConn must be closed on entry. There is no transaction: if a statement
     ''' throws, the tables written before it keep their new values.
