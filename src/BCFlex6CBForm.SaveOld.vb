@@ -40,7 +40,7 @@ Partial Public Class BCFlex6CBForm
                 ' The limit is the sum of the six segment lengths, which is also the x
                 ' coordinate given to joint 18 below. With segments 10, 12, 15, 15, 8 and 6
                 ' the limit is 66, and a location of exactly 66 passes. A location left of
-                ' -S1 is refused too.
+                ' -HPRVathLeft is refused too.
                 Case Is < -HPRVathLeft
                     MsgBox("                            The value of Location Ri on 'Dead Load' page cannot be less than " & -HPRVathLeft & ".  Please change the value and try again!                               ", vbInformation)
                     saveOldFail = 1
