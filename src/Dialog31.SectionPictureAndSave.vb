@@ -73,7 +73,7 @@ Partial Public Class Dialog31
         g.DrawEllipse(System.Drawing.Pens.Red, r1)
 
         If TextBox1.Text <> "" Then
-            g.DrawLine(System.Drawing.Pens.Black, 0, circle_y, 348, circle_y)
+            g.DrawLine(System.Drawing.Pens.Black, 0, circle_y, picture_Side, circle_y)
             g.DrawString(TextBox1.Text & "  inches", Font, Brushes.Black, 160, 160)
         End If
 
