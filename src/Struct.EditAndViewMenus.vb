@@ -92,7 +92,7 @@ Partial Public Class Struct
         End If
     End Sub
 
-    Private Sub MDIParent1_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Struct_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ToolStrip.Enabled = False
         ViewGeneratedDataFileToolStripMenuItem.Enabled = False
         PrintToolStripMenuItem.Enabled = False
