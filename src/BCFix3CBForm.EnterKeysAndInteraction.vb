@@ -19,7 +19,7 @@ Partial Public Class BCFix3CBForm
     ''' 0 disables both groups, 1 leaves only GroupBox2 enabled, 2 leaves only GroupBox4 enabled and
     ''' 3 enables both. TextBox68_TextChanged repeats this table, and the two must stay in step.
     ''' </summary>
-    Private Sub ComboBox4_SelectedIndexChanged( _
+    Private Sub ComboBox4_SelectionChangeCommitted( _
        ByVal sender As System.Object, ByVal e As System.EventArgs) _
        Handles ComboBox4.SelectionChangeCommitted
 

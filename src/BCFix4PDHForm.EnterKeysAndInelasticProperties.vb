@@ -137,7 +137,7 @@ Partial Public Class BCFix4PDHForm
     ''' SelectedIndex from code does not trigger it. Index 0 turns the A0–A3 group off, index 1
     ''' turns it on, and any other index does nothing.
     ''' </summary>
-    Private Sub ComboBox4_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox4.SelectionChangeCommitted
+    Private Sub ComboBox4_SelectionChangeCommitted(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox4.SelectionChangeCommitted
         If ComboBox4.SelectedIndex = 0 Then
             ' Only A0 is checked. If A0 is empty, the group is disabled without a prompt, even
             ' when A1–A3 still hold values.

@@ -7,7 +7,7 @@ Partial Public Class BCFix4PForm
     ''' commits a choice. Setting SelectedIndex in code does not reach it and will not clear or
     ''' toggle the A0–A3 group.
     ''' </summary>
-    Private Sub ComboBox4_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox4.SelectionChangeCommitted
+    Private Sub ComboBox4_SelectionChangeCommitted(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox4.SelectionChangeCommitted
         Dim response As MsgBoxResult
 
         ' Index 0 clears and locks the coefficients. Only TextBox50 decides whether to ask first;

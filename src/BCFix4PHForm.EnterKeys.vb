@@ -14,7 +14,7 @@ Partial Public Class BCFix4PHForm
     ''' Handles SelectionChangeCommitted, so it runs only when the user picks an item, not when code
     ''' sets SelectedIndex. Any index other than 0 or 1 changes nothing.
     ''' </summary>
-    Private Sub ComboBox4_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox4.SelectionChangeCommitted
+    Private Sub ComboBox4_SelectionChangeCommitted(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox4.SelectionChangeCommitted
         If ComboBox4.SelectedIndex = 0 Then
             ' Only TextBox50 decides whether to prompt. When it is empty the group is disabled at
             ' once, and any text left in the other three fields stays as it is.

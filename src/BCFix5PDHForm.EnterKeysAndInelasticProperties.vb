@@ -147,7 +147,7 @@ Partial Public Class BCFix5PDHForm
     ''' when the user commits a choice, never when SelectedIndex is set from code, so loading saved
     ''' data does not trigger the prompts below.
     ''' </summary>
-    Private Sub ComboBox4_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox4.SelectionChangeCommitted
+    Private Sub ComboBox4_SelectionChangeCommitted(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox4.SelectionChangeCommitted
 
         Dim r1 As MsgBoxResult
         Dim r3 As MsgBoxResult

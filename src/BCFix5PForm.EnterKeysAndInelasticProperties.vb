@@ -136,11 +136,11 @@ Partial Public Class BCFix5PForm
         End Try
     End Sub
     ''' <summary>
-    ''' Despite its name, this handler is wired to SelectionChangeCommitted, so it runs only when
+    ''' This handler is wired to SelectionChangeCommitted, so it runs only when
     ''' the user commits a choice. Setting SelectedIndex from code does not trigger the prompts or
     ''' enable GroupBox2.
     ''' </summary>
-    Private Sub ComboBox4_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox4.SelectionChangeCommitted
+    Private Sub ComboBox4_SelectionChangeCommitted(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox4.SelectionChangeCommitted
         If ComboBox4.SelectedIndex = 0 Then
             ' The decision rests on A0 alone. If A0 is empty, the group is disabled with no
             ' prompt, and any text left in A1 to A3 is kept.

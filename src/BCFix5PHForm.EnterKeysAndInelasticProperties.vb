@@ -158,7 +158,7 @@ Partial Public Class BCFix5PHForm
     ''' This handles SelectionChangeCommitted, so it runs only when the user picks an item. Setting
     ''' SelectedIndex from code does not clear or enable anything here.
     ''' </summary>
-    Private Sub ComboBox4_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox4.SelectionChangeCommitted
+    Private Sub ComboBox4_SelectionChangeCommitted(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox4.SelectionChangeCommitted
         If ComboBox4.SelectedIndex = 0 Then
             ' Only TextBox50 decides whether to prompt. If it is empty, the group is disabled
             ' without clearing the other three boxes, even when they hold values.

@@ -133,7 +133,7 @@ Partial Public Class BCFix6CBForm
     ''' (GroupBox2), 2 the B set (GroupBox4) and 3 both; the values of a set the choice leaves out
     ''' are removed on OK, those of a set it keeps may be reset.
     ''' </summary>
-    Private Sub ComboBox4_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox4.SelectionChangeCommitted
+    Private Sub ComboBox4_SelectionChangeCommitted(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox4.SelectionChangeCommitted
         Dim aBoxes As TextBox() = {TextBox50, TextBox51, TextBox66, TextBox67}
         Dim bBoxes As TextBox() = {TextBox52, TextBox53, TextBox54, TextBox55}
         Select Case ComboBox4.SelectedIndex

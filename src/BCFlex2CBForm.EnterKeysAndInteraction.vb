@@ -84,7 +84,7 @@ Partial Public Class BCFlex2CBForm
     ''' binding or code sets the index. That keeps record loading from raising these prompts. Index
     ''' 0 uses neither group, 1 uses A only, 2 uses B only, and 3 uses both.
     ''' </summary>
-    Private Sub ComboBox4_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox4.SelectionChangeCommitted
+    Private Sub ComboBox4_SelectionChangeCommitted(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox4.SelectionChangeCommitted
 
         If ComboBox4.SelectedIndex = 0 Then
             ' Leaving both groups enabled but holding values needs consent, because OK wipes all

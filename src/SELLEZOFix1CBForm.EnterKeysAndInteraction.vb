@@ -3,7 +3,7 @@ Partial Public Class SELLEZOFix1CBForm
     Inherits System.Windows.Forms.Form
 
     '***************************** Option Group **************************
-    Private Sub ComboBox4_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox4.SelectionChangeCommitted
+    Private Sub ComboBox4_SelectionChangeCommitted(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox4.SelectionChangeCommitted
         ' Handles SelectionChangeCommitted, so this runs only when the user picks an item, not
         ' when SelectedIndex is set in code. Index 0 disables both coefficient groups, 1 enables
         ' only GroupBox2, 2 enables only GroupBox4, and 3 enables both. TextBox68_TextChanged
@@ -175,7 +175,7 @@ Partial Public Class SELLEZOFix1CBForm
             GroupBox4.Enabled = False
             Exit Sub
         End If
-        ' This is the same index-to-group mapping as in ComboBox4_SelectedIndexChanged and must
+        ' This is the same index-to-group mapping as in ComboBox4_SelectionChangeCommitted and must
         ' match it.
         If ComboBox4.SelectedIndex = 0 Then
             GroupBox2.Enabled = False

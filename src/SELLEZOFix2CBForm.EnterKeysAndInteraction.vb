@@ -20,7 +20,7 @@ Partial Public Class SELLEZOFix2CBForm
     ''' nothing. Each index fixes which coefficient groups stay editable: 0 none, 1 GroupBox2 only,
     ''' 2 GroupBox4 only, 3 both.
     ''' </summary>
-    Private Sub ComboBox4_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox4.SelectionChangeCommitted
+    Private Sub ComboBox4_SelectionChangeCommitted(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox4.SelectionChangeCommitted
         If ComboBox4.SelectedIndex = 0 Then
             ' Only TextBox50 and TextBox52 are tested. Values left in the other three fields of a
             ' group raise no prompt, and they are not cleared when the group is disabled.

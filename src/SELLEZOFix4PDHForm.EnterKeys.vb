@@ -6,7 +6,7 @@ Partial Public Class SELLEZOFix4PDHForm
     ''' SelectedIndex in code does not trigger it or its prompts. Indexes other than 0 and 1 change
     ''' nothing.
     ''' </summary>
-    Private Sub ComboBox4_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox4.SelectionChangeCommitted
+    Private Sub ComboBox4_SelectionChangeCommitted(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox4.SelectionChangeCommitted
         ' Index 0 turns the coefficient inputs off. If values are already present, the user must
         ' confirm before they are removed.
         If ComboBox4.SelectedIndex = 0 Then

@@ -14,7 +14,7 @@ Partial Public Class SELLEZOFix4PForm
     ''' Handles SelectionChangeCommitted, so this runs only when the user picks an item. Setting
     ''' SelectedIndex or Text in code does not raise it.
     ''' </summary>
-    Private Sub ComboBox4_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboBox4.SelectionChangeCommitted
+    Private Sub ComboBox4_SelectionChangeCommitted(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboBox4.SelectionChangeCommitted
         ' Choice 0 turns the coefficient group off. If the values are not cleared, the group stays
         ' as it was.
         If ComboBox4.SelectedIndex = 0 Then

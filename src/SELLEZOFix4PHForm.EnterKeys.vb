@@ -6,7 +6,7 @@ Partial Public Class SELLEZOFix4PHForm
     ''' the user commits a choice. Setting SelectedIndex from code does not run it, and any code
     ''' that does so must set GroupBox2.Enabled itself.
     ''' </summary>
-    Private Sub ComboBox4_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox4.SelectionChangeCommitted
+    Private Sub ComboBox4_SelectionChangeCommitted(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox4.SelectionChangeCommitted
 
         ' Index 0 turns the coefficient group off and index 1 turns it on. Any other index leaves
         ' GroupBox2 as it was.

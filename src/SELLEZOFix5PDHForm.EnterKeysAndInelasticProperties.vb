@@ -155,7 +155,7 @@ Partial Public Class SELLEZOFix5PDHForm
     ''' commits a choice, so setting SelectedIndex from code never triggers these prompts or the
     ''' enable and disable logic.
     ''' </summary>
-    Private Sub ComboBox4_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox4.SelectionChangeCommitted
+    Private Sub ComboBox4_SelectionChangeCommitted(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox4.SelectionChangeCommitted
         If ComboBox4.SelectedIndex = 0 Then
             ' Only the A0 box decides whether to prompt. If A0 is empty but A1 to A3 hold values,
             ' the group is disabled with those values still in place.

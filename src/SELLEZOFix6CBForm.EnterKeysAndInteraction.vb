@@ -8,7 +8,7 @@ Partial Public Class SELLEZOFix6CBForm
     ''' (GroupBox2), 2 = B only (GroupBox4), 3 = both. The A set is TextBox50, 51, 66 and 67. The B
     ''' set is TextBox52 to 55.
     ''' </summary>
-    Private Sub ComboBox4_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboBox4.SelectionChangeCommitted
+    Private Sub ComboBox4_SelectionChangeCommitted(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboBox4.SelectionChangeCommitted
         If Me.ComboBox4.SelectedIndex = 0 Then
             ' Only the first box of each set is tested. If TextBox50 or TextBox52 is empty, the
             ' rest of that set is treated as empty and is neither prompted for nor cleared.

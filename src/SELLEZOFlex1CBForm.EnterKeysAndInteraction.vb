@@ -30,7 +30,7 @@ Partial Public Class SELLEZOFlex1CBForm
     ''' 2 only the B group (GroupBox4), and 3 both. TextBox68_TextChanged repeats the same mapping,
     ''' so the two must be changed together.
     ''' </summary>
-    Private Sub ComboBox4_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox4.SelectionChangeCommitted
+    Private Sub ComboBox4_SelectionChangeCommitted(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox4.SelectionChangeCommitted
 
         Dim answer As MsgBoxResult
         ' Only TextBox50 and TextBox52 are tested as the sign that a set holds values. Text in the

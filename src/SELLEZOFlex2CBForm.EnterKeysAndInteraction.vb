@@ -54,7 +54,7 @@ Partial Public Class SELLEZOFlex2CBForm
     ''' when SelectedIndex is set in code. Option 0 locks both coefficient groups. Option 1 opens
     ''' GroupBox2 (A0-A3), option 2 opens GroupBox4 (B0-B3), and option 3 opens both.
     ''' </summary>
-    Private Sub ComboBox4_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox4.SelectionChangeCommitted
+    Private Sub ComboBox4_SelectionChangeCommitted(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox4.SelectionChangeCommitted
         If ComboBox4.SelectedIndex = 0 Then
 
             ' Only A0 and B0 are tested for content. If both are blank, the groups are locked

@@ -68,7 +68,7 @@ Partial Public Class SELLEZOFlex6CBForm
     ''' (the A group), 2 only GroupBox4 (the B group), and 3 enables both. Dropping a group asks
     ''' OK/Cancel before clearing it; keeping a group asks Yes/No about resetting it.
     ''' </summary>
-    Private Sub ComboBox4_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox4.SelectionChangeCommitted
+    Private Sub ComboBox4_SelectionChangeCommitted(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox4.SelectionChangeCommitted
         Dim ch, ch1, ch2, ch3, ch4, ch5 As MsgBoxResult
         Dim b4, b5 As Boolean
 
