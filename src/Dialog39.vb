@@ -236,7 +236,7 @@ Public Class Dialog39
     ''' Handles SelectionChangeCommitted, which fires only on a user choice. The SelectedIndex
     ''' changes made in Load and in ICHOICE3TextBox_TextChanged therefore never raise these prompts.
     ''' </summary>
-    Private Sub ComboBox1_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboBox1.SelectionChangeCommitted
+    Private Sub ComboBox1_SelectionChangeCommitted(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboBox1.SelectionChangeCommitted
         If ComboBox1.SelectedIndex = 0 Then
             GroupBox1.Enabled = True
             ' The reset prompt appears only when VCI holds a value. If VCI is empty, whatever the
