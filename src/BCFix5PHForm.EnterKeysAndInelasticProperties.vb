@@ -45,11 +45,11 @@ Partial Public Class BCFix5PHForm
         Dim PRC As String = Nothing
         Dim EA As String = Nothing
         Dim JG As String = Nothing
-        Dim Va As String = Nothing
         Dim Intract As String = Nothing
         Dim A0 As String = Nothing
         Dim A1 As String = Nothing
         Dim A2 As String = Nothing
+        Dim A3 As String = Nothing
         Dim F1 As String = Nothing
         Dim F2 As String = Nothing
         Dim F3 As String = Nothing
@@ -74,17 +74,17 @@ Partial Public Class BCFix5PHForm
         JG = TextBox49.Text
         ' The displayed text of the choice is stored, not its index. Renaming a list item changes
         ' what is written to the Interaction column.
-        Va = ComboBox4.Text
-        Intract = TextBox50.Text
-        A0 = TextBox51.Text
-        A1 = TextBox66.Text
-        A2 = TextBox67.Text
+        Intract = ComboBox4.Text
+        A0 = TextBox50.Text
+        A1 = TextBox51.Text
+        A2 = TextBox66.Text
+        A3 = TextBox67.Text
 
         F1 = F1TextBox.Text
         F2 = F2TextBox.Text
         F3 = F3TextBox.Text
         F4 = F4TextBox.Text
-        ' F7 and F14 come from combo box text rather than text boxes. Like Va, they are stored as
+        ' F7 and F14 come from combo box text rather than text boxes. Like Intract, they are stored as
         ' the visible item text.
         F7 = ComboBox7.Text
         F5 = F5TextBox.Text
@@ -119,14 +119,14 @@ Partial Public Class BCFix5PHForm
         ExcelComm.Parameters.AddWithValue("@PRC", PRC)
         ExcelComm.Parameters.AddWithValue("@EA", EA)
         ExcelComm.Parameters.AddWithValue("@JG", JG)
-        ' The local names are one step behind the columns. Interaction takes the ComboBox4 text,
+        ' Interaction takes the ComboBox4 text,
         ' and A0 to A3 take TextBox50, TextBox51, TextBox66 and TextBox67. These are the same four
         ' boxes the interaction prompts clear as A0, A1, A2 and A3.
-        ExcelComm.Parameters.AddWithValue("@Interaction", Va)
-        ExcelComm.Parameters.AddWithValue("@A0", Intract)
-        ExcelComm.Parameters.AddWithValue("@A1", A0)
-        ExcelComm.Parameters.AddWithValue("@A2", A1)
-        ExcelComm.Parameters.AddWithValue("@A3", A2)
+        ExcelComm.Parameters.AddWithValue("@Interaction", Intract)
+        ExcelComm.Parameters.AddWithValue("@A0", A0)
+        ExcelComm.Parameters.AddWithValue("@A1", A1)
+        ExcelComm.Parameters.AddWithValue("@A2", A2)
+        ExcelComm.Parameters.AddWithValue("@A3", A3)
         ExcelComm.Parameters.AddWithValue("@f1", F1)
         ExcelComm.Parameters.AddWithValue("@f2", F2)
         ExcelComm.Parameters.AddWithValue("@f3", F3)
