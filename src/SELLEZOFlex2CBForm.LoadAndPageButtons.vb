@@ -37,13 +37,13 @@ Partial Public Class SELLEZOFlex2CBForm
         ' The form caption is the project key. If no Template row has this Project_Name, the
         ' update affects zero rows and raises no error.
         pn = Me.Text
-        Dim Model, Title, l1, l2, l3, l4, s1, s2, s3, s4, s5, d, xc, c1, c2, c3, c4, c5, i, cs, ce, w1, w2, w3, w4, w5, e, g, Izz, Iyy, a, v1, xs, es As String
+        Dim Model, Title, l1, l2, l3, l4, s1, s2, s3, s4, s5, d, xc, n, c1, c2, c3, c4, i, cs, ce, w1, w2, w3, w4, w5, e, g, Izz, Iyy, a, v1, xs, es As String
 
         Model = ModelRichTextBox.Text
         Title = TitleRichTextBox.Text
         l1 = TextBox1.Text
         l2 = TextBox2.Text
-        ' The unused slots (L3, L4, S4, S5, C4, C5, W4, W5) are written as empty strings, so they
+        ' The unused slots (L3, L4, S4, S5, C3, C4, W4, W5) are written as empty strings, so they
         ' overwrite whatever those columns held before.
         l3 = ""
         l4 = ""
@@ -54,13 +54,13 @@ Partial Public Class SELLEZOFlex2CBForm
         s5 = ""
         d = TextBox10.Text
         xc = TextBox11.Text
-        c1 = ComboBox5.Text
+        n = ComboBox5.Text
         i = ComboBox6.Text
         cs = TextBox78.Text
-        c2 = TextBox69.Text
-        c3 = TextBox70.Text
+        c1 = TextBox69.Text
+        c2 = TextBox70.Text
+        c3 = ""
         c4 = ""
-        c5 = ""
         ce = TextBox79.Text
         w1 = TextBox73.Text
         w2 = TextBox74.Text
@@ -100,16 +100,13 @@ Partial Public Class SELLEZOFlex2CBForm
         command.Parameters.AddWithValue("@S5", s5)
         command.Parameters.AddWithValue("@D", d)
         command.Parameters.AddWithValue("@Xc", xc)
-        ' The variable names are shifted against the column names here. Column N gets c1
-        ' (ComboBox5), C1 gets c2 (TextBox69), C2 gets c3, and so on. Keep this pairing if you
-        ' reorder anything.
-        command.Parameters.AddWithValue("@N", c1)
+        command.Parameters.AddWithValue("@N", n)
         command.Parameters.AddWithValue("@I", i)
         command.Parameters.AddWithValue("@CS", cs)
-        command.Parameters.AddWithValue("@C1", c2)
-        command.Parameters.AddWithValue("@C2", c3)
-        command.Parameters.AddWithValue("@C3", c4)
-        command.Parameters.AddWithValue("@C4", c5)
+        command.Parameters.AddWithValue("@C1", c1)
+        command.Parameters.AddWithValue("@C2", c2)
+        command.Parameters.AddWithValue("@C3", c3)
+        command.Parameters.AddWithValue("@C4", c4)
         command.Parameters.AddWithValue("@CE", ce)
         command.Parameters.AddWithValue("@W1", w1)
         command.Parameters.AddWithValue("@W2", w2)
