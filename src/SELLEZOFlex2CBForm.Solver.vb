@@ -116,37 +116,36 @@ Partial Public Class SELLEZOFlex2CBForm
         Dim temp_files As Integer = ComboBox1.Items.Count
         If temp_files > 0 Then
             For n = 0 To temp_files - 1
-                ' Despite its name, this entry is the copy source. It is passed first to CopyFile.
-                Dim file_copy_to As String = ComboBox1.Items(n).ToString
+                Dim file_copy_from As String = ComboBox1.Items(n).ToString
                 ' The destination comes from the item at the same index in Form2's list. Form2's
                 ' list needs at least as many items as this one, or the index is out of range.
-                Dim file_copy_from As String = Form2.ComboBox1.Items(n).ToString
-                If System.IO.File.Exists(file_copy_from) Then
+                Dim file_copy_to As String = Form2.ComboBox1.Items(n).ToString
+                If System.IO.File.Exists(file_copy_to) Then
                     ' CopyFile is called without overwrite and throws if the destination exists,
                     ' so any old copy is removed first. A missing source is not copied.
-                    My.Computer.FileSystem.DeleteFile(file_copy_from)
-                    If System.IO.File.Exists(file_copy_to) Then My.Computer.FileSystem.CopyFile(file_copy_to, file_copy_from)
+                    My.Computer.FileSystem.DeleteFile(file_copy_to)
+                    If System.IO.File.Exists(file_copy_from) Then My.Computer.FileSystem.CopyFile(file_copy_from, file_copy_to)
                 Else
-                    If System.IO.File.Exists(file_copy_to) Then My.Computer.FileSystem.CopyFile(file_copy_to, file_copy_from)
+                    If System.IO.File.Exists(file_copy_from) Then My.Computer.FileSystem.CopyFile(file_copy_from, file_copy_to)
                 End If
-                file_copy_to = ""
                 file_copy_from = ""
+                file_copy_to = ""
             Next
         End If
         ' Same pairing for the shear list, against Form2.ComboBox2.
         Dim temp_filesShear As Integer = ComboBox2.Items.Count
         If temp_filesShear <> 0 Then
             For n = 0 To temp_filesShear - 1
-                Dim file_copy_toShear As String = ComboBox2.Items(n).ToString
-                Dim file_copy_fromShear As String = Form2.ComboBox2.Items(n).ToString
-                If System.IO.File.Exists(file_copy_fromShear) Then
-                    My.Computer.FileSystem.DeleteFile(file_copy_fromShear)
-                    If System.IO.File.Exists(file_copy_toShear) Then My.Computer.FileSystem.CopyFile(file_copy_toShear, file_copy_fromShear)
+                Dim file_copy_fromShear As String = ComboBox2.Items(n).ToString
+                Dim file_copy_toShear As String = Form2.ComboBox2.Items(n).ToString
+                If System.IO.File.Exists(file_copy_toShear) Then
+                    My.Computer.FileSystem.DeleteFile(file_copy_toShear)
+                    If System.IO.File.Exists(file_copy_fromShear) Then My.Computer.FileSystem.CopyFile(file_copy_fromShear, file_copy_toShear)
                 Else
-                    If System.IO.File.Exists(file_copy_toShear) Then My.Computer.FileSystem.CopyFile(file_copy_toShear, file_copy_fromShear)
+                    If System.IO.File.Exists(file_copy_fromShear) Then My.Computer.FileSystem.CopyFile(file_copy_fromShear, file_copy_toShear)
                 End If
-                file_copy_toShear = ""
                 file_copy_fromShear = ""
+                file_copy_toShear = ""
             Next
         End If
 
