@@ -205,8 +205,7 @@ Partial Public Class SELLEZOFlex2CBForm
 
         Dim delete_fileShear As String = temporary_directory & "\tempShear.out"
         Dim delete_fileControlPoints As String = temporary_directory & "\tempControlPoints.out"
-        ' Despite the variable name, this is the tempPMCurve.out file.
-        Dim delete_fileCurvePointsOutsideEdgeGroup1 As String = temporary_directory & "\tempPMCurve.out"
+        Dim delete_filePMCurve As String = temporary_directory & "\tempPMCurve.out"
 
         Dim delete_file51 As String
         Dim delete_file52 As String
@@ -386,8 +385,8 @@ Partial Public Class SELLEZOFlex2CBForm
             My.Computer.FileSystem.DeleteFile(delete_fileControlPoints)
         End If
 
-        If System.IO.File.Exists(delete_fileCurvePointsOutsideEdgeGroup1) Then
-            My.Computer.FileSystem.DeleteFile(delete_fileCurvePointsOutsideEdgeGroup1)
+        If System.IO.File.Exists(delete_filePMCurve) Then
+            My.Computer.FileSystem.DeleteFile(delete_filePMCurve)
         End If
 
     End Sub
