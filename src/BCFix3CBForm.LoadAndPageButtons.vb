@@ -82,7 +82,7 @@ Partial Public Class BCFix3CBForm
         TextBox40.Text = TemplateDataGridView.Rows(0).Cells(42).Value.ToString
         TextBox41.Text = TemplateDataGridView.Rows(0).Cells(43).Value.ToString
 
-        Dim iRow As DataGridViewBand
+        Dim column As DataGridViewBand
         ' ''for row at 0 deactivate all
         If ComboBox4.Text = "" Then
             GroupBox2.Enabled = False
@@ -110,8 +110,8 @@ Partial Public Class BCFix3CBForm
         End If
 
         ' Inelastic values are shown for viewing only; they are not edited in this grid.
-        For Each iRow In InelasticDataGridView.Columns
-            iRow.ReadOnly = True
+        For Each column In InelasticDataGridView.Columns
+            column.ReadOnly = True
         Next
 
         ' The template grid only feeds the text boxes above, so it is hidden.
