@@ -42,7 +42,7 @@ Partial Public Class BCFlex6CBForm
     Private Sub BCFlex6CBForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Under Mono, bound boxes, combos and grids need help to act as on Windows (MonoControls).
         MonoControls.ActAsOnWindows(Me)
-        Dim row As System.Windows.Forms.DataGridViewBand
+        Dim column As System.Windows.Forms.DataGridViewBand
 
         ''''''''''Dead Load by Project''''''''''''
         pn = Me.Text
@@ -107,10 +107,10 @@ Partial Public Class BCFlex6CBForm
 
         My.Forms.Struct.FundationSpringsToolStripMenuItem.Enabled = True
 
-        ' DataGridViewBand is the common base of rows and columns, so this loop walks columns
-        ' despite the variable name. It makes the inelastic grid view-only.
-        For Each row In InelasticDataGridView.Columns
-            row.ReadOnly = True
+        ' DataGridViewBand is the common base of rows and columns, so this loop walks columns.
+        ' It makes the inelastic grid view-only.
+        For Each column In InelasticDataGridView.Columns
+            column.ReadOnly = True
         Next
 
         ' The template grid stays bound and is read above. It is only hidden from view.
