@@ -111,11 +111,11 @@ Partial Public Class BCFix4PHForm
             GroupBox2.Enabled = True
         End If
 
-        Dim myrowbolt As DataGridViewBand
+        Dim column As DataGridViewBand
         ' Every Inelastic column is made read-only, so the grid only carries values and is never
         ' edited here.
-        For Each myrowbolt In InelasticDataGridView.Columns
-            myrowbolt.ReadOnly = True
+        For Each column In InelasticDataGridView.Columns
+            column.ReadOnly = True
         Next
 
         ' These grids and boxes are hidden but still hold the loaded rows that fed the visible
