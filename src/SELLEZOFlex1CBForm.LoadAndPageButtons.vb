@@ -108,9 +108,9 @@ Partial Public Class SELLEZOFlex1CBForm
         'We save data into Inelastic form datagridview,
         'but we fill it with data from Struct form subdatagridview.
         'Therefore Inelastic datagridview is readonly
-        Dim ReadinC As DataGridViewBand
-        For Each ReadinC In InelasticDataGridView.Columns
-            ReadinC.ReadOnly = True
+        Dim column As DataGridViewBand
+        For Each column In InelasticDataGridView.Columns
+            column.ReadOnly = True
         Next
 
         'Hide Template datagridview, used for easy access to corresponding properties, such as V1, Xs, Es
