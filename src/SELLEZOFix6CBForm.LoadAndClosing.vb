@@ -105,7 +105,7 @@ Partial Public Class SELLEZOFix6CBForm
         TextBox40.Text = TemplateDataGridView.Rows(0).Cells(42).Value.ToString
         TextBox41.Text = TemplateDataGridView.Rows(0).Cells(43).Value.ToString
 
-        Dim Ban As DataGridViewBand
+        Dim column As DataGridViewBand
 
         ' An empty or first choice disables both group boxes. Index 1 enables GroupBox2 only,
         ' index 2 enables GroupBox4 only, and index 3 enables both.
@@ -134,8 +134,8 @@ Partial Public Class SELLEZOFix6CBForm
         End If
 
         ' Inelastic rows are display-only here.
-        For Each Ban In InelasticDataGridView.Columns
-            Ban.ReadOnly = True
+        For Each column In InelasticDataGridView.Columns
+            column.ReadOnly = True
         Next
 
         ' The Template grid stays loaded but hidden because the text boxes above read from it.
