@@ -69,7 +69,7 @@ Partial Public Class SELLEZOFix4PHForm
     Private Sub SELLEZOFix4PHForm_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Under Mono, bound boxes, combos and grids need help to act as on Windows (MonoControls).
         MonoControls.ActAsOnWindows(Me)
-        Dim db As DataGridViewBand
+        Dim column As DataGridViewBand
 
         ' The project name comes from the form caption, so the caller must set Text before the
         ' form loads. Every fill, update and delete below filters on this value.
@@ -121,9 +121,9 @@ Partial Public Class SELLEZOFix4PHForm
 
         End If
 
-        For Each db In Me.InelasticDataGridView.Columns
+        For Each column In Me.InelasticDataGridView.Columns
 
-            db.ReadOnly = True
+            column.ReadOnly = True
 
         Next
 
