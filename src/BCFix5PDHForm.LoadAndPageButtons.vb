@@ -101,9 +101,9 @@ Partial Public Class BCFix5PDHForm
 
         ' The inelastic grid only feeds values to the form, so every column is locked against
         ' edits.
-        Dim Columns As DataGridViewBand
-        For Each Columns In InelasticDataGridView.Columns
-            Columns.ReadOnly = True
+        Dim column As DataGridViewBand
+        For Each column In InelasticDataGridView.Columns
+            column.ReadOnly = True
         Next
 
         ' These hidden controls still hold their loaded data. They are hidden only after the
