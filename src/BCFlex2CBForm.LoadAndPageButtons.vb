@@ -107,8 +107,8 @@ Partial Public Class BCFlex2CBForm
         My.Forms.Struct.FundationSpringsToolStripMenuItem.Enabled = True 'Enable user methods.
 
         'Set columns to read only
-        For Each set_to_ReadOnly As DataGridViewBand In InelasticDataGridView.Columns
-            set_to_ReadOnly.ReadOnly = True
+        For Each column As DataGridViewBand In InelasticDataGridView.Columns
+            column.ReadOnly = True
         Next
 
         'Set hidden boxes to be invisible
