@@ -27,7 +27,7 @@ Partial Public Class SELLEZOFix5PDHForm
         path4 = prjct & ".dat"
 
         Dim fileName As String
-        Dim pidAutoCad As Process
+        Dim solverProcess As Process
         Dim ound0 As Boolean
         Dim path1Out As String
 
@@ -41,7 +41,7 @@ Partial Public Class SELLEZOFix5PDHForm
         If ound0 = True Then
             My.Computer.FileSystem.DeleteFile(path1Out)
         End If
-        pidAutoCad = Process.Start(My.Application.Info.DirectoryPath & "\INRESB3D.exe")
+        solverProcess = Process.Start(My.Application.Info.DirectoryPath & "\INRESB3D.exe")
         ' This fixed pause is the only wait for the solver window to appear and take focus.
         ' SendWait types into whatever window is active, so if focus is elsewhere the keys go
         ' there.
@@ -52,8 +52,8 @@ Partial Public Class SELLEZOFix5PDHForm
         SendKeys.SendWait(System.Text.RegularExpressions.Regex.Replace(drcty & vbLf & path4 & vbLf & fileName & vbLf, "[+^%~(){}\[\]]", "{$0}").Replace(vbLf, "{ENTER}"))
         ' This blocks the UI thread until the solver exits, so the form does not repaint while the
         ' solver runs.
-        pidAutoCad.WaitForExit()
-        pidAutoCad.Dispose()
+        solverProcess.WaitForExit()
+        solverProcess.Dispose()
         Threading.Thread.Sleep(500)
         Me.Hide()
 
