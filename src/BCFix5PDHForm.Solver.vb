@@ -21,14 +21,14 @@ Partial Public Class BCFix5PDHForm
         Dim InputFilePath As String = filename & ".dat"
         Dim OutputFile As String = filename & "Out.dat"
         Dim OutputFilePath As String = myfolder & "\" & filename & "Out.dat"
-        Dim fRCONRESB3D As System.Diagnostics.Process
+        Dim solverProcess As System.Diagnostics.Process
         ' Removing the previous output means that if this run writes none, the read below fails
         ' and reports it, rather than showing an earlier run's results.
         If File.Exists(OutputFilePath) Then
             My.Computer.FileSystem.DeleteFile(OutputFilePath)
         End If
         ' The solver executable must sit in the application's own folder.
-        fRCONRESB3D = Process.Start(My.Application.Info.DirectoryPath & "\INRESB3D.exe")
+        solverProcess = Process.Start(My.Application.Info.DirectoryPath & "\INRESB3D.exe")
         ' SendKeys types into whichever window has focus, so the solver's window needs time to
         ' open and take focus before the keystrokes are sent.
         Thread.Sleep(500)
@@ -37,8 +37,8 @@ Partial Public Class BCFix5PDHForm
         SendKeys.SendWait(EscapeSendKeys(myfolder) & "{ENTER}" & EscapeSendKeys(InputFilePath) & "{ENTER}" & EscapeSendKeys(OutputFile) & "{ENTER}")
         ' This blocks the UI thread until the solver exits, so the forms do not repaint while it
         ' runs.
-        fRCONRESB3D.WaitForExit()
-        fRCONRESB3D.Dispose()
+        solverProcess.WaitForExit()
+        solverProcess.Dispose()
         Thread.Sleep(500)
         Me.Hide()
 
