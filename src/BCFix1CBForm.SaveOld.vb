@@ -84,7 +84,7 @@ Partial Public Class BCFix1CBForm
         Dim SOL04_JointDisp As String
         Dim Value35Elem As String
         Dim Value36Sp As String
-        Dim myCommand9dither As OleDbCommand
+        Dim myCommand9Elastic As OleDbCommand
 
         Dim ValueDl2 As Double
         ' Validation runs before any write, so a rejected location leaves the database unchanged.
@@ -419,26 +419,26 @@ Partial Public Class BCFix1CBForm
             ' The columns take position by position: Value1 "0", Value2 "0", Value3 "1", Value4
             ' Value2Elast, Value5–7 "0", Value8 "-1", Value9–12 empty and Value37 the description.
             sqlString16 = "UPDATE Material SET Value1 = ?, Value2 = ?, Value3 = ?, Value4 = ?, Value5 = ?, Value6 = ?, Value7 = ?, Value8 = ?, Value9 = ?, Value10 = ?, Value11 = ?, Value12 = ?, Value37 = ? Where Project_Name = ? AND Material_Type = ? AND MAT_Num = ?"
-            myCommand9dither = New OleDbCommand(sqlString16, myConn)
-            myCommand9dither.CommandType = CommandType.Text
-            myCommand9dither.Parameters.AddWithValue("?", Value37Bilin)
-            myCommand9dither.Parameters.AddWithValue("?", Value16Ec)
-            myCommand9dither.Parameters.AddWithValue("?", Value3Elast)
-            myCommand9dither.Parameters.AddWithValue("?", If(Value2Elast, ""))
-            myCommand9dither.Parameters.AddWithValue("?", Value5Elast)
-            myCommand9dither.Parameters.AddWithValue("?", CapBeamNumber)
-            myCommand9dither.Parameters.AddWithValue("?", GhostJoint)
-            myCommand9dither.Parameters.AddWithValue("?", Value4Bilin)
-            myCommand9dither.Parameters.AddWithValue("?", If(Value10Bilin, ""))
-            myCommand9dither.Parameters.AddWithValue("?", If(Value11Bilin, ""))
-            myCommand9dither.Parameters.AddWithValue("?", If(Value12Bilin, ""))
-            myCommand9dither.Parameters.AddWithValue("?", If(Value13Bilin, ""))
-            myCommand9dither.Parameters.AddWithValue("?", Value36Sp)
-            myCommand9dither.Parameters.AddWithValue("?", pn)
-            myCommand9dither.Parameters.AddWithValue("?", MaterialTypeBilin)
-            myCommand9dither.Parameters.AddWithValue("?", CStr(MaterialIDNumberME_PseudoDof))
+            myCommand9Elastic = New OleDbCommand(sqlString16, myConn)
+            myCommand9Elastic.CommandType = CommandType.Text
+            myCommand9Elastic.Parameters.AddWithValue("?", Value37Bilin)
+            myCommand9Elastic.Parameters.AddWithValue("?", Value16Ec)
+            myCommand9Elastic.Parameters.AddWithValue("?", Value3Elast)
+            myCommand9Elastic.Parameters.AddWithValue("?", If(Value2Elast, ""))
+            myCommand9Elastic.Parameters.AddWithValue("?", Value5Elast)
+            myCommand9Elastic.Parameters.AddWithValue("?", CapBeamNumber)
+            myCommand9Elastic.Parameters.AddWithValue("?", GhostJoint)
+            myCommand9Elastic.Parameters.AddWithValue("?", Value4Bilin)
+            myCommand9Elastic.Parameters.AddWithValue("?", If(Value10Bilin, ""))
+            myCommand9Elastic.Parameters.AddWithValue("?", If(Value11Bilin, ""))
+            myCommand9Elastic.Parameters.AddWithValue("?", If(Value12Bilin, ""))
+            myCommand9Elastic.Parameters.AddWithValue("?", If(Value13Bilin, ""))
+            myCommand9Elastic.Parameters.AddWithValue("?", Value36Sp)
+            myCommand9Elastic.Parameters.AddWithValue("?", pn)
+            myCommand9Elastic.Parameters.AddWithValue("?", MaterialTypeBilin)
+            myCommand9Elastic.Parameters.AddWithValue("?", CStr(MaterialIDNumberME_PseudoDof))
             myConn.Open()
-            myCommand9dither.ExecuteNonQuery()
+            myCommand9Elastic.ExecuteNonQuery()
             myConn.Close()
 
         Next MaterialIDNumberME_PseudoDof
