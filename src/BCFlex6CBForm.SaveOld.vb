@@ -337,14 +337,14 @@ Partial Public Class BCFlex6CBForm
             Dim sSql1 As String = "UPDATE Material SET Value1 = ?, Value2 = ?, Value3 = ?, Value4 = ?, Value5 = ?, Value6 = ?, Value7 = ?, Value8 = ?, Value9 = ?, Value10 = ?, Value11 = ?," &
                                          " Value12 = ?, Value13 = ?, Value14 = ?, Value15 = ?, Value16 = ?, Value37 = ? Where Project_Name = ?" &
                                          " AND Material_Type = ? AND MAT_Num = ?"
-            Dim madd1SlimboInelantOUPD As New OleDbCommand(sSql1, myConn)
-            madd1SlimboInelantOUPD.CommandType = CommandType.Text
+            Dim madd1UPD As New OleDbCommand(sSql1, myConn)
+            madd1UPD.CommandType = CommandType.Text
             For Each pv As Object In New Object() {CStr(Mr), CStr(fyyy), CStr(fc_mod), a_type, type_2d, fc_opt, fc, selectAxalStatus, esh, Esec, theta_mulu,
                                                    theta_p_plus, theta_p_neg, ksh_plus, theta_pc_pos, theta_pc_neg, flagForAxial, pn, mat_type, CStr(mat_num)}
-                madd1SlimboInelantOUPD.Parameters.AddWithValue("?", If(pv, ""))
+                madd1UPD.Parameters.AddWithValue("?", If(pv, ""))
             Next
             myConn.Open()
-            madd1SlimboInelantOUPD.ExecuteNonQuery()
+            madd1UPD.ExecuteNonQuery()
             myConn.Close()
         Next
         mat_type = "IA_BILN"
@@ -439,14 +439,14 @@ Partial Public Class BCFlex6CBForm
             Dim sSql1 As String = "UPDATE Material SET Value1 = ?, Value2 = ?, Value3 = ?, Value4 = ?, Value5 = ?, Value6 = ?, Value7 = ?, Value8 = ?, Value9 = ?, Value10 = ?, Value11 = ?," &
                                          " Value12 = ?, Value13 = ?, Value14 = ?, Value15 = ?, Value16 = ?, Value37 = ? Where Project_Name = ?" &
                                          " AND Material_Type = ? AND MAT_Num = ?"
-            Dim madd1SlimboInelantOUPD As New OleDbCommand(sSql1, myConn)
-            madd1SlimboInelantOUPD.CommandType = CommandType.Text
+            Dim madd1UPD As New OleDbCommand(sSql1, myConn)
+            madd1UPD.CommandType = CommandType.Text
             For Each pv As Object In New Object() {CStr(Mr), CStr(fyyy), CStr(fc_mod), a_type, type_2d, fc_opt, fc, selectAxalStatus, esh, Esec, theta_mulu,
                                                    theta_p_plus, theta_p_neg, ksh_plus, theta_pc_pos, theta_pc_neg, flagForAxial, pn, mat_type, CStr(mat_num)}
-                madd1SlimboInelantOUPD.Parameters.AddWithValue("?", If(pv, ""))
+                madd1UPD.Parameters.AddWithValue("?", If(pv, ""))
             Next
             myConn.Open()
-            madd1SlimboInelantOUPD.ExecuteNonQuery()
+            madd1UPD.ExecuteNonQuery()
             myConn.Close()
         Next
         mat_type = "IA_BILN"
@@ -527,14 +527,14 @@ Partial Public Class BCFlex6CBForm
             Dim sSql1 As String = "UPDATE Material SET Value1 = ?, Value2 = ?, Value3 = ?, Value4 = ?, Value5 = ?, Value6 = ?, Value7 = ?, Value8 = ?, Value9 = ?, Value10 = ?, Value11 = ?," &
                                          " Value12 = ?, Value13 = ?, Value14 = ?, Value15 = ?, Value16 = ?, Value37 = ? Where Project_Name = ?" &
                                          " AND Material_Type = ? AND MAT_Num = ?"
-            Dim madd1SlimboInelantOUPD As New OleDbCommand(sSql1, myConn)
-            madd1SlimboInelantOUPD.CommandType = CommandType.Text
+            Dim madd1UPD As New OleDbCommand(sSql1, myConn)
+            madd1UPD.CommandType = CommandType.Text
             For Each pv As Object In New Object() {CStr(Mr), CStr(fyyy), CStr(fc_mod), a_type, type_2d, fc_opt, fc, selectAxalStatus, esh, Esec, theta_mulu,
                                                    theta_p_plus, theta_p_neg, ksh_plus, theta_pc_pos, theta_pc_neg, flagForAxial, pn, mat_type, CStr(mat_num)}
-                madd1SlimboInelantOUPD.Parameters.AddWithValue("?", If(pv, ""))
+                madd1UPD.Parameters.AddWithValue("?", If(pv, ""))
             Next
             myConn.Open()
-            madd1SlimboInelantOUPD.ExecuteNonQuery()
+            madd1UPD.ExecuteNonQuery()
             myConn.Close()
         Next
         mat_type = "IA_BILN"
@@ -615,14 +615,14 @@ Partial Public Class BCFlex6CBForm
             Dim sSql1 As String = "UPDATE Material SET Value1 = ?, Value2 = ?, Value3 = ?, Value4 = ?, Value5 = ?, Value6 = ?, Value7 = ?, Value8 = ?, Value9 = ?, Value10 = ?, Value11 = ?," &
                                          " Value12 = ?, Value13 = ?, Value14 = ?, Value15 = ?, Value16 = ?, Value37 = ? Where Project_Name = ?" &
                                          " AND Material_Type = ? AND MAT_Num = ?"
-            Dim madd1SlimboInelantOUPD As New OleDbCommand(sSql1, myConn)
-            madd1SlimboInelantOUPD.CommandType = CommandType.Text
+            Dim madd1UPD As New OleDbCommand(sSql1, myConn)
+            madd1UPD.CommandType = CommandType.Text
             For Each pv As Object In New Object() {CStr(Mr), CStr(fyyy), CStr(fc_mod), a_type, type_2d, fc_opt, fc, selectAxalStatus, esh, Esec, theta_mulu,
                                                    theta_p_plus, theta_p_neg, ksh_plus, theta_pc_pos, theta_pc_neg, flagForAxial, pn, mat_type, CStr(mat_num)}
-                madd1SlimboInelantOUPD.Parameters.AddWithValue("?", If(pv, ""))
+                madd1UPD.Parameters.AddWithValue("?", If(pv, ""))
             Next
             myConn.Open()
-            madd1SlimboInelantOUPD.ExecuteNonQuery()
+            madd1UPD.ExecuteNonQuery()
             myConn.Close()
         Next
         mat_type = "IA_BILN"
@@ -703,14 +703,14 @@ Partial Public Class BCFlex6CBForm
             Dim sSql1 As String = "UPDATE Material SET Value1 = ?, Value2 = ?, Value3 = ?, Value4 = ?, Value5 = ?, Value6 = ?, Value7 = ?, Value8 = ?, Value9 = ?, Value10 = ?, Value11 = ?," &
                                          " Value12 = ?, Value13 = ?, Value14 = ?, Value15 = ?, Value16 = ?, Value37 = ? Where Project_Name = ?" &
                                          " AND Material_Type = ? AND MAT_Num = ?"
-            Dim madd1SlimboInelantOUPD As New OleDbCommand(sSql1, myConn)
-            madd1SlimboInelantOUPD.CommandType = CommandType.Text
+            Dim madd1UPD As New OleDbCommand(sSql1, myConn)
+            madd1UPD.CommandType = CommandType.Text
             For Each pv As Object In New Object() {CStr(Mr), CStr(fyyy), CStr(fc_mod), a_type, type_2d, fc_opt, fc, selectAxalStatus, esh, Esec, theta_mulu,
                                                    theta_p_plus, theta_p_neg, ksh_plus, theta_pc_pos, theta_pc_neg, flagForAxial, pn, mat_type, CStr(mat_num)}
-                madd1SlimboInelantOUPD.Parameters.AddWithValue("?", If(pv, ""))
+                madd1UPD.Parameters.AddWithValue("?", If(pv, ""))
             Next
             myConn.Open()
-            madd1SlimboInelantOUPD.ExecuteNonQuery()
+            madd1UPD.ExecuteNonQuery()
             myConn.Close()
         Next
         mat_type = "IA_BILN"
@@ -792,14 +792,14 @@ Partial Public Class BCFlex6CBForm
             Dim sSql1 As String = "UPDATE Material SET Value1 = ?, Value2 = ?, Value3 = ?, Value4 = ?, Value5 = ?, Value6 = ?, Value7 = ?, Value8 = ?, Value9 = ?, Value10 = ?, Value11 = ?," &
                                          " Value12 = ?, Value13 = ?, Value14 = ?, Value15 = ?, Value16 = ?, Value37 = ? Where Project_Name = ?" &
                                          " AND Material_Type = ? AND MAT_Num = ?"
-            Dim madd1SlimboInelantOUPD As New OleDbCommand(sSql1, myConn)
-            madd1SlimboInelantOUPD.CommandType = CommandType.Text
+            Dim madd1UPD As New OleDbCommand(sSql1, myConn)
+            madd1UPD.CommandType = CommandType.Text
             For Each pv As Object In New Object() {CStr(Mr), CStr(fyyy), CStr(fc_mod), a_type, type_2d, fc_opt, fc, selectAxalStatus, esh, Esec, theta_mulu,
                                                    theta_p_plus, theta_p_neg, ksh_plus, theta_pc_pos, theta_pc_neg, flagForAxial, pn, mat_type, CStr(mat_num)}
-                madd1SlimboInelantOUPD.Parameters.AddWithValue("?", If(pv, ""))
+                madd1UPD.Parameters.AddWithValue("?", If(pv, ""))
             Next
             myConn.Open()
-            madd1SlimboInelantOUPD.ExecuteNonQuery()
+            madd1UPD.ExecuteNonQuery()
             myConn.Close()
         Next
         mat_type = "IA_BILN"
@@ -847,13 +847,13 @@ Partial Public Class BCFlex6CBForm
             max_t = InelasticDataGridView1.Rows(i).Cells(90).Value
             Dim sSql1 As String = "UPDATE Material SET Value1 = ?, Value3 = ?, Value5 = ? Where Project_Name = ?" &
                                          " AND Material_Type = ? AND MAT_Num = ?"
-            Dim madd1SlimboInelantOUPD As New OleDbCommand(sSql1, myConn)
-            madd1SlimboInelantOUPD.CommandType = CommandType.Text
+            Dim madd1UPD As New OleDbCommand(sSql1, myConn)
+            madd1UPD.CommandType = CommandType.Text
             For Each pv As Object In New Object() {CStr(max_m), CStr(max_v), CStr(max_t), pn, mat_type, CStr(mat_num)}
-                madd1SlimboInelantOUPD.Parameters.AddWithValue("?", If(pv, ""))
+                madd1UPD.Parameters.AddWithValue("?", If(pv, ""))
             Next
             myConn.Open()
-            madd1SlimboInelantOUPD.ExecuteNonQuery()
+            madd1UPD.ExecuteNonQuery()
             myConn.Close()
             mat_num = mat_num + 1
         Next
@@ -865,13 +865,13 @@ Partial Public Class BCFlex6CBForm
         For i = 1 To 6
             Dim sSql1 As String = "UPDATE Element SET Value12 = ? Where Project_Name = ?" &
                                          " AND Element_Type = ? AND ELE_Num = ?"
-            Dim madd1SlimboInelantOUPD As New OleDbCommand(sSql1, myConn)
-            madd1SlimboInelantOUPD.CommandType = CommandType.Text
+            Dim madd1UPD As New OleDbCommand(sSql1, myConn)
+            madd1UPD.CommandType = CommandType.Text
             For Each pv As Object In New Object() {CStr(now_m), pn, ELE_type, CStr(i)}
-                madd1SlimboInelantOUPD.Parameters.AddWithValue("?", If(pv, ""))
+                madd1UPD.Parameters.AddWithValue("?", If(pv, ""))
             Next
             myConn.Open()
-            madd1SlimboInelantOUPD.ExecuteNonQuery()
+            madd1UPD.ExecuteNonQuery()
             myConn.Close()
         Next
         Dim joint_value As String = Nothing
