@@ -51,7 +51,7 @@ Partial Public Class BCFix4PForm
 
         Dim dcount As Integer = DeadLoadDataGridView.RowCount - 1
         Dim saveInt As Integer = 0
-        Dim DeadLoadDataGridView_Side_Cell_Love As Double '     'this save depth for concentrated and uniform load, not clogadical loads
+        Dim DeadLoadDataGridView_Side_Cell_Value As Double '     'this save depth for concentrated and uniform load, not clogadical loads
         Dim DeadLoadDataGridView_Load_Cell_Love As Double
         Dim Compare_depthe As Double
 
@@ -60,16 +60,16 @@ Partial Public Class BCFix4PForm
         ' in the insert loop below.
         For j As Integer = saveInt To dcount - 1
 
-            DeadLoadDataGridView_Side_Cell_Love = DeadLoadDataGridView.Rows(j).Cells(3).Value
+            DeadLoadDataGridView_Side_Cell_Value = DeadLoadDataGridView.Rows(j).Cells(3).Value
             ' The limit is H1+H2+H3+H4, the X of joint 10. Negative locations down to -HO pass this
             ' check and are later placed on element 5 over the HO span.
-            If DeadLoadDataGridView_Side_Cell_Love > BeamParameters_H1_Main + BeamParameters_H2_Main + BeamParameters_H3_Main + BeamParameters_H4_Main Then
+            If DeadLoadDataGridView_Side_Cell_Value > BeamParameters_H1_Main + BeamParameters_H2_Main + BeamParameters_H3_Main + BeamParameters_H4_Main Then
                 Compare_depthe = BeamParameters_H1_Main + BeamParameters_H2_Main + BeamParameters_H3_Main + BeamParameters_H4_Main
                 MsgBox("                            The value of Location Ri on 'Dead Load' page cannot be greater than " & Compare_depthe & ".  Please change the value and try again!                               ", MsgBoxStyle.Information)
                 saveOldFail = 1
                 GoTo SecondBreak
             End If
-            If DeadLoadDataGridView_Side_Cell_Love < -BeamParameters_HO_Main Then
+            If DeadLoadDataGridView_Side_Cell_Value < -BeamParameters_HO_Main Then
                 Compare_depthe = -BeamParameters_HO_Main
                 MsgBox("                            The value of Location Ri on 'Dead Load' page cannot be less than " & Compare_depthe & ".  Please change the value and try again!                               ", MsgBoxStyle.Information)
                 saveOldFail = 1
