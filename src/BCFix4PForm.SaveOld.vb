@@ -52,7 +52,7 @@ Partial Public Class BCFix4PForm
         Dim dcount As Integer = DeadLoadDataGridView.RowCount - 1
         Dim saveInt As Integer = 0
         Dim DeadLoadDataGridView_Side_Cell_Value As Double '     'this save depth for concentrated and uniform load, not clogadical loads
-        Dim DeadLoadDataGridView_Load_Cell_Love As Double
+        Dim DeadLoadDataGridView_Load_Cell_Value As Double
         Dim Compare_depthe As Double
 
         ' The dead-load check runs before any write, so a rejected save leaves the database
@@ -494,44 +494,44 @@ Partial Public Class BCFix4PForm
         ' Same rows as the check above. Cells(3) is the location and Cells(2) the load, which is
         ' stored negated.
         For j As Integer = 0 To dcount - 1
-            DeadLoadDataGridView_Load_Cell_Love = DeadLoadDataGridView.Rows(j).Cells(3).Value
+            DeadLoadDataGridView_Load_Cell_Value = DeadLoadDataGridView.Rows(j).Cells(3).Value
             ' The ratio formulas treat element 5 as the span from -HO to 0, and elements 6 to 9 as
             ' the spans between successive joints 6 to 10. ATT3 is the fraction along that
             ' element, written with four decimals. With HO=5, a location of -2 gives (5-2)/5 =
             ' 0.6000. With H1=10, a location of 4 on element 6 gives 0.4000.
-            If DeadLoadDataGridView_Load_Cell_Love < 0 Then
+            If DeadLoadDataGridView_Load_Cell_Value < 0 Then
                 Load_ELE_ID = 5
                 ATT1 = (-DeadLoadDataGridView.Rows(j).Cells(2).Value).ToString
-                ATT3 = (String.Format("{0:0.0000}", (BeamParameters_HO_Main + DeadLoadDataGridView_Load_Cell_Love) / BeamParameters_HO_Main))
+                ATT3 = (String.Format("{0:0.0000}", (BeamParameters_HO_Main + DeadLoadDataGridView_Load_Cell_Value) / BeamParameters_HO_Main))
 
             End If
             ' Each element takes locations up to and including its end joint, and element 6 also
             ' takes 0, so every location from 0 to the X of joint 10 matches one branch.
-            If DeadLoadDataGridView_Load_Cell_Love >= 0 And DeadLoadDataGridView_Load_Cell_Love <= BeamParameters_H1_Main Then
+            If DeadLoadDataGridView_Load_Cell_Value >= 0 And DeadLoadDataGridView_Load_Cell_Value <= BeamParameters_H1_Main Then
                 Load_ELE_ID = 6
                 ATT1 = (-DeadLoadDataGridView.Rows(j).Cells(2).Value).ToString
-                ATT3 = String.Format("{0:0.0000}", (DeadLoadDataGridView_Load_Cell_Love) / BeamParameters_H1_Main)
+                ATT3 = String.Format("{0:0.0000}", (DeadLoadDataGridView_Load_Cell_Value) / BeamParameters_H1_Main)
 
 
             End If
-            If DeadLoadDataGridView_Load_Cell_Love > BeamParameters_H1_Main And DeadLoadDataGridView_Load_Cell_Love <= BeamParameters_H1_Main + BeamParameters_H2_Main Then
+            If DeadLoadDataGridView_Load_Cell_Value > BeamParameters_H1_Main And DeadLoadDataGridView_Load_Cell_Value <= BeamParameters_H1_Main + BeamParameters_H2_Main Then
                 Load_ELE_ID = 7
                 ATT1 = (-DeadLoadDataGridView.Rows(j).Cells(2).Value).ToString
-                ATT3 = String.Format("{0:0.0000}", ((DeadLoadDataGridView_Load_Cell_Love - BeamParameters_H1_Main) / BeamParameters_H2_Main))
+                ATT3 = String.Format("{0:0.0000}", ((DeadLoadDataGridView_Load_Cell_Value - BeamParameters_H1_Main) / BeamParameters_H2_Main))
 
             End If
 
-            If DeadLoadDataGridView_Load_Cell_Love > BeamParameters_H1_Main + BeamParameters_H2_Main And DeadLoadDataGridView_Load_Cell_Love <= BeamParameters_H1_Main + BeamParameters_H2_Main + BeamParameters_H3_Main Then
+            If DeadLoadDataGridView_Load_Cell_Value > BeamParameters_H1_Main + BeamParameters_H2_Main And DeadLoadDataGridView_Load_Cell_Value <= BeamParameters_H1_Main + BeamParameters_H2_Main + BeamParameters_H3_Main Then
                 Load_ELE_ID = 8
                 ATT1 = (-DeadLoadDataGridView.Rows(j).Cells(2).Value).ToString
-                ATT3 = String.Format("{0:0.0000}", ((DeadLoadDataGridView_Load_Cell_Love - BeamParameters_H1_Main - BeamParameters_H2_Main) / BeamParameters_H3_Main))
+                ATT3 = String.Format("{0:0.0000}", ((DeadLoadDataGridView_Load_Cell_Value - BeamParameters_H1_Main - BeamParameters_H2_Main) / BeamParameters_H3_Main))
 
 
             End If
-            If DeadLoadDataGridView_Load_Cell_Love > BeamParameters_H1_Main + BeamParameters_H2_Main + BeamParameters_H3_Main And DeadLoadDataGridView_Load_Cell_Love <= BeamParameters_H1_Main + BeamParameters_H2_Main + BeamParameters_H3_Main + BeamParameters_H4_Main Then
+            If DeadLoadDataGridView_Load_Cell_Value > BeamParameters_H1_Main + BeamParameters_H2_Main + BeamParameters_H3_Main And DeadLoadDataGridView_Load_Cell_Value <= BeamParameters_H1_Main + BeamParameters_H2_Main + BeamParameters_H3_Main + BeamParameters_H4_Main Then
                 Load_ELE_ID = 9
                 ATT1 = (-DeadLoadDataGridView.Rows(j).Cells(2).Value).ToString
-                ATT3 = String.Format("{0:0.0000}", ((DeadLoadDataGridView_Load_Cell_Love - BeamParameters_H1_Main - BeamParameters_H2_Main - BeamParameters_H3_Main) / BeamParameters_H4_Main))
+                ATT3 = String.Format("{0:0.0000}", ((DeadLoadDataGridView_Load_Cell_Value - BeamParameters_H1_Main - BeamParameters_H2_Main - BeamParameters_H3_Main) / BeamParameters_H4_Main))
 
 
             End If
