@@ -28,7 +28,7 @@ Partial Public Class SELLEZOFix5PDHForm
 
         Dim fileName As String
         Dim solverProcess As Process
-        Dim ound0 As Boolean
+        Dim outputExists As Boolean
         Dim path1Out As String
 
         ' fileName is what the solver is told to write, and path1Out is where this form reads it
@@ -37,8 +37,8 @@ Partial Public Class SELLEZOFix5PDHForm
         path1Out = drcty & "\" & prjct & "Out.dat"
         ' An old result is deleted first, so that if the solver writes nothing, the read below
         ' fails instead of showing stale output.
-        ound0 = File.Exists(path1Out)
-        If ound0 = True Then
+        outputExists = File.Exists(path1Out)
+        If outputExists = True Then
             My.Computer.FileSystem.DeleteFile(path1Out)
         End If
         solverProcess = Process.Start(My.Application.Info.DirectoryPath & "\INRESB3D.exe")
