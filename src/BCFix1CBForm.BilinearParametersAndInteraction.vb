@@ -122,7 +122,7 @@ Partial Public Class BCFix1CBForm
     End Sub
     Private Sub saveV1()
 
-        Dim myDealer As String = Me.Text
+        Dim projectName As String = Me.Text
 
         ' OLE DB parameters bind by position, so the V1 value must be added before the project
         ' name.
@@ -130,7 +130,7 @@ Partial Public Class BCFix1CBForm
         Dim myCommand As New OleDb.OleDbCommand(myQuery, myConn)
         myCommand.CommandType = CommandType.Text
         myCommand.Parameters.AddWithValue("?", V1TextBox.Text)
-        myCommand.Parameters.AddWithValue("?", myDealer)
+        myCommand.Parameters.AddWithValue("?", projectName)
         myConn.Open()
         Try
             myCommand.ExecuteNonQuery()
