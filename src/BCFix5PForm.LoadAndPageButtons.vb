@@ -231,21 +231,21 @@ Partial Public Class BCFix5PForm
         "Izz = ?, Iyy = ?, A = ?, V1 = ? " &
         "Where Project_Name = ?"
 
-        Dim mySell As OleDbCommand = New OleDbCommand(UpdateTemplate, myConn)
-        mySell.CommandType = CommandType.Text
+        Dim updateCommand As OleDbCommand = New OleDbCommand(UpdateTemplate, myConn)
+        updateCommand.CommandType = CommandType.Text
         ' Parameters bind by position, so this array order is the order the values fill the ?
         ' marks. The project name comes last to fill the WHERE clause.
         For Each value As String In New String() {mod1, tit, L1, S1, S2, S3, S4, S5, S6, Xc, d, N, I,
                                                   CS, C1, C2, C3, C4, C5, CE, W1, W2, W3, W4, W5, W6,
                                                   E, G, Izz, Iyy, A, V1, pn}
             ' Nothing becomes an empty string so every placeholder receives a value.
-            mySell.Parameters.AddWithValue("?", If(value, ""))
+            updateCommand.Parameters.AddWithValue("?", If(value, ""))
         Next
 
         ' If ExecuteNonQuery throws, Close is skipped here and the catch in saveAll closes the
         ' connection.
         myConn.Open()
-        mySell.ExecuteNonQuery()
+        updateCommand.ExecuteNonQuery()
         myConn.Close()
 
     End Sub
