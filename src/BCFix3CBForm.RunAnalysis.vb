@@ -11,7 +11,7 @@ Partial Public Class BCFix3CBForm
         Call saveAll()
         Call InelasticFill()
         Dim NNMBR, NNMBR1, ln, ln11, ln12, ln2, ln3, k, I2, NNS, NNJ, jj, jj1 As Integer
-        Dim Delrhino, Delrhino2 As String
+        Dim delFile, delFile2 As String
         Dim ln21 As Integer
         Dim myCmd As OleDbCommand
         Dim myRdr As OleDbDataReader
@@ -382,22 +382,22 @@ Partial Public Class BCFix3CBForm
 
         If NNMBR1 > 0 Then
             For k = 0 To NNMBR1 - 1
-                Delrhino = Form2.ComboBox1.Items.Item(k).ToString
-                If System.IO.File.Exists(Delrhino) = True Then
-                    My.Computer.FileSystem.DeleteFile(Delrhino)
+                delFile = Form2.ComboBox1.Items.Item(k).ToString
+                If System.IO.File.Exists(delFile) = True Then
+                    My.Computer.FileSystem.DeleteFile(delFile)
                 End If
-                Delrhino = ""
+                delFile = ""
             Next
         End If
         NNMBR2 = Form2.ComboBox2.Items.Count
 
         If NNMBR2 > 0 Then
             For I2 = 0 To NNMBR2 - 1
-                Delrhino2 = Form2.ComboBox2.Items.Item(I2).ToString
-                If System.IO.File.Exists(Delrhino2) = True Then
-                    My.Computer.FileSystem.DeleteFile(Delrhino2)
+                delFile2 = Form2.ComboBox2.Items.Item(I2).ToString
+                If System.IO.File.Exists(delFile2) = True Then
+                    My.Computer.FileSystem.DeleteFile(delFile2)
                 End If
-                Delrhino2 = ""
+                delFile2 = ""
             Next
         End If
 
