@@ -19,7 +19,7 @@ Partial Public Class SELLEZOFix4PHForm
         InelasticFill()
 
         Dim a, b, c, d, f, g As Integer
-        Dim SAPplink As String, HKSekt As String
+        Dim delFile As String, delFile2 As String
         Dim k As OleDbCommand, m1 As String, project_name As String
         Dim sqlRead As OleDbDataReader, Exist_List_App As Integer
 
@@ -168,24 +168,24 @@ Partial Public Class SELLEZOFix4PHForm
                     b = Form2.ComboBox1.Items.Count
                     If b > 0 Then
                         For f = 0 To b - 1
-                            SAPplink = Form2.ComboBox1.Items(f).ToString
+                            delFile = Form2.ComboBox1.Items(f).ToString
                             ' Each list item is used as a file path and missing files are skipped.
                             ' Deletion happens only after the name dialog is confirmed.
-                            If File.Exists(SAPplink) Then
-                                My.Computer.FileSystem.DeleteFile(SAPplink)
+                            If File.Exists(delFile) Then
+                                My.Computer.FileSystem.DeleteFile(delFile)
                             End If
-                            SAPplink = ""
+                            delFile = ""
                         Next
                     End If
 
                     c = Form2.ComboBox2.Items.Count
                     If c > 0 Then
                         For d = 0 To c - 1
-                            HKSekt = Form2.ComboBox2.Items(d).ToString
-                            If File.Exists(HKSekt) Then
-                                My.Computer.FileSystem.DeleteFile(HKSekt)
+                            delFile2 = Form2.ComboBox2.Items(d).ToString
+                            If File.Exists(delFile2) Then
+                                My.Computer.FileSystem.DeleteFile(delFile2)
                             End If
-                            HKSekt = ""
+                            delFile2 = ""
                         Next
                     End If
 
