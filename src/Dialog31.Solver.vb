@@ -13,13 +13,13 @@ Partial Public Class Dialog31
     ''' input file name, then output file name.
     ''' </summary>
     Private Sub runFORTRAN1()
-        Dim testChapterF1 As String
-        Dim testChapterF2 As String
-        Dim testChapterF3 As String
+        Dim folderPath As String
+        Dim inputName As String
+        Dim outputName As String
 
-        testChapterF1 = My.Application.Info.DirectoryPath & "\" & "PMCurve"
-        testChapterF2 = "PMCurve1.dat"
-        testChapterF3 = "PMCurve1Out.dat"
+        folderPath = My.Application.Info.DirectoryPath & "\" & "PMCurve"
+        inputName = "PMCurve1.dat"
+        outputName = "PMCurve1Out.dat"
         Dim Proc As Process
         Proc = Process.Start(My.Application.Info.DirectoryPath & "\PMCurve\PMCurve.exe")
         ' SendWait types into whichever window is active. The pause gives the new solver window
@@ -28,7 +28,7 @@ Partial Public Class Dialog31
         Threading.Thread.Sleep(500)
         ' Each answer ends with {ENTER}. With Enter after the folder, then after the input name,
         ' then after the output name, the solver gets exactly three lines.
-        SendKeys.SendWait(System.Text.RegularExpressions.Regex.Replace(testChapterF1, "[+^%~(){}\[\]]", "{$0}") & "{ENTER}" & testChapterF2 & "{ENTER}" & testChapterF3 & "{ENTER}")
+        SendKeys.SendWait(System.Text.RegularExpressions.Regex.Replace(folderPath, "[+^%~(){}\[\]]", "{$0}") & "{ENTER}" & inputName & "{ENTER}" & outputName & "{ENTER}")
         ' This blocks the UI thread until the solver closes. If a prompt was never answered, the
         ' dialog hangs here.
         Proc.WaitForExit()
@@ -41,17 +41,17 @@ Partial Public Class Dialog31
     ''' (PMCurve7Out.dat).
     ''' </summary>
     Private Sub runFORTRAN7()
-        Dim testChapterF1 As String
-        Dim testChapterF2 As String
-        Dim testChapterF3 As String
+        Dim folderPath As String
+        Dim inputName As String
+        Dim outputName As String
 
-        testChapterF1 = My.Application.Info.DirectoryPath & "\" & "PMCurve"
-        testChapterF2 = "PMCurve7.dat"
-        testChapterF3 = "PMCurve7Out.dat"
+        folderPath = My.Application.Info.DirectoryPath & "\" & "PMCurve"
+        inputName = "PMCurve7.dat"
+        outputName = "PMCurve7Out.dat"
         Dim Proc As Process
         Proc = Process.Start(My.Application.Info.DirectoryPath & "\PMCurve\PMCurve.exe")
         Threading.Thread.Sleep(500)
-        SendKeys.SendWait(System.Text.RegularExpressions.Regex.Replace(testChapterF1, "[+^%~(){}\[\]]", "{$0}") & "{ENTER}" & testChapterF2 & "{ENTER}" & testChapterF3 & "{ENTER}")
+        SendKeys.SendWait(System.Text.RegularExpressions.Regex.Replace(folderPath, "[+^%~(){}\[\]]", "{$0}") & "{ENTER}" & inputName & "{ENTER}" & outputName & "{ENTER}")
         Proc.WaitForExit()
         Proc.Close()
         Threading.Thread.Sleep(500)
