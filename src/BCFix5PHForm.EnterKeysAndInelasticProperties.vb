@@ -97,8 +97,8 @@ Partial Public Class BCFix5PHForm
         
         ' Only the row for this project with Col_Num 1 is updated. If no row matches,
         ' ExecuteNonQuery writes nothing and raises no error. The row must already exist in the
-        ' Inelastic sheet table.
-        Dim ExcelCmd As String = "UPDATE Inelastic SET Jn = ?, Mn = ?, Ju = ?" & _
+        ' Inelastic table.
+        Dim InelasticCmd As String = "UPDATE Inelastic SET Jn = ?, Mn = ?, Ju = ?" & _
               ", Mu = ?, PRC = ?, EA = ?" & _
               ", JG = ?, Interaction = ?" & _
               ", A0 = ?, A1 = ?, A2 = ?, A3 = ?" & _
@@ -107,7 +107,7 @@ Partial Public Class BCFix5PHForm
               ", f8 = ?, f9 = ?" & _
               ", f10 = ?, f11 = ?, f12 = ?" & _
               ", f14 = ? Where Project_Name = ? AND Col_Num = ?"
-        Dim ExcelComm As New OleDbCommand(ExcelCmd, myConn)
+        Dim ExcelComm As New OleDbCommand(InelasticCmd, myConn)
         ExcelComm.CommandType = CommandType.Text
         ' OLE DB ignores these parameter names and binds by position, so each AddWithValue must
         ' stay in the same order as its ? in the command text. Reordering lines or inserting a
