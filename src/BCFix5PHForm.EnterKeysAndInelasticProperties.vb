@@ -107,47 +107,47 @@ Partial Public Class BCFix5PHForm
               ", f8 = ?, f9 = ?" & _
               ", f10 = ?, f11 = ?, f12 = ?" & _
               ", f14 = ? Where Project_Name = ? AND Col_Num = ?"
-        Dim ExcelComm As New OleDbCommand(InelasticCmd, myConn)
-        ExcelComm.CommandType = CommandType.Text
+        Dim InelasticComm As New OleDbCommand(InelasticCmd, myConn)
+        InelasticComm.CommandType = CommandType.Text
         ' OLE DB ignores these parameter names and binds by position, so each AddWithValue must
         ' stay in the same order as its ? in the command text. Reordering lines or inserting a
         ' column in only one place silently writes values into the wrong columns.
-        ExcelComm.Parameters.AddWithValue("@Jn", JN)
-        ExcelComm.Parameters.AddWithValue("@Mn", MN)
-        ExcelComm.Parameters.AddWithValue("@Ju", Ju)
-        ExcelComm.Parameters.AddWithValue("@Mu", Mu)
-        ExcelComm.Parameters.AddWithValue("@PRC", PRC)
-        ExcelComm.Parameters.AddWithValue("@EA", EA)
-        ExcelComm.Parameters.AddWithValue("@JG", JG)
+        InelasticComm.Parameters.AddWithValue("@Jn", JN)
+        InelasticComm.Parameters.AddWithValue("@Mn", MN)
+        InelasticComm.Parameters.AddWithValue("@Ju", Ju)
+        InelasticComm.Parameters.AddWithValue("@Mu", Mu)
+        InelasticComm.Parameters.AddWithValue("@PRC", PRC)
+        InelasticComm.Parameters.AddWithValue("@EA", EA)
+        InelasticComm.Parameters.AddWithValue("@JG", JG)
         ' Interaction takes the ComboBox4 text,
         ' and A0 to A3 take TextBox50, TextBox51, TextBox66 and TextBox67. These are the same four
         ' boxes the interaction prompts clear as A0, A1, A2 and A3.
-        ExcelComm.Parameters.AddWithValue("@Interaction", Intract)
-        ExcelComm.Parameters.AddWithValue("@A0", A0)
-        ExcelComm.Parameters.AddWithValue("@A1", A1)
-        ExcelComm.Parameters.AddWithValue("@A2", A2)
-        ExcelComm.Parameters.AddWithValue("@A3", A3)
-        ExcelComm.Parameters.AddWithValue("@f1", F1)
-        ExcelComm.Parameters.AddWithValue("@f2", F2)
-        ExcelComm.Parameters.AddWithValue("@f3", F3)
-        ExcelComm.Parameters.AddWithValue("@f4", F4)
-        ExcelComm.Parameters.AddWithValue("@f5", F5)
-        ExcelComm.Parameters.AddWithValue("@f7", F7)
-        ExcelComm.Parameters.AddWithValue("@f8", F8)
-        ExcelComm.Parameters.AddWithValue("@f9", F9)
-        ExcelComm.Parameters.AddWithValue("@f10", F10)
-        ExcelComm.Parameters.AddWithValue("@f11", F11)
-        ExcelComm.Parameters.AddWithValue("@f12", F12)
-        ExcelComm.Parameters.AddWithValue("@f14", F14)
-        ExcelComm.Parameters.AddWithValue("@Project_Name", pn)
+        InelasticComm.Parameters.AddWithValue("@Interaction", Intract)
+        InelasticComm.Parameters.AddWithValue("@A0", A0)
+        InelasticComm.Parameters.AddWithValue("@A1", A1)
+        InelasticComm.Parameters.AddWithValue("@A2", A2)
+        InelasticComm.Parameters.AddWithValue("@A3", A3)
+        InelasticComm.Parameters.AddWithValue("@f1", F1)
+        InelasticComm.Parameters.AddWithValue("@f2", F2)
+        InelasticComm.Parameters.AddWithValue("@f3", F3)
+        InelasticComm.Parameters.AddWithValue("@f4", F4)
+        InelasticComm.Parameters.AddWithValue("@f5", F5)
+        InelasticComm.Parameters.AddWithValue("@f7", F7)
+        InelasticComm.Parameters.AddWithValue("@f8", F8)
+        InelasticComm.Parameters.AddWithValue("@f9", F9)
+        InelasticComm.Parameters.AddWithValue("@f10", F10)
+        InelasticComm.Parameters.AddWithValue("@f11", F11)
+        InelasticComm.Parameters.AddWithValue("@f12", F12)
+        InelasticComm.Parameters.AddWithValue("@f14", F14)
+        InelasticComm.Parameters.AddWithValue("@Project_Name", pn)
         ' Col_Num is sent as the text "1", not as a number. The comparison therefore depends on
         ' the cell holding a value that matches that text.
-        ExcelComm.Parameters.AddWithValue("@Col_Num", id.ToString)
+        InelasticComm.Parameters.AddWithValue("@Col_Num", id.ToString)
         ' The connection stays open only for this single command. It must be closed on entry,
         ' because opening an already open connection throws.
         myConn.Open()
         Try
-            ExcelComm.ExecuteNonQuery()
+            InelasticComm.ExecuteNonQuery()
         Finally
             myConn.Close()
         End Try
