@@ -97,20 +97,20 @@ Partial Public Class BCFix5PHForm
         ' With no beam files this step is skipped, so Form2's beam list is not read.
         If NumBeams > 0 Then
             Dim Line As String
-            Dim Folder As String
+            Dim destFile As String
             For i = 0 To NumBeams - 1 Step 1
                 Line = ComboBox1.Items.Item(i).ToString
-                Folder = Form2.ComboBox1.Items.Item(i).ToString
+                destFile = Form2.ComboBox1.Items.Item(i).ToString
                 ' CopyFile without the overwrite flag throws if the target exists, so an existing
                 ' target is deleted before copying.
-                If IO.File.Exists(Folder) Then
-                    My.Computer.FileSystem.DeleteFile(Folder)
-                    My.Computer.FileSystem.CopyFile(Line, Folder)
+                If IO.File.Exists(destFile) Then
+                    My.Computer.FileSystem.DeleteFile(destFile)
+                    My.Computer.FileSystem.CopyFile(Line, destFile)
                 Else
-                    My.Computer.FileSystem.CopyFile(Line, Folder)
+                    My.Computer.FileSystem.CopyFile(Line, destFile)
                 End If
                 Line = ""
-                Folder = ""
+                destFile = ""
             Next
 
         End If
@@ -120,18 +120,18 @@ Partial Public Class BCFix5PHForm
         ' With no column files this step is skipped, so Form2's column list is not read.
         If NumColumns <> 0 Then
             Dim Line2 As String
-            Dim Folder2 As String
+            Dim destFile2 As String
             For i = 0 To NumColumns - 1 Step 1
                 Line2 = ComboBox2.Items.Item(i).ToString
-                Folder2 = Form2.ComboBox2.Items.Item(i).ToString
-                If IO.File.Exists(Folder2) Then
-                    My.Computer.FileSystem.DeleteFile(Folder2)
-                    My.Computer.FileSystem.CopyFile(Line2, Folder2)
+                destFile2 = Form2.ComboBox2.Items.Item(i).ToString
+                If IO.File.Exists(destFile2) Then
+                    My.Computer.FileSystem.DeleteFile(destFile2)
+                    My.Computer.FileSystem.CopyFile(Line2, destFile2)
                 Else
-                    My.Computer.FileSystem.CopyFile(Line2, Folder2)
+                    My.Computer.FileSystem.CopyFile(Line2, destFile2)
                 End If
                 Line2 = ""
-                Folder2 = ""
+                destFile2 = ""
             Next
         End If
     End Sub
