@@ -96,20 +96,20 @@ Partial Public Class BCFix5PHForm
         NumBeams = ComboBox1.Items.Count()
         ' With no beam files this step is skipped, so Form2's beam list is not read.
         If NumBeams > 0 Then
-            Dim Line As String
+            Dim sourceFile As String
             Dim destFile As String
             For i = 0 To NumBeams - 1 Step 1
-                Line = ComboBox1.Items.Item(i).ToString
+                sourceFile = ComboBox1.Items.Item(i).ToString
                 destFile = Form2.ComboBox1.Items.Item(i).ToString
                 ' CopyFile without the overwrite flag throws if the target exists, so an existing
                 ' target is deleted before copying.
                 If IO.File.Exists(destFile) Then
                     My.Computer.FileSystem.DeleteFile(destFile)
-                    My.Computer.FileSystem.CopyFile(Line, destFile)
+                    My.Computer.FileSystem.CopyFile(sourceFile, destFile)
                 Else
-                    My.Computer.FileSystem.CopyFile(Line, destFile)
+                    My.Computer.FileSystem.CopyFile(sourceFile, destFile)
                 End If
-                Line = ""
+                sourceFile = ""
                 destFile = ""
             Next
 
@@ -119,18 +119,18 @@ Partial Public Class BCFix5PHForm
         NumColumns = ComboBox2.Items.Count()
         ' With no column files this step is skipped, so Form2's column list is not read.
         If NumColumns <> 0 Then
-            Dim Line2 As String
+            Dim sourceFile2 As String
             Dim destFile2 As String
             For i = 0 To NumColumns - 1 Step 1
-                Line2 = ComboBox2.Items.Item(i).ToString
+                sourceFile2 = ComboBox2.Items.Item(i).ToString
                 destFile2 = Form2.ComboBox2.Items.Item(i).ToString
                 If IO.File.Exists(destFile2) Then
                     My.Computer.FileSystem.DeleteFile(destFile2)
-                    My.Computer.FileSystem.CopyFile(Line2, destFile2)
+                    My.Computer.FileSystem.CopyFile(sourceFile2, destFile2)
                 Else
-                    My.Computer.FileSystem.CopyFile(Line2, destFile2)
+                    My.Computer.FileSystem.CopyFile(sourceFile2, destFile2)
                 End If
-                Line2 = ""
+                sourceFile2 = ""
                 destFile2 = ""
             Next
         End If
