@@ -18,7 +18,7 @@ Partial Public Class BCFix6CBForm
     ''' through leaves all earlier updates stored.
     ''' </summary>
     Private Sub saveOld()
-        Dim objectUnderStress As Integer
+        Dim jointId As Integer
 
         ' The form caption is the Project_Name key for every statement below. A caption that
         ' matches no project row makes each UPDATE change nothing, without error.
@@ -182,62 +182,62 @@ Partial Public Class BCFix6CBForm
         ' Joint IDs 7 to 10 are not touched.
         For i11 = 1 To C4
             If (i11 = 1) Then
-                objectUnderStress = 1
+                jointId = 1
                 X1 = 0 : Y1 = 0 : Z1 = -Value1
             End If
             If (i11 = 2) Then
-                objectUnderStress = 2
+                jointId = 2
                 X1 = Alp2 : Y1 = 0 : Z1 = -Value2
             End If
             If (i11 = 3) Then
-                objectUnderStress = 3
+                jointId = 3
                 X1 = Alp2 + Alp5 : Y1 = 0 : Z1 = -Value3
             End If
             If (i11 = 4) Then
-                objectUnderStress = 4
+                jointId = 4
                 ' X is the running sum of spans from joint 12. For example, Alp2 10, Alp5 12 and
                 ' Match39 8 put joint 4 at X = 30.
                 X1 = Alp2 + Alp5 + Match39 : Y1 = 0 : Z1 = -Value4
             End If
             If (i11 = 5) Then
-                objectUnderStress = 5
+                jointId = 5
                 X1 = Alp2 + Alp5 + Match39 + Match40 : Y1 = 0 : Z1 = -Value5
             End If
             If (i11 = 6) Then
-                objectUnderStress = 6
+                jointId = 6
                 X1 = Alp2 + Alp5 + Match39 + Match40 + Match41 : Y1 = 0 : Z1 = -Value6
             End If
             If (i11 = 7) Then
-                objectUnderStress = 11
+                jointId = 11
                 ' Joint 11 is the left end of the cap beam, Alp1 to the left of joint 12.
                 X1 = -Alp1 : Y1 = 0 : Z1 = 0
             End If
             If (i11 = 8) Then
-                objectUnderStress = 12
+                jointId = 12
                 X1 = 0 : Y1 = 0 : Z1 = 0
             End If
             If (i11 = 9) Then
-                objectUnderStress = 13
+                jointId = 13
                 X1 = Alp2 : Y1 = 0 : Z1 = 0
             End If
             If (i11 = 10) Then
-                objectUnderStress = 14
+                jointId = 14
                 X1 = Alp2 + Alp5 : Y1 = 0 : Z1 = 0
             End If
             If (i11 = 11) Then
-                objectUnderStress = 15
+                jointId = 15
                 X1 = Alp2 + Alp5 + Match39 : Y1 = 0 : Z1 = 0
             End If
             If (i11 = 12) Then
-                objectUnderStress = 16
+                jointId = 16
                 X1 = Alp2 + Alp5 + Match39 + Match40 : Y1 = 0 : Z1 = 0
             End If
             If (i11 = 13) Then
-                objectUnderStress = 17
+                jointId = 17
                 X1 = Alp2 + Alp5 + Match39 + Match40 + Match41 : Y1 = 0 : Z1 = 0
             End If
             If (i11 = 14) Then
-                objectUnderStress = 18
+                jointId = 18
                 X1 = Alp2 + Alp5 + Match39 + Match40 + Match41 + beta1 : Y1 = 0 : Z1 = 0
             End If
 
@@ -248,7 +248,7 @@ Partial Public Class BCFix6CBForm
             SQLcmd100.Parameters.AddWithValue("@Y", CDbl(Y1))
             SQLcmd100.Parameters.AddWithValue("@Z", CDbl(Z1))
             SQLcmd100.Parameters.AddWithValue("@Project_Name", pn)
-            SQLcmd100.Parameters.AddWithValue("@Joint_ID", objectUnderStress)
+            SQLcmd100.Parameters.AddWithValue("@Joint_ID", jointId)
             myConn.Open()
             SQLcmd100.ExecuteNonQuery()
             myConn.Close()
