@@ -22,7 +22,7 @@ Partial Public Class BCFlex6CBForm
         Dim L4 = Val(TextBox4.Text)
         Dim L5 = Val(L5TextBox.Text)
         Dim L6 = Val(L6TextBox.Text)
-        Dim HPRVathLeft = Val(TextBox5.Text)
+        Dim S1 = Val(TextBox5.Text)
         Dim Dpanelright = Val(TextBox6.Text)
         Dim Dpanelleft = Val(TextBox7.Text)
         Dim Dpanel1 = Val(TextBox8.Text)
@@ -40,9 +40,9 @@ Partial Public Class BCFlex6CBForm
                 ' The limit is the sum of the six segment lengths, which is also the x
                 ' coordinate given to joint 18 below. With segments 10, 12, 15, 15, 8 and 6
                 ' the limit is 66, and a location of exactly 66 passes. A location left of
-                ' -HPRVathLeft is refused too.
-                Case Is < -HPRVathLeft
-                    MsgBox("                            The value of Location Ri on 'Dead Load' page cannot be less than " & -HPRVathLeft & ".  Please change the value and try again!                               ", vbInformation)
+                ' -S1 is refused too.
+                Case Is < -S1
+                    MsgBox("                            The value of Location Ri on 'Dead Load' page cannot be less than " & -S1 & ".  Please change the value and try again!                               ", vbInformation)
                     saveOldFail = 1
                     Exit Sub
                 Case Is > Dpanelright + Dpanelleft + Dpanel1 + Dpanel2 + Hcapbeam + Hrampstub
@@ -121,7 +121,7 @@ Partial Public Class BCFlex6CBForm
         Dim name1 As String = Nothing
         Dim jointnum As Integer
         ' Joints 12 to 17 sit at z = 0 at the cumulative segment ends. Joints 1 to 6 share
-        ' those x values and sit L1 to L6 below them. Joint 11 is at x = -HPRVathLeft and
+        ' those x values and sit L1 to L6 below them. Joint 11 is at x = -S1 and
         ' joint 18 at the full length. With segments 10 and 12, joints 3 and 14 both get x =
         ' 22, and joint 3 gets z = -L3. Joints 7 to 10 are not written here.
         For n As Integer = 1 To CInt(s01_num_of_solution)
@@ -163,7 +163,7 @@ Partial Public Class BCFlex6CBForm
             End If
             If n = 7 Then
                 jointnum = 11
-                xFlex = -HPRVathLeft
+                xFlex = -S1
                 yFlex = 0
                 zFlex = 0
             End If
@@ -953,10 +953,10 @@ Partial Public Class BCFlex6CBForm
                 ' Cell 2 is stored with its sign flipped, as are the uniform loads and joint
                 ' values in this method.
                 FXX = (-DeadLoadDataGridView.Rows(i).Cells(2).Value).ToString()
-                ' Element 7 runs from x = -HPRVathLeft to 0, so a negative location is
-                ' measured from its left end. With HPRVathLeft = 20 and location -5, FYY = 15
+                ' Element 7 runs from x = -S1 to 0, so a negative location is
+                ' measured from its left end. With S1 = 20 and location -5, FYY = 15
                 ' / 20 = 0.7500.
-                FYY = String.Format("{0:0.0000}", Val((HPRVathLeft + CDbl(value1)) / HPRVathLeft))
+                FYY = String.Format("{0:0.0000}", Val((S1 + CDbl(value1)) / S1))
             End If
             If Val(value1) >= 0 And Val(value1) < Dpanelright Then
                 FTheta = "8"
@@ -1017,7 +1017,7 @@ Partial Public Class BCFlex6CBForm
                                   "'FZ'", comments, FXX, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing)
         Next
 
-        ' Displacement control is applied at joint 11, the joint at x = -HPRVathLeft.
+        ' Displacement control is applied at joint 11, the joint at x = -S1.
         ' TextBox11 is stored as typed, neither passed through Val nor negated.
         Dim s04_joint_id1 As String = "11"
         Dim displacement_value As String = TextBox11.Text
