@@ -23,7 +23,7 @@ Partial Public Class BCFlex6CBForm
         Dim L5 = Val(L5TextBox.Text)
         Dim L6 = Val(L6TextBox.Text)
         Dim S1 = Val(TextBox5.Text)
-        Dim Dpanelright = Val(TextBox6.Text)
+        Dim S2 = Val(TextBox6.Text)
         Dim Dpanelleft = Val(TextBox7.Text)
         Dim Dpanel1 = Val(TextBox8.Text)
         Dim Dpanel2 = Val(TextBox9.Text)
@@ -45,8 +45,8 @@ Partial Public Class BCFlex6CBForm
                     MsgBox("                            The value of Location Ri on 'Dead Load' page cannot be less than " & -S1 & ".  Please change the value and try again!                               ", vbInformation)
                     saveOldFail = 1
                     Exit Sub
-                Case Is > Dpanelright + Dpanelleft + Dpanel1 + Dpanel2 + Hcapbeam + Hrampstub
-                    Dim maxRi = Dpanelright + Dpanelleft + Dpanel1 + Dpanel2 + Hcapbeam + Hrampstub
+                Case Is > S2 + Dpanelleft + Dpanel1 + Dpanel2 + Hcapbeam + Hrampstub
+                    Dim maxRi = S2 + Dpanelleft + Dpanel1 + Dpanel2 + Hcapbeam + Hrampstub
                     MsgBox("                            The value of Location Ri on 'Dead Load' page cannot be greater than " & maxRi & ".  Please change the value and try again!                               ", vbInformation)
                     ' Validation runs before any database write, so a rejected location leaves
                     ' every table untouched. The flag tells the caller the save did not
@@ -133,31 +133,31 @@ Partial Public Class BCFlex6CBForm
             End If
             If n = 2 Then
                 jointnum = 2
-                xFlex = Dpanelright
+                xFlex = S2
                 yFlex = 0
                 zFlex = -L2
             End If
             If n = 3 Then
                 jointnum = 3
-                xFlex = Dpanelright + Dpanelleft
+                xFlex = S2 + Dpanelleft
                 yFlex = 0
                 zFlex = -L3
             End If
             If n = 4 Then
                 jointnum = 4
-                xFlex = Dpanelright + Dpanelleft + Dpanel1
+                xFlex = S2 + Dpanelleft + Dpanel1
                 yFlex = 0
                 zFlex = -L4
             End If
             If n = 5 Then
                 jointnum = 5
-                xFlex = Dpanelright + Dpanelleft + Dpanel1 + Dpanel2
+                xFlex = S2 + Dpanelleft + Dpanel1 + Dpanel2
                 yFlex = 0
                 zFlex = -L5
             End If
             If n = 6 Then
                 jointnum = 6
-                xFlex = Dpanelright + Dpanelleft + Dpanel1 + Dpanel2 + Hcapbeam
+                xFlex = S2 + Dpanelleft + Dpanel1 + Dpanel2 + Hcapbeam
                 yFlex = 0
                 zFlex = -L6
             End If
@@ -175,37 +175,37 @@ Partial Public Class BCFlex6CBForm
             End If
             If n = 9 Then
                 jointnum = 13
-                xFlex = Dpanelright
+                xFlex = S2
                 yFlex = 0
                 zFlex = 0
             End If
             If n = 10 Then
                 jointnum = 14
-                xFlex = Dpanelright + Dpanelleft
+                xFlex = S2 + Dpanelleft
                 yFlex = 0
                 zFlex = 0
             End If
             If n = 11 Then
                 jointnum = 15
-                xFlex = Dpanelright + Dpanelleft + Dpanel1
+                xFlex = S2 + Dpanelleft + Dpanel1
                 yFlex = 0
                 zFlex = 0
             End If
             If n = 12 Then
                 jointnum = 16
-                xFlex = Dpanelright + Dpanelleft + Dpanel1 + Dpanel2
+                xFlex = S2 + Dpanelleft + Dpanel1 + Dpanel2
                 yFlex = 0
                 zFlex = 0
             End If
             If n = 13 Then
                 jointnum = 17
-                xFlex = Dpanelright + Dpanelleft + Dpanel1 + Dpanel2 + Hcapbeam
+                xFlex = S2 + Dpanelleft + Dpanel1 + Dpanel2 + Hcapbeam
                 yFlex = 0
                 zFlex = 0
             End If
             If n = 14 Then
                 jointnum = 18
-                xFlex = Dpanelright + Dpanelleft + Dpanel1 + Dpanel2 + Hcapbeam + Hrampstub
+                xFlex = S2 + Dpanelleft + Dpanel1 + Dpanel2 + Hcapbeam + Hrampstub
                 yFlex = 0
                 zFlex = 0
             End If
@@ -958,35 +958,35 @@ Partial Public Class BCFlex6CBForm
                 ' / 20 = 0.7500.
                 FYY = String.Format("{0:0.0000}", Val((S1 + CDbl(value1)) / S1))
             End If
-            If Val(value1) >= 0 And Val(value1) < Dpanelright Then
+            If Val(value1) >= 0 And Val(value1) < S2 Then
                 FTheta = "8"
                 FXX = (-DeadLoadDataGridView.Rows(i).Cells(2).Value).ToString()
-                FYY = String.Format("{0:0.0000}", Val(value1) / Dpanelright)
+                FYY = String.Format("{0:0.0000}", Val(value1) / S2)
             End If
-            If Val(value1) >= Dpanelright And Val(value1) < (Dpanelright + Dpanelleft) Then
+            If Val(value1) >= S2 And Val(value1) < (S2 + Dpanelleft) Then
                 FTheta = "9"
                 FXX = (-DeadLoadDataGridView.Rows(i).Cells(2).Value).ToString()
-                FYY = String.Format("{0:0.0000}", (Val(value1) - Dpanelright) / Dpanelleft)
+                FYY = String.Format("{0:0.0000}", (Val(value1) - S2) / Dpanelleft)
             End If
-            If Val(value1) >= (Dpanelright + Dpanelleft) And Val(value1) < (Dpanelright + Dpanelleft + Dpanel1) Then
+            If Val(value1) >= (S2 + Dpanelleft) And Val(value1) < (S2 + Dpanelleft + Dpanel1) Then
                 FTheta = "10"
                 FXX = (-DeadLoadDataGridView.Rows(i).Cells(2).Value).ToString()
-                FYY = String.Format("{0:0.0000}", (Val(value1) - Dpanelright - Dpanelleft) / Dpanel1)
+                FYY = String.Format("{0:0.0000}", (Val(value1) - S2 - Dpanelleft) / Dpanel1)
             End If
-            If Val(value1) >= (Dpanelright + Dpanelleft + Dpanel1) And Val(value1) < (Dpanelright + Dpanelleft + Dpanel1 + Dpanel2) Then
+            If Val(value1) >= (S2 + Dpanelleft + Dpanel1) And Val(value1) < (S2 + Dpanelleft + Dpanel1 + Dpanel2) Then
                 FTheta = "11"
                 FXX = (-DeadLoadDataGridView.Rows(i).Cells(2).Value).ToString()
-                FYY = String.Format("{0:0.0000}", (Val(value1) - Dpanelright - Dpanelleft - Dpanel1) / Dpanel2)
+                FYY = String.Format("{0:0.0000}", (Val(value1) - S2 - Dpanelleft - Dpanel1) / Dpanel2)
             End If
-            If Val(value1) >= (Dpanelright + Dpanelleft + Dpanel1 + Dpanel2) And Val(value1) < (Dpanelright + Dpanelleft + Dpanel1 + Dpanel2 + Hcapbeam) Then
+            If Val(value1) >= (S2 + Dpanelleft + Dpanel1 + Dpanel2) And Val(value1) < (S2 + Dpanelleft + Dpanel1 + Dpanel2 + Hcapbeam) Then
                 FTheta = "12"
                 FXX = (-DeadLoadDataGridView.Rows(i).Cells(2).Value).ToString()
-                FYY = String.Format("{0:0.0000}", (Val(value1) - Dpanelright - Dpanelleft - Dpanel1 - Dpanel2) / Hcapbeam)
+                FYY = String.Format("{0:0.0000}", (Val(value1) - S2 - Dpanelleft - Dpanel1 - Dpanel2) / Hcapbeam)
             End If
-            If Val(value1) >= (Dpanelright + Dpanelleft + Dpanel1 + Dpanel2 + Hcapbeam) And Val(value1) <= (Dpanelright + Dpanelleft + Dpanel1 + Dpanel2 + Hcapbeam + Hrampstub) Then
+            If Val(value1) >= (S2 + Dpanelleft + Dpanel1 + Dpanel2 + Hcapbeam) And Val(value1) <= (S2 + Dpanelleft + Dpanel1 + Dpanel2 + Hcapbeam + Hrampstub) Then
                 FTheta = "13"
                 FXX = (-DeadLoadDataGridView.Rows(i).Cells(2).Value).ToString()
-                FYY = String.Format("{0:0.0000}", (Val(value1) - Dpanelright - Dpanelleft - Dpanel1 - Dpanel2 - Hcapbeam) / Hrampstub)
+                FYY = String.Format("{0:0.0000}", (Val(value1) - S2 - Dpanelleft - Dpanel1 - Dpanel2 - Hcapbeam) / Hrampstub)
             End If
             adp11SlimboInelant.Insert(pn, CInt("1"), CInt(FTheta), CInt("0"), CInt("0"), FX, "Concentrated Load",
                                       "'FZ'", comments, FXX, FYY, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing)
