@@ -26,7 +26,7 @@ Partial Public Class BCFlex6CBForm
         Dim S2 = Val(TextBox6.Text)
         Dim S3 = Val(TextBox7.Text)
         Dim S4 = Val(TextBox8.Text)
-        Dim Dpanel2 = Val(TextBox9.Text)
+        Dim S5 = Val(TextBox9.Text)
         Dim Hcapbeam = Val(S6TextBox.Text)
         Dim Hrampstub = Val(S7TextBox.Text)
         ' RowCount minus one, so the grid's last row is never read as a load. With an empty
@@ -45,8 +45,8 @@ Partial Public Class BCFlex6CBForm
                     MsgBox("                            The value of Location Ri on 'Dead Load' page cannot be less than " & -S1 & ".  Please change the value and try again!                               ", vbInformation)
                     saveOldFail = 1
                     Exit Sub
-                Case Is > S2 + S3 + S4 + Dpanel2 + Hcapbeam + Hrampstub
-                    Dim maxRi = S2 + S3 + S4 + Dpanel2 + Hcapbeam + Hrampstub
+                Case Is > S2 + S3 + S4 + S5 + Hcapbeam + Hrampstub
+                    Dim maxRi = S2 + S3 + S4 + S5 + Hcapbeam + Hrampstub
                     MsgBox("                            The value of Location Ri on 'Dead Load' page cannot be greater than " & maxRi & ".  Please change the value and try again!                               ", vbInformation)
                     ' Validation runs before any database write, so a rejected location leaves
                     ' every table untouched. The flag tells the caller the save did not
@@ -151,13 +151,13 @@ Partial Public Class BCFlex6CBForm
             End If
             If n = 5 Then
                 jointnum = 5
-                xFlex = S2 + S3 + S4 + Dpanel2
+                xFlex = S2 + S3 + S4 + S5
                 yFlex = 0
                 zFlex = -L5
             End If
             If n = 6 Then
                 jointnum = 6
-                xFlex = S2 + S3 + S4 + Dpanel2 + Hcapbeam
+                xFlex = S2 + S3 + S4 + S5 + Hcapbeam
                 yFlex = 0
                 zFlex = -L6
             End If
@@ -193,19 +193,19 @@ Partial Public Class BCFlex6CBForm
             End If
             If n = 12 Then
                 jointnum = 16
-                xFlex = S2 + S3 + S4 + Dpanel2
+                xFlex = S2 + S3 + S4 + S5
                 yFlex = 0
                 zFlex = 0
             End If
             If n = 13 Then
                 jointnum = 17
-                xFlex = S2 + S3 + S4 + Dpanel2 + Hcapbeam
+                xFlex = S2 + S3 + S4 + S5 + Hcapbeam
                 yFlex = 0
                 zFlex = 0
             End If
             If n = 14 Then
                 jointnum = 18
-                xFlex = S2 + S3 + S4 + Dpanel2 + Hcapbeam + Hrampstub
+                xFlex = S2 + S3 + S4 + S5 + Hcapbeam + Hrampstub
                 yFlex = 0
                 zFlex = 0
             End If
@@ -973,20 +973,20 @@ Partial Public Class BCFlex6CBForm
                 FXX = (-DeadLoadDataGridView.Rows(i).Cells(2).Value).ToString()
                 FYY = String.Format("{0:0.0000}", (Val(value1) - S2 - S3) / S4)
             End If
-            If Val(value1) >= (S2 + S3 + S4) And Val(value1) < (S2 + S3 + S4 + Dpanel2) Then
+            If Val(value1) >= (S2 + S3 + S4) And Val(value1) < (S2 + S3 + S4 + S5) Then
                 FTheta = "11"
                 FXX = (-DeadLoadDataGridView.Rows(i).Cells(2).Value).ToString()
-                FYY = String.Format("{0:0.0000}", (Val(value1) - S2 - S3 - S4) / Dpanel2)
+                FYY = String.Format("{0:0.0000}", (Val(value1) - S2 - S3 - S4) / S5)
             End If
-            If Val(value1) >= (S2 + S3 + S4 + Dpanel2) And Val(value1) < (S2 + S3 + S4 + Dpanel2 + Hcapbeam) Then
+            If Val(value1) >= (S2 + S3 + S4 + S5) And Val(value1) < (S2 + S3 + S4 + S5 + Hcapbeam) Then
                 FTheta = "12"
                 FXX = (-DeadLoadDataGridView.Rows(i).Cells(2).Value).ToString()
-                FYY = String.Format("{0:0.0000}", (Val(value1) - S2 - S3 - S4 - Dpanel2) / Hcapbeam)
+                FYY = String.Format("{0:0.0000}", (Val(value1) - S2 - S3 - S4 - S5) / Hcapbeam)
             End If
-            If Val(value1) >= (S2 + S3 + S4 + Dpanel2 + Hcapbeam) And Val(value1) <= (S2 + S3 + S4 + Dpanel2 + Hcapbeam + Hrampstub) Then
+            If Val(value1) >= (S2 + S3 + S4 + S5 + Hcapbeam) And Val(value1) <= (S2 + S3 + S4 + S5 + Hcapbeam + Hrampstub) Then
                 FTheta = "13"
                 FXX = (-DeadLoadDataGridView.Rows(i).Cells(2).Value).ToString()
-                FYY = String.Format("{0:0.0000}", (Val(value1) - S2 - S3 - S4 - Dpanel2 - Hcapbeam) / Hrampstub)
+                FYY = String.Format("{0:0.0000}", (Val(value1) - S2 - S3 - S4 - S5 - Hcapbeam) / Hrampstub)
             End If
             adp11SlimboInelant.Insert(pn, CInt("1"), CInt(FTheta), CInt("0"), CInt("0"), FX, "Concentrated Load",
                                       "'FZ'", comments, FXX, FYY, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing)
