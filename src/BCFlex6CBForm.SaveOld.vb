@@ -27,7 +27,7 @@ Partial Public Class BCFlex6CBForm
         Dim S3 = Val(TextBox7.Text)
         Dim S4 = Val(TextBox8.Text)
         Dim S5 = Val(TextBox9.Text)
-        Dim Hcapbeam = Val(S6TextBox.Text)
+        Dim S6 = Val(S6TextBox.Text)
         Dim Hrampstub = Val(S7TextBox.Text)
         ' RowCount minus one, so the grid's last row is never read as a load. With an empty
         ' grid this is -1 and both dead-load loops are skipped.
@@ -45,8 +45,8 @@ Partial Public Class BCFlex6CBForm
                     MsgBox("                            The value of Location Ri on 'Dead Load' page cannot be less than " & -S1 & ".  Please change the value and try again!                               ", vbInformation)
                     saveOldFail = 1
                     Exit Sub
-                Case Is > S2 + S3 + S4 + S5 + Hcapbeam + Hrampstub
-                    Dim maxRi = S2 + S3 + S4 + S5 + Hcapbeam + Hrampstub
+                Case Is > S2 + S3 + S4 + S5 + S6 + Hrampstub
+                    Dim maxRi = S2 + S3 + S4 + S5 + S6 + Hrampstub
                     MsgBox("                            The value of Location Ri on 'Dead Load' page cannot be greater than " & maxRi & ".  Please change the value and try again!                               ", vbInformation)
                     ' Validation runs before any database write, so a rejected location leaves
                     ' every table untouched. The flag tells the caller the save did not
@@ -157,7 +157,7 @@ Partial Public Class BCFlex6CBForm
             End If
             If n = 6 Then
                 jointnum = 6
-                xFlex = S2 + S3 + S4 + S5 + Hcapbeam
+                xFlex = S2 + S3 + S4 + S5 + S6
                 yFlex = 0
                 zFlex = -L6
             End If
@@ -199,13 +199,13 @@ Partial Public Class BCFlex6CBForm
             End If
             If n = 13 Then
                 jointnum = 17
-                xFlex = S2 + S3 + S4 + S5 + Hcapbeam
+                xFlex = S2 + S3 + S4 + S5 + S6
                 yFlex = 0
                 zFlex = 0
             End If
             If n = 14 Then
                 jointnum = 18
-                xFlex = S2 + S3 + S4 + S5 + Hcapbeam + Hrampstub
+                xFlex = S2 + S3 + S4 + S5 + S6 + Hrampstub
                 yFlex = 0
                 zFlex = 0
             End If
@@ -978,15 +978,15 @@ Partial Public Class BCFlex6CBForm
                 FXX = (-DeadLoadDataGridView.Rows(i).Cells(2).Value).ToString()
                 FYY = String.Format("{0:0.0000}", (Val(value1) - S2 - S3 - S4) / S5)
             End If
-            If Val(value1) >= (S2 + S3 + S4 + S5) And Val(value1) < (S2 + S3 + S4 + S5 + Hcapbeam) Then
+            If Val(value1) >= (S2 + S3 + S4 + S5) And Val(value1) < (S2 + S3 + S4 + S5 + S6) Then
                 FTheta = "12"
                 FXX = (-DeadLoadDataGridView.Rows(i).Cells(2).Value).ToString()
-                FYY = String.Format("{0:0.0000}", (Val(value1) - S2 - S3 - S4 - S5) / Hcapbeam)
+                FYY = String.Format("{0:0.0000}", (Val(value1) - S2 - S3 - S4 - S5) / S6)
             End If
-            If Val(value1) >= (S2 + S3 + S4 + S5 + Hcapbeam) And Val(value1) <= (S2 + S3 + S4 + S5 + Hcapbeam + Hrampstub) Then
+            If Val(value1) >= (S2 + S3 + S4 + S5 + S6) And Val(value1) <= (S2 + S3 + S4 + S5 + S6 + Hrampstub) Then
                 FTheta = "13"
                 FXX = (-DeadLoadDataGridView.Rows(i).Cells(2).Value).ToString()
-                FYY = String.Format("{0:0.0000}", (Val(value1) - S2 - S3 - S4 - S5 - Hcapbeam) / Hrampstub)
+                FYY = String.Format("{0:0.0000}", (Val(value1) - S2 - S3 - S4 - S5 - S6) / Hrampstub)
             End If
             adp11SlimboInelant.Insert(pn, CInt("1"), CInt(FTheta), CInt("0"), CInt("0"), FX, "Concentrated Load",
                                       "'FZ'", comments, FXX, FYY, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing)
