@@ -28,7 +28,7 @@ Partial Public Class BCFlex6CBForm
         Dim S4 = Val(TextBox8.Text)
         Dim S5 = Val(TextBox9.Text)
         Dim S6 = Val(S6TextBox.Text)
-        Dim Hrampstub = Val(S7TextBox.Text)
+        Dim S7 = Val(S7TextBox.Text)
         ' RowCount minus one, so the grid's last row is never read as a load. With an empty
         ' grid this is -1 and both dead-load loops are skipped.
         Dim deadloadnum = DeadLoadDataGridView.RowCount - 1
@@ -45,8 +45,8 @@ Partial Public Class BCFlex6CBForm
                     MsgBox("                            The value of Location Ri on 'Dead Load' page cannot be less than " & -S1 & ".  Please change the value and try again!                               ", vbInformation)
                     saveOldFail = 1
                     Exit Sub
-                Case Is > S2 + S3 + S4 + S5 + S6 + Hrampstub
-                    Dim maxRi = S2 + S3 + S4 + S5 + S6 + Hrampstub
+                Case Is > S2 + S3 + S4 + S5 + S6 + S7
+                    Dim maxRi = S2 + S3 + S4 + S5 + S6 + S7
                     MsgBox("                            The value of Location Ri on 'Dead Load' page cannot be greater than " & maxRi & ".  Please change the value and try again!                               ", vbInformation)
                     ' Validation runs before any database write, so a rejected location leaves
                     ' every table untouched. The flag tells the caller the save did not
@@ -205,7 +205,7 @@ Partial Public Class BCFlex6CBForm
             End If
             If n = 14 Then
                 jointnum = 18
-                xFlex = S2 + S3 + S4 + S5 + S6 + Hrampstub
+                xFlex = S2 + S3 + S4 + S5 + S6 + S7
                 yFlex = 0
                 zFlex = 0
             End If
@@ -983,10 +983,10 @@ Partial Public Class BCFlex6CBForm
                 FXX = (-DeadLoadDataGridView.Rows(i).Cells(2).Value).ToString()
                 FYY = String.Format("{0:0.0000}", (Val(value1) - S2 - S3 - S4 - S5) / S6)
             End If
-            If Val(value1) >= (S2 + S3 + S4 + S5 + S6) And Val(value1) <= (S2 + S3 + S4 + S5 + S6 + Hrampstub) Then
+            If Val(value1) >= (S2 + S3 + S4 + S5 + S6) And Val(value1) <= (S2 + S3 + S4 + S5 + S6 + S7) Then
                 FTheta = "13"
                 FXX = (-DeadLoadDataGridView.Rows(i).Cells(2).Value).ToString()
-                FYY = String.Format("{0:0.0000}", (Val(value1) - S2 - S3 - S4 - S5 - S6) / Hrampstub)
+                FYY = String.Format("{0:0.0000}", (Val(value1) - S2 - S3 - S4 - S5 - S6) / S7)
             End If
             adp11SlimboInelant.Insert(pn, CInt("1"), CInt(FTheta), CInt("0"), CInt("0"), FX, "Concentrated Load",
                                       "'FZ'", comments, FXX, FYY, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing)
