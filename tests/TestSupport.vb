@@ -88,10 +88,6 @@ Friend Module TestSupport
 
     Friend Const ConnectionString As String = "Provider=Microsoft.Jet.OLEDB.4.0; Data Source=|DataDirectory|\AccessDatabase1.mdb"
 
-    ''' <summary>
-    ''' Makes one of the program's own OleDb classes (the stand-in compiled into Instruct.exe), which
-    ''' the tests cannot name: System.Data holds classes of the same names.
-    ''' </summary>
     ''' <summary>Rows the query finds for a project, through the program's own OleDb classes.</summary>
     Friend Function Query(sql As String, project As String) As List(Of String())
         Dim conn As Object = NewOleDb("OleDbConnection", ConnectionString)
@@ -112,6 +108,10 @@ Friend Module TestSupport
         Return rows
     End Function
 
+    ''' <summary>
+    ''' Makes one of the program's own OleDb classes (the stand-in compiled into Instruct.exe), which
+    ''' the tests cannot name: System.Data holds classes of the same names.
+    ''' </summary>
     Friend Function NewOleDb(ByVal name As String, ByVal ParamArray args() As Object) As Object
         Return Activator.CreateInstance(GetType(Instruct.Struct).Assembly.GetType("System.Data.OleDb." & name), args)
     End Function
