@@ -1045,11 +1045,11 @@ Partial Public Class BCFlex6CBForm
         Next
 
         Dim Element01Active, Element01FzC1, Element01FzC2, Element01FzC3, Element01FzC4, Element01FzC5, Element01FzC6, Element01FzC7 As String
-        Dim Elace_no As String
+        Dim element_no As String
         Dim Element01FzC7str As String
 
         Element01Active = "1"
-        Elace_no = Nothing
+        element_no = Nothing
         Element01FzC4 = "0"
         Element01FzC5 = "0"
         Element01FzC2 = "'CONC'"
@@ -1068,7 +1068,7 @@ Partial Public Class BCFlex6CBForm
 
             'check loads <0
             If Val(Element01FzC7str) < 0 Then
-                Elace_no = "7"
+                element_no = "7"
                 ' The magnitude from cell 2 is negated the same way, so 30 is written as "-30".
                 Element01FzC6 = (-DeadLoadDataGridView.Rows(j).Cells(2).Value).ToString
 
@@ -1081,7 +1081,7 @@ Partial Public Class BCFlex6CBForm
             'check loads >0 and <S2
 
             If Val(Element01FzC7str) >= 0 And Val(Element01FzC7str) < S2 Then
-                Elace_no = "8"
+                element_no = "8"
                 Element01FzC6 = (-DeadLoadDataGridView.Rows(j).Cells(2).Value).ToString
 
                 Element01FzC7 = String.Format("{0:0.0000}", Val(Element01FzC7str) / S2)
@@ -1089,7 +1089,7 @@ Partial Public Class BCFlex6CBForm
 
             'check loads > S2 and < S2 + S3
             If Val(Element01FzC7str) >= S2 And Val(Element01FzC7str) < S2 + S3 Then
-                Elace_no = "9"
+                element_no = "9"
                 Element01FzC6 = (-DeadLoadDataGridView.Rows(j).Cells(2).Value).ToString
                 Element01FzC7 = String.Format("{0:0.0000}", (Val(Element01FzC7str) - S2) / S3)
 
@@ -1098,7 +1098,7 @@ Partial Public Class BCFlex6CBForm
             'check loads > S2+S3 and < S2+S3+S4
 
             If Val(Element01FzC7str) >= S2 + S3 And Val(Element01FzC7str) < S2 + S3 + S4 Then
-                Elace_no = "10"
+                element_no = "10"
                 Element01FzC6 = (-DeadLoadDataGridView.Rows(j).Cells(2).Value).ToString
                 Element01FzC7 = String.Format("{0:0.0000}", (Val(Element01FzC7str) - S2 - S3) / S4)
 
@@ -1106,28 +1106,28 @@ Partial Public Class BCFlex6CBForm
 
             'check loads > S2+S3+S4 and < S2+S3+S4+S5
             If Val(Element01FzC7str) >= S2 + S3 + S4 And Val(Element01FzC7str) < S2 + S3 + S4 + S5 Then
-                Elace_no = "11"
+                element_no = "11"
                 Element01FzC6 = (-DeadLoadDataGridView.Rows(j).Cells(2).Value).ToString
                 Element01FzC7 = String.Format("{0:0.0000}", (Val(Element01FzC7str) - S2 - S3 - S4) / S5)
             End If
 
             'check loads > S2+S3+S4+S5 and < S2+S3+S4+S5+S6
             If Val(Element01FzC7str) >= S2 + S3 + S4 + S5 And Val(Element01FzC7str) < S2 + S3 + S4 + S5 + S6 Then
-                Elace_no = "12"
+                element_no = "12"
                 Element01FzC6 = (-DeadLoadDataGridView.Rows(j).Cells(2).Value).ToString
                 Element01FzC7 = String.Format("{0:0.0000}", (Val(Element01FzC7str) - S2 - S3 - S4 - S5) / S6)
             End If
 
             'check loads > S2+S3+S4+S5+S6 and < S2+S3+S4+S5+S6+S7
             If Val(Element01FzC7str) >= S2 + S3 + S4 + S5 + S6 And Val(Element01FzC7str) <= S2 + S3 + S4 + S5 + S6 + S7 Then
-                Elace_no = "13"
+                element_no = "13"
                 Element01FzC6 = (-DeadLoadDataGridView.Rows(j).Cells(2).Value).ToString
                 Element01FzC7 = String.Format("{0:0.0000}", (Val(Element01FzC7str) - S2 - S3 - S4 - S5 - S6) / S7)
             End If
 
             ' Each range takes its left end, and the last one also S2 + ... + S7, so every
             ' location that passes the check matches one branch.
-            Element01TableAdapter.Insert(pN, CInt(Element01Active), CInt(Elace_no), CInt(Element01FzC4), CInt(Element01FzC5), Element01FzC2, "Concentrated Load", Element01FzC1, Element01FzC3, Element01FzC6, Element01FzC7, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing)
+            Element01TableAdapter.Insert(pN, CInt(Element01Active), CInt(element_no), CInt(Element01FzC4), CInt(Element01FzC5), Element01FzC2, "Concentrated Load", Element01FzC1, Element01FzC3, Element01FzC6, Element01FzC7, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing)
         Next
 
         ' Uniform Distributed Pressure
