@@ -938,8 +938,8 @@ Partial Public Class BCFlex6CBForm
         FXX = Nothing
         FYY = Nothing
         Dim comments As String = "Force in laocal element's Z direction"
-        Dim adp11SlimboInelant As AccessDatabase1DataSetTableAdapters.SOL01_ElementTableAdapter
-        adp11SlimboInelant = New AccessDatabase1DataSetTableAdapters.SOL01_ElementTableAdapter
+        Dim adp11 As AccessDatabase1DataSetTableAdapters.SOL01_ElementTableAdapter
+        adp11 = New AccessDatabase1DataSetTableAdapters.SOL01_ElementTableAdapter
         num1 = 0
         ' Each location is turned into an element number from 7 to 13 and a position along
         ' that element. The seven ranges are the spans between consecutive joints 11 to 18 set
@@ -988,7 +988,7 @@ Partial Public Class BCFlex6CBForm
                 FXX = (-DeadLoadDataGridView.Rows(i).Cells(2).Value).ToString()
                 FYY = String.Format("{0:0.0000}", (Val(value1) - S2 - S3 - S4 - S5 - S6) / S7)
             End If
-            adp11SlimboInelant.Insert(pn, CInt("1"), CInt(FTheta), CInt("0"), CInt("0"), FX, "Concentrated Load",
+            adp11.Insert(pn, CInt("1"), CInt(FTheta), CInt("0"), CInt("0"), FX, "Concentrated Load",
                                       "'FZ'", comments, FXX, FYY, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing)
 
         Next
@@ -1013,7 +1013,7 @@ Partial Public Class BCFlex6CBForm
                 Case 13
                     FXX = (-Val(W7TextBox.Text)).ToString
             End Select
-            adp11SlimboInelant.Insert(pn, CInt("1"), CInt(i), CInt("0"), CInt("0"), FX, "Uniform Load",
+            adp11.Insert(pn, CInt("1"), CInt(i), CInt("0"), CInt("0"), FX, "Uniform Load",
                                   "'FZ'", comments, FXX, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing)
         Next
 
