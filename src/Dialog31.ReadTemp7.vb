@@ -701,17 +701,16 @@ Partial Public Class Dialog31
                 ' Division and multiplication bind before the subtraction, so each value is
                 ' (stressC - (strainB / strainA) * stressA) times the factor in TextBox31. For
                 ' example, stressC 300, strainB 2, strainA 1, stressA 100 and factor 0.5 give
-                ' (300 - 200) * 0.5 = 50, shown as "5.000000E+01". CDbl, unlike Val, raises an
-                ' error on text that is not a number, so each position needs its 1.00, B-group
-                ' and C-group lines before this point. A zero strainA gives an infinite or NaN
-                ' result rather than an error.
-                Dialog34.TextBox8.Text = String.Format("{0:0.000000E+00}", (CDbl(stressC1) - CDbl(strainB1) / CDbl(strainA1) * CDbl(stressA1)) * Val(Dialog34.TextBox31.Text))
-                Dialog34.TextBox9.Text = String.Format("{0:0.000000E+00}", (CDbl(stressC2) - CDbl(strainB2) / CDbl(strainA2) * CDbl(stressA2)) * Val(Dialog34.TextBox31.Text))
-                Dialog34.TextBox10.Text = String.Format("{0:0.000000E+00}", (CDbl(stressC3) - CDbl(strainB3) / CDbl(strainA3) * CDbl(stressA3)) * Val(Dialog34.TextBox31.Text))
-                Dialog34.TextBox11.Text = String.Format("{0:0.000000E+00}", (CDbl(stressC4) - CDbl(strainB4) / CDbl(strainA4) * CDbl(stressA4)) * Val(Dialog34.TextBox31.Text))
-                Dialog34.TextBox12.Text = String.Format("{0:0.000000E+00}", (CDbl(stressC5) - CDbl(strainB5) / CDbl(strainA5) * CDbl(stressA5)) * Val(Dialog34.TextBox31.Text))
-                Dialog34.TextBox13.Text = String.Format("{0:0.000000E+00}", (CDbl(stressC6) - CDbl(strainB6) / CDbl(strainA6) * CDbl(stressA6)) * Val(Dialog34.TextBox31.Text))
-                Dialog34.TextBox14.Text = String.Format("{0:0.000000E+00}", (CDbl(stressC7) - CDbl(strainB7) / CDbl(strainA7) * CDbl(stressA7)) * Val(Dialog34.TextBox31.Text))
+                ' (300 - 200) * 0.5 = 50, shown as "5.000000E+01". Val reads a value of a line the
+                ' position lacks as 0, so a zero strainA, or no 1.00 line, gives an infinite or
+                ' NaN result rather than an error.
+                Dialog34.TextBox8.Text = String.Format("{0:0.000000E+00}", (Val(stressC1) - Val(strainB1) / Val(strainA1) * Val(stressA1)) * Val(Dialog34.TextBox31.Text))
+                Dialog34.TextBox9.Text = String.Format("{0:0.000000E+00}", (Val(stressC2) - Val(strainB2) / Val(strainA2) * Val(stressA2)) * Val(Dialog34.TextBox31.Text))
+                Dialog34.TextBox10.Text = String.Format("{0:0.000000E+00}", (Val(stressC3) - Val(strainB3) / Val(strainA3) * Val(stressA3)) * Val(Dialog34.TextBox31.Text))
+                Dialog34.TextBox11.Text = String.Format("{0:0.000000E+00}", (Val(stressC4) - Val(strainB4) / Val(strainA4) * Val(stressA4)) * Val(Dialog34.TextBox31.Text))
+                Dialog34.TextBox12.Text = String.Format("{0:0.000000E+00}", (Val(stressC5) - Val(strainB5) / Val(strainA5) * Val(stressA5)) * Val(Dialog34.TextBox31.Text))
+                Dialog34.TextBox13.Text = String.Format("{0:0.000000E+00}", (Val(stressC6) - Val(strainB6) / Val(strainA6) * Val(stressA6)) * Val(Dialog34.TextBox31.Text))
+                Dialog34.TextBox14.Text = String.Format("{0:0.000000E+00}", (Val(stressC7) - Val(strainB7) / Val(strainA7) * Val(stressA7)) * Val(Dialog34.TextBox31.Text))
 
                 ' The f8 to f14 boxes show which C-group velocity was kept for each position.
                 ' This is the first one found in the file, as set by the parsing checks.

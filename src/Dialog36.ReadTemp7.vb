@@ -627,17 +627,16 @@ Partial Public Class Dialog36
                     reRun = 0
                     ' The result is (g3 − (f2 / f1) · g1) · TextBox31 for each pair. For example,
                     ' g13 = 8, f12 = 2, f11 = 4, g11 = 6 and TextBox31 = 10 give (8 − 0.5 · 6) ·
-                    ' 10 = 50, shown as "5.000000E+01". The strings here are converted implicitly,
-                    ' not with Val. So every g and f value used needs numeric text, and an empty
-                    ' one raises an exception. An f1 of zero gives an infinite or NaN result
-                    ' through Double division rather than an exception.
-                    Dialog34.TextBox8.Text = String.Format("{0:0.000000E+00}", ((g13 - ((f12 / f11) * g11)) * Val(Dialog34.TextBox31.Text)))
-                    Dialog34.TextBox9.Text = String.Format("{0:0.000000E+00}", ((g23 - ((f22 / f21) * g21)) * Val(Dialog34.TextBox31.Text)))
-                    Dialog34.TextBox10.Text = String.Format("{0:0.000000E+00}", ((g33 - ((f32 / f31) * g31)) * Val(Dialog34.TextBox31.Text)))
-                    Dialog34.TextBox11.Text = String.Format("{0:0.000000E+00}", ((g43 - ((f42 / f41) * g41)) * Val(Dialog34.TextBox31.Text)))
-                    Dialog34.TextBox12.Text = String.Format("{0:0.000000E+00}", ((g53 - ((f52 / f51) * g51)) * Val(Dialog34.TextBox31.Text)))
-                    Dialog34.TextBox13.Text = String.Format("{0:0.000000E+00}", ((g63 - ((f62 / f61) * g61)) * Val(Dialog34.TextBox31.Text)))
-                    Dialog34.TextBox14.Text = String.Format("{0:0.000000E+00}", ((g73 - ((f72 / f71) * g71)) * Val(Dialog34.TextBox31.Text)))
+                    ' 10 = 50, shown as "5.000000E+01". Val reads a value of a row the pair lacks as
+                    ' 0, so an f1 of zero, or no 1.00 row, gives an infinite or NaN result through
+                    ' Double division rather than an exception.
+                    Dialog34.TextBox8.Text = String.Format("{0:0.000000E+00}", ((Val(g13) - ((Val(f12) / Val(f11)) * Val(g11))) * Val(Dialog34.TextBox31.Text)))
+                    Dialog34.TextBox9.Text = String.Format("{0:0.000000E+00}", ((Val(g23) - ((Val(f22) / Val(f21)) * Val(g21))) * Val(Dialog34.TextBox31.Text)))
+                    Dialog34.TextBox10.Text = String.Format("{0:0.000000E+00}", ((Val(g33) - ((Val(f32) / Val(f31)) * Val(g31))) * Val(Dialog34.TextBox31.Text)))
+                    Dialog34.TextBox11.Text = String.Format("{0:0.000000E+00}", ((Val(g43) - ((Val(f42) / Val(f41)) * Val(g41))) * Val(Dialog34.TextBox31.Text)))
+                    Dialog34.TextBox12.Text = String.Format("{0:0.000000E+00}", ((Val(g53) - ((Val(f52) / Val(f51)) * Val(g51))) * Val(Dialog34.TextBox31.Text)))
+                    Dialog34.TextBox13.Text = String.Format("{0:0.000000E+00}", ((Val(g63) - ((Val(f62) / Val(f61)) * Val(g61))) * Val(Dialog34.TextBox31.Text)))
+                    Dialog34.TextBox14.Text = String.Format("{0:0.000000E+00}", ((Val(g73) - ((Val(f72) / Val(f71)) * Val(g71))) * Val(Dialog34.TextBox31.Text)))
                     ' These labels are the slot-3 frequencies, 5.00 to 12.00. They stay empty when
                     ' a pair had none.
                     Dialog34.f8TextBox.Text = f8

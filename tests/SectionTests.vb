@@ -190,6 +190,59 @@ Public Class SectionTests
         Assert.True(Val(shown(1)) > 0 AndAlso Val(shown(2)) > Val(shown(0)))
     End Sub
 
+    ''' <summary>
+    ''' Dialog34's run through either section dialog with a curvature limit below first yield: the
+    ''' control points hold no first-yield row, and the rotations are still put into Dialog34.
+    ''' </summary>
+    <Fact>
+    Public Sub RotationCapacityRunBelowYieldStillFillsDialog34()
+        FreshDatabase()
+        Dim shown As New List(Of String)
+        OnUiThread(Sub()
+                       Dim main As Struct = Global.Instruct.My.MyProject.Forms.Struct
+                       main.Show()
+                       Dim model = NewOneColumnBent(main, "Y1")
+                       model.TextBox42.Text = "20"
+                       For Each circular In {True, False}
+                           Using answers As New ModalAnswers(Sub(d) d.BeginInvoke(Sub()
+                                                                                   Dim fit = DirectCast(d, Dialog34)
+                                                                                   fit.Button1.PerformClick()
+                                                                                   shown.Add(fit.f8TextBox.Text & " " & fit.TextBox8.Text)
+                                                                                   d.DialogResult = DialogResult.Cancel
+                                                                               End Sub),
+                                                             Sub(d)
+                                                                 DirectCast(d, Dialog37).RadioButton1.Checked = circular
+                                                                 DirectCast(d, Dialog37).RadioButton2.Checked = Not circular
+                                                                 d.DialogResult = DialogResult.OK
+                                                             End Sub,
+                                                             Sub(d)
+                                                                 If circular Then
+                                                                     Dim c = DirectCast(d, Dialog31)
+                                                                     Fill({c.TextBox1, c.TextBox2, c.TextBox3, c.TextBox4, c.TextBox5, c.TextBox6, c.TextBox7, c.TextBox8,
+                                                                           c.TextBox9, c.TextBox10, c.STRPERIODTextBox, c.TextBox11, c.TextBox12, c.SPLICELTTextBox, c.Value1TextBox},
+                                                                          {"36", "2", "4", "1600", "1.27", "20", "60", "0.5", "4", "60", "0.5", "29000", "0.01", "-1", "0.00001"})
+                                                                     c.ComboBox1.SelectedIndex = 0
+                                                                     c.BeginInvoke(Sub() c.Button3.PerformClick())
+                                                                 Else
+                                                                     Dim r = DirectCast(d, Dialog36)
+                                                                     Fill({r.TextBox1, r.TextBox2, r.TextBox3, r.TextBox4, r.TextBox5, r.TextBox6, r.TextBox7, r.TextBox8, r.TextBox9,
+                                                                           r.TextBox10, r.TextBox11, r.TextBox22, r.TextBox23, r.TextBox24, r.RHOOPDIATextBox, r.RHOOPSPATextBox,
+                                                                           r.TextBox25, r.STRPERIODTextBox, r.TextBox26, r.TextBox27, r.SPLICELTTextBox, r.Value1TextBox},
+                                                                          {"24", "24", "1.5", "4", "1600", "0.5", "2", "1.0", "4", "0.5", "0", "60", "0.005", "0.005",
+                                                                           "0.5", "4", "60", "0.5", "29000", "0", "-1", "0.00001"})
+                                                                     r.BeginInvoke(Sub() r.Button3.PerformClick())
+                                                                 End If
+                                                             End Sub)
+                               answers.MessageAnswer = DialogResult.OK
+                               AnsweringPMCurve("PMCurve7", 2, Sub() Handler(model, "Button13_Click"))
+                           End Using
+                       Next
+                       main.Dispose()
+                   End Sub)
+        Assert.Equal(2, shown.Count)
+        Assert.All(shown, Sub(s) Assert.StartsWith("10.00 ", s))
+    End Sub
+
     ''' <summary>Dialog34 fits a cubic to seven points of plastic rotation against axial load: points
     ''' taken from a cubic give back its coefficients B0 to B3, in the model's boxes.</summary>
     <Fact>
