@@ -46,6 +46,14 @@ Public Class SectionTests
         Next
     End Sub
 
+    ''' <summary>Dialog31's circular 36 in section, with the given maximum curvature analysed.</summary>
+    Private Shared Sub FillCircular(c As Dialog31, curvatureLimit As String)
+        Fill({c.TextBox1, c.TextBox2, c.TextBox3, c.TextBox4, c.TextBox5, c.TextBox6, c.TextBox7, c.TextBox8,
+              c.TextBox9, c.TextBox10, c.STRPERIODTextBox, c.TextBox11, c.TextBox12, c.SPLICELTTextBox, c.Value1TextBox},
+             {"36", "2", "4", "1600", "1.27", "20", "60", "0.5", "4", "60", "0.5", "29000", "0.01", "-1", curvatureLimit})
+        c.ComboBox1.SelectedIndex = 0
+    End Sub
+
     ''' <summary>File > New > concrete bent > BC, Fix, 1CB: the model form the member dialogs serve.</summary>
     Private Shared Function NewOneColumnBent(main As Struct, name As String) As BCFix1CBForm
         Using New ModalAnswers(Sub(d)
@@ -165,10 +173,7 @@ Public Class SectionTests
                                                          End Sub,
                                                          Sub(d)
                                                              Dim c = DirectCast(d, Dialog31)
-                                                             Fill({c.TextBox1, c.TextBox2, c.TextBox3, c.TextBox4, c.TextBox5, c.TextBox6, c.TextBox7, c.TextBox8,
-                                                                   c.TextBox9, c.TextBox10, c.STRPERIODTextBox, c.TextBox11, c.TextBox12, c.SPLICELTTextBox, c.Value1TextBox},
-                                                                  {"36", "2", "4", "1600", "1.27", "20", "60", "0.5", "4", "60", "0.5", "29000", "0.01", "-1", "0.005"})
-                                                             c.ComboBox1.SelectedIndex = 0
+                                                             FillCircular(c, "0.005")
                                                              c.ComboBox2.SelectedIndex = hingeOption
                                                              c.BeginInvoke(Sub() c.Button3.PerformClick())
                                                          End Sub,
@@ -218,10 +223,7 @@ Public Class SectionTests
                                                              Sub(d)
                                                                  If circular Then
                                                                      Dim c = DirectCast(d, Dialog31)
-                                                                     Fill({c.TextBox1, c.TextBox2, c.TextBox3, c.TextBox4, c.TextBox5, c.TextBox6, c.TextBox7, c.TextBox8,
-                                                                           c.TextBox9, c.TextBox10, c.STRPERIODTextBox, c.TextBox11, c.TextBox12, c.SPLICELTTextBox, c.Value1TextBox},
-                                                                          {"36", "2", "4", "1600", "1.27", "20", "60", "0.5", "4", "60", "0.5", "29000", "0.01", "-1", "0.00001"})
-                                                                     c.ComboBox1.SelectedIndex = 0
+                                                                     FillCircular(c, "0.00001")
                                                                      c.BeginInvoke(Sub() c.Button3.PerformClick())
                                                                  Else
                                                                      Dim r = DirectCast(d, Dialog36)
